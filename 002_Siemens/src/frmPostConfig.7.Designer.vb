@@ -1,0 +1,893 @@
+Partial Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart8()
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_14)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_13)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_12)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_10)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_9)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_5)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_2)
+		Me._SSTab1_TabPage9.Controls.Add(_cmdCode_1)
+		Me._SSTab1_TabPage9.Controls.Add(cmdCodeClear)
+		Me._SSTab1_TabPage9.Controls.Add(txtWindow)
+		Me._SSTab1_TabPage9.Controls.Add(fraMainSections)
+		Me._SSTab1_TabPage9.Controls.Add(lstSectionList)
+		Me._SSTab1_TabPage9.Controls.Add(lblSectionList)
+		Me._SSTab1_TabPage9.Controls.Add(lblSection)
+		Me._SSTab1_TabPage9.Location = New System.Drawing.Point(4, 22)
+		Me._SSTab1_TabPage9.Name = "_SSTab1_TabPage9"
+		Me._SSTab1_TabPage9.Size = New System.Drawing.Size(789, 744)
+		Me._SSTab1_TabPage9.TabIndex = 9
+		Me._SSTab1_TabPage9.Text = "Sections"
+		Me._cmdCode_124.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_124.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_124.Enabled = False
+		Me._cmdCode_124.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_124.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_124, CType(124, Short))
+		Me._cmdCode_124.Location = New System.Drawing.Point(488, 282)
+		Me._cmdCode_124.Name = "_cmdCode_124"
+		Me._cmdCode_124.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_124.Size = New System.Drawing.Size(97, 20)
+		Me._cmdCode_124.TabIndex = 514
+		Me._cmdCode_124.Text = "Revision"
+		Me._cmdCode_124.UseVisualStyleBackColor = False
+		Me._cmdCode_123.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_123.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_123.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_123.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_123, CType(123, Short))
+		Me._cmdCode_123.Location = New System.Drawing.Point(744, 171)
+		Me._cmdCode_123.Name = "_cmdCode_123"
+		Me._cmdCode_123.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_123.Size = New System.Drawing.Size(33, 20)
+		Me._cmdCode_123.TabIndex = 499
+		Me._cmdCode_123.Text = "FZ"
+		Me._cmdCode_123.UseVisualStyleBackColor = False
+		Me._cmdCode_122.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_122.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_122.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_122, CType(122, Short))
+		Me._cmdCode_122.Location = New System.Drawing.Point(712, 171)
+		Me._cmdCode_122.Name = "_cmdCode_122"
+		Me._cmdCode_122.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_122.Size = New System.Drawing.Size(33, 20)
+		Me._cmdCode_122.TabIndex = 498
+		Me._cmdCode_122.Text = "FY"
+		Me._cmdCode_122.UseVisualStyleBackColor = False
+		Me._cmdCode_121.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_121.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_121.Enabled = False
+		Me._cmdCode_121.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_121.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_121, CType(121, Short))
+		Me._cmdCode_121.Location = New System.Drawing.Point(372, 248)
+		Me._cmdCode_121.Name = "_cmdCode_121"
+		Me._cmdCode_121.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_121.Size = New System.Drawing.Size(57, 20)
+		Me._cmdCode_121.TabIndex = 488
+		Me._cmdCode_121.TabStop = False
+		Me._cmdCode_121.Text = "Date"
+		Me._cmdCode_121.UseVisualStyleBackColor = False
+		Me._cmdCode_120.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_120.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_120.Enabled = False
+		Me._cmdCode_120.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_120.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_120, CType(120, Short))
+		Me._cmdCode_120.Location = New System.Drawing.Point(272, 248)
+		Me._cmdCode_120.Name = "_cmdCode_120"
+		Me._cmdCode_120.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_120.Size = New System.Drawing.Size(101, 20)
+		Me._cmdCode_120.TabIndex = 487
+		Me._cmdCode_120.TabStop = False
+		Me._cmdCode_120.Text = "Oper. Number"
+		Me._cmdCode_120.UseVisualStyleBackColor = False
+		Me._cmdCode_118.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_118.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_118.Enabled = False
+		Me._cmdCode_118.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_118.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_118, CType(118, Short))
+		Me._cmdCode_118.Location = New System.Drawing.Point(168, 248)
+		Me._cmdCode_118.Name = "_cmdCode_118"
+		Me._cmdCode_118.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_118.Size = New System.Drawing.Size(105, 20)
+		Me._cmdCode_118.TabIndex = 486
+		Me._cmdCode_118.TabStop = False
+		Me._cmdCode_118.Text = "Customer Name"
+		Me._cmdCode_118.UseVisualStyleBackColor = False
+		Me._cmdCode_119.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_119.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_119.Enabled = False
+		Me._cmdCode_119.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_119.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_119, CType(119, Short))
+		Me._cmdCode_119.Location = New System.Drawing.Point(336, 228)
+		Me._cmdCode_119.Name = "_cmdCode_119"
+		Me._cmdCode_119.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_119.Size = New System.Drawing.Size(93, 20)
+		Me._cmdCode_119.TabIndex = 485
+		Me._cmdCode_119.TabStop = False
+		Me._cmdCode_119.Text = "Programmer"
+		Me._cmdCode_119.UseVisualStyleBackColor = False
+		Me._cmdCode_117.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_117.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_117.Enabled = False
+		Me._cmdCode_117.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_117.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_117, CType(117, Short))
+		Me._cmdCode_117.Location = New System.Drawing.Point(256, 228)
+		Me._cmdCode_117.Name = "_cmdCode_117"
+		Me._cmdCode_117.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_117.Size = New System.Drawing.Size(81, 20)
+		Me._cmdCode_117.TabIndex = 484
+		Me._cmdCode_117.TabStop = False
+		Me._cmdCode_117.Text = "Part Name"
+		Me._cmdCode_117.UseVisualStyleBackColor = False
+		Me._cmdCode_116.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_116.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_116.Enabled = False
+		Me._cmdCode_116.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_116.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_116, CType(116, Short))
+		Me._cmdCode_116.Location = New System.Drawing.Point(168, 228)
+		Me._cmdCode_116.Name = "_cmdCode_116"
+		Me._cmdCode_116.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_116.Size = New System.Drawing.Size(89, 20)
+		Me._cmdCode_116.TabIndex = 483
+		Me._cmdCode_116.TabStop = False
+		Me._cmdCode_116.Text = "Part Number"
+		Me._cmdCode_116.UseVisualStyleBackColor = False
+		Me._cmdCode_115.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_115.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_115.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_115.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_115, CType(115, Short))
+		Me._cmdCode_115.Location = New System.Drawing.Point(364, 149)
+		Me._cmdCode_115.Name = "_cmdCode_115"
+		Me._cmdCode_115.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_115.Size = New System.Drawing.Size(65, 20)
+		Me._cmdCode_115.TabIndex = 470
+		Me._cmdCode_115.TabStop = False
+		Me._cmdCode_115.Text = "Blank"
+		Me._cmdCode_115.UseVisualStyleBackColor = False
+		Me._cmdCode_4.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_4.Enabled = False
+		Me._cmdCode_4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_4, CType(4, Short))
+		Me._cmdCode_4.Location = New System.Drawing.Point(168, 188)
+		Me._cmdCode_4.Name = "_cmdCode_4"
+		Me._cmdCode_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_4.Size = New System.Drawing.Size(129, 20)
+		Me._cmdCode_4.TabIndex = 283
+		Me._cmdCode_4.TabStop = False
+		Me._cmdCode_4.Text = "O Program No."
+		Me._cmdCode_4.UseVisualStyleBackColor = False
+		Me._cmdCode_16.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_16.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_16.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_16, CType(16, Short))
+		Me._cmdCode_16.Location = New System.Drawing.Point(324, 307)
+		Me._cmdCode_16.Name = "_cmdCode_16"
+		Me._cmdCode_16.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_16.Size = New System.Drawing.Size(105, 20)
+		Me._cmdCode_16.TabIndex = 282
+		Me._cmdCode_16.TabStop = False
+		Me._cmdCode_16.Text = "G20 or G21"
+		Me._cmdCode_16.UseVisualStyleBackColor = False
+		Me._cmdCode_3.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_3, CType(3, Short))
+		Me._cmdCode_3.Location = New System.Drawing.Point(296, 149)
+		Me._cmdCode_3.Name = "_cmdCode_3"
+		Me._cmdCode_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_3.Size = New System.Drawing.Size(69, 20)
+		Me._cmdCode_3.TabIndex = 280
+		Me._cmdCode_3.TabStop = False
+		Me._cmdCode_3.Text = "EOL"
+		Me._cmdCode_3.UseVisualStyleBackColor = False
+		Me._cmdCode_114.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_114.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_114.Enabled = False
+		Me._cmdCode_114.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_114.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_114, CType(114, Short))
+		Me._cmdCode_114.Location = New System.Drawing.Point(296, 168)
+		Me._cmdCode_114.Name = "_cmdCode_114"
+		Me._cmdCode_114.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_114.Size = New System.Drawing.Size(133, 20)
+		Me._cmdCode_114.TabIndex = 452
+		Me._cmdCode_114.TabStop = False
+		Me._cmdCode_114.Text = "Program Name"
+		Me._cmdCode_114.UseVisualStyleBackColor = False
+		Me._cmdCode_113.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_113.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_113.Enabled = False
+		Me._cmdCode_113.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_113.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_113, CType(113, Short))
+		Me._cmdCode_113.Location = New System.Drawing.Point(168, 168)
+		Me._cmdCode_113.Name = "_cmdCode_113"
+		Me._cmdCode_113.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_113.Size = New System.Drawing.Size(129, 20)
+		Me._cmdCode_113.TabIndex = 444
+		Me._cmdCode_113.TabStop = False
+		Me._cmdCode_113.Text = "Tool Sequence"
+		Me._cmdCode_113.UseVisualStyleBackColor = False
+		Me._cmdCode_92.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_92.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_92.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_92.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_92, CType(92, Short))
+		Me._cmdCode_92.Location = New System.Drawing.Point(728, 149)
+		Me._cmdCode_92.Name = "_cmdCode_92"
+		Me._cmdCode_92.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_92.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_92.TabIndex = 394
+		Me._cmdCode_92.TabStop = False
+		Me._cmdCode_92.Text = "R"
+		Me._cmdCode_92.UseVisualStyleBackColor = False
+		Me._cmdCode_102.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_102.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_102.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_102.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_102, CType(102, Short))
+		Me._cmdCode_102.Location = New System.Drawing.Point(704, 215)
+		Me._cmdCode_102.Name = "_cmdCode_102"
+		Me._cmdCode_102.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_102.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_102.TabIndex = 393
+		Me._cmdCode_102.TabStop = False
+		Me._cmdCode_102.Text = "Z Offset"
+		Me._cmdCode_102.UseVisualStyleBackColor = False
+		Me._cmdCode_101.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_101.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_101.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_101.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_101, CType(101, Short))
+		Me._cmdCode_101.Location = New System.Drawing.Point(632, 215)
+		Me._cmdCode_101.Name = "_cmdCode_101"
+		Me._cmdCode_101.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_101.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_101.TabIndex = 392
+		Me._cmdCode_101.TabStop = False
+		Me._cmdCode_101.Text = "Y Offset"
+		Me._cmdCode_101.UseVisualStyleBackColor = False
+		Me._cmdCode_100.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_100.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_100.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_100.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_100, CType(100, Short))
+		Me._cmdCode_100.Location = New System.Drawing.Point(560, 215)
+		Me._cmdCode_100.Name = "_cmdCode_100"
+		Me._cmdCode_100.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_100.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_100.TabIndex = 391
+		Me._cmdCode_100.TabStop = False
+		Me._cmdCode_100.Text = "X Offset"
+		Me._cmdCode_100.UseVisualStyleBackColor = False
+		Me._cmdCode_104.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_104.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_104.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_104.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_104, CType(104, Short))
+		Me._cmdCode_104.Location = New System.Drawing.Point(632, 238)
+		Me._cmdCode_104.Name = "_cmdCode_104"
+		Me._cmdCode_104.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_104.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_104.TabIndex = 390
+		Me._cmdCode_104.TabStop = False
+		Me._cmdCode_104.Text = "Next Tool"
+		Me._cmdCode_104.UseVisualStyleBackColor = False
+		Me._cmdCode_105.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_105.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_105.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_105.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_105, CType(105, Short))
+		Me._cmdCode_105.Location = New System.Drawing.Point(704, 238)
+		Me._cmdCode_105.Name = "_cmdCode_105"
+		Me._cmdCode_105.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_105.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_105.TabIndex = 389
+		Me._cmdCode_105.TabStop = False
+		Me._cmdCode_105.Text = "Last Tool"
+		Me._cmdCode_105.UseVisualStyleBackColor = False
+		Me._cmdCode_103.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_103.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_103.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_103.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_103, CType(103, Short))
+		Me._cmdCode_103.Location = New System.Drawing.Point(560, 238)
+		Me._cmdCode_103.Name = "_cmdCode_103"
+		Me._cmdCode_103.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_103.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_103.TabIndex = 388
+		Me._cmdCode_103.TabStop = False
+		Me._cmdCode_103.Text = "First Tool"
+		Me._cmdCode_103.UseVisualStyleBackColor = False
+		Me._cmdCode_106.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_106.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_106.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_106.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_106, CType(106, Short))
+		Me._cmdCode_106.Location = New System.Drawing.Point(584, 282)
+		Me._cmdCode_106.Name = "_cmdCode_106"
+		Me._cmdCode_106.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_106.Size = New System.Drawing.Size(97, 20)
+		Me._cmdCode_106.TabIndex = 387
+		Me._cmdCode_106.TabStop = False
+		Me._cmdCode_106.Text = "Tool Comment"
+		Me._cmdCode_106.UseVisualStyleBackColor = False
+		Me._cmdCode_95.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_95.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_95.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_95.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_95, CType(95, Short))
+		Me._cmdCode_95.Location = New System.Drawing.Point(704, 193)
+		Me._cmdCode_95.Name = "_cmdCode_95"
+		Me._cmdCode_95.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_95.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_95.TabIndex = 386
+		Me._cmdCode_95.TabStop = False
+		Me._cmdCode_95.Text = "Q Shift"
+		Me._cmdCode_95.UseVisualStyleBackColor = False
+		Me._cmdCode_94.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_94.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_94.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_94.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_94, CType(94, Short))
+		Me._cmdCode_94.Location = New System.Drawing.Point(632, 193)
+		Me._cmdCode_94.Name = "_cmdCode_94"
+		Me._cmdCode_94.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_94.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_94.TabIndex = 385
+		Me._cmdCode_94.TabStop = False
+		Me._cmdCode_94.Text = "Q Peck"
+		Me._cmdCode_94.UseVisualStyleBackColor = False
+		Me._cmdCode_98.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_98.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_98.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_98.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_98, CType(98, Short))
+		Me._cmdCode_98.Location = New System.Drawing.Point(488, 215)
+		Me._cmdCode_98.Name = "_cmdCode_98"
+		Me._cmdCode_98.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_98.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_98.TabIndex = 384
+		Me._cmdCode_98.TabStop = False
+		Me._cmdCode_98.Text = "Z Clear"
+		Me._cmdCode_98.UseVisualStyleBackColor = False
+		Me._cmdCode_97.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_97.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_97.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_97.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_97, CType(97, Short))
+		Me._cmdCode_97.Location = New System.Drawing.Point(488, 193)
+		Me._cmdCode_97.Name = "_cmdCode_97"
+		Me._cmdCode_97.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_97.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_97.TabIndex = 383
+		Me._cmdCode_97.TabStop = False
+		Me._cmdCode_97.Text = "Z Rapid"
+		Me._cmdCode_97.UseVisualStyleBackColor = False
+		Me._cmdCode_99.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_99.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_99.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_99.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_99, CType(99, Short))
+		Me._cmdCode_99.Location = New System.Drawing.Point(488, 238)
+		Me._cmdCode_99.Name = "_cmdCode_99"
+		Me._cmdCode_99.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_99.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_99.TabIndex = 382
+		Me._cmdCode_99.TabStop = False
+		Me._cmdCode_99.Text = "Z Depth"
+		Me._cmdCode_99.UseVisualStyleBackColor = False
+		Me._cmdCode_96.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_96.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_96.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_96.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_96, CType(96, Short))
+		Me._cmdCode_96.Location = New System.Drawing.Point(560, 193)
+		Me._cmdCode_96.Name = "_cmdCode_96"
+		Me._cmdCode_96.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_96.Size = New System.Drawing.Size(73, 20)
+		Me._cmdCode_96.TabIndex = 381
+		Me._cmdCode_96.TabStop = False
+		Me._cmdCode_96.Text = "R Clear"
+		Me._cmdCode_96.UseVisualStyleBackColor = False
+		Me._cmdCode_91.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_91.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_91.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_91.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_91, CType(91, Short))
+		Me._cmdCode_91.Location = New System.Drawing.Point(560, 171)
+		Me._cmdCode_91.Name = "_cmdCode_91"
+		Me._cmdCode_91.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_91.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_91.TabIndex = 380
+		Me._cmdCode_91.TabStop = False
+		Me._cmdCode_91.Text = "Z"
+		Me._cmdCode_91.UseVisualStyleBackColor = False
+		Me._cmdCode_90.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_90.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_90.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_90.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_90, CType(90, Short))
+		Me._cmdCode_90.Location = New System.Drawing.Point(536, 171)
+		Me._cmdCode_90.Name = "_cmdCode_90"
+		Me._cmdCode_90.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_90.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_90.TabIndex = 379
+		Me._cmdCode_90.TabStop = False
+		Me._cmdCode_90.Text = "Y"
+		Me._cmdCode_90.UseVisualStyleBackColor = False
+		Me._cmdCode_89.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_89.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_89.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_89.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_89, CType(89, Short))
+		Me._cmdCode_89.Location = New System.Drawing.Point(512, 171)
+		Me._cmdCode_89.Name = "_cmdCode_89"
+		Me._cmdCode_89.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_89.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_89.TabIndex = 378
+		Me._cmdCode_89.TabStop = False
+		Me._cmdCode_89.Text = "X"
+		Me._cmdCode_89.UseVisualStyleBackColor = False
+		Me._cmdCode_88.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_88.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_88.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_88.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_88, CType(88, Short))
+		Me._cmdCode_88.Location = New System.Drawing.Point(488, 171)
+		Me._cmdCode_88.Name = "_cmdCode_88"
+		Me._cmdCode_88.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_88.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_88.TabIndex = 377
+		Me._cmdCode_88.TabStop = False
+		Me._cmdCode_88.Text = "T"
+		Me._cmdCode_88.UseVisualStyleBackColor = False
+		Me._cmdCode_87.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_87.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_87.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_87.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_87, CType(87, Short))
+		Me._cmdCode_87.Location = New System.Drawing.Point(752, 149)
+		Me._cmdCode_87.Name = "_cmdCode_87"
+		Me._cmdCode_87.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_87.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_87.TabIndex = 376
+		Me._cmdCode_87.TabStop = False
+		Me._cmdCode_87.Text = "S"
+		Me._cmdCode_87.UseVisualStyleBackColor = False
+		Me._cmdCode_86.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_86.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_86.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_86.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_86, CType(86, Short))
+		Me._cmdCode_86.Location = New System.Drawing.Point(704, 149)
+		Me._cmdCode_86.Name = "_cmdCode_86"
+		Me._cmdCode_86.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_86.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_86.TabIndex = 375
+		Me._cmdCode_86.TabStop = False
+		Me._cmdCode_86.Text = "P"
+		Me._cmdCode_86.UseVisualStyleBackColor = False
+		Me._cmdCode_85.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_85.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_85.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_85.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_85, CType(85, Short))
+		Me._cmdCode_85.Location = New System.Drawing.Point(680, 149)
+		Me._cmdCode_85.Name = "_cmdCode_85"
+		Me._cmdCode_85.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_85.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_85.TabIndex = 374
+		Me._cmdCode_85.TabStop = False
+		Me._cmdCode_85.Text = "L"
+		Me._cmdCode_85.UseVisualStyleBackColor = False
+		Me._cmdCode_83.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_83.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_83.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_83.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_83, CType(83, Short))
+		Me._cmdCode_83.Location = New System.Drawing.Point(656, 149)
+		Me._cmdCode_83.Name = "_cmdCode_83"
+		Me._cmdCode_83.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_83.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_83.TabIndex = 373
+		Me._cmdCode_83.TabStop = False
+		Me._cmdCode_83.Text = "J"
+		Me._cmdCode_83.UseVisualStyleBackColor = False
+		Me._cmdCode_82.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_82.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_82.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_82.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_82, CType(82, Short))
+		Me._cmdCode_82.Location = New System.Drawing.Point(632, 149)
+		Me._cmdCode_82.Name = "_cmdCode_82"
+		Me._cmdCode_82.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_82.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_82.TabIndex = 372
+		Me._cmdCode_82.TabStop = False
+		Me._cmdCode_82.Text = "I"
+		Me._cmdCode_82.UseVisualStyleBackColor = False
+		Me._cmdCode_81.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_81.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_81.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_81.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_81, CType(81, Short))
+		Me._cmdCode_81.Location = New System.Drawing.Point(608, 149)
+		Me._cmdCode_81.Name = "_cmdCode_81"
+		Me._cmdCode_81.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_81.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_81.TabIndex = 371
+		Me._cmdCode_81.TabStop = False
+		Me._cmdCode_81.Text = "H"
+		Me._cmdCode_81.UseVisualStyleBackColor = False
+		Me._cmdCode_80.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_80.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_80.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_80.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_80, CType(80, Short))
+		Me._cmdCode_80.Location = New System.Drawing.Point(584, 149)
+		Me._cmdCode_80.Name = "_cmdCode_80"
+		Me._cmdCode_80.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_80.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_80.TabIndex = 370
+		Me._cmdCode_80.TabStop = False
+		Me._cmdCode_80.Text = "F"
+		Me._cmdCode_80.UseVisualStyleBackColor = False
+		Me._cmdCode_79.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_79.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_79.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_79.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_79, CType(79, Short))
+		Me._cmdCode_79.Location = New System.Drawing.Point(560, 149)
+		Me._cmdCode_79.Name = "_cmdCode_79"
+		Me._cmdCode_79.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_79.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_79.TabIndex = 369
+		Me._cmdCode_79.TabStop = False
+		Me._cmdCode_79.Text = "D"
+		Me._cmdCode_79.UseVisualStyleBackColor = False
+		Me._cmdCode_78.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_78.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_78.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_78.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_78, CType(78, Short))
+		Me._cmdCode_78.Location = New System.Drawing.Point(536, 149)
+		Me._cmdCode_78.Name = "_cmdCode_78"
+		Me._cmdCode_78.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_78.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_78.TabIndex = 368
+		Me._cmdCode_78.TabStop = False
+		Me._cmdCode_78.Text = "C"
+		Me._cmdCode_78.UseVisualStyleBackColor = False
+		Me._cmdCode_77.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_77.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_77.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_77.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_77, CType(77, Short))
+		Me._cmdCode_77.Location = New System.Drawing.Point(512, 149)
+		Me._cmdCode_77.Name = "_cmdCode_77"
+		Me._cmdCode_77.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_77.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_77.TabIndex = 367
+		Me._cmdCode_77.TabStop = False
+		Me._cmdCode_77.Text = "B"
+		Me._cmdCode_77.UseVisualStyleBackColor = False
+		Me._cmdCode_76.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_76.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_76.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_76.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_76, CType(76, Short))
+		Me._cmdCode_76.Location = New System.Drawing.Point(488, 149)
+		Me._cmdCode_76.Name = "_cmdCode_76"
+		Me._cmdCode_76.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_76.Size = New System.Drawing.Size(25, 20)
+		Me._cmdCode_76.TabIndex = 366
+		Me._cmdCode_76.TabStop = False
+		Me._cmdCode_76.Text = "A"
+		Me._cmdCode_76.UseVisualStyleBackColor = False
+		Me._cmdCode_75.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_75.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_75.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_75.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_75, CType(75, Short))
+		Me._cmdCode_75.Location = New System.Drawing.Point(672, 361)
+		Me._cmdCode_75.Name = "_cmdCode_75"
+		Me._cmdCode_75.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_75.Size = New System.Drawing.Size(105, 20)
+		Me._cmdCode_75.TabIndex = 365
+		Me._cmdCode_75.TabStop = False
+		Me._cmdCode_75.Text = "Misc. M Code"
+		Me._cmdCode_75.UseVisualStyleBackColor = False
+		Me.txtCode.AcceptsReturn = True
+		Me.txtCode.BackColor = System.Drawing.SystemColors.Window
+		Me.txtCode.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.txtCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.txtCode.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.txtCode.Location = New System.Drawing.Point(672, 383)
+		Me.txtCode.MaxLength = 0
+		Me.txtCode.Name = "txtCode"
+		Me.txtCode.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.txtCode.Size = New System.Drawing.Size(105, 20)
+		Me.txtCode.TabIndex = 364
+		Me.txtCode.TabStop = False
+		Me._cmdCode_74.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_74.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_74.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_74.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_74, CType(74, Short))
+		Me._cmdCode_74.Location = New System.Drawing.Point(672, 338)
+		Me._cmdCode_74.Name = "_cmdCode_74"
+		Me._cmdCode_74.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_74.Size = New System.Drawing.Size(105, 20)
+		Me._cmdCode_74.TabIndex = 363
+		Me._cmdCode_74.TabStop = False
+		Me._cmdCode_74.Text = "Misc. G Code"
+		Me._cmdCode_74.UseVisualStyleBackColor = False
+		Me._cmdCode_66.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_66.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_66.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_66.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_66, CType(66, Short))
+		Me._cmdCode_66.Location = New System.Drawing.Point(728, 459)
+		Me._cmdCode_66.Name = "_cmdCode_66"
+		Me._cmdCode_66.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_66.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_66.TabIndex = 362
+		Me._cmdCode_66.TabStop = False
+		Me._cmdCode_66.Text = "M14"
+		Me._cmdCode_66.UseVisualStyleBackColor = False
+		Me._cmdCode_65.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_65.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_65.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_65.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_65, CType(65, Short))
+		Me._cmdCode_65.Location = New System.Drawing.Point(680, 459)
+		Me._cmdCode_65.Name = "_cmdCode_65"
+		Me._cmdCode_65.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_65.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_65.TabIndex = 361
+		Me._cmdCode_65.TabStop = False
+		Me._cmdCode_65.Text = "M13"
+		Me._cmdCode_65.UseVisualStyleBackColor = False
+		Me._cmdCode_72.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_72.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_72.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_72.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_72, CType(72, Short))
+		Me._cmdCode_72.Location = New System.Drawing.Point(488, 503)
+		Me._cmdCode_72.Name = "_cmdCode_72"
+		Me._cmdCode_72.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_72.Size = New System.Drawing.Size(145, 20)
+		Me._cmdCode_72.TabIndex = 360
+		Me._cmdCode_72.TabStop = False
+		Me._cmdCode_72.Text = "M07-M08-M09"
+		Me._cmdCode_72.UseVisualStyleBackColor = False
+		Me._cmdCode_71.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_71.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_71.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_71.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_71, CType(71, Short))
+		Me._cmdCode_71.Location = New System.Drawing.Point(680, 481)
+		Me._cmdCode_71.Name = "_cmdCode_71"
+		Me._cmdCode_71.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_71.Size = New System.Drawing.Size(97, 20)
+		Me._cmdCode_71.TabIndex = 359
+		Me._cmdCode_71.TabStop = False
+		Me._cmdCode_71.Text = "M03 or M04"
+		Me._cmdCode_71.UseVisualStyleBackColor = False
+		Me._cmdCode_70.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_70.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_70.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_70.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_70, CType(70, Short))
+		Me._cmdCode_70.Location = New System.Drawing.Point(632, 481)
+		Me._cmdCode_70.Name = "_cmdCode_70"
+		Me._cmdCode_70.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_70.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_70.TabIndex = 358
+		Me._cmdCode_70.TabStop = False
+		Me._cmdCode_70.Text = "M99"
+		Me._cmdCode_70.UseVisualStyleBackColor = False
+		Me._cmdCode_69.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_69.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_69.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_69.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_69, CType(69, Short))
+		Me._cmdCode_69.Location = New System.Drawing.Point(584, 481)
+		Me._cmdCode_69.Name = "_cmdCode_69"
+		Me._cmdCode_69.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_69.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_69.TabIndex = 357
+		Me._cmdCode_69.TabStop = False
+		Me._cmdCode_69.Text = "M98"
+		Me._cmdCode_69.UseVisualStyleBackColor = False
+		Me._cmdCode_68.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_68.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_68.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_68.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_68, CType(68, Short))
+		Me._cmdCode_68.Location = New System.Drawing.Point(536, 481)
+		Me._cmdCode_68.Name = "_cmdCode_68"
+		Me._cmdCode_68.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_68.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_68.TabIndex = 356
+		Me._cmdCode_68.TabStop = False
+		Me._cmdCode_68.Text = "M30"
+		Me._cmdCode_68.UseVisualStyleBackColor = False
+		Me._cmdCode_67.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_67.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_67.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_67.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_67, CType(67, Short))
+		Me._cmdCode_67.Location = New System.Drawing.Point(488, 481)
+		Me._cmdCode_67.Name = "_cmdCode_67"
+		Me._cmdCode_67.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_67.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_67.TabIndex = 355
+		Me._cmdCode_67.TabStop = False
+		Me._cmdCode_67.Text = "M19"
+		Me._cmdCode_67.UseVisualStyleBackColor = False
+		Me._cmdCode_64.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_64.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_64.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_64.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_64, CType(64, Short))
+		Me._cmdCode_64.Location = New System.Drawing.Point(632, 459)
+		Me._cmdCode_64.Name = "_cmdCode_64"
+		Me._cmdCode_64.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_64.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_64.TabIndex = 354
+		Me._cmdCode_64.TabStop = False
+		Me._cmdCode_64.Text = "M09"
+		Me._cmdCode_64.UseVisualStyleBackColor = False
+		Me._cmdCode_63.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_63.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_63.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_63.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_63, CType(63, Short))
+		Me._cmdCode_63.Location = New System.Drawing.Point(584, 459)
+		Me._cmdCode_63.Name = "_cmdCode_63"
+		Me._cmdCode_63.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_63.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_63.TabIndex = 353
+		Me._cmdCode_63.TabStop = False
+		Me._cmdCode_63.Text = "M08"
+		Me._cmdCode_63.UseVisualStyleBackColor = False
+		Me._cmdCode_62.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_62.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_62.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_62.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_62, CType(62, Short))
+		Me._cmdCode_62.Location = New System.Drawing.Point(536, 459)
+		Me._cmdCode_62.Name = "_cmdCode_62"
+		Me._cmdCode_62.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_62.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_62.TabIndex = 352
+		Me._cmdCode_62.TabStop = False
+		Me._cmdCode_62.Text = "M07"
+		Me._cmdCode_62.UseVisualStyleBackColor = False
+		Me._cmdCode_61.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_61.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_61.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_61.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_61, CType(61, Short))
+		Me._cmdCode_61.Location = New System.Drawing.Point(488, 459)
+		Me._cmdCode_61.Name = "_cmdCode_61"
+		Me._cmdCode_61.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_61.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_61.TabIndex = 351
+		Me._cmdCode_61.TabStop = False
+		Me._cmdCode_61.Text = "M06"
+		Me._cmdCode_61.UseVisualStyleBackColor = False
+		Me._cmdCode_60.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_60.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_60.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_60.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_60, CType(60, Short))
+		Me._cmdCode_60.Location = New System.Drawing.Point(728, 437)
+		Me._cmdCode_60.Name = "_cmdCode_60"
+		Me._cmdCode_60.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_60.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_60.TabIndex = 350
+		Me._cmdCode_60.TabStop = False
+		Me._cmdCode_60.Text = "M05"
+		Me._cmdCode_60.UseVisualStyleBackColor = False
+		Me._cmdCode_59.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_59.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_59.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_59.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_59, CType(59, Short))
+		Me._cmdCode_59.Location = New System.Drawing.Point(680, 437)
+		Me._cmdCode_59.Name = "_cmdCode_59"
+		Me._cmdCode_59.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_59.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_59.TabIndex = 349
+		Me._cmdCode_59.TabStop = False
+		Me._cmdCode_59.Text = "M04"
+		Me._cmdCode_59.UseVisualStyleBackColor = False
+		Me._cmdCode_58.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_58.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_58.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_58.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_58, CType(58, Short))
+		Me._cmdCode_58.Location = New System.Drawing.Point(632, 437)
+		Me._cmdCode_58.Name = "_cmdCode_58"
+		Me._cmdCode_58.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_58.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_58.TabIndex = 348
+		Me._cmdCode_58.TabStop = False
+		Me._cmdCode_58.Text = "M03"
+		Me._cmdCode_58.UseVisualStyleBackColor = False
+		Me._cmdCode_57.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_57.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_57.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_57.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_57, CType(57, Short))
+		Me._cmdCode_57.Location = New System.Drawing.Point(584, 437)
+		Me._cmdCode_57.Name = "_cmdCode_57"
+		Me._cmdCode_57.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_57.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_57.TabIndex = 347
+		Me._cmdCode_57.TabStop = False
+		Me._cmdCode_57.Text = "M02"
+		Me._cmdCode_57.UseVisualStyleBackColor = False
+		Me._cmdCode_56.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_56.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_56.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_56.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_56, CType(56, Short))
+		Me._cmdCode_56.Location = New System.Drawing.Point(536, 437)
+		Me._cmdCode_56.Name = "_cmdCode_56"
+		Me._cmdCode_56.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_56.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_56.TabIndex = 346
+		Me._cmdCode_56.TabStop = False
+		Me._cmdCode_56.Text = "M01"
+		Me._cmdCode_56.UseVisualStyleBackColor = False
+		Me._cmdCode_55.BackColor = System.Drawing.SystemColors.Control
+		Me._cmdCode_55.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmdCode_55.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmdCode_55.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.cmdCode.SetIndex(_cmdCode_55, CType(55, Short))
+		Me._cmdCode_55.Location = New System.Drawing.Point(488, 437)
+		Me._cmdCode_55.Name = "_cmdCode_55"
+		Me._cmdCode_55.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmdCode_55.Size = New System.Drawing.Size(49, 20)
+		Me._cmdCode_55.TabIndex = 345
+		Me._cmdCode_55.TabStop = False
+		Me._cmdCode_55.Text = "M00"
+		Me._cmdCode_55.UseVisualStyleBackColor = False
+		Me.frmModal.BackColor = System.Drawing.SystemColors.Control
+		Me.frmModal.Controls.Add(_optModal_2)
+		Me.frmModal.Controls.Add(_optModal_1)
+		Me.frmModal.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.frmModal.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.frmModal.Location = New System.Drawing.Point(488, 342)
+		Me.frmModal.Name = "frmModal"
+		Me.frmModal.Padding = New System.Windows.Forms.Padding(0)
+		Me.frmModal.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.frmModal.Size = New System.Drawing.Size(105, 53)
+		Me.frmModal.TabIndex = 342
+		Me.frmModal.TabStop = False
+		Me.frmModal.Text = "Modal Flag"
+		Me._optModal_2.BackColor = System.Drawing.SystemColors.Control
+		Me._optModal_2.Cursor = System.Windows.Forms.Cursors.Default
+
+	End Sub
+#End Region
+End Class

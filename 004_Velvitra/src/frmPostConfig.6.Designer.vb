@@ -1,0 +1,66 @@
+Partial Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents fraReaming As System.Windows.Forms.GroupBox
+	Public WithEvents _chkBackBore_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBackBore_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBackBore_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBackBore_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBackBore_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _fraOperBackBore_1 As System.Windows.Forms.GroupBox
+	Public WithEvents _chkBoreDwell_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBoreDwell_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBoreDwell_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBoreDwell_4 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBoreDwell_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBoreDwell_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _fraOperBoreDwell_1 As System.Windows.Forms.GroupBox
+	Public WithEvents _chkFineBore_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkFineBore_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkFineBore_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkFineBore_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkFineBore_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _fraOperFineBore_1 As System.Windows.Forms.GroupBox
+	Public WithEvents _chkBore_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBore_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBore_4 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBore_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkBore_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _fraOperBoring_1 As System.Windows.Forms.GroupBox
+	Public WithEvents fraboring As System.Windows.Forms.GroupBox
+	Public WithEvents _lblMachineCode_7 As System.Windows.Forms.Label
+	Public WithEvents _SSTab1_TabPage6 As System.Windows.Forms.TabPage
+	Public WithEvents chkRevision As System.Windows.Forms.CheckBox
+	Public WithEvents txtRevision As System.Windows.Forms.TextBox
+	Public WithEvents _lblSetup_18 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_18 As System.Windows.Forms.GroupBox
+	Public WithEvents txtZMax As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_17 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_17 As System.Windows.Forms.GroupBox
+	Public WithEvents txtZMin As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_16 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_16 As System.Windows.Forms.GroupBox
+	Public WithEvents txtYMax As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_4 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_15 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_15 As System.Windows.Forms.GroupBox
+	Public WithEvents txtYMin As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_14 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_14 As System.Windows.Forms.GroupBox
+	Public WithEvents txtXMax As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_13 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_13 As System.Windows.Forms.GroupBox
+	Public WithEvents txtXMin As System.Windows.Forms.TextBox
+	Public WithEvents _chkMinMax_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_12 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_12 As System.Windows.Forms.GroupBox
+	Public WithEvents chkDate As System.Windows.Forms.CheckBox
+	Public WithEvents txtDate As System.Windows.Forms.TextBox
+	Public WithEvents _lblSetup_11 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_11 As System.Windows.Forms.GroupBox
+#End Region 
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmMachineType
+    Inherits System.Windows.Forms.Form
+
+End Class

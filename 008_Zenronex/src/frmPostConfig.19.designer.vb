@@ -1,0 +1,50 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbrToolBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents CloseSource As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Open As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Save As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Delete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Print As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Cut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Copy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Paste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Undo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Help As System.Windows.Forms.ToolStripButton
+    Friend WithEvents txtCAMWorksVersion As System.Windows.Forms.TextBox
+    Friend WithEvents chkCAMWorksVersion As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCAMWorksVersionDate As System.Windows.Forms.TextBox
+    Friend WithEvents chkCAMWorksVersionDate As System.Windows.Forms.CheckBox
+    Friend WithEvents txtLibraryVersion As System.Windows.Forms.TextBox
+    Friend WithEvents chkLibraryVersion As System.Windows.Forms.CheckBox
+    Friend WithEvents txtLibrarySubVersion As System.Windows.Forms.TextBox
+    Friend WithEvents chkLibrarySubVersion As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLicenseExperationDate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSysLicense As System.Windows.Forms.CheckBox
+    Public WithEvents opt8Axis As System.Windows.Forms.RadioButton
+    Public WithEvents opt6Axis As System.Windows.Forms.RadioButton
+    Public WithEvents chkSortByTurret As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowBaxisOffsetRear As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowFirstFeedSyncCannedCycle As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowMAXRPMOper As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowPartMAXRPM As System.Windows.Forms.CheckBox
+    Public WithEvents chkSignIFront As System.Windows.Forms.CheckBox
+    Public WithEvents chkSignXFront As System.Windows.Forms.CheckBox
+    Public WithEvents chkOperMaxRPMModal As System.Windows.Forms.CheckBox
+    Public WithEvents chkForceMaxRPMPerToolChange As System.Windows.Forms.CheckBox
+    Public WithEvents chkSeqPerTurret As System.Windows.Forms.CheckBox
+    Public WithEvents chkFilePerTurret As System.Windows.Forms.CheckBox
+    Friend WithEvents fraRear1Setup As System.Windows.Forms.GroupBox
+    Friend WithEvents fraRear1MainSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtRear1MainZPreset As System.Windows.Forms.TextBox
+    Friend WithEvents lblRear1MainZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear1MainZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtRear1MainXPreset As System.Windows.Forms.TextBox
+    Friend WithEvents lblRear1MainXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear1MainXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraRear1SubSpindle As System.Windows.Forms.GroupBox
+End Class

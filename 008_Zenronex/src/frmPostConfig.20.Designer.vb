@@ -1,0 +1,63 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Friend WithEvents txtRear1SubXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear1SubXPreset As System.Windows.Forms.Label
+	Friend WithEvents chkRear1SubXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtRear1SubZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear1SubZPreset As System.Windows.Forms.Label
+	Friend WithEvents chkRear1SubZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraRear2Setup As System.Windows.Forms.GroupBox
+    Friend WithEvents fraRear2SubSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtRear2SubXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear2SubXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear2SubXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtRear2SubZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear2SubZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear2SubZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraRear2MainSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtRear2MainXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear2MainXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear2MainXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtRear2MainZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblRear2MainZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkRear2MainZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraFront1Setup As System.Windows.Forms.GroupBox
+    Friend WithEvents fraFront1SubSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFront1SubXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront1SubXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront1SubXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtFront1SubZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront1SubZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront1SubZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraFront1MainSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFront1MainXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront1MainXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront1MainXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtFront1MainZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront1MainZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront1MainZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraFront2Setup As System.Windows.Forms.GroupBox
+    Friend WithEvents fraFront2SubSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFront2SubXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront2SubXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront2SubXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtFront2SubZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront2SubZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront2SubZPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents fraFront2MainSpindle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtFront2MainXPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront2MainXPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront2MainXPreset As System.Windows.Forms.CheckBox
+    Friend WithEvents txtFront2MainZPreset As System.Windows.Forms.TextBox
+	Friend WithEvents lblFront2MainZPreset As System.Windows.Forms.Label
+    Friend WithEvents chkFront2MainZPreset As System.Windows.Forms.CheckBox
+    Public WithEvents chkTurnOperSetup As System.Windows.Forms.CheckBox
+    Public WithEvents chkWorkCoordinate As System.Windows.Forms.CheckBox
+    Public WithEvents chkWorkSubCoordinates As System.Windows.Forms.CheckBox
+    Public WithEvents chkGenericPost As System.Windows.Forms.CheckBox
+    Public WithEvents optSpindleOp As System.Windows.Forms.RadioButton
+    Public WithEvents cmdRear1SubXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear1SubZPreset As System.Windows.Forms.Button
+#End Region
+End Class

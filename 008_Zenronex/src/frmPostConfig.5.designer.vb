@@ -1,0 +1,65 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents txtCustomerName As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_12 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_12 As System.Windows.Forms.GroupBox
+    Public WithEvents chkProgrammer As System.Windows.Forms.CheckBox
+    Public WithEvents txtProgrammer As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_13 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_13 As System.Windows.Forms.GroupBox
+    Public WithEvents chkOperationNumber As System.Windows.Forms.CheckBox
+    Public WithEvents txtOperationNumber As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_14 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_14 As System.Windows.Forms.GroupBox
+    Public WithEvents chkDate As System.Windows.Forms.CheckBox
+    Public WithEvents txtDate As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_15 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_15 As System.Windows.Forms.GroupBox
+    Public WithEvents txtMaxrpm As System.Windows.Forms.TextBox
+    Public WithEvents chkMaxrpm As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_9 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_9 As System.Windows.Forms.GroupBox
+    Public WithEvents txtCoord As System.Windows.Forms.TextBox
+    Public WithEvents chkCoord As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_4 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_4 As System.Windows.Forms.GroupBox
+    Public WithEvents chkRevision As System.Windows.Forms.CheckBox
+    Public WithEvents txtRevision As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_17 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_17 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTab1_TabPage7 As System.Windows.Forms.TabPage
+    Public WithEvents _chkOperCW_2 As System.Windows.Forms.CheckBox
+    Public WithEvents txtMachineCode As System.Windows.Forms.TextBox
+    Public WithEvents cmdMachineCancel As System.Windows.Forms.Button
+    Public WithEvents lblOptionalStop As System.Windows.Forms.Label
+    Public WithEvents lblOptStop As System.Windows.Forms.Label
+    Public WithEvents fraOptStop As System.Windows.Forms.GroupBox
+    Public WithEvents txtAttachCode As System.Windows.Forms.TextBox
+    Public WithEvents _chkOperCW_1 As System.Windows.Forms.CheckBox
+    Public WithEvents lblProgramStop As System.Windows.Forms.Label
+    Public WithEvents lblProStop As System.Windows.Forms.Label
+    Public WithEvents fraProStop As System.Windows.Forms.GroupBox
+    Public WithEvents lblAttachCode As System.Windows.Forms.Label
+    Public WithEvents _SSTab1_TabPage8 As System.Windows.Forms.TabPage
+    Public WithEvents _cmdCode_125 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_124 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_123 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_122 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_33 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_41 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_40 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_39 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_7 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_6 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_37 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_38 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_42 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_43 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_44 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_45 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_36 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_121 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_120 As System.Windows.Forms.Button
+#End Region
+End Class

@@ -1,0 +1,60 @@
+Partial Friend Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _cmdCode_51 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_35 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_34 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_32 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_31 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_30 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_29 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_28 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_24 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_23 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_22 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_50 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_49 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_47 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_11 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_27 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_26 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_25 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_21 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_20 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_19 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_15 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_14 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_13 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_12 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_10 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_9 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_5 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_2 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_1 As System.Windows.Forms.Button
+	Public WithEvents cmdCodeClear As System.Windows.Forms.Button
+	Public WithEvents c As System.Windows.Forms.TextBox
+	Public WithEvents _optSection_6 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_5 As System.Windows.Forms.RadioButton
+	Public WithEvents fraMainSections As System.Windows.Forms.GroupBox
+	Public WithEvents lstSectionList As System.Windows.Forms.ListBox
+	Public WithEvents lblSectionList As System.Windows.Forms.Label
+	Public WithEvents lblSection As System.Windows.Forms.Label
+	Public WithEvents _SSTab1_TabPage9 As System.Windows.Forms.TabPage
+	Public WithEvents SSTab1 As System.Windows.Forms.TabControl
+	Public WithEvents cboGlobal As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents cboMetric As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents chkBar As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkCutoff As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkDrill As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkGroove As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkIntFormat As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkMisc As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkNumFormat As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkOperCW As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkProfile As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+#End Region 
+End Class

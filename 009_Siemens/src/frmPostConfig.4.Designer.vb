@@ -1,0 +1,62 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents _cmdSelect_3 As System.Windows.Forms.Button
+    Public WithEvents txtOptionalCode As System.Windows.Forms.TextBox
+    Public WithEvents _chkTail_1 As System.Windows.Forms.CheckBox
+    Public WithEvents fraTailstock As System.Windows.Forms.GroupBox
+    Public WithEvents _chkBar_11 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_10 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_15 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_14 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_9 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_8 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_7 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_6 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_5 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_3 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_2 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_1 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_13 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_12 As System.Windows.Forms.CheckBox
+    Public WithEvents _chkBar_4 As System.Windows.Forms.CheckBox
+    Public WithEvents fraBarPuller As System.Windows.Forms.GroupBox
+    Public WithEvents fraOptional As System.Windows.Forms.GroupBox
+    Public WithEvents lblOptionalCode As System.Windows.Forms.Label
+    Public WithEvents _SSTab1_TabPage5 As System.Windows.Forms.TabPage
+    Public WithEvents txtBoreCode As System.Windows.Forms.TextBox
+    Public WithEvents txtDrillCode As System.Windows.Forms.TextBox
+    Public WithEvents txtMill3DCode As System.Windows.Forms.TextBox
+    Public WithEvents txtMillCode As System.Windows.Forms.TextBox
+    Public WithEvents lblDummytxtboxes As System.Windows.Forms.Label
+    Public WithEvents lblFuture As System.Windows.Forms.Label
+    Public WithEvents _SSTab1_TabPage6 As System.Windows.Forms.TabPage
+    Public WithEvents lblSetupCode As System.Windows.Forms.Label
+    Public WithEvents txtZPreset As System.Windows.Forms.TextBox
+    Public WithEvents chkZPreset As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_5 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_5 As System.Windows.Forms.GroupBox
+    Public WithEvents txtSetupMatDefault As System.Windows.Forms.TextBox
+    Public WithEvents chkSetupMat As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_3 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_3 As System.Windows.Forms.GroupBox
+    Public WithEvents txtSetupProDefault As System.Windows.Forms.TextBox
+    Public WithEvents chkSetupProNum As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_1 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_1 As System.Windows.Forms.GroupBox
+    Public WithEvents txtSetupCode As System.Windows.Forms.TextBox
+    Public WithEvents txtXPreset As System.Windows.Forms.TextBox
+    Public WithEvents chkXPreset As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_6 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_6 As System.Windows.Forms.GroupBox
+    Public WithEvents txtProName As System.Windows.Forms.TextBox
+    Public WithEvents chkProName As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_2 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_2 As System.Windows.Forms.GroupBox
+    Public WithEvents txtPartNumber As System.Windows.Forms.TextBox
+    Public WithEvents chkPartNumber As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_10 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_10 As System.Windows.Forms.GroupBox
+    Public WithEvents txtPartName As System.Windows.Forms.TextBox
+#End Region 
+End Class

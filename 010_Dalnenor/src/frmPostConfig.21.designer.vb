@@ -1,0 +1,60 @@
+Partial Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Friend WithEvents tbrToolBar As System.Windows.Forms.ToolStrip
+	Friend WithEvents CloseSource As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Open As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Save As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Delete As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Print As System.Windows.Forms.ToolStripButton
+	Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents Cut As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Copy As System.Windows.Forms.ToolStripButton
+	Friend WithEvents Paste As System.Windows.Forms.ToolStripButton
+	Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents Undo As System.Windows.Forms.ToolStripButton
+	Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents Help As System.Windows.Forms.ToolStripButton
+    Public WithEvents GroupBox1 As GroupBox
+    Friend WithEvents fraCAMWorksVersion As GroupBox
+    Friend WithEvents lblCAMWorksVersion As Label
+    Friend WithEvents txtCAMWorksVersion As TextBox
+    Friend WithEvents txtCAMWorksVersionDate As TextBox
+    Friend WithEvents chkCAMWorksVersionDate As CheckBox
+    Friend WithEvents lblCAMWorksVersionDate As Label
+    Friend WithEvents chkCAMWorksVersion As CheckBox
+    Friend WithEvents fraLibraryVersion As GroupBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents txtLibraryVersion As TextBox
+    Friend WithEvents chkLibrarySubVersion As CheckBox
+    Friend WithEvents txtLibrarySubVersion As TextBox
+    Friend WithEvents chkLibraryVersion As CheckBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents fraPostLicense As GroupBox
+    Friend WithEvents chkSysLicense As CheckBox
+    Friend WithEvents chkLicenseExperationDate As CheckBox
+    Friend WithEvents chkCylindrical As CheckBox
+    Friend WithEvents chkProbe As CheckBox
+    Friend WithEvents chkGenericPost As CheckBox
+    Friend WithEvents chkMill3AxisOnly As CheckBox
+    Friend WithEvents chkNoSetFile As CheckBox
+    Friend WithEvents chkWorldCoordinates As CheckBox
+    Friend WithEvents chkGunDrillingCannedCycles As CheckBox
+    Friend WithEvents chkLongCodeGunDrilling As CheckBox
+    Friend WithEvents chkLongCodeDrilling As CheckBox
+    Friend WithEvents chkLengthDiameterOffsets As CheckBox
+    Friend WithEvents txt5thUnlock As TextBox
+    Friend WithEvents txt5thLock As TextBox
+    Friend WithEvents lbl5thUnlock As Label
+    Friend WithEvents lbl5thLock As Label
+    Friend WithEvents txt4thUnlock As TextBox
+    Friend WithEvents lbl4thUnlock As Label
+    Friend WithEvents txt4thLock As TextBox
+    Friend WithEvents lbl4thLock As Label
+    Friend WithEvents chkReverseFeedrate As CheckBox
+    Friend WithEvents chk5thLock As CheckBox
+    Friend WithEvents chk4thLock As CheckBox
+    Friend WithEvents cmdKinFile As Button
+    Friend WithEvents fra5AxisMultiaxis As GroupBox
+#End Region 
+End Class

@@ -1,0 +1,63 @@
+Partial Friend Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents txtProName As System.Windows.Forms.TextBox
+	Public WithEvents chkProName As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_2 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_2 As System.Windows.Forms.GroupBox
+	Public WithEvents txtCoord As System.Windows.Forms.TextBox
+	Public WithEvents chkCoord As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_5 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_5 As System.Windows.Forms.GroupBox
+	Public WithEvents txtSetupCode As System.Windows.Forms.TextBox
+	Public WithEvents txtSetupProDefault As System.Windows.Forms.TextBox
+	Public WithEvents chkSetupProNum As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_1 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_1 As System.Windows.Forms.GroupBox
+	Public WithEvents txtSetupMatDefault As System.Windows.Forms.TextBox
+	Public WithEvents chkSetupMat As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_3 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_3 As System.Windows.Forms.GroupBox
+	Public WithEvents txtSetupThickDefault As System.Windows.Forms.TextBox
+	Public WithEvents chkSetupThick As System.Windows.Forms.CheckBox
+	Public WithEvents _lblSetup_4 As System.Windows.Forms.Label
+	Public WithEvents _fraSetup_4 As System.Windows.Forms.GroupBox
+	Public WithEvents lblSetupCode As System.Windows.Forms.Label
+	Public WithEvents lblSectionName As System.Windows.Forms.Label
+	Public WithEvents _SSTab1_TabPage7 As System.Windows.Forms.TabPage
+	Public WithEvents lblAttachCode As System.Windows.Forms.Label
+	Public WithEvents _chkOperCW_1 As System.Windows.Forms.CheckBox
+	Public WithEvents lblProgramStop As System.Windows.Forms.Label
+	Public WithEvents lblProStop As System.Windows.Forms.Label
+	Public WithEvents fraProStop As System.Windows.Forms.GroupBox
+	Public WithEvents txtAttachCode As System.Windows.Forms.TextBox
+	Public WithEvents _chkOperCW_2 As System.Windows.Forms.CheckBox
+	Public WithEvents txtMachineCode As System.Windows.Forms.TextBox
+	Public WithEvents cmdMachineCancel As System.Windows.Forms.Button
+	Public WithEvents lblOptionalStop As System.Windows.Forms.Label
+	Public WithEvents lblOptStop As System.Windows.Forms.Label
+	Public WithEvents fraOptStop As System.Windows.Forms.GroupBox
+	Public WithEvents _SSTab1_TabPage8 As System.Windows.Forms.TabPage
+	Public WithEvents lblSection As System.Windows.Forms.Label
+	Public WithEvents lblSectionList As System.Windows.Forms.Label
+	Public WithEvents lstSectionList As System.Windows.Forms.ListBox
+	Public WithEvents _optSection_6 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_7 As System.Windows.Forms.RadioButton
+	Public WithEvents _optSection_8 As System.Windows.Forms.RadioButton
+	Public WithEvents fraMainSections As System.Windows.Forms.GroupBox
+	Public WithEvents txtWindow As System.Windows.Forms.TextBox
+	Public WithEvents cmdCodeClear As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_1 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_2 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_5 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_9 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_10 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_12 As System.Windows.Forms.Button
+	Public WithEvents _cmdCode_13 As System.Windows.Forms.Button
+#End Region 
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents _cmdCode_78 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_79 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_80 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_81 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_82 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_83 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_85 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_86 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_87 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_88 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_89 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_90 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_91 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_96 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_99 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_97 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_98 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_94 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_95 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_106 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_103 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_105 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_104 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_100 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_101 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_102 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_92 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_113 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_114 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_3 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_16 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_4 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_115 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_116 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_117 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_119 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_118 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_120 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_121 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_122 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_123 As System.Windows.Forms.Button
+    Public WithEvents _cmdCode_124 As System.Windows.Forms.Button
+    Public WithEvents _SSTab1_TabPage9 As System.Windows.Forms.TabPage
+    Public WithEvents SSTab1 As System.Windows.Forms.TabControl
+    Public WithEvents cboGlobal As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cboMetric As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents chkBackBore As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkBore As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkBoreDwell As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkCurve As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkDrill As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkFineBore As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkFree As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkIntFormat As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkLace As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkMMisc As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+#End Region 
+End Class

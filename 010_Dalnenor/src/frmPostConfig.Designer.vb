@@ -1,0 +1,67 @@
+Partial Friend Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents txtMachCode As System.Windows.Forms.TextBox
+	Public WithEvents tmrCheckKey As System.Windows.Forms.Timer
+    Public WithEvents _SSTab1_TabPage0 As TabPage
+	Public WithEvents _optMulti_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _optMulti_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _fraMultiType_2 As System.Windows.Forms.GroupBox
+	Public WithEvents _optMulti_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _optMulti_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optMulti_1 As System.Windows.Forms.RadioButton
+	Public WithEvents _fraMultiType_1 As System.Windows.Forms.GroupBox
+	Public WithEvents txtTiltTrailing As System.Windows.Forms.TextBox
+	Public WithEvents txtRotateTrailing As System.Windows.Forms.TextBox
+	Public WithEvents txtTilt As System.Windows.Forms.TextBox
+	Public WithEvents txtRotation As System.Windows.Forms.TextBox
+	Public WithEvents lblTiltTrailing As System.Windows.Forms.Label
+	Public WithEvents lblRotateTrailing As System.Windows.Forms.Label
+	Public WithEvents lblTilt As System.Windows.Forms.Label
+	Public WithEvents lblRotation As System.Windows.Forms.Label
+	Public WithEvents fraMulti As System.Windows.Forms.GroupBox
+	Public WithEvents _cboMetric_1 As System.Windows.Forms.ComboBox
+	Public WithEvents lblShiftPlaces As System.Windows.Forms.Label
+	Public WithEvents fraMetric As System.Windows.Forms.GroupBox
+	Public WithEvents _chkIntFormat_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkIntFormat_1 As System.Windows.Forms.CheckBox
+	Public WithEvents fraInteger As System.Windows.Forms.GroupBox
+	Public WithEvents _cboGlobal_3 As System.Windows.Forms.ComboBox
+	Public WithEvents _cboGlobal_2 As System.Windows.Forms.ComboBox
+	Public WithEvents _cboGlobal_1 As System.Windows.Forms.ComboBox
+	Public WithEvents lblIntLeft As System.Windows.Forms.Label
+	Public WithEvents lblRightDec As System.Windows.Forms.Label
+	Public WithEvents lblLeftDec As System.Windows.Forms.Label
+	Public WithEvents fraGlobal As System.Windows.Forms.GroupBox
+	Public WithEvents _chkNumFormat_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkNumFormat_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkNumFormat_2 As System.Windows.Forms.CheckBox
+	Public WithEvents fraNumber As System.Windows.Forms.GroupBox
+	Public WithEvents fraFormat As System.Windows.Forms.GroupBox
+    Public WithEvents txtMaxLine As TextBox
+	Public WithEvents chkSpaces As System.Windows.Forms.CheckBox
+	Public WithEvents lblMaxLine As System.Windows.Forms.Label
+	Public WithEvents fraMisc As System.Windows.Forms.GroupBox
+	Public WithEvents _optQuad_5 As System.Windows.Forms.RadioButton
+	Public WithEvents _optQuad_4 As System.Windows.Forms.RadioButton
+	Public WithEvents _optQuad_3 As System.Windows.Forms.RadioButton
+	Public WithEvents _optQuad_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optQuad_1 As System.Windows.Forms.RadioButton
+	Public WithEvents fraArcQuadrants As System.Windows.Forms.GroupBox
+	Public WithEvents _optArc_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optArc_1 As System.Windows.Forms.RadioButton
+	Public WithEvents fraArcCenter As System.Windows.Forms.GroupBox
+	Public WithEvents fraArcs As System.Windows.Forms.GroupBox
+	Public WithEvents _chkMacroRotate_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkMacroRotate_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkMacroRotate_2 As System.Windows.Forms.CheckBox
+	Public WithEvents fraMacroRotate As System.Windows.Forms.GroupBox
+	Public WithEvents _optMacroCall_2 As System.Windows.Forms.RadioButton
+	Public WithEvents _optMacroCall_1 As System.Windows.Forms.RadioButton
+	Public WithEvents fraMacroCall As System.Windows.Forms.GroupBox
+	Public WithEvents fraMacros As System.Windows.Forms.GroupBox
+    Public WithEvents txtHeaderCode As TextBox
+	Public WithEvents lblHeaderCode As System.Windows.Forms.Label
+	Public WithEvents _SSTab1_TabPage1 As TabPage
+#End Region 
+End Class

@@ -1,0 +1,60 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents cboLeftPlaces As System.Windows.Forms.ComboBox
+    Public WithEvents lblIntLeft As System.Windows.Forms.Label
+    Public WithEvents lblRightDec As System.Windows.Forms.Label
+    Public WithEvents lblLeftDec As System.Windows.Forms.Label
+    Public WithEvents fraNumber As System.Windows.Forms.GroupBox
+    Public WithEvents chkNumLeadingFormat As System.Windows.Forms.CheckBox
+    Public WithEvents chkNumDecimalFormat As System.Windows.Forms.CheckBox
+    Public WithEvents chkNumTrailingFormat As System.Windows.Forms.CheckBox
+    Public WithEvents _fraMisc_0 As System.Windows.Forms.GroupBox
+    Public WithEvents chkNoSetFile As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowMAXRPMOper As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowPartMAXRPM As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowFirstFeedSyncCannedCycle As System.Windows.Forms.CheckBox
+    Public WithEvents chkAllowBaxisOffsetRear As System.Windows.Forms.CheckBox
+    Public WithEvents chkSortByTurret As System.Windows.Forms.CheckBox
+    Public WithEvents fraSystem As System.Windows.Forms.GroupBox
+    Public WithEvents opt8Axis As System.Windows.Forms.RadioButton
+    Public WithEvents opt6Axis As System.Windows.Forms.RadioButton
+    Public WithEvents opt2Axis As System.Windows.Forms.RadioButton
+    Public WithEvents opt4Axis As System.Windows.Forms.RadioButton
+    Public WithEvents chkDualSpindle As System.Windows.Forms.CheckBox
+    Public WithEvents txtMaxLine As System.Windows.Forms.TextBox
+    Public WithEvents chkSpaces As System.Windows.Forms.CheckBox
+    Public WithEvents lblMaxLine As System.Windows.Forms.Label
+    Public WithEvents txtHeaderCode As System.Windows.Forms.TextBox
+    Public WithEvents lblHeaderCode As System.Windows.Forms.Label
+    Public WithEvents fraArcs As System.Windows.Forms.GroupBox
+    Public WithEvents fraArcQuadrants As System.Windows.Forms.GroupBox
+    Public WithEvents optQuadLines As System.Windows.Forms.RadioButton
+    Public WithEvents optQuad360 As System.Windows.Forms.RadioButton
+    Public WithEvents optQuad359 As System.Windows.Forms.RadioButton
+    Public WithEvents optQuad180 As System.Windows.Forms.RadioButton
+    Public WithEvents optQuad90 As System.Windows.Forms.RadioButton
+    Public WithEvents fraArcCenter As System.Windows.Forms.GroupBox
+    Public WithEvents optArcRadial As System.Windows.Forms.RadioButton
+    Public WithEvents optArcCenter As System.Windows.Forms.RadioButton
+    Public WithEvents lblMiscCode As System.Windows.Forms.Label
+    Public WithEvents lblLibrary As System.Windows.Forms.Label
+    Public WithEvents txtMiscCode As System.Windows.Forms.TextBox
+    Public WithEvents fraPostMisc As System.Windows.Forms.GroupBox
+    Public WithEvents fraTail As System.Windows.Forms.GroupBox
+    Public WithEvents txtTailOut As System.Windows.Forms.TextBox
+    Public WithEvents txtTailIn As System.Windows.Forms.TextBox
+    Public WithEvents lblTailOut As System.Windows.Forms.Label
+    Public WithEvents lblTailIn As System.Windows.Forms.Label
+    Public WithEvents fraGCodeStyle As System.Windows.Forms.GroupBox
+    Public WithEvents optC As System.Windows.Forms.RadioButton
+    Public WithEvents optB As System.Windows.Forms.RadioButton
+    Public WithEvents optA As System.Windows.Forms.RadioButton
+    Public WithEvents fraConfig As System.Windows.Forms.GroupBox
+    Public WithEvents chkWorkSubCoordinates As System.Windows.Forms.CheckBox
+    Public WithEvents chkWorkCoordinate As System.Windows.Forms.CheckBox
+    Public WithEvents chkTurnMillOperSetup As System.Windows.Forms.CheckBox
+    Public WithEvents chkSeqPerTurret As System.Windows.Forms.CheckBox
+    Public WithEvents chkFilePerTurret As System.Windows.Forms.CheckBox
+#End Region 
+End Class

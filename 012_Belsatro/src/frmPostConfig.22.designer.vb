@@ -1,0 +1,56 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents chkPartNumber As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_10 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_11 As System.Windows.Forms.GroupBox
+    Public WithEvents txtPartName As System.Windows.Forms.TextBox
+    Public WithEvents chkPartName As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_11 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_12 As System.Windows.Forms.GroupBox
+    Public WithEvents chkCustomerName As System.Windows.Forms.CheckBox
+    Public WithEvents txtCustomerName As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_12 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_13 As System.Windows.Forms.GroupBox
+    Public WithEvents chkProgrammer As System.Windows.Forms.CheckBox
+    Public WithEvents txtProgrammer As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_13 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_14 As System.Windows.Forms.GroupBox
+    Public WithEvents chkOperationNumber As System.Windows.Forms.CheckBox
+    Public WithEvents txtOperationNumber As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_14 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_15 As System.Windows.Forms.GroupBox
+    Public WithEvents chkDate As System.Windows.Forms.CheckBox
+    Public WithEvents txtDate As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_15 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_9 As System.Windows.Forms.GroupBox
+    Public WithEvents txtMaxrpm As System.Windows.Forms.TextBox
+    Public WithEvents chkMaxrpm As System.Windows.Forms.CheckBox
+    Public WithEvents _lblSetup_9 As System.Windows.Forms.Label
+    Public WithEvents _fraSetup_17 As System.Windows.Forms.GroupBox
+    Public WithEvents chkRevision As System.Windows.Forms.CheckBox
+    Public WithEvents txtRevision As System.Windows.Forms.TextBox
+    Public WithEvents _lblSetup_17 As System.Windows.Forms.Label
+    Public WithEvents cmdFront2SubZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear2SubXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdFront2MainXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdFront2MainZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear2SubZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear2MainXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear2MainZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdFront1SubXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdFront1SubZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear1SubXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRear1SubZPreset As System.Windows.Forms.Button
+    Public WithEvents cmdRevision As System.Windows.Forms.Button
+    Public WithEvents cmdG21SemiAutothreadC As System.Windows.Forms.Button
+    Public WithEvents cmdG94G95BC As System.Windows.Forms.Button
+    Public WithEvents cmdXFinish As System.Windows.Forms.Button
+    Public WithEvents cmdThreadFirstCut As System.Windows.Forms.Button
+    Public WithEvents cmdThreadHeight As System.Windows.Forms.Button
+    Public WithEvents cmdTaper As System.Windows.Forms.Button
+    Public WithEvents cmdQSeq As System.Windows.Forms.Button
+    Public WithEvents cmdPSeq As System.Windows.Forms.Button
+    Public WithEvents cmdZFinish As System.Windows.Forms.Button
+    Public WithEvents cmdCutAmount As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdInfeedAngle As System.Windows.Forms.Button
+    Public WithEvents cmdBarXRapid As System.Windows.Forms.Button
+    Public WithEvents cmdBarXDepth As System.Windows.Forms.Button
+    Public WithEvents cmdBarZRapid As System.Windows.Forms.Button
+    Public WithEvents cmdFront2SubXPreset As System.Windows.Forms.Button
+    Public WithEvents cmdDate As System.Windows.Forms.Button
+    Public WithEvents cmdOperationNumber As System.Windows.Forms.Button
+    Public WithEvents cmdCustomerName As System.Windows.Forms.Button
+    Public WithEvents cmdProgrammer As System.Windows.Forms.Button
+    Public WithEvents cmdPartName As System.Windows.Forms.Button
+    Public WithEvents cmdPartNumber As System.Windows.Forms.Button
+    Public WithEvents cmdBlankLine As System.Windows.Forms.Button
+    Public WithEvents cmdOProgramNumber As System.Windows.Forms.Button
+    Public WithEvents cmdG20G21AB As System.Windows.Forms.Button
+    Public WithEvents cmdEOL As System.Windows.Forms.Button
+    Public WithEvents cmdProgramName As System.Windows.Forms.Button
+    Public WithEvents cmdToolSeq As System.Windows.Forms.Button
+    Public WithEvents cmdR As System.Windows.Forms.Button
+    Public WithEvents cmdG94BC As System.Windows.Forms.Button
+    Public WithEvents cmdG92SemiAutothreadA As System.Windows.Forms.Button
+    Public WithEvents cmdG78CannedThreadC As System.Windows.Forms.Button
+    Public WithEvents cmdNextTool As System.Windows.Forms.Button
+    Public WithEvents cmdLastTool As System.Windows.Forms.Button
+    Public WithEvents cmdFirstTool As System.Windows.Forms.Button
+    Public WithEvents cmdToolComment As System.Windows.Forms.Button
+    Public WithEvents cmdG72FinishC As System.Windows.Forms.Button
+    Public WithEvents cmdSubPeck As System.Windows.Forms.Button
+    Public WithEvents cmdG74FaceRoughC As System.Windows.Forms.Button
+    Public WithEvents cmdG70G71C As System.Windows.Forms.Button
+    Public WithEvents cmdG76DrillingC As System.Windows.Forms.Button
+    Public WithEvents cmdG73ODRoughC As System.Windows.Forms.Button
+    Public WithEvents cmdZ As System.Windows.Forms.Button
+    Public WithEvents cmdPartsCatcherIn As System.Windows.Forms.Button
+    Public WithEvents cmdX As System.Windows.Forms.Button
+    Public WithEvents cmdT As System.Windows.Forms.Button
+    Public WithEvents cmdS As System.Windows.Forms.Button
+    Public WithEvents cmdP As System.Windows.Forms.Button
+    Public WithEvents cmdBarFeed As System.Windows.Forms.Button
+    Public WithEvents cmdK As System.Windows.Forms.Button
+    Public WithEvents cmdI As System.Windows.Forms.Button
+    Public WithEvents cmdG71C As System.Windows.Forms.Button
+    Public WithEvents cmdF As System.Windows.Forms.Button
+    Public WithEvents cmdG70C As System.Windows.Forms.Button
+    Public WithEvents cmdBarZPullout As System.Windows.Forms.Button
+    Public WithEvents cmdPartsCatcherOut As System.Windows.Forms.Button
+    Public WithEvents cmdBarZDepth As System.Windows.Forms.Button
+    Public WithEvents cmdMiscMCode As System.Windows.Forms.Button
+    Public WithEvents txtCode As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdMiscGCode As System.Windows.Forms.Button
+    Public WithEvents cmdM14 As System.Windows.Forms.Button
+    Public WithEvents cmdM13 As System.Windows.Forms.Button
+    Public WithEvents cmdM07M08M09 As System.Windows.Forms.Button
+    Public WithEvents cmdM03M04 As System.Windows.Forms.Button
+    Public WithEvents cmdM99 As System.Windows.Forms.Button
+    Public WithEvents cmdM98 As System.Windows.Forms.Button
+    Public WithEvents cmdM30 As System.Windows.Forms.Button
+    Public WithEvents cmdM19 As System.Windows.Forms.Button
+    Public WithEvents cmdM09 As System.Windows.Forms.Button
+    Public WithEvents cmdM08 As System.Windows.Forms.Button
+    Public WithEvents cmdM07 As System.Windows.Forms.Button
+    Public WithEvents cmdM06 As System.Windows.Forms.Button
+    Public WithEvents cmdM05 As System.Windows.Forms.Button
+    Public WithEvents cmdM04 As System.Windows.Forms.Button
+    Public WithEvents cmdM03 As System.Windows.Forms.Button
+    Public WithEvents cmdM02 As System.Windows.Forms.Button
+    Public WithEvents cmdM01 As System.Windows.Forms.Button
+    Public WithEvents cmdM00 As System.Windows.Forms.Button
+    Public WithEvents fraModal As System.Windows.Forms.GroupBox
+    Public WithEvents optNoneModal As System.Windows.Forms.RadioButton
+    Public WithEvents optModal As System.Windows.Forms.RadioButton
+    Public WithEvents cmdPercent As System.Windows.Forms.Button
+    Public WithEvents cmdG33BC As System.Windows.Forms.Button
+    Public WithEvents cmdM13M14 As System.Windows.Forms.Button
+    Public WithEvents cmdXZero As System.Windows.Forms.Button
+    Public WithEvents cmdWZero As System.Windows.Forms.Button
+    Public WithEvents cmdZZero As System.Windows.Forms.Button
+    Public WithEvents cmdUZero As System.Windows.Forms.Button
+    Public WithEvents cmdG95BC As System.Windows.Forms.Button
+    Public WithEvents cmdG92PresetBC As System.Windows.Forms.Button
+    Public WithEvents cmdOperationName As System.Windows.Forms.Button
+    Public WithEvents cmdG50PresetA As System.Windows.Forms.Button
+    Public WithEvents cmdG21AB As System.Windows.Forms.Button
+    Public WithEvents cmdG20AB As System.Windows.Forms.Button
+    Public WithEvents cmdG90G91BC As System.Windows.Forms.Button
+    Public WithEvents cmdG98G99A As System.Windows.Forms.Button
+    Public WithEvents cmdG99A As System.Windows.Forms.Button
+    Public WithEvents cmdG98A As System.Windows.Forms.Button
+    Public WithEvents cmdG97ABC As System.Windows.Forms.Button
+    Public WithEvents cmdG96ABC As System.Windows.Forms.Button
+    Public WithEvents cmdG76CannedThreadAB As System.Windows.Forms.Button
+    Public WithEvents cmdG74DrillingAB As System.Windows.Forms.Button
+    Public WithEvents cmdG72FaceRoughAB As System.Windows.Forms.Button
+    Public WithEvents cmdG71ODRoughAB As System.Windows.Forms.Button
+    Public WithEvents cmdG70FinishAB As System.Windows.Forms.Button
+    Public WithEvents cmdG41G42ABC As System.Windows.Forms.Button
+    Public WithEvents cmdG42ABC As System.Windows.Forms.Button
+    Public WithEvents cmdG41ABC As System.Windows.Forms.Button
+    Public WithEvents cmdG96G97ABC As System.Windows.Forms.Button
+End Class

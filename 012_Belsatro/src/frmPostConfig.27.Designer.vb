@@ -1,0 +1,62 @@
+Partial Class frmPostConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents cmdG87Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG86Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG85Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG84Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG83Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG82Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG81Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG76Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG74Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG73Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG54G59Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG59Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG58Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG57Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG56Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG55Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG41G42Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG42Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG41Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG92Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG91Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG90Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG80Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG02G03Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG54Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG49Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG43Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG40Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG30Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG28Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG19Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG18Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG17Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG04Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG01Mill As System.Windows.Forms.Button
+	Public WithEvents cmdG00Mill As System.Windows.Forms.Button
+	Protected WithEvents cmdColonProgramNumberMill As System.Windows.Forms.Button
+	Public WithEvents cmdSeqNumberMill As System.Windows.Forms.Button
+	Public WithEvents cmdTemplateCommandMill As System.Windows.Forms.Button
+	Public WithEvents cmdClearMillText As System.Windows.Forms.Button
+	Public WithEvents txtMillSections As System.Windows.Forms.TextBox
+	Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+	Public WithEvents optMillTool As System.Windows.Forms.RadioButton
+	Public WithEvents optMillMisc As System.Windows.Forms.RadioButton
+	Public WithEvents optMillRapid As System.Windows.Forms.RadioButton
+	Public WithEvents optMillFeed As System.Windows.Forms.RadioButton
+	Public WithEvents optMillCannedDrill As System.Windows.Forms.RadioButton
+	Public WithEvents MillSectionList As System.Windows.Forms.ListBox
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents lblMillSection As System.Windows.Forms.Label
+	Public WithEvents lblMillOperCode As System.Windows.Forms.Label
+	Public WithEvents _fra2Axis_0 As System.Windows.Forms.GroupBox
+	Public WithEvents _fra2Axis_4 As System.Windows.Forms.GroupBox
+	Friend WithEvents chkMillMiscSubCoord As System.Windows.Forms.CheckBox
+	Public WithEvents chkMillMiscCoolant As System.Windows.Forms.CheckBox
+	Public WithEvents chkMillMiscWorkCoord As System.Windows.Forms.CheckBox
+	Public WithEvents chkMillMiscAbsInc As System.Windows.Forms.CheckBox
+#End Region
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lblOperationCode As System.Windows.Forms.Label
+    Friend WithEvents fraTurrets As System.Windows.Forms.GroupBox
+    Public WithEvents chkTurnBaxisSimultaneus As System.Windows.Forms.CheckBox
+    Public WithEvents chkLongCodeDrilling As System.Windows.Forms.CheckBox
+    Public WithEvents chkGunDrillingCannedCycle As System.Windows.Forms.CheckBox
+    Public WithEvents chkGunDrilling As System.Windows.Forms.CheckBox
+    Public WithEvents chkMillAdvancedEntryRetract As System.Windows.Forms.CheckBox
+    Public WithEvents chkLiveYaxis As System.Windows.Forms.CheckBox
+    Public WithEvents chkGenericPost As System.Windows.Forms.CheckBox
+    Friend WithEvents lblODDrill As System.Windows.Forms.Label
+    Friend WithEvents cboODDrill As System.Windows.Forms.ComboBox
+    Friend WithEvents lblODMill As System.Windows.Forms.Label
+    Friend WithEvents cboODMill As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFaceDrill As System.Windows.Forms.Label
+    Friend WithEvents cboFaceDrill As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFaceMill As System.Windows.Forms.Label
+    Friend WithEvents cboFaceMill As System.Windows.Forms.ComboBox
+    Friend WithEvents lblODArc As System.Windows.Forms.Label
+    Friend WithEvents cboODArc As System.Windows.Forms.ComboBox
+    Public WithEvents chkFacePolar As System.Windows.Forms.CheckBox
+    Public WithEvents chkODCylindrical As System.Windows.Forms.CheckBox
+    Friend WithEvents fraMill As System.Windows.Forms.GroupBox
+    Friend WithEvents fraBoth As System.Windows.Forms.GroupBox
+    Friend WithEvents fraTurn As System.Windows.Forms.GroupBox
+    Friend WithEvents lblFaceArc As System.Windows.Forms.Label
+    Friend WithEvents cboFaceArc As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdPostOpSelect As System.Windows.Forms.Button
+    Friend WithEvents cmdPostOpUnSelect As System.Windows.Forms.Button
+    Friend WithEvents fraPostLicense As System.Windows.Forms.GroupBox
+    Friend WithEvents fraLibraryVersion As System.Windows.Forms.GroupBox
+    Friend WithEvents fraCAMWorksVersion As System.Windows.Forms.GroupBox
+    Friend WithEvents fraSubSpindleOperations As System.Windows.Forms.GroupBox
+    Friend WithEvents fraTurnSubSpindleOperation As System.Windows.Forms.GroupBox
+    Friend WithEvents chkTurnSubSpindleSpindleDirection As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTurnSubSpindleCoolant As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTurnSubSpindleSubWork As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTurnSubSpindleWorkCoord As System.Windows.Forms.CheckBox
+    Public WithEvents optSpindleOp As System.Windows.Forms.RadioButton
+    Friend WithEvents optProgramStart As System.Windows.Forms.RadioButton
+    Friend WithEvents optMillDrillRapid As System.Windows.Forms.RadioButton
+    Public WithEvents cmdG78SemiAutothreadB As System.Windows.Forms.Button
+    Public WithEvents cmdSaveTurnSection As System.Windows.Forms.Button
+    Public WithEvents cmdG70G71Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG70Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG71Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG94G95Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG94Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG95Mill As System.Windows.Forms.Button
+    Public WithEvents cmdG50Mill As System.Windows.Forms.Button
+    Public WithEvents cmdSaveMillSections As System.Windows.Forms.Button
+    Friend WithEvents lblAbsolutePreset As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmPostConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Friend WithEvents txtAbsolutePreset As System.Windows.Forms.TextBox
+    Friend WithEvents MillMultiaxis As System.Windows.Forms.TabPage
+    Public WithEvents fraRotaryAxisDirection As System.Windows.Forms.GroupBox
+    Public WithEvents fraSecondRotaryDirection As System.Windows.Forms.GroupBox
+    Public WithEvents txtZSecondRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtYSecondRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtXSecondRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents lblZSecondRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents lblYSecondRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents lblXSecondRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents fraFirstRotaryDirection As System.Windows.Forms.GroupBox
+    Public WithEvents txtZFirstRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtYFirstRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtXFirstRotaryDirection As System.Windows.Forms.TextBox
+    Public WithEvents lblZFirstRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents lblYFirstRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents lblXFirstRotaryDirection As System.Windows.Forms.Label
+    Public WithEvents fraSpindleDirection As System.Windows.Forms.GroupBox
+    Public WithEvents txtZSpindleDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtYSpindleDirection As System.Windows.Forms.TextBox
+    Public WithEvents txtXSpindleDirection As System.Windows.Forms.TextBox
+    Public WithEvents lblZSpindleDirection As System.Windows.Forms.Label
+    Public WithEvents lblYSpindleDirection As System.Windows.Forms.Label
+    Public WithEvents lblXSpindleDirection As System.Windows.Forms.Label
+    Public WithEvents fraMachineLimits As System.Windows.Forms.GroupBox
+    Public WithEvents fraSecondRotaryLimits As System.Windows.Forms.GroupBox
+    Public WithEvents txtSecondMax As System.Windows.Forms.TextBox
+    Public WithEvents txtSecondMin As System.Windows.Forms.TextBox
+    Public WithEvents lblSecondMax As System.Windows.Forms.Label
+    Public WithEvents lblSecondMin As System.Windows.Forms.Label
+    Public WithEvents fraFirstRotaryLimits As System.Windows.Forms.GroupBox
+    Public WithEvents txtFirstMax As System.Windows.Forms.TextBox
+    Public WithEvents txtFirstMin As System.Windows.Forms.TextBox
+    Public WithEvents lblFirstMax As System.Windows.Forms.Label
+    Public WithEvents lblFirstMin As System.Windows.Forms.Label
+    Public WithEvents fraBasePoints As System.Windows.Forms.GroupBox
+    Public WithEvents txtBasePointZ As System.Windows.Forms.TextBox
+    Public WithEvents txtBasePointY As System.Windows.Forms.TextBox
+    Public WithEvents txtBasePointX As System.Windows.Forms.TextBox
+    Public WithEvents lblBasePointZ As System.Windows.Forms.Label
+    Public WithEvents lblBasePointY As System.Windows.Forms.Label
+    Public WithEvents lblBasePointX As System.Windows.Forms.Label
+    Public WithEvents cboMachSim As System.Windows.Forms.ComboBox
+    Public WithEvents fraCoord As System.Windows.Forms.GroupBox
+    Public WithEvents _optCoord_2 As System.Windows.Forms.RadioButton
+    Public WithEvents _optCoord_1 As System.Windows.Forms.RadioButton
+    Public WithEvents frm5AxisType As System.Windows.Forms.GroupBox
+    Protected WithEvents _optFiveAxisType_6 As System.Windows.Forms.RadioButton
+    Protected WithEvents _optFiveAxisType_5 As System.Windows.Forms.RadioButton
+    Public WithEvents _optFiveAxisType_4 As System.Windows.Forms.RadioButton
+    Public WithEvents _optFiveAxisType_3 As System.Windows.Forms.RadioButton
+    Public WithEvents _optFiveAxisType_2 As System.Windows.Forms.RadioButton
+    Public WithEvents _optFiveAxisType_1 As System.Windows.Forms.RadioButton
+    Public WithEvents lblMachSim As System.Windows.Forms.Label
+    Friend WithEvents lblMultiaxis As System.Windows.Forms.Label
+    Friend WithEvents chkG50 As System.Windows.Forms.CheckBox
+#End Region 
+End Class
