@@ -53,6 +53,8 @@ Module Module1
     Public Browsing As Short
     Public NewPostLibPath As String
     Public NewGeneralLibPath As String
+    Public NewProbeLibPath As String
+    Public NewMultiTurretLibPath As String
     Public NewSavePostPath As String
     Public SourcePath As String
     Public GenName As String
@@ -65,10 +67,10 @@ Module Module1
     Public DrillOper(500) As String
     Public MillOper(500) As String
     Public LatheOper(500) As String
-    Public SectionList(150) As String
-    Public SectionNumber(150) As String
-    Public SectionName(150) As String
-    Public NoCodeSectionName(150) As String
+    Public SectionList(200) As String
+    Public SectionNumber(200) As String
+    Public SectionName(200) As String
+    Public NoCodeSectionName(200) As String
     Public MillArray(500) As String
     Public LatheArray(500) As String
     Public Undolist(20) As String
@@ -184,6 +186,7 @@ ByVal dwData As Integer) As Integer
     Private Const HH_HELP_CONTEXT = &HF
     Private Const HH_TP_HELP_CONTEXTMENU = &H10
     Private Const HH_TP_HELP_WM_HELP = &H11
+    Public Const HH_HELP_FINDER = &H0
 
     ''' <summary>
     ''' Predefined root key handles; as hex literals they are negative Integer values, the 32-bit

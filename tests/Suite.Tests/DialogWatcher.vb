@@ -1,0 +1,58 @@
+Imports System.Reflection
+
+' Tests run one at a time: the forms under test share one UI thread and the programs' globals.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the modal boxes a program shows while a test drives it. Each message box seen is
+''' recorded ("title: text") and answered with the next of the given button captions (the last one
+''' repeats). Any other modal form that opens is handed to OnForm, which may fill and close it.
+''' The watcher ticks on the test's own thread, so it acts inside the program's modal loops.
+''' </summary>
+Public Class DialogWatcher
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public OnForm As Action(Of Form)
+    Private ReadOnly answers As String()
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray answers As String())
+        Me.answers = If(answers.Length = 0, New String() {"OK"}, answers)
+        For Each f As Form In Application.OpenForms
+            seen.Add(f)
+        Next
+        timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                If Not f.Visible OrElse seen.Contains(f) Then Continue For
+                seen.Add(f)
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Messages.Add(f.Text & ": " & CStr(text))
+                Dim answer = answers(Math.Min(Messages.Count - 1, answers.Length - 1))
+                Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                Dim target = buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = answer)
+                If target IsNot Nothing Then target.PerformClick() Else f.Close()
+            ElseIf f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) AndAlso OnForm IsNot Nothing Then
+                seen.Add(f)
+                OnForm(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The last message seen, or Nothing.</summary>
+    Public ReadOnly Property Last As String
+        Get
+            Return Messages.LastOrDefault()
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
