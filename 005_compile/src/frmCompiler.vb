@@ -444,7 +444,7 @@ BadCompile:
         Dim PostLen As Integer
         PostLen = Len(PostPath)
         For i = 1 To PostLen
-            If Strings.Right(PostPath, 1) = "\" Then
+            If Strings.Right(NewPath, 1) = "\" Then
                 Exit For
             End If
             NewPath = Strings.Left(PostPath, PostLen - i)

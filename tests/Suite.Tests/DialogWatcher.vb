@@ -1,8 +1,5 @@
 Imports System.Reflection
 
-' Tests run one at a time: the forms under test share one UI thread and the programs' globals.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Answers the modal boxes a program shows while a test drives it. Each message box seen is
 ''' recorded ("title: text") and answered with the next of the given button captions (the last one
@@ -14,6 +11,7 @@ Public Class DialogWatcher
 
     Public ReadOnly Messages As New List(Of String)
     Public OnForm As Action(Of Form)
+    Public OnMessage As Action(Of String)
     Private ReadOnly answers As String()
     Private ReadOnly seen As New HashSet(Of Form)
     Private WithEvents timer As New Timer With {.Interval = 50}
@@ -33,6 +31,7 @@ Public Class DialogWatcher
                 seen.Add(f)
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                 Messages.Add(f.Text & ": " & CStr(text))
+                If OnMessage IsNot Nothing Then OnMessage(Messages.Last())
                 Dim answer = answers(Math.Min(Messages.Count - 1, answers.Length - 1))
                 Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                 Dim target = buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = answer)
