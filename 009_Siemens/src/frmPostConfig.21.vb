@@ -47,7 +47,7 @@ Retry:
 			
 			LibraryFilePath = ""
 			Post = ""
-			Post = "*GALROTIA" & vbNewLine
+			Post = "*SIEMENST" & vbNewLine
 			If opt2Axis.Checked = True Then
 				Post = Post & ":SYSTEM=LATHE" & vbNewLine
 			Else
@@ -250,7 +250,7 @@ Retry:
 			Call LoadGcode()
 			
 			Post = ""
-			Post = "*GALROTIA" & vbNewLine
+			Post = "*SIEMENST" & vbNewLine
 			If opt2Axis.Checked = True Then
 				Post = Post & ":SYSTEM=LATHE" & vbNewLine
 			Else

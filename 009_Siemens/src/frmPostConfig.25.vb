@@ -36,9 +36,9 @@ Partial Friend Class frmPostConfig
                         ' A body ends at a line that is "*" or starts with ":S", "**" or "* "; at
                         ' most 30 body lines are read per section.
                         If Section = "*" Or
-                           Left(Section, 2) = ":S" Or
-                           Left(Section, 2) = "**" Or
-                           Left(Section, 2) = "* " Then
+                           Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
+                           Microsoft.VisualBasic.Left(Section, 2) = "**" Or
+                           Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(J - 3) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(J - 3) = "None"
@@ -68,9 +68,9 @@ NextSection1:
                     For M = 1 To 30
                         Section = LineInput(1)
                         If Section = "*" Or
-                           Left(Section, 2) = ":S" Or
-                           Left(Section, 2) = "**" Or
-                           Left(Section, 2) = "* " Then
+                           Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
+                           Microsoft.VisualBasic.Left(Section, 2) = "**" Or
+                           Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(J - 13) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(J - 13) = "None"
@@ -98,7 +98,7 @@ NextSection2:
         Do While Not EOF(1)
             D = 1
             Section = LineInput(1)
-            If Left(Section, 8) = ":SECTION" Then
+            If Microsoft.VisualBasic.Left(Section, 8) = ":SECTION" Then
                 For J = 3 To 43
                     ' Only the standard names 3 to 43 are excluded here; any other :SECTION line
                     ' is stored as custom unless it matches one of IgnoredSections(0) to
@@ -140,9 +140,9 @@ NextSection2:
                         Section = LineInput(1)
                         A = A + 1
                         If (Section = "*" Or
-                            Left(Section, 2) = ":S" Or
-                            Left(Section, 2) = "**" Or
-                            Left(Section, 2) = "* ") Then
+                            Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
+                            Microsoft.VisualBasic.Left(Section, 2) = "**" Or
+                            Microsoft.VisualBasic.Left(Section, 2) = "* ") Then
                             ' A is 1 only when the terminator is the first line after the header,
                             ' so an empty custom section is stored as "None" plus a line break.
                             If A = 1 Then
@@ -232,7 +232,7 @@ NextSection2:
                 CharCount = CShort(Len(Section))
                 ' Only the last character is read: "0" selects option 1, "2" option 3, "3" option
                 ' 4, and anything else keeps option 2.
-                Dummy = Right(Section, 1)
+                Dummy = Microsoft.VisualBasic.Right(Section, 1)
                 If Dummy = "0" Then optArcCenter(1).Checked = True : optArcCenter(2).Checked = False : optArcCenter(3).Checked = False : optArcCenter(4).Checked = False
                 If Dummy = "2" Then optArcCenter(1).Checked = False : optArcCenter(2).Checked = False : optArcCenter(3).Checked = True : optArcCenter(4).Checked = False
                 If Dummy = "3" Then optArcCenter(1).Checked = False : optArcCenter(2).Checked = False : optArcCenter(3).Checked = False : optArcCenter(4).Checked = True
@@ -386,9 +386,9 @@ NextSection2:
                 For M = 1 To 30
                     Section = LineInput(1)
                     If Section = "*" Or
-                       Left(Section, 2) = ":S" Or
-                       Left(Section, 2) = "**" Or
-                       Left(Section, 2) = "* " Then
+                       Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
+                       Microsoft.VisualBasic.Left(Section, 2) = "**" Or
+                       Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                         SectionNumber(41) = Dummy
                         If Dummy = "" Then
                             SectionNumber(41) = "None"
@@ -454,7 +454,7 @@ NextSection:
             Section = LineInput(1)
             ' Only the first 15 characters are compared, so the header line may carry trailing
             ' text.
-            If Left(Section, 15) = SectionActual(59) Then
+            If Microsoft.VisualBasic.Left(Section, 15) = SectionActual(59) Then
                 For M = 1 To 500
                     ' Running out of lines before "*END COMMENTS" leaves "None" and leaves the
                     ' method early; every other setting has already been loaded by this point.
@@ -466,7 +466,7 @@ NextSection:
                         Section = LineInput(1)
                         ' If the end marker directly follows the header, K(1) is still "Done" and
                         ' the stored value is an empty string rather than "None".
-                        If Left(Section, 13) = "*END COMMENTS" Then
+                        If Microsoft.VisualBasic.Left(Section, 13) = "*END COMMENTS" Then
                             For N = 1 To 500
                                 If K(N) = "Done" Then Exit For
                                 ' Lines are joined with CrLf except the last, so stored lines "A"

@@ -242,6 +242,7 @@ Friend Class frmPreferences
         PrintLine(1, Previous(2))
         PrintLine(1, txtEnterNewMaster.Text)
         PrintLine(1, Previous(4))
+        PrintLine(1, Previous(5))
         Compiler = "Windows"
         PrintLine(1, Previous(6))
         PrintLine(1, Previous(8))
@@ -392,6 +393,7 @@ ErrorHandlerBrowse2:
         PrintLine(1, Previous(2))
         PrintLine(1, txtEnterNewMaster.Text)
         PrintLine(1, Previous(4))
+        PrintLine(1, Previous(5))
         Compiler = "Windows"
         PrintLine(1, Previous(6))
         PrintLine(1, Previous(8))
@@ -546,14 +548,14 @@ Err_cmdSavePref_Click:
                 lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
                 End If
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
@@ -766,14 +768,14 @@ Err_frmPreferences_Load:
                 lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
                 End If
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
@@ -980,14 +982,14 @@ Err_frmPreferences_GotFocus:
                 lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory
                 End If
             End If
             If MasterATRDirectory <> "Default" Then
-                If Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
+                If Strings.Right(MasterATRDirectory, 18) = "\Master\master.atr" Then
                     MasterATRDirectory = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\master.atr"
                     Call SaveUnivINI()
                     lblMasterPath.Text = "Current Master ATR Path = " & MasterATRDirectory

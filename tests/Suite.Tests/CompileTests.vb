@@ -23,6 +23,7 @@ Public Class CompileTests
         Next
         File.WriteAllText(Path.Combine(work, "SRC", "MILL.SRC"), "*HEADER" & vbCrLf & ":SYSTEM=MILL" & vbCrLf)
         File.WriteAllText(Path.Combine(work, "SRC", "PLAIN.SRC"), "*HEADER" & vbCrLf)
+        File.WriteAllText(Path.Combine(work, "MASTER.ATR"), "")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -53,6 +54,14 @@ Public Class CompileTests
 
         Assert.Equal("No errors: ../SRC/MILL.SRC - Post compiled successfully!", messages)
         Assert.Equal({"../SRC/MILL.SRC", "../MASTER.ATR", "../CTL", "S", app, "1234", "123130"}, File.ReadAllLines(Path.Combine(app, "loadfile.spc")))
+    End Sub
+
+    <Fact>
+    Public Sub ReportsTheErrorsTheCompilerFound()
+        File.Delete(Path.Combine(work, "MASTER.ATR"))
+
+        Assert.Equal("Error - in Open_Errors: The compiler found errors, do you want to view them?", Run("No", Args("MILL.SRC")))
+        Assert.Equal({"Post compile of ../SRC/MILL.SRC", "Master.atr not found - ../MASTER.ATR"}, File.ReadAllLines(Path.Combine(app, "loadfile.err")))
     End Sub
 
     <Theory>
