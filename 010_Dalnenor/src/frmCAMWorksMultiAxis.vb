@@ -55,12 +55,12 @@ Partial Friend Class frmCAMWorksMultiAxis
         Call Me.Hide()
     End Sub
     
-	Private Sub frmCAMWorksMultiAxis_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+	Private Sub frmCAMWorksMultiAxis_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load, Me.Activated
 		Dim i As Integer
         Dim Item_VB As String
 		Dim n, j As Short
-		' This runs on every activation, so the controls are refilled from the stored values or
-		' the defaults each time the form regains focus.
+		' This runs when the form loads and on every activation, so the controls are refilled from
+		' the stored values or the defaults each time the form is shown or regains focus.
 		Call Load_Language()
         'Tools, Options, Post Parameters had been used to modify the .  Get CAMWorks defaults from TEMPLATE.TBL
         If Template = "TEMPLATE" Then
@@ -182,31 +182,31 @@ Partial Friend Class frmCAMWorksMultiAxis
             ' Only the first character of AxisType is read back. Digit d checks button d+1, so "0
             ' * ..." checks optFiveAxisType(1). Any other leading character leaves all six buttons
             ' cleared.
-            If Left(AxisType, 1) = "0" Then optFiveAxisType(1).Checked = True
-            If Left(AxisType, 1) = "1" Then optFiveAxisType(2).Checked = True
-            If Left(AxisType, 1) = "2" Then optFiveAxisType(3).Checked = True
-            If Left(AxisType, 1) = "3" Then optFiveAxisType(4).Checked = True
-            If Left(AxisType, 1) = "4" Then optFiveAxisType(5).Checked = True
-            If Left(AxisType, 1) = "5" Then optFiveAxisType(6).Checked = True
+            If VB.Left(AxisType, 1) = "0" Then optFiveAxisType(1).Checked = True
+            If VB.Left(AxisType, 1) = "1" Then optFiveAxisType(2).Checked = True
+            If VB.Left(AxisType, 1) = "2" Then optFiveAxisType(3).Checked = True
+            If VB.Left(AxisType, 1) = "3" Then optFiveAxisType(4).Checked = True
+            If VB.Left(AxisType, 1) = "4" Then optFiveAxisType(5).Checked = True
+            If VB.Left(AxisType, 1) = "5" Then optFiveAxisType(6).Checked = True
 
-            If Left(CoordType, 1) = "0" Then optCoord(1).Checked = True
-            If Left(CoordType, 1) = "1" Then optCoord(2).Checked = True
+            If VB.Left(CoordType, 1) = "0" Then optCoord(1).Checked = True
+            If VB.Left(CoordType, 1) = "1" Then optCoord(2).Checked = True
 
             ' Direction values are stored as "number * label", so the number is cut back out by
             ' width. It is 8 characters for "d.dddddd" and 9 when a leading "-" is added. For
             ' example, "-1.000000 * Spindle Direction X" gives "-1.000000". A value with more
             ' integer digits or decimals would be truncated.
-            If Left(SpindleDir(1), 1) = "-" Then txtXSpindleDirection.Text = Left(SpindleDir(1), 9) Else txtXSpindleDirection.Text = Left(SpindleDir(1), 8)
-            If Left(SpindleDir(2), 1) = "-" Then txtYSpindleDirection.Text = Left(SpindleDir(2), 9) Else txtYSpindleDirection.Text = Left(SpindleDir(2), 8)
-            If Left(SpindleDir(3), 1) = "-" Then txtZSpindleDirection.Text = Left(SpindleDir(3), 9) Else txtZSpindleDirection.Text = Left(SpindleDir(3), 8)
+            If VB.Left(SpindleDir(1), 1) = "-" Then txtXSpindleDirection.Text = VB.Left(SpindleDir(1), 9) Else txtXSpindleDirection.Text = VB.Left(SpindleDir(1), 8)
+            If VB.Left(SpindleDir(2), 1) = "-" Then txtYSpindleDirection.Text = VB.Left(SpindleDir(2), 9) Else txtYSpindleDirection.Text = VB.Left(SpindleDir(2), 8)
+            If VB.Left(SpindleDir(3), 1) = "-" Then txtZSpindleDirection.Text = VB.Left(SpindleDir(3), 9) Else txtZSpindleDirection.Text = VB.Left(SpindleDir(3), 8)
 
-            If Left(FirstRotaryDir(1), 1) = "-" Then txtXFirstRotaryDirection.Text = Left(FirstRotaryDir(1), 9) Else txtXFirstRotaryDirection.Text = Left(FirstRotaryDir(1), 8)
-            If Left(FirstRotaryDir(2), 1) = "-" Then txtYFirstRotaryDirection.Text = Left(FirstRotaryDir(2), 9) Else txtYFirstRotaryDirection.Text = Left(FirstRotaryDir(2), 8)
-            If Left(FirstRotaryDir(3), 1) = "-" Then txtZFirstRotaryDirection.Text = Left(FirstRotaryDir(3), 9) Else txtZFirstRotaryDirection.Text = Left(FirstRotaryDir(3), 8)
+            If VB.Left(FirstRotaryDir(1), 1) = "-" Then txtXFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(1), 9) Else txtXFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(1), 8)
+            If VB.Left(FirstRotaryDir(2), 1) = "-" Then txtYFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(2), 9) Else txtYFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(2), 8)
+            If VB.Left(FirstRotaryDir(3), 1) = "-" Then txtZFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(3), 9) Else txtZFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(3), 8)
 
-            If Left(SecondRotaryDir(1), 1) = "-" Then txtXSecondRotaryDirection.Text = Left(SecondRotaryDir(1), 9) Else txtXSecondRotaryDirection.Text = Left(SecondRotaryDir(1), 8)
-            If Left(SecondRotaryDir(2), 1) = "-" Then txtYSecondRotaryDirection.Text = Left(SecondRotaryDir(2), 9) Else txtYSecondRotaryDirection.Text = Left(SecondRotaryDir(2), 8)
-            If Left(SecondRotaryDir(3), 1) = "-" Then txtZSecondRotaryDirection.Text = Left(SecondRotaryDir(3), 9) Else txtZSecondRotaryDirection.Text = Left(SecondRotaryDir(3), 8)
+            If VB.Left(SecondRotaryDir(1), 1) = "-" Then txtXSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(1), 9) Else txtXSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(1), 8)
+            If VB.Left(SecondRotaryDir(2), 1) = "-" Then txtYSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(2), 9) Else txtYSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(2), 8)
+            If VB.Left(SecondRotaryDir(3), 1) = "-" Then txtZSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(3), 9) Else txtZSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(3), 8)
 
             txtBasePointX.Text = BasePointX
             txtBasePointY.Text = BasePointY

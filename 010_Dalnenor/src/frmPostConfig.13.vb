@@ -105,7 +105,7 @@ Partial Friend Class frmPostConfig
             Undolist(x) = ""
         Next x
         STemp = ""
-        Controller = "ZALRIRIA"
+        Controller = "FADALM"
         SaveTemplate = Template
         ' "TEMPLATE" shows a message and End terminates the application, so nothing after this
         ' runs. NO_TEMPLATE and EXTERNAL_TEMPLATE are handled identically. Any other Template

@@ -83,7 +83,7 @@ Error_Renamed:
 		
 		' Every post starts with this marker and the MILL system line, followed by header entries
 		' 1 to 50.
-		Post = "*ZALRIRIA" & vbCrLf
+		Post = "*FADALM" & vbCrLf
 		Post = Post & ":SYSTEM=MILL" & vbCrLf
 		For l = 1 To 50
 			Post = Post & Header(l)

@@ -36,7 +36,7 @@ LoadIt:
 		If Microsoft.VisualBasic.Left(holder, 5) = "*CINM" Then
 			FileGood = 1
 		End If
-		If Microsoft.VisualBasic.Left(holder, 7) = "*ZALRIRIA" Then
+		If Microsoft.VisualBasic.Left(holder, 7) = "*FADALM" Then
 			FileGood = 1
 		End If
 		If Microsoft.VisualBasic.Left(holder, 7) = "*FANUCM" Then
@@ -72,7 +72,7 @@ LoadIt:
 				GoTo LoadIt
 			End If
 		End If
-		If holder = "*ZALRIRIA" Then
+		If holder = "*FADALM" Then
 			Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 			Me.Text = Path
 			

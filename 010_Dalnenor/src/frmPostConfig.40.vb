@@ -49,7 +49,7 @@ Partial Friend Class frmPostConfig
 				LoadGcode() 'Load Default G code settings
 
 				Post = ""
-				Post = "*ZALRIRIA" & vbCrLf
+				Post = "*FADALM" & vbCrLf
 				Post = Post & ":SYSTEM=MILL" & vbCrLf
 				For n = 1 To 50 'Save header comments
 					Post = Post & Header(n)
@@ -366,7 +366,7 @@ Partial Friend Class frmPostConfig
 		LoadAttributes()
 		LoadGcode()
 		Post = ""
-		Post = "*ZALRIRIA" & vbCrLf
+		Post = "*FADALM" & vbCrLf
 		Post = Post & ":SYSTEM=MILL" & vbCrLf
 		For n = 1 To 50
 			Post = Post & Header(n)
@@ -381,13 +381,13 @@ Partial Friend Class frmPostConfig
 		Temp = Temp & "LIB"
 		TempDir = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\"
 		SaveLibpath = VB.Left(dlgSaveSave.FileName, llen - slen)
-		Dim fa As New FileInfo(dlgSaveAsSave.FileName)
+		Dim fa As New FileInfo(dlgSaveSave.FileName)
 		Dim lTemp As Integer
 		kinpath = fa.DirectoryName & "\"
 		lTemp = Len(kinpath)
 		' For C:\P\MILL.SRC, kinpath is C:\P\ (5 characters); the 8 rightmost characters give
 		' MILL.SRC, stored as MILL.LIB.
-		NewPostLibPath = VB.Right(dlgSaveAsSave.FileName, slen - lTemp)
+		NewPostLibPath = VB.Right(dlgSaveSave.FileName, slen - lTemp)
 		lTemp = Len(NewPostLibPath)
 		NewPostLibPath = VB.Left(NewPostLibPath, lTemp - 3)
 		NewPostLibPath = NewPostLibPath & "LIB"

@@ -62,7 +62,7 @@ OpenError:
 		LoadSetup()
 		LoadGcode()
 		Post = ""
-		Post = "*ZALRIRIA" & vbCrLf
+		Post = "*FADALM" & vbCrLf
 		Post = Post & ":SYSTEM=MILL" & vbCrLf
 		For n = 1 To 50
 			Post = Post & Header(n)

@@ -52,7 +52,7 @@ Partial Friend Class frmPostConfig
                         ' A block ends at a line that is exactly "*" or starts with ":S", "**" or
                         ' "* ". Each kept line gets vbCrLf appended, so stored text ends with a
                         ' line break. An empty block is stored as "None".
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(i) = "None"
@@ -82,7 +82,7 @@ NextSection:
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(i) = "None"
@@ -110,7 +110,7 @@ NextSection2:
             If Section = SectionActual(116) Then
                 For StepCount = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(101) = Dummy
                         If Dummy = "" Then
                             SectionNumber(101) = "None"
@@ -147,7 +147,7 @@ NextSection8:
             ' A ":SECTION" header is kept as a miscellaneous section when it is not in the known
             ' ranges 0-99, 122-146, 147-175 or 176-192, and not in IgnoredSections(0) to (21). A
             ' new known range read as a block must be added here too, or it is also saved here.
-            If Left(Section, 8) = ":SECTION" Then
+            If Strings.Left(Section, 8) = ":SECTION" Then
                 For j = 0 To 99
                     If Section = SectionActual(j) Then
                         Check = 0
@@ -197,7 +197,7 @@ NextSection8:
                     'Write the section until the next one shows up
                     Do While Not EOF(1)
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             Exit Do
                         Else
                             SavedSections(CommentPointer) = SavedSections(CommentPointer) & Section
@@ -409,7 +409,7 @@ NextSection8:
             Section = LineInput(1)
             If InStr(Section, SectionActual(110)) Then
                 CharCount = Len(Section)
-                Dummy = Right(Section, 1)
+                Dummy = Strings.Right(Section, 1)
                 If Dummy = "0" Then
                     optArcCenter(1).Checked = True
                     optArcCenter(2).Checked = False
@@ -443,10 +443,10 @@ NextSection8:
                 CharCount = Len(Section)
                 ' Drops 3 characters, then leading spaces, then 12 more. "ABC  " followed by any
                 ' 12 characters and "250" gives "250".
-                Dummy = Right(Section, CharCount - 3)
+                Dummy = Strings.Right(Section, CharCount - 3)
                 Dummy = LTrim(Dummy)
                 CharCount = Len(Dummy)
-                Dummy = Right(Dummy, CharCount - 12)
+                Dummy = Strings.Right(Dummy, CharCount - 12)
                 txtMMisc(2).Text = Dummy
                 Exit Do
             End If
@@ -518,7 +518,7 @@ NextSection8:
             If Section = SectionActual(115) Then
                 For StepCount = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(100) = Dummy
                         If Dummy = "" Then
                             SectionNumber(100) = "None"
@@ -552,7 +552,7 @@ NextSection3:
             Section = LineInput(1)
             ' The header is matched on the first 15 characters only, so text after them on that
             ' line is allowed.
-            If Left(Section, 15) = SectionActual(117) Then
+            If Strings.Left(Section, 15) = SectionActual(117) Then
                 For StepCount = 1 To 500
                     ' End of file before "*END COMMENTS" stores "None" and leaves the method.
                     ' Every read below is then skipped, including slots 103 to 105 and 122 to 192.
@@ -564,7 +564,7 @@ NextSection3:
                         Section = LineInput(1)
                         ' Lines before "*END COMMENTS" go to TempString(1) onward, at most 500 of
                         ' them.
-                        If Left(Section, 13) = "*END COMMENTS" Then
+                        If Strings.Left(Section, 13) = "*END COMMENTS" Then
                             For x = 1 To 500
                                 If TempString(x) = "Done" Then Exit For
                                 If TempString(x + 1) = "Done" Then
@@ -599,7 +599,7 @@ NextSection4:
             If Section = SectionActual(118) Then
                 For StepCount = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(103) = Dummy
                         If Dummy = "" Then
                             SectionNumber(103) = "None"
@@ -625,7 +625,7 @@ NextSection5:
             If Section = SectionActual(119) Then
                 For StepCount = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(104) = Dummy
                         If Dummy = "" Then
                             SectionNumber(104) = "None"
@@ -653,7 +653,7 @@ NextSection6:
             If Section = SectionActual(121) Then
                 For StepCount = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(105) = Dummy
                         If Dummy = "" Then
                             SectionNumber(105) = "None"
@@ -683,7 +683,7 @@ NextSection7:
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(i) = "None"
@@ -713,7 +713,7 @@ NextSection9:
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(i) = "None"
@@ -743,7 +743,7 @@ NextSection10:
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 SectionNumber(i) = "None"

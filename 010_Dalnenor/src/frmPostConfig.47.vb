@@ -50,9 +50,9 @@ GetName:
 		
 		Dim j As Integer
 		Dim I As Integer
-		' A "*ZALRIRIA" first line marks a template this form fills itself. Any other first line is
+		' A "*FADALM" first line marks a template this form fills itself. Any other first line is
 		' matched against MillArray below.
-		If FirstLine = "*ZALRIRIA" Then
+		If FirstLine = "*FADALM" Then
 			Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
 			Me.Text = PostName

@@ -42,7 +42,7 @@ Partial Friend Class frmPostConfig
             ' Path. The loop ends only through an Exit Do.
             If BadPath = 2 Then GoTo SkipOut
 
-            If tempstring = "*ZALRIRIA" Then
+            If tempstring = "*FADALM" Then
                 Dim mystring As Short
                 Dim ignore As Integer
                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor

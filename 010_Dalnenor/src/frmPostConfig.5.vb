@@ -108,7 +108,7 @@ Partial Friend Class frmPostConfig
 		MillArray(26) = "TOSNUCM"
 		MillArray(27) = "TRAKM"
 		MillArray(28) = "YASNACM"
-		MillArray(29) = "ZALRIRIA"
+		MillArray(29) = "FADALM"
 		MillArray(30) = "FANUCT"
 		MillArray(31) = "OKUMAL"
 		

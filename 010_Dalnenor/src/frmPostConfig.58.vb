@@ -10,7 +10,7 @@ Partial Friend Class frmPostConfig
 	''' only in the license-number block and in what txtMachCode shows afterwards, so an edit to a
 	''' shared block has to be made in both branches.
 	''' </summary>
-	Private Sub chkSysLicense_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub chkSysLicense_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSysLicense.CheckedChanged
         If chkSysLicense.Checked = True Then
 
             ' Machine is reset before anything is appended, so toggling the box repeatedly

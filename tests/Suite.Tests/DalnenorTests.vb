@@ -1,0 +1,129 @@
+Imports System.IO
+
+''' <summary>
+''' 010 FADALM: the configurator opened as the launcher hands it a source (postinfo already read
+''' into Template and Control), its option tabs, the multi-axis dialog and Save / Save As.
+''' </summary>
+Public Class DalnenorTests
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "fad" & Guid.NewGuid().ToString("N"))).FullName
+
+    Private Const Kin As String = "2 * axis" & vbCrLf & "1 * coord" & vbCrLf &
+        "0.000000 * s" & vbCrLf & "0.000000 * s" & vbCrLf & "1.000000 * s" & vbCrLf &
+        "1.000000 * a" & vbCrLf & "0.000000 * a" & vbCrLf & "0.000000 * a" & vbCrLf &
+        "0.000000 * b" & vbCrLf & "1.000000 * b" & vbCrLf & "0.000000 * b" & vbCrLf &
+        "5.000000 * X" & vbCrLf & "6.000000 * Y" & vbCrLf & "7.000000 * Z" & vbCrLf &
+        "-90.000000 * 1" & vbCrLf & "90.000000 * 1" & vbCrLf & "-45.000000 * 2" & vbCrLf & "45.000000 * 2" & vbCrLf &
+        "HeadHead * Default Machine Simulation" & vbCrLf
+
+    ''' <summary>Writes post.src (and a .kin when given) and opens it as the launcher does.</summary>
+    Private Function Open(first As String, Optional kinText As String = Nothing) As Dalnenor.frmPostConfig
+        File.WriteAllText(Path.Combine(dir, "post.src"), first & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        If kinText IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "post.kin"), kinText)
+        Dalnenor.Module1.Template = "NO_TEMPLATE"
+        Dalnenor.Module1.Control = dir & "\post.src"
+        Dalnenor.Module1.MachineSimulator = ""
+        Dim f As New Dalnenor.frmPostConfig()
+        Using w As New DialogWatcher("OK") With {.OnForm = Sub(d) d.Close()}
+            f.Show()
+            Application.DoEvents()
+        End Using
+        Return f
+    End Function
+
+    ''' <summary>Closes a form without its save question (Cancel keeps the process alive).</summary>
+    Private Shared Sub Shut(f As Form)
+        Using w As New DialogWatcher("Cancel")
+            f.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
+    Private Shared Sub Accept(form As Form, file As String)
+        Dim all = Descendants(form)
+        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each k As Control In c.Controls
+            l.Add(k)
+            l.AddRange(Descendants(k))
+        Next
+        Return l
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheHandedSourceAndItsKin()
+        Dim f = Open("*FADALM", Kin)
+        Assert.Equal(dir & "\post.src", f.Text)
+        Assert.Equal("post.LIB", f.txtLibrary.Text)
+        Assert.Equal("2 * axis", Dalnenor.Module1.AxisType)
+        Assert.Equal("HeadHead", Dalnenor.Module1.MachineSimulator)
+        Assert.Equal(1, Dalnenor.Module1.KinFile)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub LicenseBoxPutsTheLicenseAttributeIntoTheMachineCode()
+        Dim f = Open("*FADALM")
+        f.chkSysLicense.Checked = True
+        Assert.Contains(":ATTRNAME=SYS LICENSE", f.txtMachCode.Text)
+        Assert.Contains("SYSTEM|LICENSE|NUMBER", Dalnenor.Module1.Machine)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub MultiAxisDialogShowsTheKinAndKeepsTheEdits()
+        Dim f = Open("*FADALM", Kin)
+        f.chk5AxisMultiaxis.Checked = True
+        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
+        d.Show()
+        Application.DoEvents()
+        Assert.Equal("-90.000000", d.txtFirstMin.Text)
+        d.txtBasePointX.Text = "12.500000"
+        d.txtSecondMax.Text = "30.000000"
+        d.cmdOK.PerformClick()
+        Assert.Equal("12.500000", Dalnenor.Module1.BasePointX)
+        Assert.Equal("30.000000", Dalnenor.Module1.SecondRotaryMax)
+        Shut(d)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsWritesSourceLibraryAndKinThatReopen()
+        Dim f = Open("*FADALM", Kin)
+        f.chk5AxisMultiaxis.Checked = True
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "copy.src"))
+            f.SaveFileAs()
+        End Using
+        Assert.StartsWith("*FADALM", File.ReadAllText(Path.Combine(dir, "copy.src")))
+        Assert.True(File.Exists(Path.Combine(dir, "copy.LIB")))
+        Assert.True(File.Exists(Path.Combine(dir, "copy.kin")))
+        Shut(f)
+        Dalnenor.Module1.Template = "NO_TEMPLATE"
+        Dalnenor.Module1.Control = dir & "\copy.src"
+        Dim g As New Dalnenor.frmPostConfig()
+        Using w As New DialogWatcher("OK")
+            g.Show()
+            Application.DoEvents()
+        End Using
+        Assert.Equal("copy.LIB", g.txtLibrary.Text)
+        Shut(g)
+    End Sub
+
+    ''' <summary>A new file's library name is taken from the Save dialog that was shown.</summary>
+    <Fact>
+    Public Sub SavingAnUnnamedPostUsesTheChosenName()
+        Dim f = Open("*FADALM")
+        Dalnenor.Module1.Path = ""
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "named.src"))
+            f.SaveFile()
+        End Using
+        Assert.Contains(":LIBRARY=.\named.LIB", File.ReadAllText(Path.Combine(dir, "named.src")))
+        Shut(f)
+    End Sub
+End Class
