@@ -58,7 +58,7 @@ Partial Friend Class frmPostConfig
 				' and ":SYSTEM=MILL".
 				Post = "*HHM" & vbNewLine
 
-				If DorvoraStyle = "*ISO" Then
+				If HiedenhainStyle = "*ISO" Then
 
 					Post = Post & "*ISO" & vbNewLine
 
@@ -156,7 +156,7 @@ Partial Friend Class frmPostConfig
 				Next ParamIndex
 
 				If Template = "TEMPLATE" Then
-					If DorvoraStyle = "*ISO" Then
+					If HiedenhainStyle = "*ISO" Then
 						Post = Post & "*" & vbNewLine
 						Post = Post & ":SECTION=RAPID_Z_MOVE_UP_DRILL" & vbNewLine
 						Post = Post & ":T:<N><G!:00><G:90><Z!><EOL>" & vbNewLine
@@ -491,7 +491,7 @@ Partial Friend Class frmPostConfig
 
 		Post = "*HHM" & vbNewLine
 
-		If DorvoraStyle = "*ISO" Then
+		If HiedenhainStyle = "*ISO" Then
 
 			Post = Post & "*ISO" & vbNewLine
 
@@ -602,7 +602,7 @@ Partial Friend Class frmPostConfig
 
 		' A template saved in ISO style also gets a RAPID_Z_MOVE_UP_DRILL section.
 		If Template = "TEMPLATE" Then
-			If DorvoraStyle = "*ISO" Then
+			If HiedenhainStyle = "*ISO" Then
 				Post = Post & "*" & vbNewLine
 				Post = Post & ":SECTION=RAPID_Z_MOVE_UP_DRILL" & vbNewLine
 				Post = Post & ":T:<N><G!:00><G:90><Z!><EOL>" & vbNewLine

@@ -902,13 +902,13 @@ Partial Friend Class frmPostConfig
 			
 			
 			' A library line that ends in VELVITRA_PROBE.LIB is passed over: the next line is
-			' read in its place and tested below. The test is on exactly the last 20 characters,
+			' read in its place and tested below. The test is on exactly the last 18 characters,
 			' in upper case.
 			If InStr(Section, PostActual(29)) Then
 				
 				LenCount = Len(Section)
 				
-				If VB.Right(Section, 20) = "VELVITRA_PROBE.LIB" Then
+				If VB.Right(Section, 18) = "VELVITRA_PROBE.LIB" Then
 					Section = LineInput(1) 'READ A LINE
 				End If
 				

@@ -45,7 +45,7 @@ Top:
             ' LineCount is left at the index where the scan stopped.
             LineCount = Count
             If SaveFiles(Count) = "Done" Then Exit For
-            If Left(SaveFiles(Count), 9) = ":LIBRARY=" Then
+            If VB.Left(SaveFiles(Count), 9) = ":LIBRARY=" Then
                 CommandPath = UCase(SaveFiles(Count))
                 SPath = CommandPath
 
@@ -69,7 +69,7 @@ Top:
                 End If
             End If
             ' This block must stay in step with the :LIBRARY= block above.
-            If Left(SaveFiles(Count), 9) = ":INCLUDE=" Then
+            If VB.Left(SaveFiles(Count), 9) = ":INCLUDE=" Then
                 CommandPath = UCase(SaveFiles(Count))
                 SPath = CommandPath
 
@@ -111,10 +111,10 @@ PostErr:
         Dim NewString As String
 
         NewLength = Len(CommandPath)
-        NewString = Left(CommandPath, 1)
+        NewString = VB.Left(CommandPath, 1)
         ' Drops the 9-character directive. For example, ":INCLUDE=C:\POST\MILL.LIB" has length 25,
         ' so Right(..., 16) gives "C:\POST\MILL.LIB". Dir then returns "" when no file matches.
-        NewString = CStr(Right(CommandPath, NewLength - 9))
+        NewString = CStr(VB.Right(CommandPath, NewLength - 9))
         ' If Dir raises error 52, the handler jumps straight to CheckFound. SourcePath and GenName
         ' below are then not set and keep whatever they held before this call.
         FoundIt = Dir(NewString)
@@ -126,8 +126,8 @@ PostErr:
         GenName = ""
         ' CommandPath is already upper case, so these end-of-name tests match any case used in the
         ' source. A name such as "XMILL.LIB" also matches.
-        If Right(SourcePath, 8) = "MILL.LIB" Then GenName = "MILL.LIB"
-        If Right(SourcePath, 9) = "LATHE.LIB" Then GenName = "LATHE.LIB"
+        If VB.Right(SourcePath, 8) = "MILL.LIB" Then GenName = "MILL.LIB"
+        If VB.Right(SourcePath, 9) = "LATHE.LIB" Then GenName = "LATHE.LIB"
 
 CheckFound:
         If FoundIt = "" Then
@@ -198,7 +198,7 @@ PostErr:
                     If TestDirectory = "" Then Direct = My.Application.Info.DirectoryPath _
                     Else Direct = TestDirectory
                     ' Keeps only the drive, for example "C:" from "C:\POST".
-                    Direct = Left(Direct, 2)
+                    Direct = VB.Left(Direct, 2)
                     ' post.exe is started from TestDirectory when it is set, otherwise from the
                     ' program folder. F receives the process id returned by Shell.
                     If TestDirectory = "" Then F = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus) _
@@ -207,7 +207,7 @@ PostErr:
                 ElseIf MsgBoxResult.No = Msg Then
                     If TestDirectory = "" Then Direct = My.Application.Info.DirectoryPath _
                     Else Direct = TestDirectory
-                    Direct = Left(Direct, 2)
+                    Direct = VB.Left(Direct, 2)
                     If TestDirectory = "" Then F = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus) _
                     Else F = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
                     Exit Sub

@@ -51,7 +51,7 @@ Partial Friend Class frmPostConfig
 						Section = LineInput(1)
 						' A line that is "*" or starts with ":S", "**" or "* " ends the section
 						' body. Only up to 30 lines after the header are read.
-						If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 							'If you get here, the section was taken, but contained no m-misc instructions
 							SectionNumber(LineCount) = Dummy
 							If Dummy = "" Then
@@ -85,7 +85,7 @@ NextLineCount:
 				'Now look for that line in the prototype.
 				For SaveTemp = 1 To 30
 					Section = LineInput(1)
-					If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+					If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 						'If you get here, the section was taken, but contained no m-misc instructions
 						SectionNumber(110) = Dummy
 						If Dummy = "" Then
@@ -124,7 +124,7 @@ NextComment:
 			Section = LineInput(1)
 			' This pass keeps only headers not in 0..99, not in 127..160 and not in
 			' IgnoredSections(0..24). Those sections are carried over as new sections.
-			If Left(Section, 8) = ":SECTION" Then
+			If Microsoft.VisualBasic.Left(Section, 8) = ":SECTION" Then
 				'Start the lines for LineCounts of the first 100 sections.
 				For LineCount = 0 To 99
 					If Section = SectionActual(LineCount) Then
@@ -168,7 +168,7 @@ NextComment:
 						Else
 							'Here begins the code collecting the m-misc (or other) code between sections.
 							Section = LineInput(1)
-							If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+							If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 								'If you get here, the section was taken, but contained no m-misc instructions
 								Exit Do
 							Else
@@ -372,7 +372,7 @@ NextComment:
 				CharCount = Len(Section)
 				' Only the last character is used: "0" selects 1, "2" selects 3, "3" selects 4.
 				' Anything else, including "1", keeps the default 2.
-				Dummy = Right(Section, 1)
+				Dummy = Microsoft.VisualBasic.Right(Section, 1)
 				If Dummy = "0" Then
 					optArcCenter(1).Checked = True
 					optArcCenter(2).Checked = False
@@ -478,7 +478,7 @@ NextComment:
 				'That means that the comment section is found in the prototype
 				For SaveTemp = 1 To 30
 					Section = LineInput(1)
-					If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+					If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 						'If you get here, the section was taken, but contains that operator comment line
 						SectionNumber(109) = Dummy
 						If Dummy = "" Then
@@ -517,7 +517,7 @@ NextOperatorComment:
 				If Section = SectionActual(HasRecord) Then
 					For SaveTemp = 1 To 30
 						Section = LineInput(1)
-						If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 							'If you get here, the section was taken, but contained no m-misc instructions
 							SectionNumber(N) = Dummy
 							If Dummy = "" Then
@@ -544,7 +544,7 @@ NextRecord:
 			Section = LineInput(1)
 			' Only the first 15 characters are compared, so text after them on the header line is
 			' ignored.
-			If Left(Section, 15) = SectionActual(126) Then
+			If Microsoft.VisualBasic.Left(Section, 15) = SectionActual(126) Then
 				'We are at the part of the postprocessor where the comments start.
 				For CommentCounter = 1 To 500
 					' Hitting end of file before "*END COMMENTS" leaves SectionNumber(111) as
@@ -556,7 +556,7 @@ NextRecord:
 						Exit Sub
 					End If
 					Section = LineInput(1)
-					If Left(Section, 13) = "*END COMMENTS" Then
+					If Microsoft.VisualBasic.Left(Section, 13) = "*END COMMENTS" Then
 						'If you get here, you have encountered the end of the comments.
 						'We can now save the comments into SectionNumber
 						For ICount = 1 To 500
@@ -592,7 +592,7 @@ NextStuff:
 					'That means that the comment section is found in the prototype
 					For SaveTemp = 1 To 30
 						Section = LineInput(1)
-						If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 							'If you get here, the section was taken, but contains that operator comment line
 							SectionNumber(N) = Dummy
 							If Dummy = "" Then

@@ -418,10 +418,10 @@ MenuEntry: Dialogpath = mnuFileArray(Index).Text
                 Exit Sub
             End If
 
-            ' PostArray is read from index 1, so it must already hold at least 32 entries from
+            ' PostArray is read from index 1, so it must already hold at least 33 entries from
             ' there. An exact match is needed: the header must be "*" followed by the identifier
             ' with nothing after it.
-            For ArrayIndex = 1 To 32
+            For ArrayIndex = 1 To 33
 
                 If FileString = ("*" & PostArray(ArrayIndex)) Then
                     ' Left of two characters keeps the drive part of a local path, for example
@@ -447,7 +447,7 @@ MenuEntry: Dialogpath = mnuFileArray(Index).Text
 
                     ' Shell does not wait here. The End that follows terminates this application
                     ' at once, leaving the launched post program running on its own.
-                    SuccessInt = Shell(Comparison, "1", False)
+                    SuccessInt = Shell(System.IO.Path.GetFullPath(Comparison), "1", False)
                     End
                 End If
 
@@ -552,7 +552,7 @@ Restart:
         If Microsoft.VisualBasic.Left(FileString, 7) = "*FANUCT" Then MachineMatchFlag = 1
         If Microsoft.VisualBasic.Left(FileString, 7) = "*OKUMAL" Then MachineMatchFlag = 1
         If Microsoft.VisualBasic.Left(FileString, 9) = "*SIEMENST" Then MachineMatchFlag = 1
-        If Microsoft.VisualBasic.Left(FileString, 8) = "*BELSATRO" Then MachineMatchFlag = 1
+        If Microsoft.VisualBasic.Left(FileString, 9) = "*BELSATRO" Then MachineMatchFlag = 1
 
         If MachineMatchFlag = 0 Then
             MsgBox(Msg2, 0, Msg12)
@@ -569,7 +569,7 @@ Restart:
         If BadPath = 2 Then GoTo Restart
         ' MenuUpdate runs only after the file has passed both the header check and CheckSource.
         MenuUpdate()
-        ' This loop bound is 33, while the recent-file handler uses 32, so PostArray needs 33
+        ' This loop bound is 33, as in the recent-file handler, so PostArray needs 33
         ' entries from index 1 for this path. Unlike the other handler, there is no End inside the
         ' loop; the End after it ends the application.
         For ArrayIndex = 1 To 33
@@ -588,7 +588,7 @@ Restart:
                 Else
                     Comparison = My.Application.Info.DirectoryPath & "\" & PostArray(ArrayIndex) & ".exe"
                 End If
-                SuccessInt = Shell(Comparison, "1", False)
+                SuccessInt = Shell(System.IO.Path.GetFullPath(Comparison), "1", False)
             End If
         Next
         End

@@ -32,7 +32,7 @@ StartOver:
         If Strings.Left(Temp, 7) = "*FANUCT" Then AllowPost = 1
         If Strings.Left(Temp, 7) = "*OKUMAL" Then AllowPost = 1
         If Strings.Left(Temp, 9) = "*SIEMENST" Then AllowPost = 1
-        If Strings.Left(Temp, 8) = "*BELSATRO" Then AllowPost = 1
+        If Strings.Left(Temp, 9) = "*BELSATRO" Then AllowPost = 1
         If AllowPost = 0 Then
             MsgBox(Msg2, 0, Msg12)
             GoTo StartOver
@@ -69,7 +69,7 @@ CheckFile:
                 End If
                 ' The generator is started and this program ends at once. The program also ends
                 ' when no entry matches.
-                System.Diagnostics.Process.Start(StupidVar, "")
+                System.Diagnostics.Process.Start(System.IO.Path.GetFullPath(StupidVar), "")
                 End
             End If
         Next
@@ -499,7 +499,7 @@ HandlerError:
                 Else
                     StupidVar = My.Application.Info.DirectoryPath & "\" & "Heidenm.exe"
                 End If
-                System.Diagnostics.Process.Start(StupidVar, "")
+                System.Diagnostics.Process.Start(System.IO.Path.GetFullPath(StupidVar), "")
                 End
             End If
         Next

@@ -478,13 +478,13 @@ SaveSaveFile:
 		' Xa and Y are equal here, so MscPath is empty and NewMscPath below is just LibOutput, the
 		' full chosen path with a LIB extension.
 		MscPath = VB.Left(dlgSaveSave.FileName, Xa - Y)
-		Dim f As New FileInfo(dlgSaveAsSave.FileName)
+		Dim f As New FileInfo(dlgSaveSave.FileName)
 		SourceName = f.DirectoryName
 		SourceName = SourceName & "\"
 		FindPath = Len(SourceName)
 		' Removes the folder and its trailing backslash (FindPath characters), then swaps the
 		' extension, leaving only the library file name for the :LIBRARY= line.
-		NewPostLibPath = VB.Right(dlgSaveAsSave.FileName, Y - FindPath)
+		NewPostLibPath = VB.Right(dlgSaveSave.FileName, Y - FindPath)
 		FindPath = Len(NewPostLibPath)
 		NewPostLibPath = VB.Left(NewPostLibPath, FindPath - 3)
 		NewPostLibPath = NewPostLibPath & "LIB"

@@ -36,7 +36,7 @@ Partial Friend Class frmPostConfig
                         ' Do then stops the file scan, so the first matching header wins. After 30
                         ' lines with no end marker, the scan goes on, and a later copy of the
                         ' header adds more text.
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             ' Known sections 3 to 43 land in SectionNumber(0) to (40). An empty
                             ' body, or a missing header, is stored as "None".
                             SectionNumber(c - 3) = Dummy
@@ -76,7 +76,7 @@ Partial Friend Class frmPostConfig
                 If Section = SectionActual(c) Then
                     For d = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(c - 3) = Dummy
                             If (Dummy = "") Then
                                 SectionNumber(c - 3) = "None"
@@ -102,7 +102,7 @@ Partial Friend Class frmPostConfig
                 If Section = SectionActual(c) Then
                     For d = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(c - 3) = Dummy
                             If (Dummy = "") Then
                                 SectionNumber(c - 3) = "None"
@@ -130,7 +130,7 @@ Partial Friend Class frmPostConfig
             Section = LineInput(1)
             ' This pass collects every ":SECTION" header that is neither a known section (3 to
             ' 109) nor in IgnoredSections(0 to 74). Each one takes the next Index slot.
-            If Left(Section, 8) = ":SECTION" Then
+            If Microsoft.VisualBasic.Left(Section, 8) = ":SECTION" Then
                 'section name searched here
                 For c = 3 To 109
                     If Section = SectionActual(c) Then
@@ -166,7 +166,7 @@ Partial Friend Class frmPostConfig
                             Exit Do
                         End If
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             Exit Do
                         End If
                         SavedSections(Index) = (SavedSections(Index) + Section)
@@ -254,7 +254,7 @@ Partial Friend Class frmPostConfig
                 CharCount = Len(Section)
                 ' Only the last character is read. "0", "2" and "3" pick options 1, 3 and 4;
                 ' anything else keeps option 2.
-                Dummy = Right(Section, 1)
+                Dummy = Microsoft.VisualBasic.Right(Section, 1)
                 If Dummy = "0" Then
                     optArcCenter(1).Checked = True
                     optArcCenter(2).Checked = False
@@ -461,7 +461,7 @@ Partial Friend Class frmPostConfig
             If Section = SectionActual(54) Then
                 For d = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                         SectionNumber(41) = Dummy
                         If Dummy = "" Then
                             SectionNumber(41) = "None"
@@ -544,7 +544,7 @@ Partial Friend Class frmPostConfig
             Section = LineInput(1)
             ' Only the first 15 characters are compared, so the header may carry trailing text.
             ' Lines up to "*END COMMENTS" go into FileSave(1) onward.
-            If Left(Section, 15) = SectionActual(59) Then
+            If Microsoft.VisualBasic.Left(Section, 15) = SectionActual(59) Then
                 For d = 1 To 500
                     ' Reaching the end of the file before "*END COMMENTS" stores "None" and leaves
                     ' the method. The file is closed first, so file number 1 is free.
@@ -554,7 +554,7 @@ Partial Friend Class frmPostConfig
                         Exit Sub
                     End If
                     Section = LineInput(1)
-                    If Left(Section, 13) = "*END COMMENTS" Then
+                    If Microsoft.VisualBasic.Left(Section, 13) = "*END COMMENTS" Then
                         For e = 1 To 500
                             If FileSave(e) = "Done" Then Exit For
                             ' FileSave slots still holding "Done" mark the end of the captured

@@ -374,7 +374,7 @@ Already_Exists:
             FileClose(1)
         End If
 
-        txtLibrary.Text = FinalTemplate
+        txtLibrary.Text = Mid(NewPostLibPath, 3)
 
         Line = ""
 

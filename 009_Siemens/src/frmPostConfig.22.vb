@@ -233,7 +233,7 @@ L0:
 			FileClose(1)
 		End If
 		
-		txtLibrary.Text = BackupPath
+		txtLibrary.Text = Mid(NewPostLibPath, 3)
 		FileExist = ""
 		Cursor = System.Windows.Forms.Cursors.Default
 		Exit Sub

@@ -243,6 +243,8 @@ NextSection2:
 
         FileOpen(1, PostName, OpenMode.Input)
         chkSignX.CheckState = System.Windows.Forms.CheckState.Unchecked
+        ' The turret sign sections, written ahead of CALC_INIT_CODES, hold the front turret's inverted sign.
+        Do Until EOF(1) OrElse LineInput(1) = ":SECTION=CALC_INIT_CODES" : Loop
         Do While Not EOF(1)
             Section = LineInput(1)
             If InStr(Section, SectionActual(49)) Then
@@ -256,6 +258,7 @@ NextSection2:
 
         FileOpen(1, PostName, OpenMode.Input)
         chkSignI.CheckState = System.Windows.Forms.CheckState.Unchecked
+        Do Until EOF(1) OrElse LineInput(1) = ":SECTION=CALC_INIT_CODES" : Loop
         Do While Not EOF(1)
             Section = LineInput(1)
             If InStr(Section, SectionActual(50)) Then

@@ -119,15 +119,24 @@ namespace SearchAndDeleteReg.Tests
             return Shell(string.Join(" ", paths.Select(p => "Console.Write(cu.OpenSubKey(@\"" + p + "\") == null ? 0 : 1);")));
         }
 
-        static readonly string[] Roots = { "Software\\SolidWorks\\", "Software\\Wow6432Node\\SolidWorks\\" };
+        /// <summary>
+        /// The four roots the class searches for a CAD version ("Host 2021"): the host's own key
+        /// and the add-in's "&lt;first word of the version name&gt;Solids2021" key, each also under
+        /// Wow6432Node.
+        /// </summary>
+        static string[] Roots(string version, string cad)
+        {
+            string host = cad.Split(' ')[0];
+            string solids = version.Split(' ')[0] + "Solids" + cad.Split(' ')[1];
+            return new[] { "Software\\" + solids + "\\", "Software\\Wow6432Node\\" + solids + "\\", "Software\\" + host + "\\", "Software\\Wow6432Node\\" + host + "\\" };
+        }
 
         [Fact]
         public void DeletesTheVersionsKeysUnderAllFourRootsAndKeepsOthers()
         {
             string version = KnownVersions().First(v => Related(v) != null);
             string cad = Supported(version).Last();
-            string solids = cad.Replace("SolidWorks ", "CAMWorksSolids");
-            var roots = new[] { "Software\\" + solids + "\\", "Software\\Wow6432Node\\" + solids + "\\" }.Concat(Roots).ToArray();
+            var roots = Roots(version, cad);
             var seed = new List<string>();
             var paths = new List<string>();
             foreach (string root in roots)
@@ -155,7 +164,8 @@ namespace SearchAndDeleteReg.Tests
         public void AnUnknownVersionDeletesNothing()
         {
             string version = KnownVersions().First();
-            string key = Roots[0] + Supported(version)[0] + "\\User Interface\\Custom API Toolbars\\1";
+            string cad = Supported(version)[0];
+            string key = Roots(version, cad)[2] + cad + "\\User Interface\\Custom API Toolbars\\1";
             Seed(key, "Title", version);
 
             Run(version + " X", "false");

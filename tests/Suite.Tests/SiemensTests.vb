@@ -76,6 +76,9 @@ Public Class SiemensTests
         Dim f = Open(source)
         f.chkDualSpindle.Checked = True
         f.opt4Axis.Checked = True
+        ' With macro calls the turret sign sections, holding the front turret's inverted sign, come first.
+        f.optMacroCall(1).Checked = True
+        f.chkSignX.CheckState = CheckState.Checked
         f.SSTab1.SelectedIndex = 3
         f.cmdSelect(1).PerformClick()
         f.cmdUnSelect(1).PerformClick()
@@ -89,11 +92,65 @@ Public Class SiemensTests
         Dim g = Open(source)
         Assert.True(g.chkDualSpindle.Checked)
         Assert.True(g.opt4Axis.Checked)
+        Assert.Equal(CheckState.Checked, g.chkSignX.CheckState)
         Assert.Equal(CheckState.Unchecked, g.chkProfile(1).CheckState)
 
         g.SSTab1.SelectedIndex = 3
         g.cmdSelect(1).PerformClick()
         g.mnuSave.PerformClick()
         Assert.Equal(16, OperLines(File.ReadAllText(source), "LATHE_PROFILING").Count(Function(l) l.StartsWith(":OPERLIST")))
+    End Sub
+
+    <Fact>
+    Public Sub SectionsTabEditsASectionAndTheCodeButtonsInsertCodes()
+        Dim f = Open(source)
+        f.SSTab1.SelectedIndex = 9
+        f.optSection(2).Checked = True
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.txtWindow.Text = "(TC)" & vbCrLf
+        f.txtWindow.SelectionStart = f.txtWindow.TextLength
+        For Each i In {1, 2, 9, 3}
+            f.cmdCode(i).PerformClick()
+        Next
+        f.mnuSave.PerformClick()
+
+        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_LATHE" & vbCrLf & "(TC)" & vbCrLf & ":T:<N><G:00><EOL>" & vbCrLf, File.ReadAllText(source))
+    End Sub
+
+    ''' <summary>
+    ''' A source whose first line names another controller is handed to that controller's exe through
+    ''' postinfo, and the program ends. Run out of process through BoxRunner, in an app folder whose
+    ''' FANUCT.exe is a script that records it was started.
+    ''' </summary>
+    <Fact>
+    Public Sub ASourceOfAnotherControllerIsHandedToItsExe()
+        Dim app = Path.Combine(work, "app")
+        Directory.CreateDirectory(app)
+        For Each f In {"SIEMENST.exe", "Microsoft.VisualBasic.Compatibility.dll", "BoxRunner.exe"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, f), Path.Combine(app, f))
+        Next
+        File.WriteAllText(Path.Combine(app, "FANUCT.exe"), "#!/bin/sh" & vbLf & "touch ""$(dirname ""$0"")/started""" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(app, "FANUCT.exe") & """").WaitForExit()
+        Dim fanuc = work & "\fanuc.SRC"
+        File.WriteAllText(fanuc, "*FANUCT" & vbCrLf & ":SYSTEM=LATHE" & vbCrLf)
+        File.WriteAllLines(Path.Combine(app, "postinfo"), {"NO_TEMPLATE", fanuc, "/t"})
+
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(app, "BoxRunner.exe") & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = app}
+        psi.EnvironmentVariables("BOXRUNNER_PROGRAM") = "SIEMENST.exe"
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p = Process.Start(psi)
+            Assert.Equal("", p.StandardOutput.ReadToEnd().Trim())
+            Assert.True(p.WaitForExit(60000))
+        End Using
+
+        Assert.Equal({"NO_TEMPLATE", fanuc, "/t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
+        Dim started = Path.Combine(app, "started")
+        For i = 1 To 50
+            If File.Exists(started) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(File.Exists(started))
     End Sub
 End Class

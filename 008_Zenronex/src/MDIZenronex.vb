@@ -1,0 +1,11 @@
+''' <summary>
+''' The MDI parent that frmPostConfig puts itself into (frmPostConfig.2.vb New) and sizes itself to
+''' (frmPostConfig_Resize).
+''' </summary>
+Friend Class MDIZenronex
+	Inherits System.Windows.Forms.Form
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+	End Sub
+End Class

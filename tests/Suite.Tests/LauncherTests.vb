@@ -1,0 +1,173 @@
+Imports System.IO
+Imports CYDAREL
+
+''' <summary>
+''' The launcher's (post.exe) jobs through frmPostGenerater and frmMachineType as post.exe joins
+''' them. The launcher reads and writes univ.ini beside its assembly (My.Application.Info), so each
+''' test writes a fresh one there and removes it again; the test's own files go in a temp folder.
+''' The paths that start a configurator end the program (End), so they are run under Xvfb, not here.
+''' </summary>
+Public Class LauncherTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Univ As String() = {"English", "Yes", "CTL", "Yes", "Default", "Yes", "None", "English",
+        "Font Size          = 10", "Font Style         = 0", "Font               = MS Sans Serif",
+        "Back Color         = 15", "Fore Color         = 0", "Yes", "File", "File", "File", "File"}
+    Private ReadOnly AppDir As String = CYDAREL.My.MyProject.Application.Info.DirectoryPath
+    Private ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly Machine As frmMachineType
+
+    Public Sub New()
+        Directory.CreateDirectory(Temp)
+        File.WriteAllLines(Path.Combine(AppDir, "univ.ini"), Univ)
+        ' post.exe's main form: its Load reads univ.ini and shows frmMachineType and frmLogo.
+        CYDAREL.My.MyProject.Forms.frmPostGenerater.Show()
+        Application.DoEvents()
+        Machine = CYDAREL.My.MyProject.Forms.frmMachineType
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CYDAREL.My.MyProject.Forms.frmPostGenerater.Close()
+        For Each f In {"univ.ini", "editors.ini", "postinfo"}
+            File.Delete(Path.Combine(AppDir, f))
+        Next
+        If Directory.Exists(Path.Combine(AppDir, "MillSourceTemplates")) Then Directory.Delete(Path.Combine(AppDir, "MillSourceTemplates"))
+        Directory.Delete(Temp, True)
+    End Sub
+
+    Private Function Src(name As String, firstLine As String) As String
+        Dim p = Path.Combine(Temp, name)
+        File.WriteAllLines(p, {firstLine, ":SYSTEM=LATHE"})
+        Return p
+    End Function
+
+    <Fact>
+    Public Sub Start_ShowsMachineTypeInsideThePostGenerator()
+        Assert.True(Machine.Visible)
+        Assert.Same(CYDAREL.My.MyProject.Forms.frmPostGenerater, Machine.MdiParent)
+        Assert.Equal("English", Module1.Preferences)
+    End Sub
+
+    ''' <summary>New -> machine type -> controller type -> controller -> OK: the key maps to its
+    ''' template; with no template there the code's own "File Error" is shown and nothing starts.</summary>
+    <Theory>
+    <InlineData("Lathe", 3, 0, "SIEM810T", "\lathesourcetemplates\siemens810t.src")>
+    <InlineData("Mill", 2, 0, "HH135", "\millsourcetemplates\hh135_2axis.src")>
+    <InlineData("MillTurn", 0, 0, "GENERIC_SINGLE_TURRET_YAXIS_NOWORKCOORD_ZENRONEX", "\MillTurnSourceTemplates\generic_single_turret_yaxis_noworkcoord_zenronex.src")>
+    Public Sub NewOk_MapsTheChosenKeyToItsTemplate_AndAMissingTemplateIsReported(machineType As String, controllerType As Integer, controller As Integer, key As String, template As String)
+        Machine.mnuNew.PerformClick()
+        If machineType = "Lathe" Then Machine.optTypeLathe.Checked = True
+        If machineType = "Mill" Then Machine.optTypeMill.Checked = True
+        If machineType = "MillTurn" Then Machine.optTypeMillTurn.Checked = True
+        Machine.lstControllerType.SelectedIndex = controllerType
+        Machine.lstController.SelectedIndex = controller
+        Assert.Equal(key, Module1.Library)
+        Assert.True(Machine.cmdOK.Enabled)
+
+        Using w As New DialogWatcher("OK")
+            Machine.cmdOK.PerformClick()
+            Assert.Equal("Editor: File Error", w.Last)
+        End Using
+        Assert.Equal(AppDir & template, Module1.Library)
+        Assert.False(File.Exists(Path.Combine(AppDir, "postinfo")))
+    End Sub
+
+    ''' <summary>Open refuses a source whose first line names no controller and offers the dialog
+    ''' again; cancelling that leaves quietly.</summary>
+    <Fact>
+    Public Sub Open_ASourceWhoseFirstLineNamesNoController_IsRefused()
+        Dim p = Src("other.src", "*     Universal Post")
+        Dim shown = 0
+        ' Mono shows the same dialog form again, which the watcher has then seen: this timer
+        ' answers the second showing with Cancel and no file.
+        Dim again As New Timer With {.Interval = 50}
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(f)
+                           shown += 1
+                           Machine.dlgOpenOpen.FileName = p
+                           f.Close()
+                           AddHandler again.Tick, Sub()
+                                                      If Not f.Visible Then Return
+                                                      again.Stop()
+                                                      shown += 1
+                                                      Machine.dlgOpenOpen.FileName = ""
+                                                      f.Close()
+                                                  End Sub
+                           again.Start()
+                       End Sub
+            Machine.mnuOpen.PerformClick()
+            Assert.Equal(2, shown)
+            Assert.Equal({"Error: " & Machine.Msg2}, w.Messages)
+        End Using
+        again.Dispose()
+        Assert.Equal("File", File.ReadAllLines(Path.Combine(AppDir, "univ.ini"))(14))
+    End Sub
+
+    ''' <summary>The recent-files list: MenuUpdate puts a source at the top of the menu and of
+    ''' univ.ini lines 15-18, LoadMenu reads it back, and a listed file that has gone is reported.</summary>
+    <Fact>
+    Public Sub RecentFiles_AreKeptInUnivIni_AndAVanishedOneIsReported()
+        Dim p = Src("a.src", "*SIEMENST")
+        Module1.Path = p
+        Machine.MenuUpdate()
+        Dim lines = File.ReadAllLines(Path.Combine(AppDir, "univ.ini"))
+        Assert.Equal(18, lines.Length)
+        Assert.Equal({p, "File", "File", "File"}, lines.Skip(14))
+        Machine.mnuFileArray(0).Text = ""
+        Machine.LoadMenu()
+        Assert.Equal(p, Machine.mnuFileArray(0).Text)
+
+        File.Delete(p)
+        Using w As New DialogWatcher("OK")
+            Machine.mnuFileArray(0).PerformClick()
+            Assert.Equal("Editor: File Error", w.Last)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_RemovesTheSourceAndItsLibrary()
+        Dim p = Src("b.src", "*SIEMENST")
+        Dim libFile = Path.ChangeExtension(p, "lib")
+        File.WriteAllText(libFile, "*")
+        ' frmDelete opens on the program's MillSourceTemplates folder.
+        Directory.CreateDirectory(Path.Combine(AppDir, "MillSourceTemplates"))
+        Machine.mnuDelete.PerformClick()
+        Dim d = CYDAREL.My.MyProject.Forms.frmDelete
+        d.dirList.Path = Temp
+        d.filList.Path = Temp
+        d.filList.SelectedIndex = d.filList.Items.IndexOf("b.src")
+        Using w As New DialogWatcher("OK")
+            d.cmdOK.PerformClick()
+            Assert.StartsWith("Delete SRC File : Delete - ", w.Last)
+        End Using
+        Assert.False(File.Exists(p))
+        Assert.False(File.Exists(libFile))
+    End Sub
+
+    ''' <summary>Preferences reads univ.ini and editors.ini and saves both with every line kept:
+    ''' 18 lines of univ.ini, which every reader needs.</summary>
+    <Fact>
+    Public Sub Preferences_SaveKeepsAllEighteenLinesOfUnivIni()
+        File.WriteAllLines(Path.Combine(AppDir, "editors.ini"), {"* MPS Editor Version", "None", "* MPS Editor Path", "None", "* EDM Editor Version", "None", "* EDM Editor Path", "None"})
+        Dim pref = CYDAREL.My.MyProject.Forms.frmPreferences
+        Using w As New DialogWatcher("OK")
+            Machine.mnuPreferences.PerformClick()
+            pref.Activate()
+            Application.DoEvents()
+            pref.cmdSavePref.PerformClick()
+        End Using
+        Dim lines = File.ReadAllLines(Path.Combine(AppDir, "univ.ini"))
+        Assert.Equal(18, lines.Length)
+        Assert.Equal(AppDir & "\MasterLibraryFiles\master.atr", lines(4))
+        Assert.Equal(Univ.Take(4), lines.Take(4))
+        Assert.Equal(Univ.Skip(5), lines.Skip(5))
+        Assert.Equal(8, File.ReadAllLines(Path.Combine(AppDir, "editors.ini")).Length)
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsTheBuildDateOfPostExe()
+        Dim exe = Path.Combine(AppDir, "post.exe")
+        Machine.mnuAboutPost.PerformClick()
+        Assert.Contains(File.GetLastWriteTime(exe).ToString("yyyy/MMdd"), CYDAREL.My.MyProject.Forms.frmAbout.lblBuild.Text)
+    End Sub
+End Class

@@ -1,0 +1,174 @@
+Imports System.IO
+
+''' <summary>
+''' 004 Heidenm: the configurator opened as the launcher hands it a source (postinfo already read
+''' into Template and Control), its option tabs, probe library, Sections tab, Save / Save As and the
+''' Edit menu.
+''' </summary>
+Public Class VelvitraTests
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "hhm" & Guid.NewGuid().ToString("N"))).FullName
+
+    Private Const Kin As String = "2 * axis" & vbCrLf & "1 * coord" & vbCrLf &
+        "0.000000 * s" & vbCrLf & "0.000000 * s" & vbCrLf & "1.000000 * s" & vbCrLf &
+        "1.000000 * a" & vbCrLf & "0.000000 * a" & vbCrLf & "0.000000 * a" & vbCrLf &
+        "0.000000 * b" & vbCrLf & "1.000000 * b" & vbCrLf & "0.000000 * b" & vbCrLf &
+        "HeadHead * Default Machine Simulation" & vbCrLf
+
+    ''' <summary>Writes name.src (style line, library, optional .kin) and opens it as the launcher does.</summary>
+    Private Function Open(style As String, Optional kinText As String = Nothing, Optional template As String = "NO_TEMPLATE", Optional name As String = "post", Optional extra As String = "") As Velvitra.frmPostConfig
+        If style IsNot Nothing Then
+            File.WriteAllText(Path.Combine(dir, name & ".src"), "*HHM" & vbCrLf & style & vbCrLf & ":SYSTEM=MILL" & vbCrLf & extra & ":LIBRARY=.\" & name & ".LIB" & vbCrLf)
+            File.WriteAllText(Path.Combine(dir, name & ".LIB"), "* " & name & ".LIB" & vbCrLf)
+        End If
+        If kinText IsNot Nothing Then File.WriteAllText(Path.Combine(dir, name & ".kin"), kinText)
+        Velvitra.Module1.Template = template
+        Velvitra.Module1.Control = dir & "\" & name & ".src"
+        Dim f As New Velvitra.frmPostConfig()
+        ' The test host's folder has no univ.ini: LoadMenu reports each missing line.
+        Using w As New DialogWatcher("OK")
+            f.Show()
+            Application.DoEvents()
+        End Using
+        Return f
+    End Function
+
+    ''' <summary>Closes a form without its save question (Cancel keeps the process alive).</summary>
+    Private Shared Sub Shut(f As Form)
+        Using w As New DialogWatcher("Cancel")
+            f.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
+    Private Shared Sub Accept(form As Form, file As String)
+        Dim all = Descendants(form)
+        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each k As Control In c.Controls
+            l.Add(k)
+            l.AddRange(Descendants(k))
+        Next
+        Return l
+    End Function
+
+    Private Function Lines(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(dir, name))
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheHandedSourceAndItsKin()
+        Dim f = Open("*ISO", Kin)
+        Assert.Equal(dir & "\post.src", f.Text)
+        Assert.True(f.MdiParent Is Velvitra.My.MyProject.Forms.MDIHeiden)
+        Assert.Equal("post.LIB", f.txtLibrary.Text)
+        Assert.Equal(1, Velvitra.Module1.KinFile)
+        Assert.Equal("2 * axis", Velvitra.Module1.AxisType)
+        Assert.Equal("HeadHead", Velvitra.Module1.MachineSimulator)
+        Shut(f)
+    End Sub
+
+    ''' <summary>A 5-axis template goes through Save As; the copy keeps *ISO, gets its .LIB and .kin,
+    ''' and saving it again in place still writes *ISO.</summary>
+    <Fact>
+    Public Sub TemplateSavedAsAndResavedStaysIso()
+        Dim f = Open("*ISO", Kin, "EXTERNAL_TEMPLATE", extra:=":5AXIS_MILLING=TRUE" & vbCrLf)
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "copy.src"))
+            f.mnuSave_Click(Nothing, EventArgs.Empty)
+        End Using
+        Assert.Equal("*ISO", Lines("copy.src")(1))
+        Assert.True(File.Exists(Path.Combine(dir, "copy.LIB")))
+        Assert.Equal("2 * axis", Lines("copy.kin")(0))
+        Shut(f)
+        Dim g = Open(Nothing, template:="NO_TEMPLATE", name:="copy")
+        Assert.Equal("copy.LIB", g.txtLibrary.Text)
+        g.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("*ISO", Lines("copy.src")(1))
+        Shut(g)
+    End Sub
+
+    <Fact>
+    Public Sub OptionTabsChangeWhatSaveWritesAndReopen()
+        Dim f = Open("*CONVERSATIONAL")
+        f.chkNumFormat(1).Checked = True
+        f.txtMachineName.Text = "VF2"
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim text = File.ReadAllText(Path.Combine(dir, "post.src"))
+        Assert.Equal("*CONVERSATIONAL", Lines("post.src")(1))
+        Assert.Contains(":LEADING=TRUE" & vbCrLf, text)
+        Assert.Contains(":ATTRDEFAULT=VF2" & vbCrLf, text)
+        Shut(f)
+        Dim g = Open(Nothing)
+        Assert.True(g.chkNumFormat(1).Checked)
+        Assert.Equal("VF2", g.txtMachineName.Text)
+        Shut(g)
+    End Sub
+
+    ''' <summary>With probing on, the probe library is listed first; reopening passes over it.</summary>
+    <Fact>
+    Public Sub ProbeLibraryIsWrittenFirstAndPassedOverOnReopen()
+        Dim f = Open("*ISO")
+        f.chkProbe.Checked = True
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim libs = Lines("post.src").Where(Function(l) l.StartsWith(":LIBRARY=")).ToList()
+        Assert.EndsWith("VELVITRA_PROBE.LIB", libs(0))
+        Assert.Equal(":LIBRARY=.\post.LIB", libs(1))
+        Assert.Contains(":ALLOW_PROBING=TRUE", Lines("post.src"))
+        Shut(f)
+        Dim g = Open(Nothing)
+        Assert.Equal("post.LIB", g.txtLibrary.Text)
+        Assert.True(g.chkProbe.Checked)
+        Assert.True(g.optProbing.Enabled)
+        Shut(g)
+    End Sub
+
+    <Fact>
+    Public Sub SectionCodeButtonsFillTheSectionThatSaveWrites()
+        Dim f = Open("*ISO")
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.txtWindow.Text = ""
+        f.cmdCode(1).PerformClick()
+        f.cmdCode(9).PerformClick()
+        f.cmdCode(3).PerformClick()
+        Assert.StartsWith(":T:<G:00><EOL>", f.txtWindow.Text)
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Contains(":T:<G:00><EOL>", Lines("post.src"))
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCutPasteAndUndo()
+        Dim f = Open("*ISO")
+        f.txtWindow.Text = "ABC"
+        f.txtWindow.SelectAll()
+        f.mnuCut_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("", f.txtWindow.Text)
+        f.mnuUndo_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("ABC", f.txtWindow.Text)
+        f.txtWindow.Select(3, 0)
+        f.mnuPaste_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("ABCABC", f.txtWindow.Text)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub FileOpenLoadsAnotherHhmSource()
+        Dim f = Open("*ISO")
+        File.WriteAllText(Path.Combine(dir, "two.src"), "*HHM" & vbCrLf & "*CONVERSATIONAL" & vbCrLf & ":LIBRARY=.\two.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "two.LIB"), "* two.LIB" & vbCrLf)
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, dir & "\two.src")
+            f.OpenFile()
+        End Using
+        Assert.Equal(dir & "\two.src", f.Text)
+        Assert.Equal("two.LIB", f.txtLibrary.Text)
+        Shut(f)
+    End Sub
+End Class

@@ -1,0 +1,189 @@
+Imports System.IO
+
+''' <summary>
+''' 008 FANUCT: the multi-turret lathe configurator opened as the launcher hands it a source
+''' (postinfo already read into Template and Control), the shipped template, its option tabs,
+''' turret options, Sections tab, Save / both Save As paths and the Edit menu.
+''' </summary>
+Public Class ZenronexTests
+    Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "fnt" & Guid.NewGuid().ToString("N"))).FullName
+    Private Const TemplateName As String = "generic_2axis_zenronex-1line_canned_cycles"
+
+    ''' <summary>Copies the shipped template (and its .LIB) into the temp folder as name.src.</summary>
+    Private Sub CopyTemplate(name As String)
+        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until Directory.Exists(Path.Combine(d.FullName, "data", "lathesourcetemplates"))
+            d = d.Parent
+        Loop
+        Dim src = Path.Combine(d.FullName, "data", "lathesourcetemplates", TemplateName)
+        File.WriteAllText(Path.Combine(dir, name & ".src"), File.ReadAllText(src & ".src").Replace(TemplateName & ".LIB", name & ".LIB"))
+        File.Copy(src & ".LIB", Path.Combine(dir, name & ".LIB"), True)
+    End Sub
+
+    ''' <summary>Opens dir\name.src the way the start does once postinfo has been read.</summary>
+    Private Function Open(name As String, Optional template As String = "NO_TEMPLATE") As Zenronex.frmPostConfig
+        Zenronex.Module1.Template = template
+        Zenronex.Module1.Control = dir & "\" & name & ".src"
+        Zenronex.Module1.Path = ""
+        Dim f As New Zenronex.frmPostConfig()
+        ' The test folder has no univ.ini, so the recent-file list reports a file error.
+        Using w As New DialogWatcher("OK")
+            f.Show()
+            Application.DoEvents()
+        End Using
+        Return f
+    End Function
+
+    Private Shared Sub Shut(f As Form)
+        Using w As New DialogWatcher("Cancel")
+            f.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
+    Private Shared Sub Accept(form As Form, file As String)
+        Dim all = Descendants(form)
+        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each k As Control In c.Controls
+            l.Add(k)
+            l.AddRange(Descendants(k))
+        Next
+        Return l
+    End Function
+
+    Private Function Lines(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(dir, name))
+    End Function
+
+    <Fact>
+    Public Sub StartLoadsTheShippedTemplateIntoTheMdiParent()
+        CopyTemplate("tpl")
+        Dim f = Open("tpl", "EXTERNAL_TEMPLATE")
+        Assert.True(f.MdiParent Is Zenronex.My.MyProject.Forms.MDIZenronex)
+        Assert.True(f.opt2Axis.Checked)
+        Assert.Equal("tpl.LIB", f.txtLibrary.Text)
+        Assert.Contains(Zenronex.Module1.SectionNumber, Function(s) s IsNot Nothing AndAlso s.Contains(":T:<N><M:30><EOL>"))
+        Shut(f)
+    End Sub
+
+    ''' <summary>Save on a template asks for a name (SaveFileAs): the copy and its .LIB are written,
+    ''' the copy names its own library, and it reopens with that library.</summary>
+    <Fact>
+    Public Sub TemplateSaveWritesACopyThatReopens()
+        CopyTemplate("tpl")
+        Dim f = Open("tpl", "EXTERNAL_TEMPLATE")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "copy.src"))
+            f.mnuSave_Click(Nothing, EventArgs.Empty)
+        End Using
+        Assert.Equal("*FANUCT", Lines("copy.src")(0))
+        Assert.Contains(":LIBRARY=.\copy.LIB", Lines("copy.src"))
+        Assert.True(File.Exists(Path.Combine(dir, "copy.LIB")))
+        Shut(f)
+        Dim g = Open("copy")
+        Assert.Equal("copy.LIB", g.txtLibrary.Text)
+        Shut(g)
+    End Sub
+
+    ''' <summary>SaveFile with no path yet (a template closed with Yes) takes its own dialog's name
+    ''' for the source and for the :LIBRARY= line.</summary>
+    <Fact>
+    Public Sub SaveWithoutPathUsesItsOwnDialogName()
+        CopyTemplate("tpl")
+        Dim f = Open("tpl", "EXTERNAL_TEMPLATE")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "named.src"))
+            f.SaveFile()
+        End Using
+        Assert.Contains(":LIBRARY=.\named.LIB", Lines("named.src"))
+        Assert.True(File.Exists(Path.Combine(dir, "named.LIB")))
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsMenuWritesSourceAndLibrary()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "other.src"))
+            f.mnuSaveAs_Click(Nothing, EventArgs.Empty)
+        End Using
+        Assert.Contains(":LIBRARY=.\other.LIB", Lines("other.src"))
+        Assert.True(File.Exists(Path.Combine(dir, "other.LIB")))
+        Shut(f)
+    End Sub
+
+    ''' <summary>An option box adds its attribute to its operation; Save writes it and reopening
+    ''' ticks the box again. Select ticks the whole turning group.</summary>
+    <Fact>
+    Public Sub OptionBoxesChangeWhatSaveWritesAndReopen()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.chkProfile(4).Checked = True
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim text = File.ReadAllText(Path.Combine(dir, "post.src"))
+        Assert.Contains(":OPERID=LATHE_PROFILING" & vbCrLf & ":OPERLIST=coolant" & vbCrLf, text)
+        Assert.DoesNotContain(":OPERID=LATHE_ROUGHING" & vbCrLf & ":OPERLIST=coolant", text)
+        Shut(f)
+        Dim g = Open("post")
+        Assert.True(g.chkProfile(4).Checked)
+        g.SSTab1.SelectedIndex = 3
+        g.cmdSelect(1).PerformClick()
+        Assert.True(g.chkRough(1).Checked AndAlso g.chkMisc(15).Checked)
+        Shut(g)
+    End Sub
+
+    ''' <summary>Two turrets: Save writes LATHE4AX with the multi-turret library first, the file per
+    ''' turret switch, and reopening reads the post library from the line after it.</summary>
+    <Fact>
+    Public Sub TurretOptionsWriteSystemAndMultiTurretLibrary()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.opt4Axis.Checked = True
+        f.chkFilePerTurret.Checked = True
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim l = Lines("post.src")
+        Assert.Equal(":SYSTEM=LATHE4AX", l(1))
+        Dim libs = l.Where(Function(x) x.StartsWith(":LIBRARY=")).ToList()
+        Assert.EndsWith("LATHE_MULTI_TURRET.LIB", libs(0))
+        Assert.Equal(":LIBRARY=.\post.LIB", libs(1))
+        Assert.Contains(":C: NOT_USING_MULTIPLE_FILES=NO", l)
+        Assert.Contains(":C: TOTAL_NUMBER_OF_TURRETS=2", l)
+        Shut(f)
+        Dim g = Open("post")
+        Assert.False(g.opt2Axis.Checked)
+        Assert.Equal("post.LIB", g.txtLibrary.Text)
+        Assert.Equal("LATHE_MULTI_TURRET.LIB", g.txtMultiTurretLib.Text)
+        Shut(g)
+    End Sub
+
+    ''' <summary>A code button puts its code into the chosen section, Cut and Undo work on that
+    ''' box, and Save writes the section.</summary>
+    <Fact>
+    Public Sub SectionsCodeButtonsAndEditMenu()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.SSTab1.SelectedIndex = 9
+        f.optSection(2).Checked = True
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        Dim before = f.c.Text
+        Assert.Contains(":T:<N><G:28> U0 W0<EOL>", before)
+        f.c.SelectionStart = f.c.Text.Length
+        f.cmdCode(1).PerformClick()
+        Assert.EndsWith(":T:", f.c.Text)
+        f.c.SelectAll()
+        f.mnuCut_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("", f.c.Text)
+        f.mnuUndo_Click(Nothing, EventArgs.Empty)
+        Assert.EndsWith(":T:", f.c.Text)
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Contains(":T:<N><G:SPEED_TYPE><S><M:SPINDLE_DIR><EOL>" & vbCrLf & ":T:", File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+End Class
