@@ -660,4 +660,24 @@ ErrorTrap:
         Err.Clear()
     End Sub
 
+    ''' <summary>
+    ''' Reads postinfo in the program folder, which the launcher (or another configurator) writes
+    ''' before it starts a configurator: the template marker (NO_TEMPLATE or EXTERNAL_TEMPLATE),
+    ''' the source file and its drive, into Template, Control and Direct. The configurators' starts
+    ''' call it before frmPostConfig is created, so its Load opens the source.
+    ''' </summary>
+    Public Sub GetTemplates()
+        Direct = Left(My.Application.Info.DirectoryPath, 2)
+        On Error GoTo FileError
+        FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Input)
+        Template = LineInput(1)
+        Control = LineInput(1)
+        Direct = LineInput(1)
+        FileClose(1)
+        Exit Sub
+FileError:
+        MsgBox("File Error", MsgBoxStyle.Exclamation, "Editor")
+        Resume Next
+    End Sub
+
 End Module

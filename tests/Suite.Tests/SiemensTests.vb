@@ -55,7 +55,7 @@ Public Class SiemensTests
     <Fact>
     Public Sub StartReadsPostinfoAndLoadsTheTemplate()
         File.WriteAllLines(Path.Combine(appDir, "postinfo"), {"EXTERNAL_TEMPLATE", source, "/t"})
-        Call New Global.Siemens.My.MyApplication().GetTemplates()
+        Module1.GetTemplates()
         Assert.Equal("EXTERNAL_TEMPLATE", Module1.Template)
 
         Dim f As New frmPostConfig()

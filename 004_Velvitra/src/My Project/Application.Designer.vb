@@ -11,24 +11,5 @@ Namespace My
             GetTemplates()
             Me.MainForm = Global.Velvitra.frmPostConfig
         End Sub
-
-        ''' <summary>
-        ''' Reads postinfo from the program folder: the template mode (NO_TEMPLATE or
-        ''' EXTERNAL_TEMPLATE), the source path and its drive, one a line, into Template, Control
-        ''' and Direct.
-        ''' </summary>
-        Public Sub GetTemplates()
-            Direct = Global.Microsoft.VisualBasic.Left(My.Application.Info.DirectoryPath, 2)
-            On Error GoTo FileError
-            FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Input)
-            Template = LineInput(1)
-            Control = LineInput(1)
-            Direct = LineInput(1)
-            FileClose(1)
-            Exit Sub
-FileError:
-            MsgBox("File Error", MsgBoxStyle.Exclamation, "Editor")
-            Resume Next
-        End Sub
     End Class
 End Namespace
