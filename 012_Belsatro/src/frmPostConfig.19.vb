@@ -236,7 +236,7 @@ Partial Public Class frmPostConfig
         Dim q As Integer = 1
 
         For q = 1 To 50
-            Header(1) = "Done"
+            Header(q) = ""
         Next
 
         ' These are plain assignments and the banner lines below are appended to them, so the

@@ -289,6 +289,14 @@ dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
             PrintLine(1, TempString)
             FileClose(1)
 
+            ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
+            If chkMultiaxis.Checked Then
+                LoadMultiaxisTab()
+                KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
+                FileOpen(1, KinPath, OpenMode.Output)
+                FileSystem.Print(1, MultiaxisTab)
+                FileClose(1)
+            End If
             Cursor = System.Windows.Forms.Cursors.Default
         End If
 
@@ -542,6 +550,14 @@ FileChanged:   'If it doesn't exist, you get invited to continue.
         PrintLine(1, TempString)
         FileClose(1)
 
+        ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
+        If chkMultiaxis.Checked Then
+            LoadMultiaxisTab()
+            KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
+            FileOpen(1, KinPath, OpenMode.Output)
+            FileSystem.Print(1, MultiaxisTab)
+            FileClose(1)
+        End If
         Cursor = System.Windows.Forms.Cursors.Default
         ' This skips the in-place branch below.
         GoTo Out
@@ -746,6 +762,14 @@ Skip:
         PrintLine(1, TempString)               ' Write tempstring to new file
         FileClose(1)                      ' Close file.
 
+        ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
+        If chkMultiaxis.Checked Then
+            LoadMultiaxisTab()
+            KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
+            FileOpen(1, KinPath, OpenMode.Output)
+            FileSystem.Print(1, MultiaxisTab)
+            FileClose(1)
+        End If
         Cursor = System.Windows.Forms.Cursors.Default
 
 ' This label is reached by the dialog error jump and by the normal end of both branches.

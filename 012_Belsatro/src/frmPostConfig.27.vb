@@ -49,7 +49,7 @@ Partial Public Class frmPostConfig
                         Section = LineInput(1)
                         ' A body ends at a line that is "*" or starts with ":S", "**" or "* ". The
                         ' ":S" case means the next ":SECTION" header also ends it.
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             ' The value is stored only when a terminator is met within 30 body
                             ' lines. A header with no body lines becomes "None".
                             TurnStartProgramSectionNumber(i) = Dummy
@@ -79,7 +79,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnToolChangeSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnToolChangeSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnToolChangeSectionNumber(i) = "None"
@@ -107,7 +107,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnRapidMoveSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnRapidMoveSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnRapidMoveSectionNumber(i) = "None"
@@ -134,7 +134,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnFeedMoveSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnFeedMoveSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnFeedMoveSectionNumber(i) = "None"
@@ -161,7 +161,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnCannedCycleSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnCannedCycleSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnCannedCycleSectionNumber(i) = "None"
@@ -195,7 +195,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnSystemCycleSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnSystemCycleSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnSystemCycleSectionNumber(i) = "None"
@@ -222,7 +222,7 @@ Partial Public Class frmPostConfig
                 If Section = TurnMiscSectionActual(i) Then
                     For b = 1 To 30
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnMiscSectionNumber(i) = Dummy
                             If Dummy = "" Then
                                 TurnMiscSectionNumber(i) = "None"
@@ -266,7 +266,7 @@ Partial Public Class frmPostConfig
 
 
             ' Only ":SECTION" header lines are candidates for saved sections.
-            If Left(Section, 8) = ":SECTION" Then
+            If Microsoft.VisualBasic.Left(Section, 8) = ":SECTION" Then
 
                 ' K stays 1 only when the header matches none of the 437 known section names.
                 For SectionSaveNumber = 1 To 437
@@ -304,7 +304,7 @@ Partial Public Class frmPostConfig
                         ' The terminator line is consumed here. A header that ends a saved section
                         ' is therefore not examined again by the outer loop.
                         Section = LineInput(1)
-                        If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                        If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             Exit Do
                         End If
                         SavedSections(i) = SavedSections(i) & Section
@@ -654,7 +654,7 @@ Partial Public Class frmPostConfig
             If Section = ":SECTION=OUTPUT_OPER_COMMENT" Then
                 For b = 1 To 30
                     Section = LineInput(1)
-                    If Section = "*" Or Left(Section, 2) = ":S" Or Left(Section, 2) = "**" Or Left(Section, 2) = "* " Then
+                    If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                         SectionNumber(41) = Dummy
                         If Dummy = "" Then
                             SectionNumber(41) = "None"

@@ -4,7 +4,7 @@ Partial Public Class frmPostConfig
 	Inherits System.Windows.Forms.Form
 	
 	Dim InsertTextStartPoint As Integer
-	Dim Insertedtxt As String
+	Dim Insertedtxt As String = ""
 	
 	
 	' GET ALL THE MILL SECTION NUMBERS

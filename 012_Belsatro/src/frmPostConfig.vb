@@ -174,5 +174,22 @@ Partial Public Class frmPostConfig
     ''' </summary>
     Private UndoList(20) As String
     Private UndoMillList(20) As String
+    ''' <summary>
+    ''' The operation texts built for the save. Module1 holds arrays of the same names; these
+    ''' String fields shadow them inside the form.
+    ''' </summary>
+    Private LatheOper, DrillOper, MillOper As String
+    Private PostOper, SetupQuestions, SetupQuestion, SetupPresets, AttachQuestion As String
+    Private LatheSections, MillSection, GMcodeArrays, ResetReg, InitCodes, GGcode, MMcode, MultiaxisTab As String
+    Private TurnOperQuestions, DrillOperQuestions, MillOperQuestions, PostOperQuestions, WhichSectionCatagory As String
+    Private MillProfile, MillMisc, MillRough, Slice, Curve, Topo, Pencil, MillOperSetup, MillSpindleOp As String
+    Private MillDrill, Peck, FastPeck, VarPeck, Tap, RevTap, Groove, GunDrill, BoreDwell, ReamDwell, BackBore, FineBore As String
+    Private StarSection, KinPath, KinPathFound As String
+    Private CharCount, KinPathLength, ThreeLibraryFiles, TotalNumberOfTurrets As Short
+    Private TurnStartProgramCount, TurnToolChangeCount, TurnRapidMoveCount, TurnFeedMoveCount, TurnCannedCycleCount, TurnSystemCycleCount, TurnMiscCount As Short
+    Private MillToolChangeCount, MillRapidMoveCount, MillFeedMoveCount, MillRapidDrillCount, MillCannedCycleCount, MillMiscCount, MillSubSpindleCount, MillProbeCount As Short
+    Private TurnCModal(500) As String
+    Private TurnNonModal(500) As String
+
 
 End Class

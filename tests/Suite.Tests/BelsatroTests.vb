@@ -1,0 +1,197 @@
+Imports System.IO
+Imports Belsatro
+
+''' <summary>
+''' BELSATRO.exe (012) as the launcher starts it: postinfo names the source, Load reads it and
+''' opens it; the option tabs, the turn and mill section editors and the multiaxis tab change what
+''' Save / Save As write (.src, .LIB, .kin), and the result reopens the same. Each test works on a
+''' copy of the shipped template and its .LIB in a fresh temp folder.
+''' </summary>
+Public Class BelsatroTests
+    Implements IDisposable
+
+    Private Const Name As String = "generic_single_turret_yaxis_workcoord_zenronex"
+    Private ReadOnly work As String = Path.Combine(Path.GetTempPath(), "belsatro-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly source As String = work & "\" & Name & ".src"
+    Private ReadOnly appDir As String = Path.GetDirectoryName(GetType(frmPostConfig).Assembly.Location)
+    Private ReadOnly forms As New List(Of frmPostConfig)
+
+    Public Sub New()
+        Directory.CreateDirectory(work)
+        Dim templates = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "MillTurnSourceTemplates"))
+        For Each f In {Name & ".src", Name & ".LIB"}
+            File.Copy(Path.Combine(templates, f), Path.Combine(work, f))
+        Next
+        ' Load reads the preferences and fonts from univ.ini beside the program.
+        File.Copy(Path.Combine(templates, "..", "univ.ini"), Path.Combine(appDir, "univ.ini"), True)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Closing asks to save; Cancel keeps the program (here the test host) from ending.
+        Using w As New DialogWatcher("Cancel")
+            For Each f In forms
+                f.Close()
+            Next
+        End Using
+        File.Delete(Path.Combine(appDir, "postinfo"))
+        File.Delete(Path.Combine(appDir, "univ.ini"))
+        Directory.Delete(work, True)
+    End Sub
+
+    ''' <summary>Writes postinfo as the launcher does and shows a new form, whose Load reads it.</summary>
+    Private Function Open(src As String, Optional template As String = "NO_TEMPLATE") As frmPostConfig
+        File.WriteAllLines(Path.Combine(appDir, "postinfo"), {template, src, "/t"})
+        Dim f As New frmPostConfig()
+        forms.Add(f)
+        Using New DialogWatcher("OK")
+            f.Show()
+            Application.DoEvents()
+        End Using
+        Return f
+    End Function
+
+    ''' <summary>Saves through Save As, answering the file dialog with the given path.</summary>
+    Private Shared Sub SaveAs(f As frmPostConfig, file As String)
+        Using w As New DialogWatcher("Yes")
+            w.OnForm = Sub(d)
+                           Dim all = Descendants(d)
+                           all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                           all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                       End Sub
+            f.mnsSaveAs.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>Picks a tab as a click on the strip does (the code acts on TabControl.Click).</summary>
+    Private Shared Sub Pick(f As frmPostConfig, index As Integer)
+        f.TabControl.SelectedIndex = index
+        GetType(frmPostConfig).GetMethod("TabControl_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TabControl, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each k As Control In c.Controls
+            l.Add(k)
+            l.AddRange(Descendants(k))
+        Next
+        Return l
+    End Function
+
+    <Fact>
+    Public Sub StartReadsPostinfoAndLoadsTheShippedTemplate()
+        Dim f = Open(source, "EXTERNAL_TEMPLATE")
+        Assert.Equal(source, f.Text)
+        Assert.Equal("EXTERNAL_TEMPLATE", Module1.Template)
+        Assert.True(f.opt2Axis.Checked)
+        Assert.Equal("MORI SEIKI", f.txtMachineName.Text)
+        Assert.Equal(16, f.TabControl.TabPages.Count)
+        Assert.Same(f.MillSections, f.TabControl.TabPages(15))
+    End Sub
+
+    ''' <summary>Save As writes the .src with the turn and mill sections, copies the .LIB, writes the
+    ''' .kin from the multiaxis tab, and the copy reopens with the same settings.</summary>
+    <Fact>
+    Public Sub SaveAsWritesSrcLibAndKinThatReopenTheSame()
+        Dim f = Open(source, "EXTERNAL_TEMPLATE")
+        f.txtMachineName.Text = "NT1000"
+        f.chkMultiaxis.Checked = True
+        f._optFiveAxisType_2.Checked = True
+        f.txtBasePointX.Text = "1.5"
+        SaveAs(f, work & "\copy.src")
+        Dim text = File.ReadAllText(Path.Combine(work, "copy.src"))
+        Assert.StartsWith("*BELSATRO" & vbCrLf & ":SYSTEM=LATHE/MILL" & vbCrLf, text)
+        Assert.DoesNotContain("Done", text)
+        Assert.Contains(":SECTION=START_OF_TAPE" & vbCrLf & ":T:%<EOL>" & vbCrLf, text)
+        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><G:28><U:0><W:0><EOL>" & vbCrLf, text)
+        Assert.True(File.Exists(Path.Combine(work, "copy.LIB")))
+        Dim kin = File.ReadAllLines(Path.Combine(work, "copy.kin"))
+        Assert.StartsWith("1 * 5 Axis Type", kin(0))
+        Assert.Contains("1.5 * Rotation Axis Base Point X  (Millimeters Only)", kin)
+
+        Dim g = Open(work & "\copy.src")
+        Assert.Equal("NT1000", g.txtMachineName.Text)
+        Assert.True(g.opt2Axis.Checked)
+        Assert.True(g.chkMultiaxis.Checked)
+        Assert.Equal("1.5", g.txtBasePointX.Text)
+    End Sub
+
+    ''' <summary>Turn section editor: pick the category and entry, add code, Save Section, Save.</summary>
+    <Fact>
+    Public Sub TurnSectionEditorChangesWhatSaveWrites()
+        Dim f = Open(source)
+        Pick(f, 14)
+        f.optProgramStart.Checked = True
+        f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
+        Assert.Equal(":SECTION=START_OF_TAPE", f.lblSection.Text)
+        Assert.Equal(":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf, f.txtWindow.Text)
+        f.cmdTemplateCommand.PerformClick()
+        f.cmdEOL.PerformClick()
+        f.cmdSaveTurnSection.PerformClick()
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Assert.Contains(":T:O<""%4LT"":program_number><EOL>" & vbCrLf & ":T:<EOL>", File.ReadAllText(source))
+    End Sub
+
+    <Fact>
+    Public Sub MillSectionEditorChangesWhatSaveWrites()
+        Dim f = Open(source)
+        Pick(f, 15)
+        f.optMillTool.Checked = True
+        f.MillSectionList.SelectedIndex = 0
+        Assert.Contains("<M:06>", f.txtMillSections.Text)
+        f.txtMillSections.Text = ":T:<N><M:06><EOL>" & vbCrLf
+        f.cmdSaveMillSections.PerformClick()
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><M:06><EOL>" & vbCrLf & "*", File.ReadAllText(source))
+    End Sub
+
+    ''' <summary>Select ticks a tab's operation boxes and Unselect clears them; Save writes the
+    ''' ticked ones as OPERLIST lines and reopening ticks them again.</summary>
+    <Fact>
+    Public Sub OperationSelectAndUnselectDriveTheSavedOperLists()
+        Dim f = Open(source)
+        Pick(f, 9)
+        f.cmdMillDrillTapSelect.PerformClick()
+        Assert.True(f.chkDrillingCoolant.Checked)
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Assert.Contains(":OPERSUB=DRILLING" & vbCrLf & ":OPERLIST=abs inc" & vbCrLf, File.ReadAllText(source))
+        Dim g = Open(source)
+        Assert.True(g.chkDrillingCoolant.Checked)
+        Pick(g, 9)
+        g.cmdMillDrillTapUnSelect.PerformClick()
+        Assert.False(g.chkDrillingCoolant.Checked)
+        Using New DialogWatcher("Yes")
+            g.mnuSave.PerformClick()
+        End Using
+        Assert.Contains(":OPERSUB=DRILLING" & vbCrLf & ":OPEREND", File.ReadAllText(source))
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCopyAndPasteOnTheTurnSectionText()
+        Dim f = Open(source)
+        Pick(f, 14)
+        Assert.True(f.mnuPaste.Enabled)
+        f.txtWindow.Text = "ABC"
+        f.txtWindow.SelectAll()
+        f.mnuCopy.PerformClick()
+        f.txtWindow.Select(3, 0)
+        f.mnuPaste.PerformClick()
+        Assert.Equal("ABCABC", f.txtWindow.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HelpAboutAndPreferencesOpenTheSharedForms()
+        Dim f = Open(source)
+        f.mnuAbout.PerformClick()
+        Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(x) x.Name = "frmAbout")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) d.Close()
+            f.mnuPreferences.PerformClick()
+        End Using
+    End Sub
+End Class
