@@ -202,7 +202,6 @@ LoadIt:
 							SecondRotaryMax = "100000.000000"
 						Else
 							'Fourth Line find First Rotary Min
-							Dummy = LineInput(1)
 							N = Len(Dummy)
 							For I = 1 To N
 								If Mid(Dummy, I, 1) = " " Or Mid(Dummy, I, 1) = "*" Then

@@ -8,8 +8,8 @@ Partial Friend Class frmPostConfig
 
 	''' <summary>
 	''' Saves the post in place when Path is set and Template is not "TEMPLATE"; otherwise asks for
-	''' a file name, saves the post there and writes a new library and, for 4- and 5-axis machines,
-	''' a kinematics file.
+	''' a file name, saves the post there and writes a new library; either way, for 4- and 5-axis
+	''' machines, it then writes a kinematics file.
 	''' </summary>
 	Public Sub SaveFile()
 		Dim FileToClose As Object
@@ -333,7 +333,7 @@ Partial Friend Class frmPostConfig
 					FileClose(1)
 				End If
 				Me.Cursor = Cursors.Default
-				Exit Sub
+				GoTo SaveKin
 			End If
 
 			dlgSaveSave.Filter = "Source Files (*.SRC)|*.SRC"
@@ -660,6 +660,7 @@ Partial Friend Class frmPostConfig
 		End If
 
 		' save .kin file for 4 and 5 axis machines
+SaveKin:
 		If chk5AxisMultiaxis.Checked = True Or chk4AxisMultiaxis.Checked = True Then
 			' The kinematics file sits beside the post, with "kin" in place of the last three
 			' characters: MILL.SRC becomes MILL.kin.

@@ -68,15 +68,6 @@ Public Class BelsatroTests
         GetType(frmPostConfig).GetMethod("TabControl_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TabControl, EventArgs.Empty})
     End Sub
 
-    Private Shared Function Descendants(c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each k As Control In c.Controls
-            l.Add(k)
-            l.AddRange(Descendants(k))
-        Next
-        Return l
-    End Function
-
     <Fact>
     Public Sub StartReadsPostinfoAndLoadsTheShippedTemplate()
         Dim f = Open(source, "EXTERNAL_TEMPLATE")

@@ -31,29 +31,6 @@ Public Class DalnenorTests
         Return f
     End Function
 
-    ''' <summary>Closes a form without its save question (Cancel keeps the process alive).</summary>
-    Private Shared Sub Shut(f As Form)
-        Using w As New DialogWatcher("Cancel")
-            f.Dispose()
-        End Using
-    End Sub
-
-    ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
-    Private Shared Sub Accept(form As Form, file As String)
-        Dim all = Descendants(form)
-        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
-    End Sub
-
-    Private Shared Function Descendants(c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each k As Control In c.Controls
-            l.Add(k)
-            l.AddRange(Descendants(k))
-        Next
-        Return l
-    End Function
-
     <Fact>
     Public Sub StartOpensTheHandedSourceAndItsKin()
         Dim f = Open("*FADALM", Kin)
@@ -75,7 +52,7 @@ Public Class DalnenorTests
     End Sub
 
     <Fact>
-    Public Sub MultiAxisDialogShowsTheKinAndKeepsTheEdits()
+    Public Sub MultiAxisDialogEditsGoIntoTheKinOnSave()
         Dim f = Open("*FADALM", Kin)
         f.chk5AxisMultiaxis.Checked = True
         Dim d As New Dalnenor.frmCAMWorksMultiAxis()
@@ -87,7 +64,27 @@ Public Class DalnenorTests
         d.cmdOK.PerformClick()
         Assert.Equal("12.500000", Dalnenor.Module1.BasePointX)
         Assert.Equal("30.000000", Dalnenor.Module1.SecondRotaryMax)
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains("12.500000 * Rotation Axis Base Point X", File.ReadAllText(Path.Combine(dir, "post.kin")))
         Shut(d)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub CodeButtonGoesIntoTheChosenSectionAndIsSaved()
+        Dim f = Open("*FADALM")
+        f.SSTab1.SelectedIndex = f.SSTab1.TabCount - 1
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.cmdCodeClear.PerformClick()
+        f.cmdCode(9).PerformClick()
+        Assert.Equal("<G:00>", f.txtWindow.Text)
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains("<G:00>", File.ReadAllText(Path.Combine(dir, "post.src")))
         Shut(f)
     End Sub
 
