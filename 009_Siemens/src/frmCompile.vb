@@ -75,6 +75,8 @@ Friend Class frmCompile
         txtLicense(1).Text = ""
         txtCharactersLeft.Text = ""
         txtFileName.Focus()
+        ' Ends ShowDialog as Hide does under .NET; Mono needs the result set.
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
     ''' <summary>
@@ -288,6 +290,7 @@ SkipDateCheck:
         If ResultDir = "" Then
             ErrStr = Chr(13) & Chr(10) & Chr(13) & Chr(10) 'New Lines
             MsgBox("File not found - " & FullPath & ErrStr & CompileMsg(16), MsgBoxStyle.Information, CompileMsg(2))
+            cmdDir.Visible = True
             Exit Sub
         End If
 
@@ -367,6 +370,7 @@ ErrorFound:
         MsgBox(CompileMsg(7) & FullPath, MsgBoxStyle.Information, CompileMsg(2))
         Exit Sub
 ExitThisLine:
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
     ''' <summary>
@@ -685,6 +689,7 @@ SkipDateCheck:
         If ResultDir = "" Then
             ErrStr = Chr(13) & Chr(10) & Chr(13) & Chr(10) 'New Lines
             MsgBox("File not found - " & FullPath & ErrStr & CompileMsg(16), MsgBoxStyle.Information, CompileMsg(2))
+            cmdDir.Visible = True
             Exit Sub
         End If
 
@@ -753,6 +758,7 @@ ErrorFound:
         MsgBox(CompileMsg(7) & FullPath, MsgBoxStyle.Information, CompileMsg(2))
         Exit Sub
 ExitThisLine:
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
     Private Sub frmCompile_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
@@ -1198,6 +1204,7 @@ Compile_CheckPoint_Alpha:
         Exit Sub
 Go_Home:
         FileClose(1)
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
 
@@ -1343,6 +1350,7 @@ ErrorFound:
                 MsgBox(CompileMsg(6), MsgBoxStyle.Information, CompileMsg(3))
             End If
         End If
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
         Exit Sub
 ' A missing or unreadable error file shows CompileMsg(7) with its path, and execution then

@@ -338,6 +338,8 @@ ErrorHandlerBrowse2:
     ''' </summary>
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
         frmBrowse.Hide()
+        ' Ends ShowDialog (the configurators) as Hide does under .NET; Mono needs the result set.
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
 	

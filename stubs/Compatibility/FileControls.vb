@@ -85,6 +85,8 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         ''' <summary>The folder as the file system spells it: the programs write Windows paths
         ''' (backslashes, any case), which name the folder on Windows whatever their case.</summary>
         Friend Shared Function FolderPath(ByVal Value As String) As String
+            ' An empty path is the current folder, as VB6's list boxes take it.
+            If String.IsNullOrEmpty(Value) Then Value = CurDir()
             Dim Sep As Char = IO.Path.DirectorySeparatorChar
             Dim Parts As String() = Value.Replace("\"c, Sep).Split(Sep)
             Dim Result As String = Parts(0) & Sep

@@ -14,7 +14,8 @@ Public Class LauncherTests
         "Font Size          = 10", "Font Style         = 0", "Font               = MS Sans Serif",
         "Back Color         = 15", "Fore Color         = 0", "Yes", "File", "File", "File", "File"}
     Private ReadOnly AppDir As String = CYDAREL.My.MyProject.Application.Info.DirectoryPath
-    Private ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    ' No "." in the name: frmCompile refuses a folder path holding one.
+    Private ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
     Private ReadOnly Machine As frmMachineType
 
     Public Sub New()
@@ -28,7 +29,7 @@ Public Class LauncherTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CYDAREL.My.MyProject.Forms.frmPostGenerater.Close()
-        For Each f In {"univ.ini", "editors.ini", "postinfo"}
+        For Each f In {"univ.ini", "editors.ini", "postinfo", "cydarel_compiler.ini"}
             File.Delete(Path.Combine(AppDir, f))
         Next
         If Directory.Exists(Path.Combine(AppDir, "MillSourceTemplates")) Then Directory.Delete(Path.Combine(AppDir, "MillSourceTemplates"))
@@ -162,6 +163,32 @@ Public Class LauncherTests
         Assert.Equal(Univ.Take(4), lines.Take(4))
         Assert.Equal(Univ.Skip(5), lines.Skip(5))
         Assert.Equal(8, File.ReadAllLines(Path.Combine(AppDir, "editors.ini")).Length)
+    End Sub
+
+    ''' <summary>Compile (frmCompile, shown modal): a source that is not there is reported, the browse
+    ''' button comes back, and closing the dialog gives control back to the launcher.</summary>
+    <Fact>
+    Public Sub Compile_AMissingSourceIsReported_AndClosingReturnsControl()
+        Dim lines = Univ.ToArray()
+        lines(2) = Temp ' the compiled-post folder (CTL path) must exist
+        File.WriteAllLines(Path.Combine(AppDir, "univ.ini"), lines)
+        File.WriteAllLines(Path.Combine(AppDir, "cydarel_compiler.ini"), {"* Quick Compiler files", "No File"})
+        Directory.CreateDirectory(Path.Combine(AppDir, "MillSourceTemplates")) ' the folder it opens on
+        Dim c = CYDAREL.My.MyProject.Forms.frmCompile
+        Dim browse = False
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(f) f.BeginInvoke(Sub()
+                                                c.lblDir.Text = Temp
+                                                c.txtFileName.Text = "missing.src"
+                                                c.cmdOK.PerformClick()
+                                                browse = c.cmdDir.Visible
+                                                c.cmdCancel.PerformClick()
+                                            End Sub)
+            Machine.mnuCompile.PerformClick()
+            Assert.Contains("File not found - " & UCase(Temp), w.Last)
+        End Using
+        Assert.True(browse)
+        Assert.True(Machine.Enabled)
     End Sub
 
     <Fact>
