@@ -452,7 +452,7 @@ ErrorHandler:
 		Direct = Strings.Left(Direct, 2)
 		' Starts the launcher from the application folder. The End that follows stops this process
 		' at once.
-		Shell(My.Application.Info.DirectoryPath() & "\post.exe", AppWinStyle.NormalFocus)
+		Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath() & "\post.exe"), AppWinStyle.NormalFocus)
 		End
 	End Sub
 End Class

@@ -360,7 +360,7 @@ ErrHand0:
 		Direct = Microsoft.VisualBasic.Left(Direct, 2)
 		' A new file is made by starting a fresh post.exe from the application folder and then
 		' ending this process, not by clearing the current form.
-		Itemid = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus, False, - 1)
+		Itemid = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus, False, - 1)
 		End
 	End Sub
 	

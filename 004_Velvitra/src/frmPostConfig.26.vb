@@ -274,7 +274,7 @@ SkipOpenSource:
                         txtMachCode.Text = FileName
                         ' Shell does not wait for the program to finish. End then stops this
                         ' application at once, without normal form closing.
-                        k = Shell(FileName, AppWinStyle.NormalFocus, False, -1)
+                        k = Shell(System.IO.Path.GetFullPath(FileName), AppWinStyle.NormalFocus, False, -1)
                         End
 
                     End If

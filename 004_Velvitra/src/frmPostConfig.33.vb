@@ -257,7 +257,7 @@ OpenUsing:
                     Dim RetVal As Integer
                     ' Shell returns without waiting for the tool, and End then closes this
                     ' application at once.
-                    RetVal = Shell(ExecuteCommand, AppWinStyle.NormalFocus)
+                    RetVal = Shell(System.IO.Path.GetFullPath(ExecuteCommand), AppWinStyle.NormalFocus)
                     End
                 End If
             Next n

@@ -252,7 +252,7 @@ ReTest:
 					Me.txtMachCode.Text = apath
 					' The End that follows terminates this program, so nothing after the launch
 					' runs.
-					ret = Shell(apath, AppWinStyle.NormalFocus, False)
+					ret = Shell(System.IO.Path.GetFullPath(apath), AppWinStyle.NormalFocus, False)
 					End
 				End If
 			Next 

@@ -201,15 +201,15 @@ PostErr:
                     Direct = VB.Left(Direct, 2)
                     ' post.exe is started from TestDirectory when it is set, otherwise from the
                     ' program folder. F receives the process id returned by Shell.
-                    If TestDirectory = "" Then F = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus) _
-                    Else F = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                    If TestDirectory = "" Then F = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus) _
+                    Else F = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
                     Exit Sub
                 ElseIf MsgBoxResult.No = Msg Then
                     If TestDirectory = "" Then Direct = My.Application.Info.DirectoryPath _
                     Else Direct = TestDirectory
                     Direct = VB.Left(Direct, 2)
-                    If TestDirectory = "" Then F = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus) _
-                    Else F = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                    If TestDirectory = "" Then F = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus) _
+                    Else F = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
                     Exit Sub
                 Else
                     Exit Sub

@@ -158,7 +158,7 @@ L0:
         Direct = VB.Left(Direct, 2)
 
         ' Starts a fresh post.exe in a normal, focused window, then ends this process.
-        Shell = Microsoft.VisualBasic.Shell(My.Application.Info.DirectoryPath & "\post.exe", 1)
+        Shell = Microsoft.VisualBasic.Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), 1)
 
         End
 
@@ -454,7 +454,7 @@ L0:
         Direct = My.Application.Info.DirectoryPath
         Direct = VB.Left(Direct, 2)
 
-        Shell = Microsoft.VisualBasic.Shell(My.Application.Info.DirectoryPath & "\post.exe", 1)
+        Shell = Microsoft.VisualBasic.Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), 1)
 
         End
     End Sub

@@ -115,7 +115,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
                     txtMachCode.Text = Pfile
                     ' Shell starts the program without waiting for it, and End then stops this
                     ' whole application at once.
-                    RetVal = Shell(Pfile, 1)
+                    RetVal = Shell(System.IO.Path.GetFullPath(Pfile), 1)
                     End
                 End If
             Next a
@@ -133,7 +133,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
                     Dim Pfile As String
                     Pfile = My.Application.Info.DirectoryPath & "\" & LatheArray(a1) & ".exe"
                     txtMachCode.Text = Pfile
-                    RetVal = Shell(Pfile, 1)
+                    RetVal = Shell(System.IO.Path.GetFullPath(Pfile), 1)
                     End
                 End If
             Next a1

@@ -80,7 +80,7 @@ Top:
                     ' Style 1 starts the editor normally with focus. The End that follows
                     ' terminates this application at once, so postinfo must already be closed
                     ' here.
-                    X = Shell(K, 1)
+                    X = Shell(System.IO.Path.GetFullPath(K), 1)
                     End
                 End If
             Next I
@@ -97,7 +97,7 @@ Top:
                     FileClose(1)
                     K = My.Application.Info.DirectoryPath & "\" & LatheArray(I) & ".exe"
                     txtMachCode.Text = K
-                    X = Shell(K, 1)
+                    X = Shell(System.IO.Path.GetFullPath(K), 1)
                     End
                 End If
             Next

@@ -88,7 +88,7 @@ Partial Friend Class frmPostConfig
 						' Shell starts the converter without waiting for it, and the End that
 						' follows closes this program straight away. The converter runs on its own
 						' and reads postinfo.
-						chckandrun = Shell(TranslatorName, AppWinStyle.NormalFocus)
+						chckandrun = Shell(System.IO.Path.GetFullPath(TranslatorName), AppWinStyle.NormalFocus)
 						End
 					End If
 				Next i
@@ -107,7 +107,7 @@ Partial Friend Class frmPostConfig
 						Translator2Name = My.Application.Info.DirectoryPath & "\" & LatheArray(i) & ".exe"
 						txtMachCode.Text = Translator2Name
 						Dim chckandrun2 As Integer
-						chckandrun2 = Shell(Translator2Name, AppWinStyle.NormalFocus)
+						chckandrun2 = Shell(System.IO.Path.GetFullPath(Translator2Name), AppWinStyle.NormalFocus)
 						End
 					End If
 				Next i

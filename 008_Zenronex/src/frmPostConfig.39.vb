@@ -44,10 +44,10 @@ Partial Friend Class frmPostConfig
                                 ' without waiting, so this handler finishes while post.exe is
                                 ' still running. With TestDirectory "D:\Post Tools" this runs
                                 ' "D:\Post Tools\post.exe".
-                                PID = Shell("""" & My.Application.Info.DirectoryPath & "\post.exe""", AppWinStyle.NormalFocus)
+                                PID = Shell("""" & System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe") & """", AppWinStyle.NormalFocus)
                             Else
                                 'UPGRADE_WARNING: Couldn't resolve default property of object TestDirectory. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-                                PID = Shell("""" & TestDirectory & "\post.exe""", AppWinStyle.NormalFocus)
+                                PID = Shell("""" & System.IO.Path.GetFullPath(TestDirectory & "\post.exe") & """", AppWinStyle.NormalFocus)
                             End If
                         ' No launches post.exe exactly as Yes does, but skips SaveFile.
                         Case vbNo
@@ -61,10 +61,10 @@ Partial Friend Class frmPostConfig
                             Direct = VB.Left(Direct, 2)
                             'UPGRADE_WARNING: Couldn't resolve default property of object TestDirectory. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
                             If TestDirectory = "" Then
-                                PID = Shell("""" & My.Application.Info.DirectoryPath & "\post.exe""", AppWinStyle.NormalFocus)
+                                PID = Shell("""" & System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe") & """", AppWinStyle.NormalFocus)
                             Else
                                 'UPGRADE_WARNING: Couldn't resolve default property of object TestDirectory. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-                                PID = Shell("""" & TestDirectory & "\post.exe""", AppWinStyle.NormalFocus)
+                                PID = Shell("""" & System.IO.Path.GetFullPath(TestDirectory & "\post.exe") & """", AppWinStyle.NormalFocus)
                             End If
                     End Select
 

@@ -352,7 +352,7 @@ skipper:
         ' Keeps only the first two characters of the program folder, for example "C:".
         Direct = Microsoft.VisualBasic.Left(Direct, 2)
         Dim lngNotUsed As Integer
-        lngNotUsed = Shell(My.Application.Info.DirectoryPath & "\post.exe", 1)
+        lngNotUsed = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), 1)
         End
     End Sub
     ''' <summary>

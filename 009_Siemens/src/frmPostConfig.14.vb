@@ -21,7 +21,7 @@ Partial Friend Class frmPostConfig
 		' Keeps only the drive, for example "C:".
 		Direct = Microsoft.VisualBasic.Left(Direct, 2)
         ' Starts a fresh copy of post.exe, and End then terminates this instance.
-        ProcessId = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+        ProcessId = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
 		End
 	End Sub
 

@@ -453,7 +453,7 @@ Skip:
 					X = My.Application.Info.DirectoryPath & "\Heidenm.exe"
 				End If
 				txtMachCode.Text = X
-				w = Shell(X, AppWinStyle.NormalFocus)
+				w = Shell(System.IO.Path.GetFullPath(X), AppWinStyle.NormalFocus)
 				End
 			End If
 		Next a
@@ -469,7 +469,7 @@ Skip:
 				FileClose(1)
 				X = My.Application.Info.DirectoryPath & "\" & LatheArray(a) & ".exe"
 				txtMachCode.Text = X
-				w = Shell(X, AppWinStyle.NormalFocus)
+				w = Shell(System.IO.Path.GetFullPath(X), AppWinStyle.NormalFocus)
 				End
 			End If
 		Next a

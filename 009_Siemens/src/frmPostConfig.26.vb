@@ -91,7 +91,7 @@ Reopen1:
 					End If
 					' End follows at once and stops this process, so postinfo must be written and
 					' closed before this line. No later entry is ever tried.
-					RetVal = Shell(MacCode2, vbNormalFocus)
+					RetVal = Shell(System.IO.Path.GetFullPath(MacCode2), vbNormalFocus)
 					End
 				End If
 			Next i
@@ -107,7 +107,7 @@ Reopen2:
 					FileClose(1)
 					MacCode2 = My.Application.Info.DirectoryPath & "\" & Module1.LatheArray(i) & ".exe"
 					txtMachCode.Text = MacCode2
-					RetVal = Shell(MacCode2, vbNormalFocus)
+					RetVal = Shell(System.IO.Path.GetFullPath(MacCode2), vbNormalFocus)
 					End
 				End If
 			Next i

@@ -79,7 +79,7 @@ Partial Friend Class frmPostConfig
                     Dim A As Short
                     ' Shell returns without waiting for the converter, and End right after it
                     ' stops this program.
-                    A = Shell(RunMe, AppWinStyle.NormalFocus)
+                    A = Shell(System.IO.Path.GetFullPath(RunMe), AppWinStyle.NormalFocus)
                     End
                 End If
             Next
@@ -97,7 +97,7 @@ Partial Friend Class frmPostConfig
                     RunMe = My.Application.Info.DirectoryPath & "\" & LatheArray(n) & ".exe"
                     txtMachCode.Text = RunMe
                     Dim A As Short
-                    A = Shell(RunMe, AppWinStyle.NormalFocus)
+                    A = Shell(System.IO.Path.GetFullPath(RunMe), AppWinStyle.NormalFocus)
                     End
                 End If
             Next

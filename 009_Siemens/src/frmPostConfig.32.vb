@@ -35,9 +35,9 @@ Partial Friend Class frmPostConfig
                         ' Shell starts post.exe and returns at once without waiting for it. The
                         ' value it returns is kept in s, and the launch uses the same folder
                         ' choice as Direct.
-                        s = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                        s = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
                     Else
-                        s = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                        s = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
                     End If
                 ElseIf response = vbNo Then
                     ' User chose No.
@@ -48,9 +48,9 @@ Partial Friend Class frmPostConfig
                     End If
                     Direct = VB.Left(Direct, 2)
                     If TestDirectory = "" Then
-                        s = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                        s = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
                     Else
-                        s = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                        s = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
                     End If
                 Else
                     ' User chose Cancel.

@@ -204,7 +204,7 @@ Defaults:
 
         ' post.exe is started first so the launcher comes back up. End then stops this whole
         ' process, including any other open forms.
-        Dim Result As Integer = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+        Dim Result As Integer = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
         End
     End Sub
 

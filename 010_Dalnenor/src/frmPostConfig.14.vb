@@ -125,7 +125,7 @@ ErrSub:
         ' Keeps the drive part, e.g. "C:\Tools" gives "C:".
         Direct = Strings.Left(Direct, 2)
         ' A new file is a fresh post.exe instance, and this process then ends.
-        X = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+        X = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
         End
     End Sub
     Sub mnuOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOpen.Click

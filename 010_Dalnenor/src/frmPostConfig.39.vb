@@ -282,7 +282,7 @@ LoadIt:
 				End If
 				txtMachCode.Text = MachHolder
 				' After the editor starts, End closes this program.
-				Temp = Shell(MachHolder, 1)
+				Temp = Shell(System.IO.Path.GetFullPath(MachHolder), 1)
 				End
 			End If
 		Next MM

@@ -256,7 +256,7 @@ GetName:
 					txtMachCode.Text = Machine
 					' Style 1 opens the program in a normal, focused window. The End that follows
 					' closes this application, so control never comes back here.
-					I = Shell(Machine, 1)
+					I = Shell(System.IO.Path.GetFullPath(Machine), 1)
 					'unload calling program only if source correctly loaded
 					End
 				End If

@@ -284,7 +284,7 @@ Partial Friend Class frmPostConfig
                     txtMachCode.Text = MachExe
                     ' Shell starts the editor without waiting for it. The End that follows
                     ' terminates this program, so nothing after it runs.
-                    Dim shelly As Integer = Shell(MachExe, AppWinStyle.NormalFocus)
+                    Dim shelly As Integer = Shell(System.IO.Path.GetFullPath(MachExe), AppWinStyle.NormalFocus)
                     End
                 End If
             Next i

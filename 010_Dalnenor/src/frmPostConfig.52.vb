@@ -222,13 +222,13 @@ NoDirExists:
 					Direct = VB.Left(Direct, 2)
 
                     Dim resultB As Integer
-                    If TestDirectory = "" Then resultB = Shell(My.Application.Info.DirectoryPath & "\post.exe", vbNormalFocus) Else resultB = Shell(TestDirectory & "\post.exe", vbNormalFocus)
+                    If TestDirectory = "" Then resultB = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), vbNormalFocus) Else resultB = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), vbNormalFocus)
                 ElseIf Msg = MsgBoxResult.No Then
 
                     If TestDirectory = "" Then Direct = My.Application.Info.DirectoryPath Else Direct = TestDirectory
                     Direct = VB.Left(Direct, 2)
                     Dim resultA As Integer
-                    If TestDirectory = "" Then resultA = Shell(My.Application.Info.DirectoryPath & "\post.exe", vbNormalFocus) Else resultA = Shell(TestDirectory & "\post.exe", vbNormalFocus)
+                    If TestDirectory = "" Then resultA = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), vbNormalFocus) Else resultA = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), vbNormalFocus)
 
                 ElseIf Msg = MsgBoxResult.Cancel Then
                 End If

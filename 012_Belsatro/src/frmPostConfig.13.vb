@@ -97,7 +97,7 @@ OpenPost:
 					' End stops this whole program right after launching the other post, so only
 					' the first matching name is ever handled. Style 1 shows the new window
 					' normally with focus.
-					BadAnswer = Shell(TempPath, 1)
+					BadAnswer = Shell(System.IO.Path.GetFullPath(TempPath), 1)
 					End
 				End If
 			Next I
@@ -113,7 +113,7 @@ OpenPost:
 					FileClose(1)
 					TempPath = My.Application.Info.DirectoryPath & "\" & LatheArray(I) & ".exe"
 					txtMachCode.Text = TempPath
-					BadAnswer = Shell(TempPath, 1)
+					BadAnswer = Shell(System.IO.Path.GetFullPath(TempPath), 1)
 					End
 				End If
 			Next I

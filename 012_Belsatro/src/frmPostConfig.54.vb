@@ -125,9 +125,9 @@ Partial Public Class frmPostConfig
                 ' Shell returns the started process ID, which is stored here as a string. post.exe
                 ' is taken from TestDirectory when that is set, otherwise from the program's own
                 ' folder.
-                FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
             Else
-                FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
             End If
             End
         Else
@@ -139,9 +139,9 @@ Partial Public Class frmPostConfig
                 End If
                 Direct = VB.Left(Direct, 2)
                 If TestDirectory = "" Then
-                    FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                    FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
                 Else
-                    FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                    FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
                 End If
                 End
             Else
@@ -171,9 +171,9 @@ Partial Public Class frmPostConfig
             End If
             Direct = VB.Left(Direct, 2)
             If TestDirectory = "" Then
-                FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
             Else
-                FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
             End If
             End
         End If
@@ -185,9 +185,9 @@ Partial Public Class frmPostConfig
             End If
             Direct = VB.Left(Direct, 2)
             If TestDirectory = "" Then
-                FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
             Else
-                FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
             End If
             End
         End If
@@ -210,9 +210,9 @@ Partial Public Class frmPostConfig
             End If
             Direct = VB.Left(Direct, 2)
             If TestDirectory = "" Then
-                FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
             Else
-                FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
             End If
             End
         End If
@@ -224,9 +224,9 @@ Partial Public Class frmPostConfig
             End If
             Direct = VB.Left(Direct, 2)
             If TestDirectory = "" Then
-                FileTag = Shell(My.Application.Info.DirectoryPath & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(My.Application.Info.DirectoryPath & "\post.exe"), AppWinStyle.NormalFocus)
             Else
-                FileTag = Shell(TestDirectory & "\post.exe", AppWinStyle.NormalFocus)
+                FileTag = Shell(System.IO.Path.GetFullPath(TestDirectory & "\post.exe"), AppWinStyle.NormalFocus)
             End If
             End
         End If
