@@ -48,6 +48,20 @@ Partial Public Class frmPostConfig
         ' always the last line of MultiaxisTab.
         MultiaxisTab += "MillTurn_Tutorial * Default Machine Simulation" & vbCrLf
     End Sub
+
+    ''' <summary>
+    ''' With multiaxis support ticked, writes the multiaxis tab to the .kin beside the source,
+    ''' which OpenKINFile reads back. Each save path calls it once the source is written.
+    ''' </summary>
+    Sub SaveKinFile()
+        If chkMultiaxis.Checked Then
+            LoadMultiaxisTab()
+            KinPath = Microsoft.VisualBasic.Left(Path, Len(Path) - 3) & "kin"
+            FileOpen(1, KinPath, OpenMode.Output)
+            FileSystem.Print(1, MultiaxisTab)
+            FileClose(1)
+        End If
+    End Sub
 	
 	Public Sub LoadLatheOperations()
         ' This becomes 1 if any bar puller box is checked. It decides whether the Bar Puller

@@ -289,14 +289,7 @@ dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
             PrintLine(1, TempString)
             FileClose(1)
 
-            ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
-            If chkMultiaxis.Checked Then
-                LoadMultiaxisTab()
-                KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
-                FileOpen(1, KinPath, OpenMode.Output)
-                FileSystem.Print(1, MultiaxisTab)
-                FileClose(1)
-            End If
+            SaveKinFile()
             Cursor = System.Windows.Forms.Cursors.Default
         End If
 
@@ -550,14 +543,7 @@ FileChanged:   'If it doesn't exist, you get invited to continue.
         PrintLine(1, TempString)
         FileClose(1)
 
-        ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
-        If chkMultiaxis.Checked Then
-            LoadMultiaxisTab()
-            KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
-            FileOpen(1, KinPath, OpenMode.Output)
-            FileSystem.Print(1, MultiaxisTab)
-            FileClose(1)
-        End If
+        SaveKinFile()
         Cursor = System.Windows.Forms.Cursors.Default
         ' This skips the in-place branch below.
         GoTo Out
@@ -762,14 +748,7 @@ Skip:
         PrintLine(1, TempString)               ' Write tempstring to new file
         FileClose(1)                      ' Close file.
 
-        ' The multiaxis tab goes to the .kin beside the source, which OpenKINFile reads back.
-        If chkMultiaxis.Checked Then
-            LoadMultiaxisTab()
-            KinPath = VB.Left(Path, Len(Path) - 3) & "kin"
-            FileOpen(1, KinPath, OpenMode.Output)
-            FileSystem.Print(1, MultiaxisTab)
-            FileClose(1)
-        End If
+        SaveKinFile()
         Cursor = System.Windows.Forms.Cursors.Default
 
 ' This label is reached by the dialog error jump and by the normal end of both branches.

@@ -11,98 +11,34 @@ Partial Public Class frmPostConfig
     ''' an entry whose Number is empty, "None" or a bare line break is left out.
     ''' </summary>
     Sub LoadLatheSections()
-        Dim CurrentLoop As Integer
         LatheSections = ""
         LatheSections = LatheSections & "*----------------------------------------------------------" & vbCrLf
         LatheSections = LatheSections & "*  Define Lathe Template Sections" & vbCrLf
         LatheSections = LatheSections & "*----------------------------------------------------------" & vbCrLf
+        AddLatheSections("S T A R T   O F   P R O G R A M   L A T H E   S E C T I O N S", TurnStartProgramSectionActual, TurnStartProgramSectionName, TurnStartProgramSectionNumber)
+        AddLatheSections("L A T H E   T O O L   C H A N G E   S E C T I O N S", TurnToolChangeSectionActual, TurnToolChangeSectionName, TurnToolChangeSectionNumber)
+        AddLatheSections("R A P I D   M O V E   L A T H E   S E C T I O N S", TurnRapidMoveSectionActual, TurnRapidMoveSectionName, TurnRapidMoveSectionNumber)
+        AddLatheSections("F E E D   M O V E   L A T H E   S E C T I O N S", TurnFeedMoveSectionActual, TurnFeedMoveSectionName, TurnFeedMoveSectionNumber)
+        AddLatheSections("C A N N E D   C Y C L E   L A T H E   S E C T I O N S", TurnCannedCycleSectionActual, TurnCannedCycleSectionName, TurnCannedCycleSectionNumber)
+        AddLatheSections("S Y S T E M   C Y C L E   L A T H E   S E C T I O N S", TurnSystemCycleSectionActual, TurnSystemCycleSectionName, TurnSystemCycleSectionNumber)
+        AddLatheSections("M I S C   L A T H E   S E C T I O N S", TurnMiscSectionActual, TurnMiscSectionName, TurnMiscSectionNumber)
+    End Sub
+
+    ''' <summary>
+    ''' Adds one turn section group under its banner: each entry's Name and Number, up to the first
+    ''' empty Actual entry (at most 50), then a closing "*" line.
+    ''' </summary>
+    Private Sub AddLatheSections(ByVal Title As String, ByVal Actual() As String, ByVal SectionName() As String, ByVal Number() As String)
+        Dim CurrentLoop As Integer
         LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     S T A R T   O F   P R O G R A M   L A T H E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnStartProgramSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnStartProgramSectionNumber(CurrentLoop) = "" Or VB.Left(TurnStartProgramSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnStartProgramSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnStartProgramSectionName(CurrentLoop) & TurnStartProgramSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     L A T H E   T O O L   C H A N G E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnToolChangeSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnToolChangeSectionNumber(CurrentLoop) = "" Or VB.Left(TurnToolChangeSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnToolChangeSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnToolChangeSectionName(CurrentLoop) & TurnToolChangeSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     R A P I D   M O V E   L A T H E   S E C T I O N S" & vbCrLf
+        LatheSections = LatheSections & "*     " & Title & vbCrLf
         LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
         CurrentLoop = 1
         Do
-            If TurnRapidMoveSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnRapidMoveSectionNumber(CurrentLoop) = "" Or VB.Left(TurnRapidMoveSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnRapidMoveSectionNumber(CurrentLoop), 2) = vbCrLf Then
+            If Actual(CurrentLoop) = "" Then Exit Do
+            If Number(CurrentLoop) = "" Or VB.Left(Number(CurrentLoop), 4) = "None" Or VB.Left(Number(CurrentLoop), 2) = vbCrLf Then
             Else
-                LatheSections = LatheSections & TurnRapidMoveSectionName(CurrentLoop) & TurnRapidMoveSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     F E E D   M O V E   L A T H E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnFeedMoveSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnFeedMoveSectionNumber(CurrentLoop) = "" Or VB.Left(TurnFeedMoveSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnFeedMoveSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnFeedMoveSectionName(CurrentLoop) & TurnFeedMoveSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     C A N N E D   C Y C L E   L A T H E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnCannedCycleSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnCannedCycleSectionNumber(CurrentLoop) = "" Or VB.Left(TurnCannedCycleSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnCannedCycleSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnCannedCycleSectionName(CurrentLoop) & TurnCannedCycleSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     S Y S T E M   C Y C L E   L A T H E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnSystemCycleSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnSystemCycleSectionNumber(CurrentLoop) = "" Or VB.Left(TurnSystemCycleSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnSystemCycleSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnSystemCycleSectionName(CurrentLoop) & TurnSystemCycleSectionNumber(CurrentLoop)
-            End If
-            CurrentLoop = CurrentLoop + 1
-        Loop Until CurrentLoop > 50
-        LatheSections = LatheSections & "*" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        LatheSections = LatheSections & "*     M I S C   L A T H E   S E C T I O N S" & vbCrLf
-        LatheSections = LatheSections & "*****************************************************************************" & vbCrLf
-        CurrentLoop = 1
-        Do
-            If TurnMiscSectionActual(CurrentLoop) = "" Then Exit Do
-            If TurnMiscSectionNumber(CurrentLoop) = "" Or VB.Left(TurnMiscSectionNumber(CurrentLoop), 4) = "None" Or VB.Left(TurnMiscSectionNumber(CurrentLoop), 2) = vbCrLf Then
-            Else
-                LatheSections = LatheSections & TurnMiscSectionName(CurrentLoop) & TurnMiscSectionNumber(CurrentLoop)
+                LatheSections = LatheSections & SectionName(CurrentLoop) & Number(CurrentLoop)
             End If
             CurrentLoop = CurrentLoop + 1
         Loop Until CurrentLoop > 50
