@@ -53,11 +53,7 @@ Public Class BelsatroTests
     ''' <summary>Saves through Save As, answering the file dialog with the given path.</summary>
     Private Shared Sub SaveAs(f As frmPostConfig, file As String)
         Using w As New DialogWatcher("Yes")
-            w.OnForm = Sub(d)
-                           Dim all = Descendants(d)
-                           all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                           all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-                       End Sub
+            w.OnForm = Sub(d) Accept(d, file)
             f.mnsSaveAs.PerformClick()
         End Using
     End Sub
