@@ -68,7 +68,13 @@ namespace SearchAndDeleteReg.Tests
 
         string Run(params string[] args)
         {
-            var psi = new ProcessStartInfo("mono", "\"" + Program.Location + "\" " + string.Join(" ", args.Select(a => "\"" + a + "\"")))
+            return Start("mono", "\"" + Program.Location + "\" " + string.Join(" ", args.Select(a => "\"" + a + "\"")));
+        }
+
+        /// <summary>Runs a command under the throwaway HOME and returns what it prints.</summary>
+        string Start(string file, string arguments)
+        {
+            var psi = new ProcessStartInfo(file, arguments)
             {
                 UseShellExecute = false,
                 RedirectStandardOutput = true,
@@ -91,18 +97,7 @@ namespace SearchAndDeleteReg.Tests
         {
             string script = Path.Combine(home, "script.cs");
             File.WriteAllText(script, "using Microsoft.Win32;\nvar cu = Registry.CurrentUser;\n" + statements);
-            var psi = new ProcessStartInfo("csharp", "\"" + script + "\"")
-            {
-                UseShellExecute = false,
-                RedirectStandardOutput = true,
-            };
-            psi.EnvironmentVariables["HOME"] = home;
-            using (var p = Process.Start(psi))
-            {
-                string output = p.StandardOutput.ReadToEnd();
-                p.WaitForExit();
-                return output;
-            }
+            return Start("csharp", "\"" + script + "\"");
         }
 
         void Seed(params string[] pathNameValue)
