@@ -47,6 +47,7 @@ GetLibPath:
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			End If
+			dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
 			If InStr(1, .FileName, "&", CompareMethod.Text) <> 0 Then 'Alert user only
 				' (Cannot have '&' within file name)
 				MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)

@@ -21,6 +21,7 @@ LoadIt:
 		' leaves the sub.
 		On Error GoTo OpenFile_Error
 		dlgOpenOpen.ShowDialog()
+		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		
 		Path = dlgOpenOpen.FileName
 		

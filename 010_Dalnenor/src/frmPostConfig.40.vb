@@ -344,6 +344,7 @@ Partial Friend Class frmPostConfig
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			End If
+			dlgSaveSave.FileName = Replace(dlgSaveSave.FileName, "/", "\")
 
 			' File names containing "&" are refused and the dialog is shown again.
 			If InStr(1, dlgSaveSave.FileName, "&", CompareMethod.Text) <> 0 Then

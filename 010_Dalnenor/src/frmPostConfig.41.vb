@@ -36,6 +36,7 @@ LegalPath:
 			Exit Sub
 
 		End If
+		dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
 
 		' A name containing "&" is refused and the dialog is shown again from LegalPath.
 		If InStr(1, dlgSaveAsSave.FileName, "&", 1) <> 0 Then

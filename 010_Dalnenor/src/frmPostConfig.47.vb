@@ -18,6 +18,7 @@ GetName:
 			' open.
 			On Error GoTo ErrorHandler
 			dlgOpenOpen.ShowDialog()
+			dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 			Path = dlgOpenOpen.FileName
 			PostName = Path
 

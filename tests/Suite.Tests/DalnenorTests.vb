@@ -123,4 +123,20 @@ Public Class DalnenorTests
         Assert.Contains(":LIBRARY=.\named.LIB", File.ReadAllText(Path.Combine(dir, "named.src")))
         Shut(f)
     End Sub
+
+    ''' <summary>File > Open takes the dialog's `/` path; Save then names the opened source's own library.</summary>
+    <Fact>
+    Public Sub OpenThroughTheDialogThenSaveKeepsItsLibrary()
+        Dim f = Open("*FADALM")
+        File.WriteAllText(Path.Combine(dir, "OTHER.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\OTHER.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "OTHER.LIB"), "* OTHER.LIB" & vbCrLf)
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "OTHER.src"))
+            f.OpenFile()
+            f.SaveFile()
+            Assert.Empty(w.Messages)
+        End Using
+        Assert.Contains(":LIBRARY=.\OTHER.LIB" & vbCrLf, File.ReadAllText(Path.Combine(dir, "OTHER.src")))
+        Shut(f)
+    End Sub
 End Class
