@@ -581,10 +581,9 @@ Defaults:
     End Sub
 
     Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
+        If txtWindow.SelectedText = "" Then Exit Sub
         ' copy selected text to Windows clipboard
         My.Computer.Clipboard.Clear()
-        ' Clipboard.SetText raises an exception for an empty string. With nothing selected, the
-        ' clipboard has already been cleared when the call throws. Copy starts disabled in Load.
         My.Computer.Clipboard.SetText(txtWindow.SelectedText)
     End Sub
 

@@ -8,6 +8,7 @@ Partial Friend Class frmPostConfig
     ''' are filled, no snapshot is kept.
     ''' </summary>
     Sub mnuCut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCut.Click
+        If txtWindow.SelectedText = "" Then Exit Sub
         Dim UL As Integer
         For UL = 0 To 20
             If Undolist(UL) = "" Then

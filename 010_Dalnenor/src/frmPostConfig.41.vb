@@ -484,6 +484,7 @@ CantBuild:
 
 
 	Public Sub CutFile()
+		If txtWindow.SelectedText = "" Then Exit Sub
 		Dim n As Integer
 
 		'save current window for second undo

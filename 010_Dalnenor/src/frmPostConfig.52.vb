@@ -268,6 +268,7 @@ NoDirExists:
             Case "Cut"
                 CutFile()
             Case "Copy"
+                If txtWindow.SelectedText = "" Then Exit Sub
                 My.Computer.Clipboard.Clear()
                 My.Computer.Clipboard.SetText(txtWindow.SelectedText)
             Case "Paste"

@@ -139,4 +139,17 @@ Public Class DalnenorTests
         Assert.Contains(":LIBRARY=.\OTHER.LIB" & vbCrLf, File.ReadAllText(Path.Combine(dir, "OTHER.src")))
         Shut(f)
     End Sub
+
+    <Fact>
+    Public Sub CopyWithNothingSelectedKeepsTheClipboard()
+        Dim f = Open("*FADALM")
+        f.SSTab1.SelectedIndex = f.SSTab1.TabCount - 1
+        Clipboard.SetText("kept")
+        f.txtWindow.Focus()
+        f.txtWindow.SelectionLength = 0
+        Assert.True(f.mnuCopy.Enabled)
+        f.mnuCopy.PerformClick()
+        Assert.Equal("kept", Clipboard.GetText())
+        Shut(f)
+    End Sub
 End Class
