@@ -251,7 +251,7 @@ Partial Friend Class frmPostConfig
                                 Exit Do
                             End If
                             Num = Num + 1
-                        Loop Until Num > 17
+                        Loop Until Num > 28
                         If Num4 = 0 Then
                             InitCodes = InitCodes + Section + vbCrLf
                         End If
