@@ -127,6 +127,9 @@ Public Class DalnenorTests
     ''' <summary>File > Open takes the dialog's `/` path; Save then names the opened source's own library.</summary>
     <Fact>
     Public Sub OpenThroughTheDialogThenSaveKeepsItsLibrary()
+        ' Open adds the source to the recent-file list in univ.ini beside the program.
+        Dim univ = Path.Combine(Path.GetDirectoryName(GetType(Dalnenor.frmPostConfig).Assembly.Location), "univ.ini")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "univ.ini"), univ, True)
         Dim f = Open("*FADALM")
         File.WriteAllText(Path.Combine(dir, "OTHER.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\OTHER.LIB" & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "OTHER.LIB"), "* OTHER.LIB" & vbCrLf)
@@ -138,6 +141,7 @@ Public Class DalnenorTests
         End Using
         Assert.Contains(":LIBRARY=.\OTHER.LIB" & vbCrLf, File.ReadAllText(Path.Combine(dir, "OTHER.src")))
         Shut(f)
+        File.Delete(univ)
     End Sub
 
     <Fact>
