@@ -311,8 +311,6 @@ Partial Friend Class frmPostConfig
 		
 		RegQuerys()
 		Arrays()
-		LoadModal()
-		LoadNonModal()
 		
 		TypeArray()
 		' Undo slots 0 to 20 start empty.
@@ -353,6 +351,8 @@ Partial Friend Class frmPostConfig
 			
 			OpenSource()
 		End If
+		LoadModal()
+		LoadNonModal()
 		
 		LoadMenu()
 		

@@ -87,6 +87,8 @@ SkipOpenSource:
                 CalcInitCodes()
                 CalcResetReg()
                 CalcGcodeMcode()
+                LoadModal()
+                LoadNonModal()
                 ' Swaps the last three characters for "kin". "C:\P\MILL.SRC" (13 chars) becomes
                 ' Left 10 "C:\P\MILL." plus "kin", giving "C:\P\MILL.kin". This assumes a
                 ' three-character extension.

@@ -58,6 +58,8 @@ ReTest:
 			CalcInitCodes()
 			CalcResetReg()
 			CalcGcodeMcode()
+			LoadModal()
+			LoadNonModal()
 			
 			'Now check for the presence of a kinematics file
 			

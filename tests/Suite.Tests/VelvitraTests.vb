@@ -32,6 +32,13 @@ Public Class VelvitraTests
         Return f
     End Function
 
+    ''' <summary>Writes two.src in the given style with its two.LIB; returns its path as Mono's dialog gives it.</summary>
+    Private Function Second(style As String) As String
+        File.WriteAllText(Path.Combine(dir, "two.src"), "*HHM" & vbCrLf & style & vbCrLf & ":LIBRARY=.\two.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "two.LIB"), "* two.LIB" & vbCrLf)
+        Return Path.Combine(dir, "two.src")
+    End Function
+
     Private Function Lines(name As String) As String()
         Return File.ReadAllLines(Path.Combine(dir, name))
     End Function
@@ -146,6 +153,29 @@ Public Class VelvitraTests
         End Using
         Assert.Equal(dir & "\two.src", f.Text)
         Assert.Equal("two.LIB", f.txtLibrary.Text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>Misc. G Code (button 74) takes the style of the source: at the start and after File > Open.</summary>
+    <Fact>
+    Public Sub MiscGCodeFollowsTheSourceStyle()
+        Dim f = Open("*ISO")
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.txtWindow.Text = ""
+        f.txtCode.Text = "80"
+        f.cmdCode(74).PerformClick()
+        Assert.Equal("<G:80>", f.txtWindow.Text)
+        Dim two = Second("*CONVERSATIONAL")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, two)
+            f.OpenFile()
+        End Using
+        f.txtWindow.Text = ""
+        f.cmdCode(74).PerformClick()
+        Assert.Equal("<G:{80}>", f.txtWindow.Text)
         Shut(f)
     End Sub
 End Class
