@@ -33,6 +33,7 @@ ReTrySaveAs:
             Cursor = System.Windows.Forms.Cursors.Default
             Exit Sub
         End If
+        dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
 
         ' A file name containing "&" is refused and the dialog shown again.
         If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) Then

@@ -30,6 +30,7 @@ TryAgain: 'if msgbox on saving come here
         ' dialog, exits with no message.
         On Error GoTo ErrHandler
 		dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Path = dlgOpenOpen.FileName
         UpdateMenu()
         'code to load new template of file to be post edited

@@ -461,6 +461,7 @@ Partial Friend Class frmPostConfig
 				Me.Cursor = System.Windows.Forms.Cursors.Default
 				Exit Sub
 			End If
+			dlgSaveSave.FileName = Replace(dlgSaveSave.FileName, "/", "\")
 			' A name containing "&" is refused with Msg14 and the dialog is shown again. The loop
 			' only ends on an accepted name or a cancel.
 			If InStr(1, dlgSaveSave.FileName, "&", CompareMethod.Text) <> 0 Then

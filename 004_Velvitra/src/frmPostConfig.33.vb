@@ -25,6 +25,7 @@ OpenUsing:
             'Set the open file functionality
             On Error GoTo OpenUsingError
             dlgOpenOpen.ShowDialog()
+            dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
             'Set the Module Path varibale to the selected file path
             Path = dlgOpenOpen.FileName
             PostName = Path

@@ -145,13 +145,12 @@ Public Class VelvitraTests
     <Fact>
     Public Sub FileOpenLoadsAnotherHhmSource()
         Dim f = Open("*ISO")
-        File.WriteAllText(Path.Combine(dir, "two.src"), "*HHM" & vbCrLf & "*CONVERSATIONAL" & vbCrLf & ":LIBRARY=.\two.LIB" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "two.LIB"), "* two.LIB" & vbCrLf)
+        Dim two = Second("*CONVERSATIONAL")
         Using w As New DialogWatcher("OK")
-            w.OnForm = Sub(d) Accept(d, dir & "\two.src")
+            w.OnForm = Sub(d) Accept(d, two)
             f.OpenFile()
         End Using
-        Assert.Equal(dir & "\two.src", f.Text)
+        Assert.Equal(two.Replace("/", "\"), f.Text)
         Assert.Equal("two.LIB", f.txtLibrary.Text)
         Shut(f)
     End Sub
@@ -177,5 +176,33 @@ Public Class VelvitraTests
         f.cmdCode(74).PerformClick()
         Assert.Equal("<G:{80}>", f.txtWindow.Text)
         Shut(f)
+    End Sub
+
+    ''' <summary>File > Open puts the source on the recent-file list (univ.ini beside the program);
+    ''' its entry opens that source again.</summary>
+    <Fact>
+    Public Sub RecentEntryAddedByFileOpenOpensTheSource()
+        Dim ini = Path.Combine(Velvitra.My.MyProject.Application.Info.DirectoryPath, "univ.ini")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "univ.ini"), ini, True)
+        Try
+            Dim f = Open("*ISO")
+            Dim two = Second("*ISO")
+            Using w As New DialogWatcher("OK")
+                w.OnForm = Sub(d) Accept(d, two)
+                f.OpenFile()
+                Assert.Empty(w.Messages)
+            End Using
+            Shut(f)
+            Dim g = Open("*ISO")
+            Using w As New DialogWatcher("OK")
+                g.mnuFileArray(0).PerformClick()
+                Assert.Empty(w.Messages)
+            End Using
+            Assert.Equal(two.Replace("/", "\"), g.Text)
+            Assert.Equal("two.LIB", g.txtLibrary.Text)
+            Shut(g)
+        Finally
+            File.Delete(ini)
+        End Try
     End Sub
 End Class
