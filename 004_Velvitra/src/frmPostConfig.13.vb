@@ -245,11 +245,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
+		If txtWindow.SelectedText = "" Then Exit Sub
 		My.Computer.Clipboard.Clear()
 		My.Computer.Clipboard.SetText(txtWindow.SelectedText)
 	End Sub
 	
 	Public Sub mnuCut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCut.Click
+		If txtWindow.SelectedText = "" Then Exit Sub
 		' Snapshots the whole text into the first empty Undolist slot before the cut, so the entry
 		' holds the pre-edit text. When all 21 slots are filled, no snapshot is taken.
 		Dim i As Integer

@@ -437,6 +437,7 @@ Error_Handler:
     ''' full, nothing is stored.
     ''' </summary>
     Sub CutFile()
+        If txtWindow.SelectedText = "" Then Exit Sub
         Dim F As Integer
         F = 0
         Do

@@ -254,6 +254,7 @@ PostErr:
                 CutFile()
 
             Case "Copy"
+                If txtWindow.SelectedText = "" Then Exit Sub
                 My.Computer.Clipboard.Clear()
                 My.Computer.Clipboard.SetText(txtWindow.SelectedText)
 

@@ -205,4 +205,15 @@ Public Class VelvitraTests
             File.Delete(ini)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub CopyWithNoSelectionKeepsTheClipboard()
+        Dim f = Open("*ISO")
+        Clipboard.SetText("kept")
+        f.txtWindow.Text = "ABC"
+        f.txtWindow.Select(1, 0)
+        f.mnuCopy_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("kept", Clipboard.GetText())
+        Shut(f)
+    End Sub
 End Class
