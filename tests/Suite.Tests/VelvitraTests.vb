@@ -39,6 +39,15 @@ Public Class VelvitraTests
         Return Path.Combine(dir, "two.src")
     End Function
 
+    ''' <summary>Shows the Sections tab with the first Tool section (Init Tool Change), its text cleared.</summary>
+    Private Sub ToolSection(f As Velvitra.frmPostConfig)
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.txtWindow.Text = ""
+    End Sub
+
     Private Function Lines(name As String) As String()
         Return File.ReadAllLines(Path.Combine(dir, name))
     End Function
@@ -113,11 +122,7 @@ Public Class VelvitraTests
     <Fact>
     Public Sub SectionCodeButtonsFillTheSectionThatSaveWrites()
         Dim f = Open("*ISO")
-        f.SSTab1.SelectedIndex = 9
-        Application.DoEvents()
-        f.optSection(1).Checked = True
-        f.lstSectionList.SelectedIndex = 0
-        f.txtWindow.Text = ""
+        ToolSection(f)
         f.cmdCode(1).PerformClick()
         f.cmdCode(9).PerformClick()
         f.cmdCode(3).PerformClick()
@@ -159,11 +164,7 @@ Public Class VelvitraTests
     <Fact>
     Public Sub MiscGCodeFollowsTheSourceStyle()
         Dim f = Open("*ISO")
-        f.SSTab1.SelectedIndex = 9
-        Application.DoEvents()
-        f.optSection(1).Checked = True
-        f.lstSectionList.SelectedIndex = 0
-        f.txtWindow.Text = ""
+        ToolSection(f)
         f.txtCode.Text = "80"
         f.cmdCode(74).PerformClick()
         Assert.Equal("<G:80>", f.txtWindow.Text)
