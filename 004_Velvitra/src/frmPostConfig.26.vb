@@ -30,6 +30,7 @@ TryAgain: 'if msgbox on saving come here
         ' dialog, exits with no message.
         On Error GoTo ErrHandler
 		dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Path = dlgOpenOpen.FileName
         UpdateMenu()
         'code to load new template of file to be post edited
@@ -87,6 +88,8 @@ SkipOpenSource:
                 CalcInitCodes()
                 CalcResetReg()
                 CalcGcodeMcode()
+                LoadModal()
+                LoadNonModal()
                 ' Swaps the last three characters for "kin". "C:\P\MILL.SRC" (13 chars) becomes
                 ' Left 10 "C:\P\MILL." plus "kin", giving "C:\P\MILL.kin". This assumes a
                 ' three-character extension.

@@ -32,6 +32,22 @@ Public Class VelvitraTests
         Return f
     End Function
 
+    ''' <summary>Writes two.src in the given style with its two.LIB; returns its path as Mono's dialog gives it.</summary>
+    Private Function Second(style As String) As String
+        File.WriteAllText(Path.Combine(dir, "two.src"), "*HHM" & vbCrLf & style & vbCrLf & ":LIBRARY=.\two.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "two.LIB"), "* two.LIB" & vbCrLf)
+        Return Path.Combine(dir, "two.src")
+    End Function
+
+    ''' <summary>Shows the Sections tab with the first Tool section (Init Tool Change), its text cleared.</summary>
+    Private Sub ToolSection(f As Velvitra.frmPostConfig)
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        f.txtWindow.Text = ""
+    End Sub
+
     Private Function Lines(name As String) As String()
         Return File.ReadAllLines(Path.Combine(dir, name))
     End Function
@@ -106,11 +122,7 @@ Public Class VelvitraTests
     <Fact>
     Public Sub SectionCodeButtonsFillTheSectionThatSaveWrites()
         Dim f = Open("*ISO")
-        f.SSTab1.SelectedIndex = 9
-        Application.DoEvents()
-        f.optSection(1).Checked = True
-        f.lstSectionList.SelectedIndex = 0
-        f.txtWindow.Text = ""
+        ToolSection(f)
         f.cmdCode(1).PerformClick()
         f.cmdCode(9).PerformClick()
         f.cmdCode(3).PerformClick()
@@ -138,14 +150,71 @@ Public Class VelvitraTests
     <Fact>
     Public Sub FileOpenLoadsAnotherHhmSource()
         Dim f = Open("*ISO")
-        File.WriteAllText(Path.Combine(dir, "two.src"), "*HHM" & vbCrLf & "*CONVERSATIONAL" & vbCrLf & ":LIBRARY=.\two.LIB" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "two.LIB"), "* two.LIB" & vbCrLf)
+        Dim two = Second("*CONVERSATIONAL")
         Using w As New DialogWatcher("OK")
-            w.OnForm = Sub(d) Accept(d, dir & "\two.src")
+            w.OnForm = Sub(d) Accept(d, two)
             f.OpenFile()
         End Using
-        Assert.Equal(dir & "\two.src", f.Text)
+        Assert.Equal(two.Replace("/", "\"), f.Text)
         Assert.Equal("two.LIB", f.txtLibrary.Text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>Misc. G Code (button 74) takes the style of the source: at the start and after File > Open.</summary>
+    <Fact>
+    Public Sub MiscGCodeFollowsTheSourceStyle()
+        Dim f = Open("*ISO")
+        ToolSection(f)
+        f.txtCode.Text = "80"
+        f.cmdCode(74).PerformClick()
+        Assert.Equal("<G:80>", f.txtWindow.Text)
+        Dim two = Second("*CONVERSATIONAL")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, two)
+            f.OpenFile()
+        End Using
+        f.txtWindow.Text = ""
+        f.cmdCode(74).PerformClick()
+        Assert.Equal("<G:{80}>", f.txtWindow.Text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>File > Open puts the source on the recent-file list (univ.ini beside the program);
+    ''' its entry opens that source again.</summary>
+    <Fact>
+    Public Sub RecentEntryAddedByFileOpenOpensTheSource()
+        Dim ini = Path.Combine(Velvitra.My.MyProject.Application.Info.DirectoryPath, "univ.ini")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "univ.ini"), ini, True)
+        Try
+            Dim f = Open("*ISO")
+            Dim two = Second("*ISO")
+            Using w As New DialogWatcher("OK")
+                w.OnForm = Sub(d) Accept(d, two)
+                f.OpenFile()
+                Assert.Empty(w.Messages)
+            End Using
+            Shut(f)
+            Dim g = Open("*ISO")
+            Using w As New DialogWatcher("OK")
+                g.mnuFileArray(0).PerformClick()
+                Assert.Empty(w.Messages)
+            End Using
+            Assert.Equal(two.Replace("/", "\"), g.Text)
+            Assert.Equal("two.LIB", g.txtLibrary.Text)
+            Shut(g)
+        Finally
+            File.Delete(ini)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CopyWithNoSelectionKeepsTheClipboard()
+        Dim f = Open("*ISO")
+        Clipboard.SetText("kept")
+        f.txtWindow.Text = "ABC"
+        f.txtWindow.Select(1, 0)
+        f.mnuCopy_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("kept", Clipboard.GetText())
         Shut(f)
     End Sub
 End Class
