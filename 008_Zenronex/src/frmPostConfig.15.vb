@@ -371,7 +371,7 @@ L0:
 
     Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
 
-        ' Clipboard.SetText rejects an empty string, so copy needs a non-empty selection.
+        If c.SelectedText = "" Then Exit Sub
         My.Computer.Clipboard.Clear()
         My.Computer.Clipboard.SetText(c.SelectedText)
 
@@ -381,6 +381,7 @@ L0:
         ' Saves the whole text into the first free undo slot before cutting. Once all 21 slots are
         ' used, nothing more is saved.
         Dim K As Integer
+        If c.SelectedText = "" Then Exit Sub
         For K = 0 To 20
             If Undolist(K) = "" Then
                 Undolist(K) = c.Text

@@ -190,7 +190,7 @@ ErrHandler2:
             End If
         Next
         For J = 110 To 114
-            If SectionNumber(J) = "None" Then
+            If SectionNumber(J - 3) = "None" Then
                 Post = Post & NoCodeSectionName(J)
             Else
                 Post = Post & SectionName(J) & SectionNumber(J - 3)

@@ -184,7 +184,7 @@ TrySave:
 			Next
 
 			For X = 110 To 114 ' VariableSegments
-				If SectionNumber(X) = "None" Then
+				If SectionNumber(X - 3) = "None" Then
 					Post = Post & NoCodeSectionName(X)
 				Else
 					Post = Post & SectionName(X) & SectionNumber(X - 3)
@@ -596,7 +596,7 @@ SaveSaveFile:
 		Next 
 
 		For X = 110 To 114 ' VariableSegments
-			If SectionNumber(X) = "None" Then
+			If SectionNumber(X - 3) = "None" Then
 				Post = Post & NoCodeSectionName(X)
 			Else
 				Post = Post & SectionName(X) & SectionNumber(X - 3)

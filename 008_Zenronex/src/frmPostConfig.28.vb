@@ -306,7 +306,7 @@ End If
     ' Spindle
     '----------------------------------
     For I = 110 To 114
-        If SectionNumber(I) = "None" Then
+        If SectionNumber(I - 3) = "None" Then
             Post = Post & NoCodeSectionName(I)
         Else
             Post = Post & SectionName(I) & SectionNumber(I - 3)
@@ -684,6 +684,7 @@ Err_Header:
 End Sub
 Public Sub CutFile()
 Dim i As Integer
+If c.SelectedText = "" Then Exit Sub
 ' The text is snapshotted before the edit into the first free of 21 undo slots. When all slots are
 ' full, no snapshot is kept.
 For i = 0 To 20

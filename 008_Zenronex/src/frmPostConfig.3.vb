@@ -149,6 +149,7 @@ Partial Friend Class frmPostConfig
         MillArray(29) = "FADALM"
         MillArray(30) = "FANUCT"
         MillArray(31) = "OKUMAL"
+        LatheArray(1) = "SIEMENST"
 	End Sub
 	
 	Private Sub cboGlobal_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboGlobal.SelectedIndexChanged

@@ -117,9 +117,7 @@ Partial Friend Class frmPostConfig
 
                     'user selects copy
                 Case "Copy"
-                    ' The clipboard is cleared before the selection check. Copy with nothing
-                    ' selected in c therefore leaves the clipboard empty instead of keeping its
-                    ' previous content.
+                    If c.SelectedText = "" Then Exit Sub
                     My.Computer.Clipboard.Clear()
                     If c.SelectedText <> "" Then
                         My.Computer.Clipboard.SetText(c.SelectedText)

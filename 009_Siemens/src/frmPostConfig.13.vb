@@ -461,6 +461,7 @@ skipper:
         HtmlHelp(Me.Handle.ToInt32, Str, 0, 0)
     End Sub
     Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
+        If txtWindow.SelectedText = "" Then Exit Sub
         My.Computer.Clipboard.Clear()
         My.Computer.Clipboard.SetText(txtWindow.SelectedText)
     End Sub
@@ -470,6 +471,7 @@ skipper:
     ''' </summary>
     Public Sub mnuCut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCut.Click
         Dim a As Integer
+        If txtWindow.SelectedText = "" Then Exit Sub
         For a = 0 To 20
             If Undolist(a) = "" Then
                 Undolist(a) = txtWindow.Text

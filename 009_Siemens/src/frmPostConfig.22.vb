@@ -246,6 +246,7 @@ L2:
 	
 	Sub CutFile()
 		Dim c As Short
+		If txtWindow.SelectedText = "" Then Exit Sub
 		
 		' The text is saved before editing into the first empty undo slot from 0 to 20. When all
 		' slots are full, nothing is saved.
@@ -256,7 +257,6 @@ L2:
 			End If
 		Next c
 		My.Computer.Clipboard.Clear()
-		' Clipboard.SetText throws on an empty string, so a selection is needed here.
 		My.Computer.Clipboard.SetText(txtWindow.SelectedText)
 		txtWindow.SelectedText = ""
 		' Copies the edited text back into the current section so that the next save includes it.

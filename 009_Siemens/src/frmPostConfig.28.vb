@@ -354,9 +354,9 @@ menuerr:
     Sub CalcGcodeMcode()
         Dim n As Integer
         Dim m As Short
-        ' Ignored entries are filtered only when the template is neither EXTERNAL_TEMPLATE nor
-        ' NO_TEMPLATE. Otherwise every ":C:" line is kept.
-        If SaveTemplate <> "EXTERNAL_TEMPLATE" And SaveTemplate <> "NO_TEMPLATE" Then
+        ' Ignored entries (the codes the form writes itself) are filtered unless the template is
+        ' EXTERNAL_TEMPLATE, which keeps every ":C:" line.
+        If SaveTemplate <> "EXTERNAL_TEMPLATE" Then
             IgnoredGcode()
             IgnoredMcode()
             m = 0

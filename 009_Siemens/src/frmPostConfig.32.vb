@@ -98,6 +98,7 @@ Partial Friend Class frmPostConfig
             Case "Cut"
                 CutFile()
             Case "Copy"
+                If txtWindow.SelectedText = "" Then Exit Sub
                 ' Only the selection in txtWindow is copied. The two generated code boxes are not
                 ' affected by this button.
                 My.Computer.Clipboard.Clear()

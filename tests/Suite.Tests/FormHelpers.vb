@@ -14,6 +14,36 @@ Module FormHelpers
         all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Starts program out of process through BoxRunner in the fresh folder app, with postinfo naming
+    ''' source, and returns the message boxes it answered. The folder's target exe is a script that
+    ''' records it was started (app\started).
+    ''' </summary>
+    Function HandOff(app As String, program As String, target As String, source As String) As String
+        IO.Directory.CreateDirectory(app)
+        For Each f In {program, "Microsoft.VisualBasic.Compatibility.dll", "BoxRunner.exe"}
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, f), IO.Path.Combine(app, f))
+        Next
+        IO.File.WriteAllText(IO.Path.Combine(app, target), "#!/bin/sh" & vbLf & "touch ""$(dirname ""$0"")/started""" & vbLf)
+        Process.Start("chmod", "+x """ & IO.Path.Combine(app, target) & """").WaitForExit()
+        IO.File.WriteAllLines(IO.Path.Combine(app, "postinfo"), {"NO_TEMPLATE", source, "/t"})
+
+        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(app, "BoxRunner.exe") & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = app}
+        psi.EnvironmentVariables("BOXRUNNER_PROGRAM") = program
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p = Process.Start(psi)
+            Dim ended = p.WaitForExit(60000)
+            If Not ended Then p.Kill()
+            Assert.True(ended)
+            For i = 1 To 50
+                If IO.File.Exists(IO.Path.Combine(app, "started")) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Return p.StandardOutput.ReadToEnd().Trim()
+        End Using
+    End Function
+
     Function Descendants(c As Control) As List(Of Control)
         Dim l As New List(Of Control)
         For Each k As Control In c.Controls

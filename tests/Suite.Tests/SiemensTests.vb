@@ -102,6 +102,37 @@ Public Class SiemensTests
     End Sub
 
     <Fact>
+    Public Sub TwoSavesKeepOneLinePerGCode()
+        Dim f = Open(source)
+        f.mnuSave.PerformClick()
+        f.mnuSave.PerformClick()
+        Assert.Single(File.ReadAllLines(source), Function(l) l.StartsWith(":C: GC(G_RAPID)"))
+    End Sub
+
+    <Fact>
+    Public Sub UnSelectAfterASaveLeavesNoQuestions()
+        Dim f = Open(source)
+        f.SSTab1.SelectedIndex = 3
+        f.cmdSelect(1).PerformClick()
+        f.mnuSave.PerformClick()
+        f.cmdUnSelect(1).PerformClick()
+        f.mnuSave.PerformClick()
+        Assert.Empty(OperLines(File.ReadAllText(source), "LATHE_PROFILING").Where(Function(l) l.StartsWith(":OPERLIST")))
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndCutWithNoSelectionKeepTheClipboard()
+        Dim f = Open(source)
+        f.txtWindow.Text = "(TC)"
+        f.txtWindow.SelectionLength = 0
+        Clipboard.SetText("kept")
+        f.mnuCopy_Click(Nothing, EventArgs.Empty)
+        f.mnuCut_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("kept", Clipboard.GetText())
+        Assert.Equal("(TC)", f.txtWindow.Text)
+    End Sub
+
+    <Fact>
     Public Sub SectionsTabEditsASectionAndTheCodeButtonsInsertCodes()
         Dim f = Open(source)
         f.SSTab1.SelectedIndex = 9
@@ -120,37 +151,15 @@ Public Class SiemensTests
 
     ''' <summary>
     ''' A source whose first line names another controller is handed to that controller's exe through
-    ''' postinfo, and the program ends. Run out of process through BoxRunner, in an app folder whose
-    ''' FANUCT.exe is a script that records it was started.
+    ''' postinfo, and the program ends.
     ''' </summary>
     <Fact>
     Public Sub ASourceOfAnotherControllerIsHandedToItsExe()
         Dim app = Path.Combine(work, "app")
-        Directory.CreateDirectory(app)
-        For Each f In {"SIEMENST.exe", "Microsoft.VisualBasic.Compatibility.dll", "BoxRunner.exe"}
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, f), Path.Combine(app, f))
-        Next
-        File.WriteAllText(Path.Combine(app, "FANUCT.exe"), "#!/bin/sh" & vbLf & "touch ""$(dirname ""$0"")/started""" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(app, "FANUCT.exe") & """").WaitForExit()
         Dim fanuc = work & "\fanuc.SRC"
         File.WriteAllText(fanuc, "*FANUCT" & vbCrLf & ":SYSTEM=LATHE" & vbCrLf)
-        File.WriteAllLines(Path.Combine(app, "postinfo"), {"NO_TEMPLATE", fanuc, "/t"})
-
-        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(app, "BoxRunner.exe") & """") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = app}
-        psi.EnvironmentVariables("BOXRUNNER_PROGRAM") = "SIEMENST.exe"
-        psi.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p = Process.Start(psi)
-            Assert.Equal("", p.StandardOutput.ReadToEnd().Trim())
-            Assert.True(p.WaitForExit(60000))
-        End Using
-
+        Assert.Equal("", HandOff(app, "SIEMENST.exe", "FANUCT.exe", fanuc))
         Assert.Equal({"NO_TEMPLATE", fanuc, "/t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
-        Dim started = Path.Combine(app, "started")
-        For i = 1 To 50
-            If File.Exists(started) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(File.Exists(started))
+        Assert.True(File.Exists(Path.Combine(app, "started")))
     End Sub
 End Class

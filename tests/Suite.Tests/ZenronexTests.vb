@@ -164,4 +164,29 @@ Public Class ZenronexTests
         Assert.Contains(":T:<N><G:SPEED_TYPE><S><M:SPINDLE_DIR><EOL>" & vbCrLf & ":T:", File.ReadAllText(Path.Combine(dir, "post.src")))
         Shut(f)
     End Sub
+
+    <Fact>
+    Public Sub ThreeSavesKeepTheLengthAndWriteNoNone()
+        CopyTemplate("post")
+        Dim lengths As New List(Of Long)
+        For i = 1 To 3
+            Dim f = Open("post")
+            f.mnuSave_Click(Nothing, EventArgs.Empty)
+            Shut(f)
+            lengths.Add(New FileInfo(Path.Combine(dir, "post.src")).Length)
+        Next
+        Assert.Equal({lengths(0), lengths(0), lengths(0)}, lengths)
+        Assert.DoesNotContain(Lines("post.src"), Function(l) l.StartsWith("None"))
+    End Sub
+
+    ''' <summary>Opening a *SIEMENST source hands it to SIEMENST.exe through postinfo.</summary>
+    <Fact>
+    Public Sub ASiemensSourceIsHandedToSiemens()
+        Dim siemens = dir & "\siemens.src"
+        File.WriteAllText(siemens, "*SIEMENST" & vbCrLf & ":SYSTEM=LATHE" & vbCrLf)
+        Dim app = Path.Combine(dir, "app")
+        HandOff(app, "FANUCT.exe", "SIEMENST.exe", siemens)
+        Assert.Equal({"NO_TEMPLATE", siemens, "/t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
+        Assert.True(File.Exists(Path.Combine(app, "started")))
+    End Sub
 End Class
