@@ -40,6 +40,7 @@ ErrHandler3:
         dlgSaveAsSave.FilterIndex = 1
         On Error GoTo ErrHandler
         If dlgSaveAsSave.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Me.Cursor = Cursors.Default : Exit Sub 'if user presses cancel on box
+        dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
         If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) Then MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1) : GoTo ErrHandler3
         PATH = dlgSaveAsSave.FileName
         'test open PATH

@@ -24,6 +24,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.FilterIndex = 1
         On Error GoTo CancelButton
         dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Path = dlgOpenOpen.FileName
         UpdateMenu()
         Call FileOpen(1, Path, OpenMode.Input)

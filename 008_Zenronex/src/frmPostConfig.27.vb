@@ -437,6 +437,7 @@ SaveSaveAS:
 			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
+		dlgSaveSave.FileName = Replace(dlgSaveSave.FileName, "/", "\")
 
 		' Names containing "&" are refused. TrySave then saves to the current Path if it
 		' qualifies, or else shows the dialog again.

@@ -44,6 +44,7 @@ If Template <> "TEMPLATE" Then
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Exit Sub
     End If
+    dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
     ' A name containing "&" is refused and the dialog reopens. Path keeps its old value.
     If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
         MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)

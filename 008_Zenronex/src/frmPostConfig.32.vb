@@ -15,6 +15,7 @@ Top:
             ' empty file name, FileOpen then fails, and the routine exits silently.
             On Error GoTo Exception
             dlgOpenOpen.ShowDialog()
+            dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
             Path = dlgOpenOpen.FileName
             PostName = Path
         End If

@@ -102,6 +102,7 @@ Loop2:
             Me.Cursor = Cursors.Default
 			Exit Sub
         End If
+        dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
 
         ' A file name containing "&" is refused and the dialog is shown again.
         If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) Then

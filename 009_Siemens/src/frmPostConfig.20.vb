@@ -366,6 +366,7 @@ TryFile:
 		' here and passes to the caller.
 		On Error GoTo 0
 		If dlgOpenOpen.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
+		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		
 		Path = dlgOpenOpen.FileName
 		UpdateMenu()

@@ -230,6 +230,7 @@ Retry:
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			Else
+				dlgSaveSave.FileName = Replace(dlgSaveSave.FileName, "/", "\")
 				' A name containing "&" is refused and the dialog opens again, because Retry
 				' re-enters this branch.
 				If InStr(1, dlgSaveSave.FileName, "&", CompareMethod.Text) <> 0 Then

@@ -34,6 +34,7 @@ Partial Friend Class frmPostConfig
 				Cursor = System.Windows.Forms.Cursors.Default
 				Exit Sub
 			End If
+			dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
 			If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
 				MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)
 			Else

@@ -27,6 +27,7 @@ Batch:
 			' quietly.
 			On Error GoTo ErrHandler
 			dlgOpenOpen.ShowDialog()
+			dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 			Module1.Path = dlgOpenOpen.FileName
 			PostName = Module1.Path
 		End If
