@@ -40,6 +40,7 @@ ErrHandler3:
         dlgSaveAsSave.FilterIndex = 1
         On Error GoTo ErrHandler
         If dlgSaveAsSave.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Me.Cursor = Cursors.Default : Exit Sub 'if user presses cancel on box
+        dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
         If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) Then MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1) : GoTo ErrHandler3
         PATH = dlgSaveAsSave.FileName
         'test open PATH
@@ -190,7 +191,7 @@ ErrHandler2:
             End If
         Next
         For J = 110 To 114
-            If SectionNumber(J) = "None" Then
+            If SectionNumber(J - 3) = "None" Then
                 Post = Post & NoCodeSectionName(J)
             Else
                 Post = Post & SectionName(J) & SectionNumber(J - 3)

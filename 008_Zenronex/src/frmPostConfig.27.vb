@@ -184,7 +184,7 @@ TrySave:
 			Next
 
 			For X = 110 To 114 ' VariableSegments
-				If SectionNumber(X) = "None" Then
+				If SectionNumber(X - 3) = "None" Then
 					Post = Post & NoCodeSectionName(X)
 				Else
 					Post = Post & SectionName(X) & SectionNumber(X - 3)
@@ -437,6 +437,7 @@ SaveSaveAS:
 			Me.Cursor = Cursors.Default
 			Exit Sub
 		End If
+		dlgSaveSave.FileName = Replace(dlgSaveSave.FileName, "/", "\")
 
 		' Names containing "&" are refused. TrySave then saves to the current Path if it
 		' qualifies, or else shows the dialog again.
@@ -596,7 +597,7 @@ SaveSaveFile:
 		Next 
 
 		For X = 110 To 114 ' VariableSegments
-			If SectionNumber(X) = "None" Then
+			If SectionNumber(X - 3) = "None" Then
 				Post = Post & NoCodeSectionName(X)
 			Else
 				Post = Post & SectionName(X) & SectionNumber(X - 3)
