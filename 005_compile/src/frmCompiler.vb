@@ -238,13 +238,12 @@ Public Class frmCompiler
             CompiledKin = CompiledDir & "\"
             Cursor = Cursors.Default
 
-            Compile_Source()
-            Cursor = Cursors.Default
-
             If KinName <> vbNullString Then
                 fso = CreateObject("Scripting.FileSystemObject")
                 CopyResult = fso.CopyFile(FndName, CompiledKin, True)
             End If
+            Compile_Source()
+            Cursor = Cursors.Default
 
 
             Exit Sub
@@ -467,10 +466,7 @@ BadCompile:
         NewLen = Len(NewPath)
         NewLen = NewLen
         OldLen = Len(PostPath)
-        DirPath = Strings.Left(PostPath, OldLen - NewLen)
-        ' SourcePath is replaced with the folder part of PostPath. Write_SPCfile and the success
-        ' message read SourcePath later.
-        SourcePath = DirPath
+        DirPath = Strings.Left(PostPath, NewLen)
         GenName = UCase(NewPath)
         OldLen = Len(CommandPath)
         ' Keeping the first nine characters means the rebuilt CommandPath is still an ":INCLUDE="

@@ -293,7 +293,7 @@ StartOver:
             If Strings.Left(SaveFiles(LineCount), 9) = ":LIBRARY=" Then
                 ' Library lines that end in one of these four names are not checked.
                 If Not (Strings.Right(SaveFiles(LineCount), 22) = "LATHE_MULTI_TURRET.LIB") And Not (Strings.Right(SaveFiles(LineCount), 25) = "MILLTURN_MULTI_TURRET.LIB") And Not (Strings.Right(SaveFiles(LineCount), 18) = "MILLTURN_PROBE.LIB") And Not (Strings.Right(SaveFiles(LineCount), 9) = "PROBE.LIB") Then
-                    CommandPath = UCase(SaveFiles(LineCount))
+                    CommandPath = SaveFiles(LineCount)
                     SPath = CommandPath
                     ' Column 10 is the first character after the nine-character ":LIBRARY="
                     ' prefix.
@@ -321,7 +321,7 @@ StartOver:
                 End If
             End If
             If Strings.Left(SaveFiles(LineCount), 9) = ":INCLUDE=" Then
-                CommandPath = UCase(SaveFiles(LineCount))
+                CommandPath = SaveFiles(LineCount)
                 SPath = CommandPath
                 If Mid(SaveFiles(LineCount), 10, 1) = "." Then
                     BadPath = 0 : FileExists()

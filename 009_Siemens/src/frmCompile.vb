@@ -206,12 +206,11 @@ SkipDateCheck:
         Else
             FullPath = VB.Left(lblDir.Text, Len(lblDir.Text)) & txtFileName.Text
         End If
-        ' The path is upper-cased so the extension test ignores case. A name still holding the
-        ' "*.SRC" pattern is rejected as no selection.
-        FullPath = UCase(FullPath)
+        ' The extension test ignores case. A name still holding the "*.SRC" pattern is rejected as
+        ' no selection.
 
         ' Check that the file selection is of type "*.src"
-        If (VB.Right(FullPath, 4) <> ".SRC") Or (VB.Right(FullPath, 5) = "*.SRC") Then
+        If (UCase(VB.Right(FullPath, 4)) <> ".SRC") Or (UCase(VB.Right(FullPath, 5)) = "*.SRC") Then
             MsgBox("No SRC file selected")
             cmdDir.Visible = True
             cmdDir.Refresh()

@@ -25,11 +25,11 @@ Friend Class frmDelete
 		
 		FileNm = dirList.Path & "\" & filList.FileName
         FnLen = Len(FileNm)
-        ' Drops the last three characters and appends "lib", so
-        ' "C:\App\MillSourceTemplates\part.src" becomes "C:\App\MillSourceTemplates\part.lib";
+        ' Drops the last three characters and appends "LIB", as Save names the library, so
+        ' "C:\App\MillSourceTemplates\part.src" becomes "C:\App\MillSourceTemplates\part.LIB";
         ' this assumes a three-letter extension, which the *.src pattern gives.
         libFile = VB.Left(FileNm, FnLen - 3)
-        libFile = libFile & "lib"
+        libFile = libFile & "LIB"
 		
 		' With no file selected FileName is empty and the path ends in "\", so nothing is deleted
 		' and control falls through to Err2, which still hides the form.
@@ -99,7 +99,7 @@ Err2:
 		FileNm = dirList.Path & "\" & filList.FileName
         FnLen = Len(FileNm)
         libFile = VB.Left(FileNm, FnLen - 3)
-        libFile = libFile & "lib"
+        libFile = libFile & "LIB"
 		
 		' Unlike the OK button, this branch exits without hiding the form.
 		If VB.Right(FileNm, 1) <> "\" Then 

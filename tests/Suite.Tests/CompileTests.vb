@@ -3,8 +3,9 @@ Imports System.IO
 ''' <summary>
 ''' compile.exe as a batch file runs it: SRC NAME ATR CTLDIR TYPE LICEXE [LIC] [MMDDYY]. Each run
 ''' starts the program's own entry point through BoxRunner in a fresh app folder holding compile.exe
-''' and the compiler stand-in, and reads the message boxes it showed. The program upper-cases the
-''' source path, so the paths given are relative ones in upper case, from the app folder.
+''' and the compiler and FileSystemObject stand-ins, and reads the message boxes it showed. The
+''' program upper-cases the source path, so the paths given are relative ones in upper case, from
+''' the app folder.
 ''' </summary>
 Public Class CompileTests
     Implements IDisposable
@@ -18,7 +19,7 @@ Public Class CompileTests
         Directory.CreateDirectory(Path.Combine(work, "SRC"))
         Dim here = AppDomain.CurrentDomain.BaseDirectory
         Dim suite = Path.GetFullPath(Path.Combine(here, "..", "..", "..", "..", "..", "bin"))
-        For Each f In {Path.Combine(here, "compile.exe"), Path.Combine(here, "BoxRunner.exe")}.Concat(Directory.GetFiles(suite, "loadfdll*"))
+        For Each f In {"compile.exe", "BoxRunner.exe", "Scripting.dll"}.Select(Function(n) Path.Combine(here, n)).Concat(Directory.GetFiles(suite, "loadfdll*"))
             File.Copy(f, Path.Combine(app, Path.GetFileName(f)))
         Next
         File.WriteAllText(Path.Combine(work, "SRC", "MILL.SRC"), "*HEADER" & vbCrLf & ":SYSTEM=MILL" & vbCrLf)
@@ -49,11 +50,25 @@ Public Class CompileTests
     End Function
 
     <Fact>
-    Public Sub CompilesASourceAndPassesTheLicenceOn()
+    Public Sub CompilesASource_PassesTheLicenceOn_AndCopiesItsKin()
+        File.WriteAllText(Path.Combine(work, "SRC", "MILL.kin"), "kin")
         Dim messages = Run("OK", Args("MILL.SRC", "1234", "123130"))
 
         Assert.Equal("No errors: ../SRC/MILL.SRC - Post compiled successfully!", messages)
         Assert.Equal({"../SRC/MILL.SRC", "../MASTER.ATR", "../CTL", "S", app, "1234", "123130"}, File.ReadAllLines(Path.Combine(app, "loadfile.spc")))
+        Assert.Equal("kin", File.ReadAllText(Path.Combine(work, "CTL", "MILL.kin")))
+    End Sub
+
+    ''' <summary>An include with no drive takes the source's: "..", as the relative path starts.</summary>
+    <Fact>
+    Public Sub CompilesASourceWhoseIncludeHasNoDrive()
+        Directory.CreateDirectory(Path.Combine(work, "LIB"))
+        File.WriteAllText(Path.Combine(work, "LIB", "A.INC"), "")
+        File.WriteAllLines(Path.Combine(work, "SRC", "MILL.SRC"), {":SYSTEM=MILL", ":INCLUDE=\LIB\A.INC"})
+
+        Assert.Equal("No errors: ../SRC/MILL.SRC - Post compiled successfully!", Run("OK", Args("MILL.SRC")))
+        Assert.Equal("../SRC/MILL.SRC", File.ReadAllLines(Path.Combine(app, "loadfile.spc"))(0))
+        Assert.Equal({":SYSTEM=MILL", ":INCLUDE=..\LIB\A.INC"}, File.ReadAllLines(Path.Combine(work, "SRC", "MILL.SRC")))
     End Sub
 
     <Fact>

@@ -29,7 +29,7 @@ Public Class LauncherTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CYDAREL.My.MyProject.Forms.frmPostGenerater.Close()
-        For Each f In {"univ.ini", "editors.ini", "postinfo", "cydarel_compiler.ini"}
+        For Each f In {"univ.ini", "editors.ini", "postinfo", "cydarel_compiler.ini", "loadfile.spc", "loadfile.err"}
             File.Delete(Path.Combine(AppDir, f))
         Next
         If Directory.Exists(Path.Combine(AppDir, "MillSourceTemplates")) Then Directory.Delete(Path.Combine(AppDir, "MillSourceTemplates"))
@@ -128,7 +128,7 @@ Public Class LauncherTests
     <Fact>
     Public Sub Delete_RemovesTheSourceAndItsLibrary()
         Dim p = Src("b.src", "*SIEMENST")
-        Dim libFile = Path.ChangeExtension(p, "lib")
+        Dim libFile = Path.ChangeExtension(p, "LIB")
         File.WriteAllText(libFile, "*")
         ' frmDelete opens on the program's MillSourceTemplates folder.
         Directory.CreateDirectory(Path.Combine(AppDir, "MillSourceTemplates"))
@@ -143,6 +143,7 @@ Public Class LauncherTests
         End Using
         Assert.False(File.Exists(p))
         Assert.False(File.Exists(libFile))
+        d.Close() ' its file list looks at Temp, which goes with this test
     End Sub
 
     ''' <summary>Preferences reads univ.ini and editors.ini and saves both with every line kept:
@@ -165,15 +166,20 @@ Public Class LauncherTests
         Assert.Equal(8, File.ReadAllLines(Path.Combine(AppDir, "editors.ini")).Length)
     End Sub
 
-    ''' <summary>Compile (frmCompile, shown modal): a source that is not there is reported, the browse
-    ''' button comes back, and closing the dialog gives control back to the launcher.</summary>
+    ''' <summary>Compile (frmCompile, shown modal) through its Compile button: a source that is not
+    ''' there is reported and the browse button comes back; a source in a lower-case folder is
+    ''' compiled, with the one result box, and its .kin copied to the compiled-post folder; closing
+    ''' the dialog gives control back to the launcher.</summary>
     <Fact>
-    Public Sub Compile_AMissingSourceIsReported_AndClosingReturnsControl()
+    Public Sub Compile_CompilesASourceInALowerCaseFolder_AndCopiesItsKin()
         Dim lines = Univ.ToArray()
-        lines(2) = Temp ' the compiled-post folder (CTL path) must exist
+        lines(2) = Path.Combine(Temp, "ctl") ' the compiled-post folder (CTL path) must exist
+        Directory.CreateDirectory(lines(2))
         File.WriteAllLines(Path.Combine(AppDir, "univ.ini"), lines)
         File.WriteAllLines(Path.Combine(AppDir, "cydarel_compiler.ini"), {"* Quick Compiler files", "No File"})
         Directory.CreateDirectory(Path.Combine(AppDir, "MillSourceTemplates")) ' the folder it opens on
+        Dim p = Src("cmpmill.src", "*FADALM")
+        File.WriteAllText(Path.ChangeExtension(p, "kin"), "kin")
         Dim c = CYDAREL.My.MyProject.Forms.frmCompile
         Dim browse = False
         Using w As New DialogWatcher("OK")
@@ -182,13 +188,56 @@ Public Class LauncherTests
                                                 c.txtFileName.Text = "missing.src"
                                                 c.cmdOK.PerformClick()
                                                 browse = c.cmdDir.Visible
+                                                c.txtFileName.Text = "cmpmill.src"
+                                                c.cmdOK.PerformClick()
                                                 c.cmdCancel.PerformClick()
                                             End Sub)
             Machine.mnuCompile.PerformClick()
-            Assert.Contains("File not found - " & UCase(Temp), w.Last)
+            Assert.Equal(2, w.Messages.Count)
+            Assert.Contains("File not found - " & Temp & "\missing.src", w.Messages(0))
         End Using
         Assert.True(browse)
+        Assert.Equal(Temp & "\cmpmill.src", File.ReadAllLines(Path.Combine(AppDir, "loadfile.spc"))(0))
+        Assert.Equal("kin", File.ReadAllText(Path.Combine(lines(2), "cmpmill.kin")))
         Assert.True(Machine.Enabled)
+    End Sub
+
+    ''' <summary>Open's library check (CheckSource, as Open runs it on the chosen source): a missing
+    ''' library shows Wrong Path (frmPath); the right path typed there, of mixed case (relative, as
+    ''' the check reads it), is written into the source and accepted at once.</summary>
+    <Fact>
+    Public Sub Open_AMissingLibrary_AcceptsTheRightPathTypedInWrongPath()
+        Dim libFile = Path.Combine(Temp, "Libs", "Mill.LIB")
+        Directory.CreateDirectory(Path.GetDirectoryName(libFile))
+        File.WriteAllText(libFile, "*")
+        Dim typed = ":LIBRARY=" & New Uri(Environment.CurrentDirectory & "/").MakeRelativeUri(New Uri(libFile)).ToString()
+        Dim p = Src("c.src", "*SIEMENST")
+        File.AppendAllLines(p, {":LIBRARY=C:\Libs\Mill.LIB"})
+        Module1.Path = p
+        Dim wrongPath = CYDAREL.My.MyProject.Forms.frmPath
+        Dim shown = 0
+        ' Each showing is answered once it is up: the right path first, Cancel if it comes again.
+        Dim answer As EventHandler = Sub()
+                                         If Not wrongPath.Visible Then Return
+                                         shown += 1
+                                         wrongPath.BeginInvoke(Sub()
+                                                                   wrongPath.txtRename.Text = typed
+                                                                   If shown = 1 Then wrongPath.cmdRenameOK.PerformClick() Else wrongPath.cmdCancel.PerformClick()
+                                                               End Sub)
+                                     End Sub
+        AddHandler wrongPath.VisibleChanged, answer
+        Using w As New DialogWatcher("OK")
+            Machine.CheckSource()
+        End Using
+        RemoveHandler wrongPath.VisibleChanged, answer
+        ' frmPath closes by Hide alone, which under Mono leaves the forms its ShowDialog disabled;
+        ' post.exe goes on to start the configurator and End, so this test enables them again.
+        For Each f As Form In Application.OpenForms
+            f.Enabled = True
+        Next
+        Assert.Equal(1, shown)
+        Assert.Equal(0, Module1.BadPath)
+        Assert.Equal(typed, File.ReadAllLines(p)(2))
     End Sub
 
     <Fact>
