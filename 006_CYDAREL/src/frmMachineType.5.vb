@@ -383,6 +383,7 @@ GetFile:
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath & "\LatheSourceTemplates\"
         dlgOpenOpen.FilterIndex = 1
         dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Dialogpath = dlgOpenOpen.FileName
 
 MenuEntry: Dialogpath = mnuFileArray(Index).Text
@@ -534,6 +535,7 @@ Restart:
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath
         dlgOpenOpen.FilterIndex = 1
         dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         FileOpen(1, dlgOpenOpen.FileName, OpenMode.Input)
         ' From here on, read or write failures show Msg1. Resume Next then continues with the
         ' statement after the one that failed.

@@ -14,6 +14,7 @@ StartOver:
         dlgOpenOpen.FilterIndex = 1
 
         dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         ' A cancelled dialog leaves FileName empty, so this open fails and the dialog handler
         ' exits quietly; errors after this point go to the message-box handler instead.
         FileOpen(1, dlgOpenOpen.FileName, OpenMode.Input)

@@ -70,6 +70,7 @@ Err_Ren:
         ' Each branch sets at most one filter, so index 1 is the only entry.
         dlgRenameOpen.FilterIndex = 1
         dlgRenameOpen.ShowDialog()
+        dlgRenameOpen.FileName = Replace(dlgRenameOpen.FileName, "/", "\")
         RenPath = dlgRenameOpen.FileName
         If RenPath <> "" Then
             ' The first nine characters of the current text are kept as a prefix and the chosen

@@ -100,6 +100,7 @@ ST:
         dlgCompileFileOpen.ValidateNames = False
         dlgCompileFileOpen.ShowReadOnly = False
         If dlgCompileFileOpen.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        dlgCompileFileOpen.FileName = Replace(dlgCompileFileOpen.FileName, "/", "\")
         FullPath = dlgCompileFileOpen.FileName
         If FullPath = "" Then GoTo Try_Again
         ' The folder is the full name minus the file name. "C:\POSTS\A.SRC" (14 characters) minus
@@ -434,6 +435,7 @@ Reopen:
         End If
         dlgRenameOpen.FilterIndex = 1
         dlgRenameOpen.ShowDialog()
+        dlgRenameOpen.FileName = Replace(dlgRenameOpen.FileName, "/", "\")
         GotName = dlgRenameOpen.FileName
         If GotName <> "" Then
             ' The first 9 characters keep the directive, and the chosen file is appended.
