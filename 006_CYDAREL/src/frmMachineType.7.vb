@@ -14,6 +14,7 @@ StartOver:
         dlgOpenOpen.FilterIndex = 1
 
         dlgOpenOpen.ShowDialog()
+        dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         ' A cancelled dialog leaves FileName empty, so this open fails and the dialog handler
         ' exits quietly; errors after this point go to the message-box handler instead.
         FileOpen(1, dlgOpenOpen.FileName, OpenMode.Input)
@@ -293,7 +294,7 @@ StartOver:
             If Strings.Left(SaveFiles(LineCount), 9) = ":LIBRARY=" Then
                 ' Library lines that end in one of these four names are not checked.
                 If Not (Strings.Right(SaveFiles(LineCount), 22) = "LATHE_MULTI_TURRET.LIB") And Not (Strings.Right(SaveFiles(LineCount), 25) = "MILLTURN_MULTI_TURRET.LIB") And Not (Strings.Right(SaveFiles(LineCount), 18) = "MILLTURN_PROBE.LIB") And Not (Strings.Right(SaveFiles(LineCount), 9) = "PROBE.LIB") Then
-                    CommandPath = UCase(SaveFiles(LineCount))
+                    CommandPath = SaveFiles(LineCount)
                     SPath = CommandPath
                     ' Column 10 is the first character after the nine-character ":LIBRARY="
                     ' prefix.
@@ -321,7 +322,7 @@ StartOver:
                 End If
             End If
             If Strings.Left(SaveFiles(LineCount), 9) = ":INCLUDE=" Then
-                CommandPath = UCase(SaveFiles(LineCount))
+                CommandPath = SaveFiles(LineCount)
                 SPath = CommandPath
                 If Mid(SaveFiles(LineCount), 10, 1) = "." Then
                     BadPath = 0 : FileExists()

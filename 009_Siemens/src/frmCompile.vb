@@ -100,6 +100,7 @@ ST:
         dlgCompileFileOpen.ValidateNames = False
         dlgCompileFileOpen.ShowReadOnly = False
         If dlgCompileFileOpen.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        dlgCompileFileOpen.FileName = Replace(dlgCompileFileOpen.FileName, "/", "\")
         FullPath = dlgCompileFileOpen.FileName
         If FullPath = "" Then GoTo Try_Again
         ' The folder is the full name minus the file name. "C:\POSTS\A.SRC" (14 characters) minus
@@ -206,12 +207,11 @@ SkipDateCheck:
         Else
             FullPath = VB.Left(lblDir.Text, Len(lblDir.Text)) & txtFileName.Text
         End If
-        ' The path is upper-cased so the extension test ignores case. A name still holding the
-        ' "*.SRC" pattern is rejected as no selection.
-        FullPath = UCase(FullPath)
+        ' The extension test ignores case. A name still holding the "*.SRC" pattern is rejected as
+        ' no selection.
 
         ' Check that the file selection is of type "*.src"
-        If (VB.Right(FullPath, 4) <> ".SRC") Or (VB.Right(FullPath, 5) = "*.SRC") Then
+        If (UCase(VB.Right(FullPath, 4)) <> ".SRC") Or (UCase(VB.Right(FullPath, 5)) = "*.SRC") Then
             MsgBox("No SRC file selected")
             cmdDir.Visible = True
             cmdDir.Refresh()
@@ -435,6 +435,7 @@ Reopen:
         End If
         dlgRenameOpen.FilterIndex = 1
         dlgRenameOpen.ShowDialog()
+        dlgRenameOpen.FileName = Replace(dlgRenameOpen.FileName, "/", "\")
         GotName = dlgRenameOpen.FileName
         If GotName <> "" Then
             ' The first 9 characters keep the directive, and the chosen file is appended.
