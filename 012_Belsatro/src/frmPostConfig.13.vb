@@ -23,6 +23,7 @@ OpenDialog:
 		' exits without a message.
 		On Error GoTo Cancel_Handler
 		dlgOpenOpen.ShowDialog()
+		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		Path = dlgOpenOpen.FileName
 
 		PostName = Path

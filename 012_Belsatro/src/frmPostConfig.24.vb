@@ -57,6 +57,7 @@ Partial Public Class frmPostConfig
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub
             End If
+            dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
             ' Names containing "&" are refused and the dialog is shown again.
             If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
                 MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)
@@ -340,6 +341,7 @@ Again:
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub
             End If
+            dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
             If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
                 MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)
                 GoTo Again

@@ -84,7 +84,7 @@ Public Class BelsatroTests
         f.chkMultiaxis.Checked = True
         f._optFiveAxisType_2.Checked = True
         f.txtBasePointX.Text = "1.5"
-        SaveAs(f, work & "\copy.src")
+        SaveAs(f, Path.Combine(work, "copy.src"))
         Dim text = File.ReadAllText(Path.Combine(work, "copy.src"))
         Assert.StartsWith("*BELSATRO" & vbCrLf & ":SYSTEM=LATHE/MILL" & vbCrLf, text)
         Assert.DoesNotContain("Done", text)
