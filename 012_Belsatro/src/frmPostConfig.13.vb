@@ -55,6 +55,8 @@ OpenPost:
 
 			' Set the caption of the dialog
 			Me.Text = PostName
+			Module1.Control = PostName
+			OldSource = PostName
 
 			' Compute the Init Code from the current selections in the 'Zenronex / Mitsu / Tsugami Options' dialog box
 			CalcInitCode_Section()

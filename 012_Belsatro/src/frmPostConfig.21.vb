@@ -307,7 +307,7 @@ Partial Public Class frmPostConfig
         MillOper += "*----------------------------------------------------------" & vbCrLf
 
         MillOper += ":OPERID=MILL_PROFILING" & vbCrLf
-        If chkMillProfileMachineComp.Checked Then MillOper += ":OPERLIST=abs inc" & vbCrLf
+        If chkMillProfileMachineComp.Checked Then MillOper += ":OPERLIST=machine compensation" & vbCrLf
         ' "display tool offset" is offered only in the milling profiling block.
         If chkMillProfileToolDisplay.Checked Then MillOper += ":OPERLIST=display tool offset" & vbCrLf
         If chkMillProfileAbsInc.Checked Then MillOper += ":OPERLIST=abs inc" & vbCrLf

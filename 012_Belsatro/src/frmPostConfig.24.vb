@@ -291,6 +291,8 @@ dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
             FileClose(1)
 
             SaveKinFile()
+            Module1.Control = Path
+            OldSource = Path
             Cursor = System.Windows.Forms.Cursors.Default
         End If
 

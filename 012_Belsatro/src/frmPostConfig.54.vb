@@ -241,9 +241,11 @@ Partial Public Class frmPostConfig
         ' current file open.
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
+            PostName = ""
             Call OpenSource()
         Else
             If r = MsgBoxResult.No Then
+                PostName = ""
                 Call OpenSource()
             Else
                 If r = MsgBoxResult.Cancel Then Exit Sub
@@ -257,14 +259,26 @@ Partial Public Class frmPostConfig
         Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
+            PostName = ""
             Call OpenSource()
         Else
             If r = MsgBoxResult.No Then
+                PostName = ""
                 Call OpenSource()
             Else
                 If r = MsgBoxResult.Cancel Then Exit Sub
             End If
         End If
+
+    End Sub
+
+    Private Sub mnuFileArray_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuFileArray1.Click, mnuFileArray2.Click, mnuFileArray3.Click, mnuFileArray4.Click
+
+        ' A recent entry's text is its source's path; with PostName set, OpenSource opens it
+        ' without the dialog.
+        Path = CType(eventSender, System.Windows.Forms.ToolStripMenuItem).Text
+        PostName = Path
+        Call OpenSource()
 
     End Sub
 

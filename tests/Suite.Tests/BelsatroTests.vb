@@ -64,6 +64,16 @@ Public Class BelsatroTests
         GetType(frmPostConfig).GetMethod("TabControl_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TabControl, EventArgs.Empty})
     End Sub
 
+    ''' <summary>A copy of the template in a folder of its own: a second source of the same name.</summary>
+    Private Function Second() As String
+        Dim dir = Path.Combine(work, "second")
+        Directory.CreateDirectory(dir)
+        For Each e In {".src", ".LIB"}
+            File.Copy(Path.Combine(work, Name & e), Path.Combine(dir, Name & e))
+        Next
+        Return Path.Combine(dir, Name & ".src")
+    End Function
+
     <Fact>
     Public Sub StartReadsPostinfoAndLoadsTheShippedTemplate()
         Dim f = Open(source, "EXTERNAL_TEMPLATE")
@@ -94,9 +104,15 @@ Public Class BelsatroTests
         Dim kin = File.ReadAllLines(Path.Combine(work, "copy.kin"))
         Assert.StartsWith("1 * 5 Axis Type", kin(0))
         Assert.Contains("1.5 * Rotation Axis Base Point X  (Millimeters Only)", kin)
+        ' Save then rewrites the copy, the source the title names.
+        f.txtMachineName.Text = "NT2000"
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Assert.DoesNotContain("NT2000", File.ReadAllText(source))
 
         Dim g = Open(work & "\copy.src")
-        Assert.Equal("NT1000", g.txtMachineName.Text)
+        Assert.Equal("NT2000", g.txtMachineName.Text)
         Assert.True(g.opt2Axis.Checked)
         Assert.True(g.chkMultiaxis.Checked)
         Assert.Equal("1.5", g.txtBasePointX.Text)
@@ -180,5 +196,54 @@ Public Class BelsatroTests
             w.OnForm = Sub(d) d.Close()
             f.mnuPreferences.PerformClick()
         End Using
+    End Sub
+
+    ''' <summary>File > Open offers the dialog; the second source given there (a / path, as Mono's
+    ''' dialog gives) is loaded, and Save rewrites that source, naming its own library.</summary>
+    <Fact>
+    Public Sub FileOpenLoadsASecondSourceGivenThroughTheDialog()
+        Dim other = Second()
+        Dim f = Open(source)
+        f.txtMachineName.Text = "CHANGED"
+        Using w As New DialogWatcher("No")
+            w.OnForm = Sub(d) Accept(d, other)
+            f.mnuOpen.PerformClick()
+        End Using
+        Assert.Equal(other.Replace("/", "\"), f.Text)
+        Assert.Equal("MORI SEIKI", f.txtMachineName.Text)
+        f.txtMachineName.Text = "NT1000"
+        Using w As New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.Contains(":ATTRDEFAULT=NT1000" & vbCrLf, File.ReadAllText(other))
+        Assert.Contains(":LIBRARY=.\" & Name & ".LIB" & vbCrLf, File.ReadAllText(other))
+        Assert.DoesNotContain("NT1000", File.ReadAllText(source))
+    End Sub
+
+    <Fact>
+    Public Sub SavedMachineCompensationComesBackTicked()
+        Dim f = Open(source)
+        f.chkMillProfileMachineComp.Checked = True
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Dim g = Open(source)
+        Assert.True(g.chkMillProfileMachineComp.Checked)
+        Assert.False(g.chkMillProfileAbsInc.Checked)
+    End Sub
+
+    ''' <summary>univ.ini lines 15-18 fill the recent-file entries; a click opens the entry's source.</summary>
+    <Fact>
+    Public Sub RecentEntryOpensItsSource()
+        Dim other = Second().Replace("/", "\")
+        Dim univ = File.ReadAllLines(Path.Combine(appDir, "univ.ini"))
+        univ(14) = other
+        File.WriteAllLines(Path.Combine(appDir, "univ.ini"), univ)
+        Dim f = Open(source)
+        f.txtMachineName.Text = "CHANGED"
+        f.mnuFileArray1.PerformClick()
+        Assert.Equal(other, f.Text)
+        Assert.Equal("MORI SEIKI", f.txtMachineName.Text)
     End Sub
 End Class
