@@ -266,6 +266,7 @@ bye:
         MillArray(29) = "FADALM"
         MillArray(30) = "FANUCT"
         MillArray(31) = "OKUMAL"
+        LatheArray(1) = "SIEMENST"
 
     End Sub
 

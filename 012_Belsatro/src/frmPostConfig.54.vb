@@ -371,6 +371,7 @@ L0:
 
         ' Tab 14 edits txtWindow. Every other tab, not just 15, edits txtMillSections.
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             ' Takes a snapshot of the whole text before the edit, in the first free slot of 0 to
             ' 20. UndoList must already hold at least 21 entries. A Nothing slot compares equal to
             ' "", so an unset slot counts as free. When all 21 slots are filled, no snapshot is
@@ -382,11 +383,11 @@ L0:
                 End If
             Next
 
-            ' Clipboard.SetText rejects an empty string, so this step needs a non-empty selection.
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
             txtWindow.SelectedText = ""
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             For Count = 0 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
@@ -404,9 +405,11 @@ L0:
     Private Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
 
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtMillSections.SelectedText)
         End If
@@ -446,6 +449,7 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             For Count = 0 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
@@ -457,6 +461,7 @@ L0:
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
             txtWindow.SelectedText = ""
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             For Count = 0 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
@@ -474,9 +479,11 @@ L0:
     Private Sub Copy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Copy.Click
 
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtMillSections.SelectedText)
         End If

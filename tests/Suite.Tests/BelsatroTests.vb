@@ -246,4 +246,17 @@ Public Class BelsatroTests
         Assert.Equal(other, f.Text)
         Assert.Equal("MORI SEIKI", f.txtMachineName.Text)
     End Sub
+
+    <Fact>
+    Public Sub CopyWithNoSelectionKeepsTheProgramAndTheClipboard()
+        Dim f = Open(source)
+        Pick(f, 14)
+        Clipboard.SetText("KEEP")
+        f.txtWindow.Text = "ABC"
+        f.txtWindow.Select(1, 0)
+        f.mnuCopy.PerformClick()
+        f.mnuCut.PerformClick()
+        Assert.Equal("KEEP", Clipboard.GetText())
+        Assert.Equal("ABC", f.txtWindow.Text)
+    End Sub
 End Class
