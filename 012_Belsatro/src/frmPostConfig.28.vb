@@ -302,6 +302,8 @@ lbl23:
 		' Insertedtxt goes in at the selection start, and any selected text is kept.
 		InsertTextStartPoint = txtWindow.SelectionStart
 		txtWindow.Text = txtWindow.Text.Insert(InsertTextStartPoint, Insertedtxt)
+		' Emptied, so the buttons that append after StoreText add no tag of an earlier click.
+		Insertedtxt = ""
 	End Sub
 	
 	

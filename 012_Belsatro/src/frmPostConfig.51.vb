@@ -306,8 +306,8 @@ Partial Public Class frmPostConfig
         If optNoneModal.Checked = True Then
             Insertedtxt = "<F!>"
         End If
-        ' StoreText is called whatever the options say. If neither is checked, Insertedtxt still
-        ' holds the tag from the last click in this group, and that is what StoreText sees.
+        ' StoreText is called whatever the options say. If neither is checked, Insertedtxt is
+        ' empty (StoreText empties it) and nothing goes in.
         StoreText()
     End Sub
 

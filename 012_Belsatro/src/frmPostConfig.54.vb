@@ -372,11 +372,11 @@ L0:
         ' Tab 14 edits txtWindow. Every other tab, not just 15, edits txtMillSections.
         If TabControl.SelectedIndex = 14 Then
             If txtWindow.SelectedText = "" Then Exit Sub
-            ' Takes a snapshot of the whole text before the edit, in the first free slot of 0 to
-            ' 20. UndoList must already hold at least 21 entries. A Nothing slot compares equal to
-            ' "", so an unset slot counts as free. When all 21 slots are filled, no snapshot is
-            ' kept for this edit.
-            For Count = 0 To 20
+            ' Takes a snapshot of the whole text before the edit, in the first free slot of 1 to
+            ' 20, the slots UndoText restores. UndoList must already hold at least 21 entries. A
+            ' Nothing slot compares equal to "", so an unset slot counts as free. When all 20 slots
+            ' are filled, no snapshot is kept for this edit.
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -388,7 +388,7 @@ L0:
             txtWindow.SelectedText = ""
         Else
             If txtMillSections.SelectedText = "" Then Exit Sub
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -421,7 +421,7 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -432,7 +432,7 @@ L0:
             ' undo returns the text as it was before the paste.
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
         Else
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -450,7 +450,7 @@ L0:
 
         If TabControl.SelectedIndex = 14 Then
             If txtWindow.SelectedText = "" Then Exit Sub
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -462,7 +462,7 @@ L0:
             txtWindow.SelectedText = ""
         Else
             If txtMillSections.SelectedText = "" Then Exit Sub
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -495,7 +495,7 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -504,7 +504,7 @@ L0:
 
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
         Else
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For

@@ -128,7 +128,9 @@ Public Class BelsatroTests
         Assert.Equal(":SECTION=START_OF_TAPE", f.lblSection.Text)
         Assert.Equal(":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf, f.txtWindow.Text)
         f.cmdTemplateCommand.PerformClick()
+        f.cmdM30.PerformClick()
         f.cmdEOL.PerformClick()
+        Assert.Equal(2, f.txtWindow.Text.Split({"<M:30>"}, StringSplitOptions.None).Length)
         f.cmdSaveTurnSection.PerformClick()
         Using New DialogWatcher("Yes")
             f.mnuSave.PerformClick()
@@ -185,6 +187,8 @@ Public Class BelsatroTests
         f.txtWindow.Select(3, 0)
         f.mnuPaste.PerformClick()
         Assert.Equal("ABCABC", f.txtWindow.Text)
+        f.mnuUndo.PerformClick()
+        Assert.Equal("ABC", f.txtWindow.Text)
     End Sub
 
     <Fact>
