@@ -57,6 +57,7 @@ Partial Public Class frmPostConfig
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub
             End If
+            dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
             ' Names containing "&" are refused and the dialog is shown again.
             If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
                 MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)
@@ -290,6 +291,8 @@ dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
             FileClose(1)
 
             SaveKinFile()
+            Module1.Control = Path
+            OldSource = Path
             Cursor = System.Windows.Forms.Cursors.Default
         End If
 
@@ -340,6 +343,7 @@ Again:
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub
             End If
+            dlgSaveAsSave.FileName = Replace(dlgSaveAsSave.FileName, "/", "\")
             If InStr(1, dlgSaveAsSave.FileName, "&", CompareMethod.Text) <> 0 Then
                 MsgBox(Msg14, MsgBoxStyle.Exclamation, Msg1)
                 GoTo Again

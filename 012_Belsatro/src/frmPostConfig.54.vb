@@ -241,9 +241,11 @@ Partial Public Class frmPostConfig
         ' current file open.
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
+            PostName = ""
             Call OpenSource()
         Else
             If r = MsgBoxResult.No Then
+                PostName = ""
                 Call OpenSource()
             Else
                 If r = MsgBoxResult.Cancel Then Exit Sub
@@ -257,14 +259,26 @@ Partial Public Class frmPostConfig
         Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
+            PostName = ""
             Call OpenSource()
         Else
             If r = MsgBoxResult.No Then
+                PostName = ""
                 Call OpenSource()
             Else
                 If r = MsgBoxResult.Cancel Then Exit Sub
             End If
         End If
+
+    End Sub
+
+    Private Sub mnuFileArray_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuFileArray1.Click, mnuFileArray2.Click, mnuFileArray3.Click, mnuFileArray4.Click
+
+        ' A recent entry's text is its source's path; with PostName set, OpenSource opens it
+        ' without the dialog.
+        Path = CType(eventSender, System.Windows.Forms.ToolStripMenuItem).Text
+        PostName = Path
+        Call OpenSource()
 
     End Sub
 
@@ -357,23 +371,24 @@ L0:
 
         ' Tab 14 edits txtWindow. Every other tab, not just 15, edits txtMillSections.
         If TabControl.SelectedIndex = 14 Then
-            ' Takes a snapshot of the whole text before the edit, in the first free slot of 0 to
-            ' 20. UndoList must already hold at least 21 entries. A Nothing slot compares equal to
-            ' "", so an unset slot counts as free. When all 21 slots are filled, no snapshot is
-            ' kept for this edit.
-            For Count = 0 To 20
+            If txtWindow.SelectedText = "" Then Exit Sub
+            ' Takes a snapshot of the whole text before the edit, in the first free slot of 1 to
+            ' 20, the slots UndoText restores. UndoList must already hold at least 21 entries. A
+            ' Nothing slot compares equal to "", so an unset slot counts as free. When all 20 slots
+            ' are filled, no snapshot is kept for this edit.
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
                 End If
             Next
 
-            ' Clipboard.SetText rejects an empty string, so this step needs a non-empty selection.
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
             txtWindow.SelectedText = ""
         Else
-            For Count = 0 To 20
+            If txtMillSections.SelectedText = "" Then Exit Sub
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -390,9 +405,11 @@ L0:
     Private Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
 
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtMillSections.SelectedText)
         End If
@@ -404,7 +421,7 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -415,7 +432,7 @@ L0:
             ' undo returns the text as it was before the paste.
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
         Else
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -432,7 +449,8 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
-            For Count = 0 To 20
+            If txtWindow.SelectedText = "" Then Exit Sub
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -443,7 +461,8 @@ L0:
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
             txtWindow.SelectedText = ""
         Else
-            For Count = 0 To 20
+            If txtMillSections.SelectedText = "" Then Exit Sub
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
@@ -460,9 +479,11 @@ L0:
     Private Sub Copy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Copy.Click
 
         If TabControl.SelectedIndex = 14 Then
+            If txtWindow.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtWindow.SelectedText)
         Else
+            If txtMillSections.SelectedText = "" Then Exit Sub
             My.Computer.Clipboard.Clear()
             My.Computer.Clipboard.SetText(txtMillSections.SelectedText)
         End If
@@ -474,7 +495,7 @@ L0:
         Dim Count As Integer
 
         If TabControl.SelectedIndex = 14 Then
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoList(Count) = "" Then
                     UndoList(Count) = txtWindow.Text
                     Exit For
@@ -483,7 +504,7 @@ L0:
 
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
         Else
-            For Count = 0 To 20
+            For Count = 1 To 20
                 If UndoMillList(Count) = "" Then
                     UndoMillList(Count) = txtMillSections.Text
                     Exit For
