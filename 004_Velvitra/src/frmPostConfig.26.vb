@@ -29,6 +29,7 @@ TryAgain: 'if msgbox on saving come here
         ' Any error up to the first read, such as opening an empty file name after a cancelled
         ' dialog, exits with no message.
         On Error GoTo ErrHandler
+		dlgOpenOpen.FileName = ""
 		dlgOpenOpen.ShowDialog()
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Path = dlgOpenOpen.FileName

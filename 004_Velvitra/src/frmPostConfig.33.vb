@@ -24,6 +24,7 @@ OpenUsing:
 
             'Set the open file functionality
             On Error GoTo OpenUsingError
+            dlgOpenOpen.FileName = ""
             dlgOpenOpen.ShowDialog()
             dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
             'Set the Module Path varibale to the selected file path

@@ -534,6 +534,7 @@ Restart:
         dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath
         dlgOpenOpen.FilterIndex = 1
+        dlgOpenOpen.FileName = ""
         dlgOpenOpen.ShowDialog()
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         FileOpen(1, dlgOpenOpen.FileName, OpenMode.Input)

@@ -12,7 +12,7 @@ StartOver:
         dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath & "\LatheSourceTemplates\"
         dlgOpenOpen.FilterIndex = 1
-
+        dlgOpenOpen.FileName = ""
         dlgOpenOpen.ShowDialog()
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         ' A cancelled dialog leaves FileName empty, so this open fails and the dialog handler
@@ -365,7 +365,7 @@ HandlerError:
         TempVar = ""
         On Error GoTo HandlerError
         For i = 1 To Len(Path)
-            RightChar = Strings.Right(Path, 1)
+            RightChar = Strings.Right(TempVar, 1)
             If RightChar = "\" Then Exit For
             TempVar = Strings.Left(Path, Len(Path) - i)
         Next

@@ -95,7 +95,9 @@ Err_Handler:
 
         ' Only Cancel sets BadPath to 2; OK leaves it unchanged.
         BadPath = 2
-        ' Hidden rather than closed, so the form and its values stay available.
+        ' Hidden rather than closed, so the form and its values stay available. Ends ShowDialog as
+        ' Hide does under .NET; Mono needs the result set.
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
 
     End Sub
@@ -120,6 +122,7 @@ Err_Handler:
             End If
         Next Inc
         FileClose(2)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Hide()
         Exit Sub
     End Sub

@@ -14,6 +14,7 @@ Top:
             ' This handler stays active through FileOpen below. Cancelling the dialog leaves an
             ' empty file name, FileOpen then fails, and the routine exits silently.
             On Error GoTo Exception
+            dlgOpenOpen.FileName = ""
             dlgOpenOpen.ShowDialog()
             dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
             Path = dlgOpenOpen.FileName

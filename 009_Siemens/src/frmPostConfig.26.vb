@@ -26,6 +26,7 @@ Batch:
 			' Cancel or a failure in the dialog jumps to ErrHandler, which leaves the method
 			' quietly.
 			On Error GoTo ErrHandler
+			dlgOpenOpen.FileName = ""
 			dlgOpenOpen.ShowDialog()
 			dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 			Module1.Path = dlgOpenOpen.FileName

@@ -20,6 +20,7 @@ LoadIt:
 		' A cancelled dialog leaves FileName empty, so FileOpen fails and this handler quietly
 		' leaves the sub.
 		On Error GoTo OpenFile_Error
+		dlgOpenOpen.FileName = ""
 		dlgOpenOpen.ShowDialog()
 		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		

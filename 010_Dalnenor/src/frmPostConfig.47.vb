@@ -17,6 +17,7 @@ GetName:
 			' so a failed open ends the sub quietly. The message handler is armed only after the
 			' open.
 			On Error GoTo ErrorHandler
+			dlgOpenOpen.FileName = ""
 			dlgOpenOpen.ShowDialog()
 			dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 			Path = dlgOpenOpen.FileName

@@ -22,6 +22,7 @@ OpenDialog:
 		' A cancelled dialog leaves FileName empty; the open below then fails and this handler
 		' exits without a message.
 		On Error GoTo Cancel_Handler
+		dlgOpenOpen.FileName = ""
 		dlgOpenOpen.ShowDialog()
 		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		Path = dlgOpenOpen.FileName

@@ -80,18 +80,17 @@ Public Class LauncherTests
         Dim p = Src("other.src", "*     Universal Post")
         Dim shown = 0
         ' Mono shows the same dialog form again, which the watcher has then seen: this timer
-        ' answers the second showing with Cancel and no file.
+        ' answers the second showing with Cancel (and a third, which comes only if Cancel reads the
+        ' refused file again, with no file).
         Dim again As New Timer With {.Interval = 50}
         Using w As New DialogWatcher("OK")
             w.OnForm = Sub(f)
                            shown += 1
-                           Machine.dlgOpenOpen.FileName = p
-                           f.Close()
+                           Accept(f, p)
                            AddHandler again.Tick, Sub()
                                                       If Not f.Visible Then Return
-                                                      again.Stop()
                                                       shown += 1
-                                                      Machine.dlgOpenOpen.FileName = ""
+                                                      If shown > 2 Then Machine.dlgOpenOpen.FileName = ""
                                                       f.Close()
                                                   End Sub
                            again.Start()
@@ -203,8 +202,9 @@ Public Class LauncherTests
     End Sub
 
     ''' <summary>Open's library check (CheckSource, as Open runs it on the chosen source): a missing
-    ''' library shows Wrong Path (frmPath); the right path typed there, of mixed case (relative, as
-    ''' the check reads it), is written into the source and accepted at once.</summary>
+    ''' library with no drive shows Wrong Path (frmPath); the right path typed there, of mixed case
+    ''' (relative, as the check reads it), is written into the source and accepted at once, and the
+    ''' launcher is usable again.</summary>
     <Fact>
     Public Sub Open_AMissingLibrary_AcceptsTheRightPathTypedInWrongPath()
         Dim libFile = Path.Combine(Temp, "Libs", "Mill.LIB")
@@ -212,8 +212,8 @@ Public Class LauncherTests
         File.WriteAllText(libFile, "*")
         Dim typed = ":LIBRARY=" & New Uri(Environment.CurrentDirectory & "/").MakeRelativeUri(New Uri(libFile)).ToString()
         Dim p = Src("c.src", "*SIEMENST")
-        File.AppendAllLines(p, {":LIBRARY=C:\Libs\Mill.LIB"})
-        Module1.Path = p
+        File.AppendAllLines(p, {":LIBRARY=\Libs\Mill.LIB"})
+        Module1.Path = Replace(p, "/", "\") ' as Open sets it from its dialog
         Dim wrongPath = CYDAREL.My.MyProject.Forms.frmPath
         Dim shown = 0
         ' Each showing is answered once it is up: the right path first, Cancel if it comes again.
@@ -230,12 +230,8 @@ Public Class LauncherTests
             Machine.CheckSource()
         End Using
         RemoveHandler wrongPath.VisibleChanged, answer
-        ' frmPath closes by Hide alone, which under Mono leaves the forms its ShowDialog disabled;
-        ' post.exe goes on to start the configurator and End, so this test enables them again.
-        For Each f As Form In Application.OpenForms
-            f.Enabled = True
-        Next
         Assert.Equal(1, shown)
+        Assert.True(Machine.Enabled)
         Assert.Equal(0, Module1.BadPath)
         Assert.Equal(typed, File.ReadAllLines(p)(2))
     End Sub
