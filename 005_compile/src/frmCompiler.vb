@@ -465,7 +465,6 @@ BadCompile:
         Dim PathLib As String
         NewLen = Len(NewPath)
         NewLen = NewLen
-        OldLen = Len(PostPath)
         DirPath = Strings.Left(PostPath, NewLen)
         GenName = UCase(NewPath)
         OldLen = Len(CommandPath)

@@ -119,9 +119,7 @@ Partial Friend Class frmPostConfig
                 Case "Copy"
                     If c.SelectedText = "" Then Exit Sub
                     My.Computer.Clipboard.Clear()
-                    If c.SelectedText <> "" Then
-                        My.Computer.Clipboard.SetText(c.SelectedText)
-                    End If
+                    My.Computer.Clipboard.SetText(c.SelectedText)
 
                 Case "Paste"
 
