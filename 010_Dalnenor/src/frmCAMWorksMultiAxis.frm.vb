@@ -7,6 +7,235 @@ Partial Friend Class frmCAMWorksMultiAxis
 	Inherits System.Windows.Forms.Form
 	
 	
+	Private Sub frmCAMWorksMultiAxis_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		
+		Dim Pos As Integer
+		Dim Limit As Short
+		
+		Call Load_Language()
+		
+		' Only these three cases set up the controls; any other Template/KinFile combination shows
+		' the designer defaults. The two template branches load the same defaults: spindle along
+		' Z, first rotary axis along X, second along Y, and limits of ±10000.
+		If (Template = "TEMPLATE") Then
+			optFiveAxisType(1).Checked = True
+			AxisType = "0 * 5 Axis Type 0-TABLE_TABLE,1-HEAD_HEAD,2-HEAD_TABLE, 3-TABLE_TABLE_TOOLCOMP, 4-HEAD_HEAD_NOTOOLCOMP, 5-HEAD_TABLE_NOTOOLCOMP"
+			optCoord(1).Checked = True
+			CoordType = "0 * XYZ Coordinate Type 0-Part , 1-Machine"
+			
+			txtXSpindleDirection.Text = "0.000000"
+			txtYSpindleDirection.Text = "0.000000"
+			txtZSpindleDirection.Text = "1.000000"
+			txtXFirstRotaryDirection.Text = "1.000000"
+			txtYFirstRotaryDirection.Text = "0.000000"
+			txtZFirstRotaryDirection.Text = "0.000000"
+			txtXSecondRotaryDirection.Text = "0.000000"
+			txtYSecondRotaryDirection.Text = "1.000000"
+			txtZSecondRotaryDirection.Text = "0.000000"
+			txtBasePointX.Text = "0.000000"
+			txtBasePointY.Text = "0.000000"
+			txtBasePointZ.Text = "0.000000"
+			txtFirstMin.Text = "-10000.000000"
+			txtFirstMax.Text = "10000.000000"
+			txtSecondMin.Text = "-10000.000000"
+			txtSecondMax.Text = "10000.000000"
+			
+			cboMachSim.Items.Clear()
+			
+			MachineSimulator = "TableTable"
+			
+			Dim MachSimFile As String
+			Dim sbuf As String
+			
+			MachSimFile = My.Application.Info.DirectoryPath & "\machsim.ini"
+			
+			' machsim.ini must exist beside the executable, because this open has no error
+			' handler. Each line becomes one list entry, in file order.
+			FileOpen(1, MachSimFile, OpenMode.Input)
+			While Not EOF(1)
+				sbuf = LineInput(1)
+				cboMachSim.Items.Add((sbuf))
+			End While
+			FileClose(1)
+			
+			Limit = cboMachSim.Items.Count - 1
+			For Pos = 0 To Limit
+				If (VB6.GetItemString(cboMachSim, Pos) = MachineSimulator) Then
+					cboMachSim.SelectedIndex = Pos
+					Exit For
+				End If
+			Next 
+		ElseIf (Template = "EXTERNAL_TEMPLATE" Or Template = "NO_TEMPLATE") And (KinFile = 0) Then  
+			optFiveAxisType(1).Checked = True
+			AxisType = "0 * 5 Axis Type 0-TABLE_TABLE,1-HEAD_HEAD,2-HEAD_TABLE, 3-TABLE_TABLE_TOOLCOMP, 4-HEAD_HEAD_NOTOOLCOMP, 5-HEAD_TABLE_NOTOOLCOMP"
+			optCoord(1).Checked = True
+			CoordType = "0 * XYZ Coordinate Type 0-Part , 1-Machine"
+			
+			txtXSpindleDirection.Text = "0.000000"
+			txtYSpindleDirection.Text = "0.000000"
+			txtZSpindleDirection.Text = "1.000000"
+			txtXFirstRotaryDirection.Text = "1.000000"
+			txtYFirstRotaryDirection.Text = "0.000000"
+			txtZFirstRotaryDirection.Text = "0.000000"
+			txtXSecondRotaryDirection.Text = "0.000000"
+			txtYSecondRotaryDirection.Text = "1.000000"
+			txtZSecondRotaryDirection.Text = "0.000000"
+			txtBasePointX.Text = "0.000000"
+			txtBasePointY.Text = "0.000000"
+			txtBasePointZ.Text = "0.000000"
+			txtFirstMin.Text = "-10000.000000"
+			txtFirstMax.Text = "10000.000000"
+			txtSecondMin.Text = "-10000.000000"
+			txtSecondMax.Text = "10000.000000"
+			
+			cboMachSim.Items.Clear()
+			
+			MachineSimulator = "TableTable"
+			
+			Dim MachSimFile As String
+			Dim sbuf As String
+			
+			MachSimFile = My.Application.Info.DirectoryPath & "\machsim.ini"
+			
+			FileOpen(1, MachSimFile, OpenMode.Input)
+			While Not EOF(1)
+				sbuf = LineInput(1)
+				cboMachSim.Items.Add((sbuf))
+			End While
+			FileClose(1)
+			
+			Limit = cboMachSim.Items.Count - 1
+			For Pos = 0 To Limit
+				If (VB6.GetItemString(cboMachSim, Pos) = MachineSimulator) Then
+					cboMachSim.SelectedIndex = Pos
+					Exit For
+				End If
+			Next 
+		ElseIf (KinFile = 1) Then 
+			optFiveAxisType(1).Checked = False
+			optFiveAxisType(2).Checked = False
+			optFiveAxisType(3).Checked = False
+			optFiveAxisType(4).Checked = False
+			optFiveAxisType(5).Checked = False
+			optFiveAxisType(6).Checked = False
+			optCoord(1).Checked = False
+			optCoord(2).Checked = False
+			
+			' The first character of AxisType is the axis code, and option index equals code plus
+			' one, so "2..." selects optFiveAxisType(3). Any other first character leaves all
+			' options cleared.
+			If (VB.Left(AxisType, 1) = "0") Then optFiveAxisType(1).Checked = True
+			If (VB.Left(AxisType, 1) = "1") Then optFiveAxisType(2).Checked = True
+			If (VB.Left(AxisType, 1) = "2") Then optFiveAxisType(3).Checked = True
+			If (VB.Left(AxisType, 1) = "3") Then optFiveAxisType(4).Checked = True
+			If (VB.Left(AxisType, 1) = "4") Then optFiveAxisType(5).Checked = True
+			If (VB.Left(AxisType, 1) = "5") Then optFiveAxisType(6).Checked = True
+			
+			If (VB.Left(CoordType, 1) = "0") Then optCoord(1).Checked = True
+			If (VB.Left(CoordType, 1) = "1") Then optCoord(2).Checked = True
+			
+			' The sign decides the width so the same digits survive either way: "-0.7071068" keeps
+			' 9 characters as "-0.707106", and "0.7071068" keeps 8 as "0.707106". This assumes one
+			' digit before the point.
+			If (VB.Left(SpindleDir(1), 1) = "-") Then
+				txtXSpindleDirection.Text = VB.Left(SpindleDir(1), 9)
+			Else
+				txtXSpindleDirection.Text = VB.Left(SpindleDir(1), 8)
+			End If
+			If (VB.Left(SpindleDir(2), 1) = "-") Then
+				txtYSpindleDirection.Text = VB.Left(SpindleDir(2), 9)
+			Else
+				txtYSpindleDirection.Text = VB.Left(SpindleDir(2), 8)
+			End If
+			If (VB.Left(SpindleDir(3), 1) = "-") Then
+				txtZSpindleDirection.Text = VB.Left(SpindleDir(3), 9)
+			Else
+				txtZSpindleDirection.Text = VB.Left(SpindleDir(3), 8)
+			End If
+			If (VB.Left(FirstRotaryDir(1), 1) = "-") Then
+				txtXFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(1), 9)
+			Else
+				txtXFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(1), 8)
+			End If
+			
+			If (VB.Left(FirstRotaryDir(2), 1) = "-") Then
+				txtYFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(2), 9)
+			Else
+				txtYFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(2), 8)
+			End If
+			If (VB.Left(FirstRotaryDir(3), 1) = "-") Then
+				txtZFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(3), 9)
+			Else
+				txtZFirstRotaryDirection.Text = VB.Left(FirstRotaryDir(3), 8)
+			End If
+			
+			If (VB.Left(SecondRotaryDir(1), 1) = "-") Then
+				txtXSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(1), 9)
+			Else
+				txtXSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(1), 8)
+			End If
+			If (VB.Left(SecondRotaryDir(2), 1) = "-") Then
+				txtYSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(2), 9)
+			Else
+				txtYSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(2), 8)
+			End If
+			If (VB.Left(SecondRotaryDir(3), 1) = "-") Then
+				txtZSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(3), 9)
+			Else
+				txtZSecondRotaryDirection.Text = VB.Left(SecondRotaryDir(3), 8)
+			End If
+			
+			txtBasePointX.Text = BasePointX
+			txtBasePointY.Text = BasePointY
+			txtBasePointZ.Text = BasePointZ
+			
+			txtFirstMin.Text = FirstRotaryMin
+			txtFirstMax.Text = FirstRotaryMax
+			
+			txtSecondMin.Text = SecondRotaryMin
+			txtSecondMax.Text = SecondRotaryMax
+			
+			cboMachSim.Items.Clear()
+			
+			' An empty saved simulator falls back to the same default the templates use.
+			If (MachineSimulator = "") Then
+				MachineSimulator = "TableTable"
+			End If
+			
+			Dim MachSimFile As String
+			Dim sbuf As String
+			
+			MachSimFile = My.Application.Info.DirectoryPath & "\machsim.ini"
+			
+			FileOpen(1, MachSimFile, OpenMode.Input)
+			While Not EOF(1)
+				sbuf = LineInput(1)
+				cboMachSim.Items.Add((sbuf))
+			End While
+			FileClose(1)
+			
+			Limit = cboMachSim.Items.Count - 1
+			Dim Flag As Short
+			Flag = 0
+			For Pos = 0 To Limit
+				If (VB6.GetItemString(cboMachSim, Pos) = MachineSimulator) Then
+					cboMachSim.SelectedIndex = Pos
+					Flag = 1
+					Exit For
+				End If
+			Next 
+			' A saved simulator missing from machsim.ini is appended and selected, so its name is
+			' kept. The template branches append nothing; if "TableTable" is not listed there,
+			' nothing is selected.
+			If (Flag = 0) Then
+				cboMachSim.Items.Add((MachineSimulator))
+				Limit = cboMachSim.Items.Count - 1
+				cboMachSim.SelectedIndex = Limit
+			End If
+			
+		End If
+	End Sub
+	
 	Sub Load_Language()
 		
 		Dim ENGFile As String

@@ -55,12 +55,12 @@ Partial Friend Class frmCAMWorksMultiAxis
         Call Me.Hide()
     End Sub
     
-	Private Sub frmCAMWorksMultiAxis_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load, Me.Activated
+	Private Sub frmCAMWorksMultiAxis_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
 		Dim i As Integer
         Dim Item_VB As String
 		Dim n, j As Short
-		' This runs when the form loads and on every activation, so the controls are refilled from
-		' the stored values or the defaults each time the form is shown or regains focus.
+		' This runs on every activation, so the controls are refilled from the stored values or
+		' the defaults each time the form regains focus.
 		Call Load_Language()
         'Tools, Options, Post Parameters had been used to modify the .  Get CAMWorks defaults from TEMPLATE.TBL
         If Template = "TEMPLATE" Then
@@ -119,7 +119,7 @@ Partial Friend Class frmCAMWorksMultiAxis
                     Exit For
                 End If
             Next i
-		ElseIf Template = "EXTERNAL_TEMPLATE" And KinFile = 0 Then 'Tools, Options, Post Parameters NOT used to modify the .  Get CAMWorks defaults from TEMPLATE.TBL
+		ElseIf (Template = "EXTERNAL_TEMPLATE" Or Template = "NO_TEMPLATE") And KinFile = 0 Then 'Tools, Options, Post Parameters NOT used to modify the .  Get CAMWorks defaults from TEMPLATE.TBL
             optFiveAxisType(1).Checked = True
             AxisType = "0 * 5 Axis Type 0-TABLE_TABLE,1-HEAD_HEAD,2-HEAD_TABLE, 3-TABLE_TABLE_TOOLCOMP, 4-HEAD_HEAD_NOTOOLCOMP, 5-HEAD_TABLE_NOTOOLCOMP"
 

@@ -228,6 +228,7 @@ Friend Partial Class frmPostConfig
         Machine = Machine & ":ATTRDEFAULT=" & txtTraverse.Text & vbNewLine
         Machine = Machine & ":ATTREND" & vbNewLine
 		
+        If chkSysLicense.CheckState = 1 Then
         Machine = Machine & "*-----------------------------------" & vbNewLine
         Machine = Machine & ":ATTRNAME=SYS LICENSE" & vbNewLine
         Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
@@ -247,6 +248,9 @@ Friend Partial Class frmPostConfig
         Machine = Machine & ":ATTRUSED=1" & vbNewLine
         Machine = Machine & ":ATTREND" & vbNewLine
 		
+        End If
+		
+        If chkLicenseExperationDate.CheckState = 1 Then
         Machine = Machine & "*-----------------------------------" & vbNewLine
         Machine = Machine & ":ATTRNAME=SYS EXPIRATION DATE" & vbNewLine
         Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
@@ -263,6 +267,7 @@ Friend Partial Class frmPostConfig
         Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbNewLine
         Machine = Machine & ":ATTRUSED=1" & vbNewLine
         Machine = Machine & ":ATTREND" & vbNewLine
+        End If
 		
 
         ' CheckState 1 is Checked. An Indeterminate box (2) adds no entry, the same as Unchecked.

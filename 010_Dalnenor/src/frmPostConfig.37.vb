@@ -9,6 +9,8 @@ Partial Friend Class frmPostConfig
 	''' 1-8, pocket 20-27, profiling 40-49, then every 20 up to pencil 200-207.
 	''' </summary>
 	Sub LoadMill()
+		' A slot that an earlier call filled from a box now unticked is emptied with the rest.
+		System.Array.Clear(MillOper, 0, MillOper.Length)
 		
 		' These slots are reset first because each one is either appended to below or only set
 		' when a box is ticked. Without the reset, a second call would append the extra text onto

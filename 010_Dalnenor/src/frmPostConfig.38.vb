@@ -9,10 +9,11 @@ Partial Class frmPostConfig
         '-----------------------------------------------------
         'This sub has all the kill codes in it.
         '-----------------------------------------------------
+        System.Array.Clear(DrillOper, 0, DrillOper.Length)
         DrillOper(8) = "" 'DRILLING.
         ' Most of these slots are the ones that the blocks below extend with &, so they are
         ' emptied first. Without this, a repeated call with the matching box unchecked would stack
-        ' the extra text after what the previous call left. No other slot is cleared here.
+        ' the extra text after what the previous call left. The Clear above empties every slot.
         DrillOper(29) = ""
         DrillOper(48) = ""
         DrillOper(68) = ""
@@ -28,8 +29,8 @@ Partial Class frmPostConfig
         DrillOper(267) = ""
         DrillOper(284) = ""
         ' Each operation owns a fixed range of slots: separator, OPERID, OPERSUB, one slot per
-        ' checkbox, then OPEREND. An unchecked box leaves its slot as it was rather than writing
-        ' an empty string, and the gaps between ranges are never written here.
+        ' checkbox, then OPEREND. An unchecked box leaves its slot empty, and the gaps between
+        ' ranges are never written here.
         DrillOper(1) = "*-----------------------------------" & vbCrLf
         DrillOper(2) = ":OPERID=MILL_DRILLING" & vbCrLf 'DRILLING.
         DrillOper(3) = ":OPERSUB=DRILLING" & vbCrLf

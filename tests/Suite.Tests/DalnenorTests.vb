@@ -20,6 +20,18 @@ Public Class DalnenorTests
         File.WriteAllText(Path.Combine(dir, "post.src"), first & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
         If kinText IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "post.kin"), kinText)
+        Return Start()
+    End Function
+
+    ''' <summary>Copies the shipped template and its .LIB as post.src and opens it as the launcher does.</summary>
+    Private Function OpenTemplate() As Dalnenor.frmPostConfig
+        Dim templates = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "millsourcetemplates")
+        File.Copy(Path.Combine(templates, "generic_3axis_dalnenor.src"), Path.Combine(dir, "post.src"))
+        File.Copy(Path.Combine(templates, "generic_3axis_dalnenor.LIB"), Path.Combine(dir, "generic_3axis_dalnenor.LIB"))
+        Return Start()
+    End Function
+
+    Private Function Start() As Dalnenor.frmPostConfig
         Dalnenor.Module1.Template = "NO_TEMPLATE"
         Dalnenor.Module1.Control = dir & "\post.src"
         Dalnenor.Module1.MachineSimulator = ""
@@ -155,5 +167,63 @@ Public Class DalnenorTests
         f.mnuCopy.PerformClick()
         Assert.Equal("kept", Clipboard.GetText())
         Shut(f)
+    End Sub
+
+    ''' <summary>Save writes the ticked 4th axis once, the old line dropped, and no block for an unticked licence box.</summary>
+    <Fact>
+    Public Sub SaveWritesWhatTheAxisAndLicenseBoxesSay()
+        Dim f = OpenTemplate()
+        Assert.True(f.chkSysLicense.Checked)
+        f.chk4AxisPreposition.Checked = True
+        f.chkSysLicense.Checked = False
+        f.chkLicenseExperationDate.Checked = False
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Dim saved = File.ReadAllText(Path.Combine(dir, "post.src"))
+        Assert.Equal({":C: USING_4TH_AXIS=YES"}, saved.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith(":C: USING_4TH_AXIS=")))
+        Assert.DoesNotContain("SYS LICENSE", saved)
+        Assert.DoesNotContain("SYS EXPIRATION DATE", saved)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub UnSelectAfterASaveLeavesNoOperationLines()
+        Dim f = Open("*FADALM")
+        ' The buttons sit on the Mill 2D (3) and Drilling (5) tabs and click only while shown.
+        f.SSTab1.SelectedIndex = 3
+        f.cmdSelect(1).PerformClick()
+        f.SSTab1.SelectedIndex = 5
+        f.cmdSelect(3).PerformClick()
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+            Assert.Contains(":OPERLIST=", File.ReadAllText(Path.Combine(dir, "post.src")))
+            f.cmdUnSelect(3).PerformClick()
+            f.SSTab1.SelectedIndex = 3
+            f.cmdUnSelect(1).PerformClick()
+            f.SaveFile()
+        End Using
+        Assert.DoesNotContain(":OPERLIST=", File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
+    ''' <summary>A source handed on without a .kin gets the defaults and the machsim.ini simulators, which OK keeps.</summary>
+    <Fact>
+    Public Sub MultiAxisDialogWithoutKinShowsTheDefaults()
+        Dim f = Open("*FADALM")
+        Dim machsim = Path.Combine(Path.GetDirectoryName(GetType(Dalnenor.frmPostConfig).Assembly.Location), "machsim.ini")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "machsim.ini"), machsim, True)
+        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
+        d.Show()
+        Application.DoEvents()
+        Assert.Equal("1.000000", d.txtZSpindleDirection.Text)
+        Assert.Equal("-10000.000000", d.txtFirstMin.Text)
+        Assert.Equal({"TableTable", "HeadHead", "HeadTable"}, d.cboMachSim.Items.Cast(Of String)())
+        d.cmdOK.PerformClick()
+        Assert.StartsWith("0 * XYZ", Dalnenor.Module1.CoordType)
+        Assert.Equal("TableTable", Dalnenor.Module1.MachineSimulator)
+        Shut(d)
+        Shut(f)
+        File.Delete(machsim)
     End Sub
 End Class
