@@ -9,9 +9,25 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Sub LoadLathe()
 
-        ' Every slot is blanked first: some are appended to and the option slots are written only
-        ' when ticked, so a second call would otherwise keep the last run's text.
+        ' A slot that an earlier call filled from a box now unticked is emptied with the rest.
         System.Array.Clear(LatheOper, 0, LatheOper.Length)
+
+        ' Slots 19, 49, 80, 108, 138, 168 and 198 are appended to further down, so they are
+        ' blanked first; otherwise a second call would stack another copy of the extra text onto
+        ' the last run's.
+        LatheOper(19) = ""
+        LatheOper(49) = ""
+        LatheOper(80) = ""
+        LatheOper(108) = ""
+        LatheOper(138) = ""
+        LatheOper(168) = ""
+        LatheOper(198) = ""
+        LatheOper(228) = ""
+        LatheOper(244) = ""
+        LatheOper(246) = ""
+        LatheOper(247) = ""
+        LatheOper(248) = ""
+        LatheOper(249) = ""
 
         Dim HH As Integer
         Dim CNTNuminc As Short = 0

@@ -357,9 +357,24 @@ Partial Friend Class frmPostConfig
 		' ticked.
 		Dim n As Short
 		
-		' Every slot is cleared, since slots are appended to or written only when a box is ticked:
-		' otherwise a second save would repeat the custom lines and keep unticked questions.
+		' A slot that an earlier call filled from a box now unticked is emptied with the rest.
 		System.Array.Clear(LatheOper, 0, LatheOper.Length)
+
+		' These are the slots this routine appends to or writes conditionally. Without clearing
+		' them, a second save would repeat the custom lines and keep an unticked program stop.
+		LatheOper(19) = ""
+		LatheOper(49) = ""
+		LatheOper(80) = ""
+		LatheOper(108) = ""
+		LatheOper(138) = ""
+		LatheOper(168) = ""
+		LatheOper(198) = ""
+		LatheOper(228) = ""
+		LatheOper(244) = ""
+		LatheOper(246) = ""
+		LatheOper(247) = ""
+		LatheOper(248) = ""
+		LatheOper(249) = ""
 		
 		n = 0
 		
