@@ -20,20 +20,21 @@ Public Class DalnenorTests
         File.WriteAllText(Path.Combine(dir, "post.src"), first & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
         If kinText IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "post.kin"), kinText)
-        Return Start()
+        Return Start("post.src")
     End Function
 
-    ''' <summary>Copies the shipped template and its .LIB as post.src and opens it as the launcher does.</summary>
+    ''' <summary>Copies the shipped template and its .LIB and opens the copy as the launcher does.</summary>
     Private Function OpenTemplate() As Dalnenor.frmPostConfig
         Dim templates = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "millsourcetemplates")
-        File.Copy(Path.Combine(templates, "generic_3axis_dalnenor.src"), Path.Combine(dir, "post.src"))
-        File.Copy(Path.Combine(templates, "generic_3axis_dalnenor.LIB"), Path.Combine(dir, "generic_3axis_dalnenor.LIB"))
-        Return Start()
+        For Each f In {"generic_3axis_dalnenor.src", "generic_3axis_dalnenor.LIB"}
+            File.Copy(Path.Combine(templates, f), Path.Combine(dir, f))
+        Next
+        Return Start("generic_3axis_dalnenor.src")
     End Function
 
-    Private Function Start() As Dalnenor.frmPostConfig
+    Private Function Start(name As String) As Dalnenor.frmPostConfig
         Dalnenor.Module1.Template = "NO_TEMPLATE"
-        Dalnenor.Module1.Control = dir & "\post.src"
+        Dalnenor.Module1.Control = dir & "\" & name
         Dalnenor.Module1.MachineSimulator = ""
         Dim f As New Dalnenor.frmPostConfig()
         Using w As New DialogWatcher("OK") With {.OnForm = Sub(d) d.Close()}
@@ -179,8 +180,9 @@ Public Class DalnenorTests
         f.chkLicenseExperationDate.Checked = False
         Using w As New DialogWatcher("OK")
             f.SaveFile()
+            Assert.Empty(w.Messages)
         End Using
-        Dim saved = File.ReadAllText(Path.Combine(dir, "post.src"))
+        Dim saved = File.ReadAllText(Path.Combine(dir, "generic_3axis_dalnenor.src"))
         Assert.Equal({":C: USING_4TH_AXIS=YES"}, saved.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith(":C: USING_4TH_AXIS=")))
         Assert.DoesNotContain("SYS LICENSE", saved)
         Assert.DoesNotContain("SYS EXPIRATION DATE", saved)
