@@ -251,7 +251,7 @@ Partial Friend Class frmPostConfig
                                 Exit Do
                             End If
                             Num = Num + 1
-                        Loop Until Num > 28
+                        Loop Until Num > 32
                         If Num4 = 0 Then
                             InitCodes = InitCodes + Section + vbCrLf
                         End If
@@ -264,7 +264,7 @@ Partial Friend Class frmPostConfig
         FileClose(1)
     End Sub
     Sub Ignored_Calc_Sections()
-        ' IgnoredClc must already hold at least 29 elements (indices 0 to 28), or these
+        ' IgnoredClc must already hold at least 33 elements (indices 0 to 32), or these
         ' assignments throw.
         IgnoredClc(0) = "DEFINING_MACRO"
         IgnoredClc(1) = "OFFSET_RESIDENT"
@@ -295,6 +295,10 @@ Partial Friend Class frmPostConfig
         IgnoredClc(26) = "WORK_COORDINATE_SUPPORT"
         IgnoredClc(27) = "WORK_AND_SUB_SUPPORT"
         IgnoredClc(28) = "RAPID_DURING"
+        IgnoredClc(29) = "USING_WORLD_COORDINATES"
+        IgnoredClc(30) = "SUPPORTING_CL_COOLANT"
+        IgnoredClc(31) = "MAX_ARC_RADIUS"
+        IgnoredClc(32) = "POLAR_ABOUT_Y_NOT_ALLOWED"
 
     End Sub
     ''' <summary>

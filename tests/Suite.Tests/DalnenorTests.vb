@@ -170,12 +170,13 @@ Public Class DalnenorTests
         Shut(f)
     End Sub
 
-    ''' <summary>Save writes the ticked 4th axis once, the old line dropped, and no block for an unticked licence box.</summary>
+    ''' <summary>Save writes each ticked axis and world-coordinate line once, the old ones dropped, and no block for an unticked licence box.</summary>
     <Fact>
     Public Sub SaveWritesWhatTheAxisAndLicenseBoxesSay()
         Dim f = OpenTemplate()
         Assert.True(f.chkSysLicense.Checked)
         f.chk4AxisPreposition.Checked = True
+        f.chkWorldCoordinates.Checked = True
         f.chkSysLicense.Checked = False
         f.chkLicenseExperationDate.Checked = False
         Using w As New DialogWatcher("OK")
@@ -183,7 +184,9 @@ Public Class DalnenorTests
             Assert.Empty(w.Messages)
         End Using
         Dim saved = File.ReadAllText(Path.Combine(dir, "generic_3axis_dalnenor.src"))
-        Assert.Equal({":C: USING_4TH_AXIS=YES"}, saved.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith(":C: USING_4TH_AXIS=")))
+        Dim lines = saved.Split({vbCrLf}, StringSplitOptions.None)
+        Assert.Equal({":C: USING_4TH_AXIS=YES"}, lines.Where(Function(l) l.StartsWith(":C: USING_4TH_AXIS=")))
+        Assert.Equal({":C: USING_WORLD_COORDINATES=YES"}, lines.Where(Function(l) l.StartsWith(":C: USING_WORLD_COORDINATES=")))
         Assert.DoesNotContain("SYS LICENSE", saved)
         Assert.DoesNotContain("SYS EXPIRATION DATE", saved)
         Shut(f)
