@@ -6,6 +6,7 @@ Imports System.IO
 ''' </summary>
 Public Class DalnenorTests
     Private ReadOnly dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "fad" & Guid.NewGuid().ToString("N"))).FullName
+    Private Shared ReadOnly data As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data")
 
     Private Const Kin As String = "2 * axis" & vbCrLf & "1 * coord" & vbCrLf &
         "0.000000 * s" & vbCrLf & "0.000000 * s" & vbCrLf & "1.000000 * s" & vbCrLf &
@@ -25,9 +26,8 @@ Public Class DalnenorTests
 
     ''' <summary>Copies the shipped template and its .LIB and opens the copy as the launcher does.</summary>
     Private Function OpenTemplate() As Dalnenor.frmPostConfig
-        Dim templates = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "millsourcetemplates")
         For Each f In {"generic_3axis_dalnenor.src", "generic_3axis_dalnenor.LIB"}
-            File.Copy(Path.Combine(templates, f), Path.Combine(dir, f))
+            File.Copy(Path.Combine(data, "millsourcetemplates", f), Path.Combine(dir, f))
         Next
         Return Start("generic_3axis_dalnenor.src")
     End Function
@@ -42,6 +42,13 @@ Public Class DalnenorTests
             Application.DoEvents()
         End Using
         Return f
+    End Function
+
+    ''' <summary>Copies data/name beside the program, where it reads it, and returns that path.</summary>
+    Private Shared Function BesideProgram(name As String) As String
+        Dim target = Path.Combine(Path.GetDirectoryName(GetType(Dalnenor.frmPostConfig).Assembly.Location), name)
+        File.Copy(Path.Combine(data, name), target, True)
+        Return target
     End Function
 
     <Fact>
@@ -141,8 +148,7 @@ Public Class DalnenorTests
     <Fact>
     Public Sub OpenThroughTheDialogThenSaveKeepsItsLibrary()
         ' Open adds the source to the recent-file list in univ.ini beside the program.
-        Dim univ = Path.Combine(Path.GetDirectoryName(GetType(Dalnenor.frmPostConfig).Assembly.Location), "univ.ini")
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "univ.ini"), univ, True)
+        Dim univ = BesideProgram("univ.ini")
         Dim f = Open("*FADALM")
         File.WriteAllText(Path.Combine(dir, "OTHER.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\OTHER.LIB" & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "OTHER.LIB"), "* OTHER.LIB" & vbCrLf)
@@ -216,8 +222,7 @@ Public Class DalnenorTests
     <Fact>
     Public Sub MultiAxisDialogWithoutKinShowsTheDefaults()
         Dim f = Open("*FADALM")
-        Dim machsim = Path.Combine(Path.GetDirectoryName(GetType(Dalnenor.frmPostConfig).Assembly.Location), "machsim.ini")
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "machsim.ini"), machsim, True)
+        Dim machsim = BesideProgram("machsim.ini")
         Dim d As New Dalnenor.frmCAMWorksMultiAxis()
         d.Show()
         Application.DoEvents()
