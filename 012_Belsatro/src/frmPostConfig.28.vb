@@ -299,9 +299,11 @@ lbl23:
 			End If
 			i = i + 1
 		Loop 
-		' Insertedtxt goes in at the selection start, and any selected text is kept.
+		' Insertedtxt goes in at the selection start, and any selected text is kept. The caret then
+		' stands after it, so the next tag follows.
 		InsertTextStartPoint = txtWindow.SelectionStart
 		txtWindow.Text = txtWindow.Text.Insert(InsertTextStartPoint, Insertedtxt)
+		txtWindow.SelectionStart = InsertTextStartPoint + Len(Insertedtxt)
 		' Emptied, so the buttons that append after StoreText add no tag of an earlier click.
 		Insertedtxt = ""
 	End Sub
@@ -358,6 +360,7 @@ lbl23:
 		Loop 
 		InsertTextStartPoint = txtMillSections.SelectionStart
 		txtMillSections.Text = txtMillSections.Text.Insert(InsertTextStartPoint, Insertedtxt)
+		txtMillSections.SelectionStart = InsertTextStartPoint + Len(Insertedtxt)
 	End Sub
 	
 	

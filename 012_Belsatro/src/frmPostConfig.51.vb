@@ -16,23 +16,23 @@ Partial Public Class frmPostConfig
         'This subprocedure is for the commands at the top of the tree
         'Nothing fancy here, just add the command to the end of the template.
         StoreText()
-        txtWindow.Text = txtWindow.Text & ":T:"
+        txtWindow.AppendText(":T:")
     End Sub
     Private Sub cmdSeqNumber_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSeqNumber.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<N>"
+        txtWindow.AppendText("<N>")
 
     End Sub
     Private Sub cmdEOL_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEOL.Click
         StoreText()
         ' Only this button adds a real line break (vbCrLf) after its tag, so the next tag starts
         ' on a new line in txtWindow. Every other button appends on the same line.
-        txtWindow.Text = txtWindow.Text & "<EOL>" & vbCrLf
+        txtWindow.AppendText("<EOL>" & vbCrLf)
 
     End Sub
     Private Sub cmdBlankLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBlankLine.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<BLANK>"
+        txtWindow.AppendText("<BLANK>")
 
     End Sub
     Private Sub cmdOProgramNumber_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOProgramNumber.Click
@@ -40,14 +40,14 @@ Partial Public Class frmPostConfig
         StoreText()
         ' With the Chr(34) quotes the appended text is O<"%4LT":program_number>. The quotes wrap
         ' only the format part before the colon.
-        txtWindow.Text = txtWindow.Text & "O<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>"
+        txtWindow.AppendText("O<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>")
     End Sub
     Private Sub cmdColonProgramNumber_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdColonProgramNumber.Click
         'To build the Program Number ":1234"
         StoreText()
         ' Appends <COLON><"%4LT":program_number>, the same number tag as the O form with <COLON>
         ' in place of the bare O.
-        txtWindow.Text = txtWindow.Text & "<COLON>" & "<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>"
+        txtWindow.AppendText("<COLON>" & "<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>")
 
     End Sub
     Private Sub cmdToolSeq_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdToolSeq.Click
@@ -56,14 +56,14 @@ Partial Public Class frmPostConfig
         StoreText()
         ' Appends T<"%2LT":TOOL>. The T is bare text here, whereas cmdT wraps the letter as a <T>
         ' tag that follows the modal choice.
-        txtWindow.Text = txtWindow.Text & "T<" & Chr(34) & "%2LT" & Chr(34) & ":TOOL>"
+        txtWindow.AppendText("T<" & Chr(34) & "%2LT" & Chr(34) & ":TOOL>")
 
 
     End Sub
     Private Sub cmdProgramName_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdProgramName.Click
         'Puts in the name of the NCI file
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<PROGRAM_NAME>"
+        txtWindow.AppendText("<PROGRAM_NAME>")
 
     End Sub
 #End Region
@@ -73,32 +73,32 @@ Partial Public Class frmPostConfig
     ''' </summary>
     Private Sub cmdPartNumber_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPartNumber.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_PART_NUMBER>"
+        txtWindow.AppendText("<S_PART_NUMBER>")
 
     End Sub
     Private Sub cmdPartName_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPartName.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_PART_NAME>"
+        txtWindow.AppendText("<S_PART_NAME>")
     End Sub
     Private Sub cmdProgrammer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdProgrammer.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_PROGRAMMER>"
+        txtWindow.AppendText("<S_PROGRAMMER>")
 
     End Sub
     Private Sub cmdCustomerName_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCustomerName.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_CUSTOMER_NAME>"
+        txtWindow.AppendText("<S_CUSTOMER_NAME>")
 
     End Sub
     Private Sub cmdOperationNumber_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOperationNumber.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_OPERATION_NUMBER>"
+        txtWindow.AppendText("<S_OPERATION_NUMBER>")
 
 
     End Sub
     Private Sub cmdDate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDate.Click
         StoreText()
-        txtWindow.Text = txtWindow.Text & "<S_DATE>"
+        txtWindow.AppendText("<S_DATE>")
 
     End Sub
 
@@ -118,22 +118,22 @@ Partial Public Class frmPostConfig
             StoreText()
             ' Assigning Text replaces the whole string with old text plus tag, so the tag always
             ' lands at the end, whatever the caret or selection.
-            txtWindow.Text = txtWindow.Text & "<Z:z_preset>"
+            txtWindow.AppendText("<Z:z_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:z_preset>"
+            txtWindow.AppendText("<Z!:z_preset>")
         End If
     End Sub
 
     Private Sub cmdRear1XPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear1XPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:x_preset>"
+            txtWindow.AppendText("<X:x_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:x_preset>"
+            txtWindow.AppendText("<X!:x_preset>")
         End If
     End Sub
 
@@ -144,154 +144,154 @@ Partial Public Class frmPostConfig
     Private Sub cmdFront1ZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront1ZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:w_preset>"
+            txtWindow.AppendText("<Z:w_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:w_preset>"
+            txtWindow.AppendText("<Z!:w_preset>")
         End If
     End Sub
 
     Private Sub cmdFront1XPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront1XPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:u_preset>"
+            txtWindow.AppendText("<X:u_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:u_preset>"
+            txtWindow.AppendText("<X!:u_preset>")
         End If
     End Sub
 
     Private Sub cmdRear1SubZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear1SubZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:sub_z_preset>"
+            txtWindow.AppendText("<Z:sub_z_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:sub_z_preset>"
+            txtWindow.AppendText("<Z!:sub_z_preset>")
         End If
     End Sub
 
     Private Sub cmdRear1SubXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear1SubXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:sub_x_preset>"
+            txtWindow.AppendText("<X:sub_x_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:sub_x_preset>"
+            txtWindow.AppendText("<X!:sub_x_preset>")
         End If
     End Sub
 
     Private Sub cmdFront1SubZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront1SubZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:sub_w_preset>"
+            txtWindow.AppendText("<Z:sub_w_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:sub_w_preset>"
+            txtWindow.AppendText("<Z!:sub_w_preset>")
         End If
     End Sub
 
     Private Sub cmdFront1SubXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront1SubXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:sub_u_preset>"
+            txtWindow.AppendText("<X:sub_u_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:sub_u_preset>"
+            txtWindow.AppendText("<X!:sub_u_preset>")
         End If
     End Sub
 
     Private Sub cmdRear2MainZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear2MainZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:rear2_z_preset>"
+            txtWindow.AppendText("<Z:rear2_z_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:rear2_z_preset>"
+            txtWindow.AppendText("<Z!:rear2_z_preset>")
         End If
     End Sub
 
     Private Sub cmdRear2MainXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear2MainXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:rear2_x_preset>"
+            txtWindow.AppendText("<X:rear2_x_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:rear2_x_preset>"
+            txtWindow.AppendText("<X!:rear2_x_preset>")
         End If
     End Sub
 
     Private Sub cmdFront2MainZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront2MainZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:front2_w_preset>"
+            txtWindow.AppendText("<Z:front2_w_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:front2_w_preset>"
+            txtWindow.AppendText("<Z!:front2_w_preset>")
         End If
     End Sub
 
     Private Sub cmdFront2MainXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront2MainXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:front2_u_preset>"
+            txtWindow.AppendText("<X:front2_u_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:front2_u_preset>"
+            txtWindow.AppendText("<X!:front2_u_preset>")
         End If
     End Sub
 
     Private Sub cmdRear2SubZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear2SubZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:rear2_sub_z_preset>"
+            txtWindow.AppendText("<Z:rear2_sub_z_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:rear2_sub_z_preset>"
+            txtWindow.AppendText("<Z!:rear2_sub_z_preset>")
         End If
     End Sub
 
     Private Sub cmdRear2SubXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRear2SubXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:rear2_sub_x_preset>"
+            txtWindow.AppendText("<X:rear2_sub_x_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:rear2_sub_x_preset>"
+            txtWindow.AppendText("<X!:rear2_sub_x_preset>")
         End If
     End Sub
 
     Private Sub cmdFront2SubZPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront2SubZPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z:front2_sub_w_preset>"
+            txtWindow.AppendText("<Z:front2_sub_w_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<Z!:front2_sub_w_preset>"
+            txtWindow.AppendText("<Z!:front2_sub_w_preset>")
         End If
     End Sub
 
     Private Sub cmdFront2SubXPreset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFront2SubXPreset.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X:front2_sub_u_preset>"
+            txtWindow.AppendText("<X:front2_sub_u_preset>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<X!:front2_sub_u_preset>"
+            txtWindow.AppendText("<X!:front2_sub_u_preset>")
         End If
     End Sub
 
@@ -927,11 +927,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG00ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG00ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:00>"
+            txtWindow.AppendText("<G:00>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:00>"
+            txtWindow.AppendText("<G!:00>")
         End If
 
     End Sub
@@ -939,11 +939,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG01ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG01ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:01>"
+            txtWindow.AppendText("<G:01>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:01>"
+            txtWindow.AppendText("<G!:01>")
         End If
     End Sub
 
@@ -951,22 +951,22 @@ Partial Public Class frmPostConfig
 
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:ARC_DIR>"
+            txtWindow.AppendText("<G:ARC_DIR>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:ARC_DIR>"
+            txtWindow.AppendText("<G!:ARC_DIR>")
         End If
     End Sub
 
     Private Sub cmdG04ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG04ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:04>"
+            txtWindow.AppendText("<G:04>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:04>"
+            txtWindow.AppendText("<G!:04>")
         End If
     End Sub
 
@@ -976,33 +976,33 @@ Partial Public Class frmPostConfig
     Private Sub cmdG70G71C_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG70G71C.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:ENGMET>"
+            txtWindow.AppendText("<G:ENGMET>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:ENGMET>"
+            txtWindow.AppendText("<G!:ENGMET>")
         End If
     End Sub
 
     Private Sub cmdG20AB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG20AB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:20>"
+            txtWindow.AppendText("<G:20>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:20>"
+            txtWindow.AppendText("<G!:20>")
         End If
     End Sub
 
     Private Sub cmdG21AB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG21AB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:21>"
+            txtWindow.AppendText("<G:21>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:21>"
+            txtWindow.AppendText("<G!:21>")
         End If
     End Sub
 
@@ -1012,11 +1012,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG20G21AB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG20G21AB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:ENGMET>"
+            txtWindow.AppendText("<G:ENGMET>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:ENGMET>"
+            txtWindow.AppendText("<G!:ENGMET>")
         End If
     End Sub
 
@@ -1026,11 +1026,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG70C_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG70C.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:70>"
+            txtWindow.AppendText("<G:70>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:70>"
+            txtWindow.AppendText("<G!:70>")
         End If
     End Sub
 
@@ -1040,110 +1040,110 @@ Partial Public Class frmPostConfig
     Private Sub cmdG71C_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG71C.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:71>"
+            txtWindow.AppendText("<G:71>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:71>"
+            txtWindow.AppendText("<G!:71>")
         End If
     End Sub
 
     Private Sub cmdG28ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG28ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:28>"
+            txtWindow.AppendText("<G:28>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:28>"
+            txtWindow.AppendText("<G!:28>")
         End If
     End Sub
 
     Private Sub cmdG30ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG30ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:30>"
+            txtWindow.AppendText("<G:30>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:30>"
+            txtWindow.AppendText("<G!:30>")
         End If
     End Sub
 
     Private Sub cmdG40ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG40ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:40>"
+            txtWindow.AppendText("<G:40>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:40>"
+            txtWindow.AppendText("<G!:40>")
         End If
     End Sub
 
     Private Sub cmdG41ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG41ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:41>"
+            txtWindow.AppendText("<G:41>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:41>"
+            txtWindow.AppendText("<G!:41>")
         End If
     End Sub
 
     Private Sub cmdG42ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG42ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:42>"
+            txtWindow.AppendText("<G:42>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:42>"
+            txtWindow.AppendText("<G!:42>")
         End If
     End Sub
 
     Private Sub cmdG32A_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG32A.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:32>"
+            txtWindow.AppendText("<G:32>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:32>"
+            txtWindow.AppendText("<G!:32>")
         End If
     End Sub
 
     Private Sub cmdG33BC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG33BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:33>"
+            txtWindow.AppendText("<G:33>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:33>"
+            txtWindow.AppendText("<G!:33>")
         End If
     End Sub
 
     Private Sub cmdG41G42ABC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG41G42ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:COMP>"
+            txtWindow.AppendText("<G:COMP>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:COMP>"
+            txtWindow.AppendText("<G!:COMP>")
         End If
     End Sub
 
     Private Sub cmdG50PresetA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG50PresetA.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:50>"
+            txtWindow.AppendText("<G:50>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:50>"
+            txtWindow.AppendText("<G!:50>")
         End If
     End Sub
 
@@ -1153,22 +1153,22 @@ Partial Public Class frmPostConfig
     Private Sub cmdG90PresetBC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG92PresetBC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:92>"
+            txtWindow.AppendText("<G:92>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:92>"
+            txtWindow.AppendText("<G!:92>")
         End If
     End Sub
 
     Private Sub cmdG70FinishAB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG70FinishAB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:70>"
+            txtWindow.AppendText("<G:70>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:70>"
+            txtWindow.AppendText("<G!:70>")
         End If
     End Sub
 
@@ -1178,44 +1178,44 @@ Partial Public Class frmPostConfig
     Private Sub cmdG72FinishC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG72FinishC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:72>"
+            txtWindow.AppendText("<G:72>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:72>"
+            txtWindow.AppendText("<G!:72>")
         End If
     End Sub
 
     Private Sub cmdG71ODRoughAB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG71ODRoughAB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:71>"
+            txtWindow.AppendText("<G:71>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:71>"
+            txtWindow.AppendText("<G!:71>")
         End If
     End Sub
 
     Private Sub cmdG73ODRoughC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG73ODRoughC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:73>"
+            txtWindow.AppendText("<G:73>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:73>"
+            txtWindow.AppendText("<G!:73>")
         End If
     End Sub
 
     Private Sub cmdG72FaceRoughAB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdG72FaceRoughAB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:72>"
+            txtWindow.AppendText("<G:72>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:72>"
+            txtWindow.AppendText("<G!:72>")
         End If
     End Sub
 #End Region

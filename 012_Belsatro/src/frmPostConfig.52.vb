@@ -15,11 +15,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG74FaceRoughC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG74FaceRoughC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:74>"
+            txtWindow.AppendText("<G:74>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:74>"
+            txtWindow.AppendText("<G!:74>")
         End If
     End Sub
     ''' <summary>
@@ -28,11 +28,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG74DrillingAB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG74DrillingAB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:74>"
+            txtWindow.AppendText("<G:74>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:74>"
+            txtWindow.AppendText("<G!:74>")
         End If
     End Sub
     ''' <summary>
@@ -41,21 +41,21 @@ Partial Public Class frmPostConfig
     Private Sub cmdG76DrillingC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG76DrillingC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:76>"
+            txtWindow.AppendText("<G:76>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:76>"
+            txtWindow.AppendText("<G!:76>")
         End If
     End Sub
     Private Sub cmdG76CannedThreadAB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG76CannedThreadAB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:76>"
+            txtWindow.AppendText("<G:76>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:76>"
+            txtWindow.AppendText("<G!:76>")
         End If
     End Sub
 
@@ -65,32 +65,32 @@ Partial Public Class frmPostConfig
     Private Sub cmdG78CannedThreadC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG78CannedThreadC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:78>"
+            txtWindow.AppendText("<G:78>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:78>"
+            txtWindow.AppendText("<G!:78>")
         End If
     End Sub
 
     Private Sub cmdG90BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG90BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:90>"
+            txtWindow.AppendText("<G:90>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:90>"
+            txtWindow.AppendText("<G!:90>")
         End If
     End Sub
     Private Sub cmdG91BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG91BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:91>"
+            txtWindow.AppendText("<G:91>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:91>"
+            txtWindow.AppendText("<G!:91>")
         End If
     End Sub
     ''' <summary>
@@ -99,22 +99,22 @@ Partial Public Class frmPostConfig
     Private Sub cmdG90G91BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG90G91BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:ABSINC>"
+            txtWindow.AppendText("<G:ABSINC>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:ABSINC>"
+            txtWindow.AppendText("<G!:ABSINC>")
         End If
     End Sub
 
     Private Sub cmdG92SemiAutothreadA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG92SemiAutothreadA.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:92>"
+            txtWindow.AppendText("<G:92>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:92>"
+            txtWindow.AppendText("<G!:92>")
         End If
     End Sub
     ''' <summary>
@@ -123,11 +123,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG21SemiAutothreadBC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG21SemiAutothreadC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:21>"
+            txtWindow.AppendText("<G:21>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:21>"
+            txtWindow.AppendText("<G!:21>")
         End If
     End Sub
     ''' <summary>
@@ -136,31 +136,31 @@ Partial Public Class frmPostConfig
     Private Sub cmdG78B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG78SemiAutothreadB.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:78>"
+            txtWindow.AppendText("<G:78>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:78>"
+            txtWindow.AppendText("<G!:78>")
         End If
     End Sub
     Private Sub cmdG96ABC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG96ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:96>"
+            txtWindow.AppendText("<G:96>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:96>"
+            txtWindow.AppendText("<G!:96>")
         End If
     End Sub
     Private Sub cmdG97ABC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG97ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:97>"
+            txtWindow.AppendText("<G:97>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:97>"
+            txtWindow.AppendText("<G!:97>")
         End If
     End Sub
     ''' <summary>
@@ -169,11 +169,11 @@ Partial Public Class frmPostConfig
     Private Sub cmdG96G97ABC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG96G97ABC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:SPEED_TYPE>"
+            txtWindow.AppendText("<G:SPEED_TYPE>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:SPEED_TYPE>"
+            txtWindow.AppendText("<G!:SPEED_TYPE>")
         End If
     End Sub
     ''' <summary>
@@ -182,67 +182,67 @@ Partial Public Class frmPostConfig
     Private Sub cmdG98G99A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG98G99A.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:FEED_TYPE>"
+            txtWindow.AppendText("<G:FEED_TYPE>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:FEED_TYPE>"
+            txtWindow.AppendText("<G!:FEED_TYPE>")
         End If
     End Sub
     Private Sub cmdG94G95BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG94G95BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:FEED_TYPE>"
+            txtWindow.AppendText("<G:FEED_TYPE>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:FEED_TYPE>"
+            txtWindow.AppendText("<G!:FEED_TYPE>")
         End If
     End Sub
     Private Sub cmdG98A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG98A.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:98>"
+            txtWindow.AppendText("<G:98>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:98>"
+            txtWindow.AppendText("<G!:98>")
         End If
     End Sub
     Private Sub cmdG99A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG99A.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:99>"
+            txtWindow.AppendText("<G:99>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:99>"
+            txtWindow.AppendText("<G!:99>")
         End If
     End Sub
     Private Sub cmdG94BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG94BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:94>"
+            txtWindow.AppendText("<G:94>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:94>"
+            txtWindow.AppendText("<G!:94>")
         End If
     End Sub
     Private Sub cmdG95BC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG95BC.Click
         If optModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G:95>"
+            txtWindow.AppendText("<G:95>")
         End If
         If optNoneModal.Checked = True Then
             StoreText()
-            txtWindow.Text = txtWindow.Text & "<G!:95>"
+            txtWindow.AppendText("<G!:95>")
         End If
     End Sub
 
     Private Sub cmdCodeClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCodeClear.Click
         StoreText()
-        txtMillSections.Text = ""
+        txtWindow.Text = ""
     End Sub
 	
 	''' <summary>
@@ -848,6 +848,557 @@ Partial Public Class frmPostConfig
 		End If
 		If (optNoneModalMill.Checked = True) Then
 			Insertedtxt = "<M!:" & txtCodeMill.Text & ">"
+		End If
+		StoreMillText()
+	End Sub
+	' The other Mill Sections buttons: each inserts what the same caption inserts on the Turn Sections tab,
+	' or, for a mill-only caption, the mill code table's tag.
+	Private Sub cmdTemplateCommandMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTemplateCommandMill.Click
+		Insertedtxt = ":T:"
+		StoreMillText()
+	End Sub
+	Private Sub cmdSeqNumberMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSeqNumberMill.Click
+		Insertedtxt = "<N>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdEOLMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEOLMill.Click
+		Insertedtxt = "<EOL>" & vbCrLf
+		StoreMillText()
+	End Sub
+	Private Sub cmdPercentMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPercentMill.Click
+		Insertedtxt = "%"
+		StoreMillText()
+	End Sub
+	Private Sub cmdOProgramNumberMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOProgramNumberMill.Click
+		Insertedtxt = "O<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdColonProgramNumberMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdColonProgramNumberMill.Click
+		Insertedtxt = "<COLON>" & "<" & Chr(34) & "%4LT" & Chr(34) & ":program_number>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdSubRoutineNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubRoutineNumber.Click
+		Insertedtxt = "O<" & Chr(34) & "%4LT" & Chr(34) & ":(program_number+CURRENT_MACRO_NUMBER)>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdColonSubRoutineNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdColonSubRoutineNumber.Click
+		Insertedtxt = "<COLON>" & "<" & Chr(34) & "%4LT" & Chr(34) & ":(program_number+CURRENT_MACRO_NUMBER)>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdProgramNameMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProgramNameMill.Click
+		Insertedtxt = "<PROGRAM_NAME>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdPartNameMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPartNameMill.Click
+		Insertedtxt = "<S_PART_NAME>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdPartNumberMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPartNumberMill.Click
+		Insertedtxt = "<S_PART_NUMBER>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdProgrammerMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProgrammerMill.Click
+		Insertedtxt = "<S_PROGRAMMER>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdCustomerNameMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerNameMill.Click
+		Insertedtxt = "<S_CUSTOMER_NAME>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdDateMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDateMill.Click
+		Insertedtxt = "<S_DATE>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdOperationNumberMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOperationNumberMill.Click
+		Insertedtxt = "<S_OPERATION_NUMBER>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdToolSeqMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdToolSeqMill.Click
+		Insertedtxt = "T<" & Chr(34) & "%2LT" & Chr(34) & ":TOOL>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdDMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDMill.Click
+		Insertedtxt = "<COMP_NUMBER>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdHMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHMill.Click
+		Insertedtxt = " H<%:TOOL>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdLMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLMill.Click
+		Insertedtxt = " L<%:((NUM_HITS-1)-SKIP_1ST_HIT)>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdPMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPMill.Click
+		Insertedtxt = "P<%:dwell>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdQShiftMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQShiftMill.Click
+		Insertedtxt = " Q<#:shift>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdX0Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdX0Mill.Click
+		Insertedtxt = " X0"
+		StoreMillText()
+	End Sub
+	Private Sub cmdY0Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdY0Mill.Click
+		Insertedtxt = " Y0"
+		StoreMillText()
+	End Sub
+	Private Sub cmdZ0Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZ0Mill.Click
+		Insertedtxt = " Z0"
+		StoreMillText()
+	End Sub
+	Private Sub cmdRotaryAMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotaryAMill.Click
+		Insertedtxt = " A<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_X>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdRotaryBMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotaryBMill.Click
+		Insertedtxt = " B<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_X>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdRotaryCMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotaryCMill.Click
+		Insertedtxt = " C<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_X>"
+		StoreMillText()
+	End Sub
+	Private Sub cmdOperationNameMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOperationNameMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<OPR_COMMENT>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<OPR_COMMENT!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdToolCommentMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdToolCommentMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<TOOL_COMMENT>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<TOOL_COMMENT!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdRevisionMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRevisionMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<S_REVISION>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<S_REVISION!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdFirstToolMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirstToolMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<T:FIRST_TOOL>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<T!:FIRST_TOOL>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdLastToolMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLastToolMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<T:LAST_TOOL>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<T!:LAST_TOOL>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdNextToolMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNextToolMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<T:NEXT_TOOL>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<T!:NEXT_TOOL>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdAMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<A>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<A!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdBMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<B>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<B!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdCMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<C>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<C!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdFMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<F>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<F!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdIMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<I>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<I!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdJMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<J>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<J!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdRMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<R>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<R!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdSMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<S>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<S!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdXMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<X>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<X!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdYMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Y>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Y!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdZMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdTMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<T><" & Chr(34) & "%2LT" & Chr(34) & ":TOOL>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<T!><" & Chr(34) & "%2LT" & Chr(34) & ":TOOL>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdFXMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFXMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<FX>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<FX!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdFYMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFYMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<FY>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<FY!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdFZMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFZMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<FZ>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<FZ!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdXOffsetMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXOffsetMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<X_OFFSET>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<X_OFFSET!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdYOffsetMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdYOffsetMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Y_OFFSET>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Y_OFFSET!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdZOffsetMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZOffsetMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z_OFFSET>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z_OFFSET!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdZRapidMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZRapidMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z:OPR_Z_RAPID_PLANE>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z!:OPR_Z_RAPID_PLANE>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdZClearMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZClearMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z:OPR_Z_CLEARANCE>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z!:OPR_Z_CLEARANCE>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdZDepthMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZDepthMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z_DEPTH>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z_DEPTH!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdRClearMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRClearMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<Z_CLEAR>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<Z_CLEAR!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdQPeckMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQPeckMill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<SUB_PECK>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<SUB_PECK!>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG54G59Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG54G59Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:work_coord>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:work_coord>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG57Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG57Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:57>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:57>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG58Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG58Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:58>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:58>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG59Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG59Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:59>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:59>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG73Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG73Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:73>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:73>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG74Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG74Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:74>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:74>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG76Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG76Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:76>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:76>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG80Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG80Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:80>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:80>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG81Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG81Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:81>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:81>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG82Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG82Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:82>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:82>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG83Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG83Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:83>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:83>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG84Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG84Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:84>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:84>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG85Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG85Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:85>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:85>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG86Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG86Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:86>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:86>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG87Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG87Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:87>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:87>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG88Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG88Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:88>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:88>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG89Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG89Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:89>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:89>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG90Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG90Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:90>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:90>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG91Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG91Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:91>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:91>"
+		End If
+		StoreMillText()
+	End Sub
+	Private Sub cmdG90G91Mill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdG90G91Mill.Click
+		If (optModalMill.Checked = True) Then
+			Insertedtxt = "<G:ABSINC>"
+		End If
+		If (optNoneModalMill.Checked = True) Then
+			Insertedtxt = "<G!:ABSINC>"
 		End If
 		StoreMillText()
 	End Sub

@@ -127,15 +127,16 @@ Public Class BelsatroTests
         f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
         Assert.Equal(":SECTION=START_OF_TAPE", f.lblSection.Text)
         Assert.Equal(":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf, f.txtWindow.Text)
-        f.cmdTemplateCommand.PerformClick()
-        f.cmdM30.PerformClick()
-        f.cmdEOL.PerformClick()
-        Assert.Equal(2, f.txtWindow.Text.Split({"<M:30>"}, StringSplitOptions.None).Length)
+        f.cmdCodeClear.PerformClick()
+        For Each b In {f.cmdTemplateCommand, f.cmdSeqNumber, f.cmdG00ABC, f.cmdM03, f.cmdEOL}
+            b.PerformClick()
+        Next
+        Assert.Equal(":T:<N><G:00><M:03><EOL>" & vbCrLf, f.txtWindow.Text)
         f.cmdSaveTurnSection.PerformClick()
         Using New DialogWatcher("Yes")
             f.mnuSave.PerformClick()
         End Using
-        Assert.Contains(":T:O<""%4LT"":program_number><EOL>" & vbCrLf & ":T:<EOL>", File.ReadAllText(source))
+        Assert.Contains(":SECTION=START_OF_TAPE" & vbCrLf & ":T:<N><G:00><M:03><EOL>" & vbCrLf & "*", File.ReadAllText(source))
     End Sub
 
     <Fact>
@@ -145,12 +146,32 @@ Public Class BelsatroTests
         f.optMillTool.Checked = True
         f.MillSectionList.SelectedIndex = 0
         Assert.Contains("<M:06>", f.txtMillSections.Text)
-        f.txtMillSections.Text = ":T:<N><M:06><EOL>" & vbCrLf
+        f.cmdClearMillText.PerformClick()
+        For Each b In {f.cmdTemplateCommandMill, f.cmdSeqNumberMill, f.cmdG00Mill, f.cmdM06Mill, f.cmdEOLMill}
+            b.PerformClick()
+        Next
+        Assert.Equal(":T:<N><G:00><M:06><EOL>" & vbCrLf, f.txtMillSections.Text)
         f.cmdSaveMillSections.PerformClick()
         Using New DialogWatcher("Yes")
             f.mnuSave.PerformClick()
         End Using
-        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><M:06><EOL>" & vbCrLf & "*", File.ReadAllText(source))
+        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><G:00><M:06><EOL>" & vbCrLf & "*", File.ReadAllText(source))
+    End Sub
+
+    ''' <summary>Turn Sections' Clear empties the turn text and leaves the mill text alone.</summary>
+    <Fact>
+    Public Sub TurnClearEmptiesOnlyTheTurnText()
+        Dim f = Open(source)
+        Pick(f, 15)
+        f.optMillTool.Checked = True
+        f.MillSectionList.SelectedIndex = 0
+        Dim mill = f.txtMillSections.Text
+        Pick(f, 14)
+        f.optProgramStart.Checked = True
+        f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
+        f.cmdCodeClear.PerformClick()
+        Assert.Equal("", f.txtWindow.Text)
+        Assert.Equal(mill, f.txtMillSections.Text)
     End Sub
 
     ''' <summary>Select ticks a tab's operation boxes and Unselect clears them; Save writes the
