@@ -118,16 +118,23 @@ Public Class BelsatroTests
         Assert.Equal("1.5", g.txtBasePointX.Text)
     End Sub
 
-    ''' <summary>Turn section editor: pick the category and entry, add code, Save Section, Save.</summary>
+    ''' <summary>Turn section editor: pick the category and entry, Clear (the turn text only), add
+    ''' code, Save Section, Save.</summary>
     <Fact>
     Public Sub TurnSectionEditorChangesWhatSaveWrites()
         Dim f = Open(source)
+        Pick(f, 15)
+        f.optMillTool.Checked = True
+        f.MillSectionList.SelectedIndex = 0
+        Dim mill = f.txtMillSections.Text
         Pick(f, 14)
         f.optProgramStart.Checked = True
         f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
         Assert.Equal(":SECTION=START_OF_TAPE", f.lblSection.Text)
         Assert.Equal(":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf, f.txtWindow.Text)
         f.cmdCodeClear.PerformClick()
+        Assert.Equal("", f.txtWindow.Text)
+        Assert.Equal(mill, f.txtMillSections.Text)
         For Each b In {f.cmdTemplateCommand, f.cmdSeqNumber, f.cmdG00ABC, f.cmdM03, f.cmdEOL}
             b.PerformClick()
         Next
@@ -156,22 +163,6 @@ Public Class BelsatroTests
             f.mnuSave.PerformClick()
         End Using
         Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><G:00><M:06><EOL>" & vbCrLf & "*", File.ReadAllText(source))
-    End Sub
-
-    ''' <summary>Turn Sections' Clear empties the turn text and leaves the mill text alone.</summary>
-    <Fact>
-    Public Sub TurnClearEmptiesOnlyTheTurnText()
-        Dim f = Open(source)
-        Pick(f, 15)
-        f.optMillTool.Checked = True
-        f.MillSectionList.SelectedIndex = 0
-        Dim mill = f.txtMillSections.Text
-        Pick(f, 14)
-        f.optProgramStart.Checked = True
-        f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
-        f.cmdCodeClear.PerformClick()
-        Assert.Equal("", f.txtWindow.Text)
-        Assert.Equal(mill, f.txtMillSections.Text)
     End Sub
 
     ''' <summary>Select ticks a tab's operation boxes and Unselect clears them; Save writes the
