@@ -140,7 +140,7 @@ Partial Friend Class frmPostConfig
       Dim KeyCode As Short = eventArgs.KeyCode
       Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-      If KeyCode = 25 Then
+      If KeyCode = System.Windows.Forms.Keys.Down Then
          chkHelical.Focus()
       End If
    End Sub
@@ -163,13 +163,13 @@ Partial Friend Class frmPostConfig
       Dim KeyCode As Short = eventArgs.KeyCode
       Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-      If KeyCode = 24 Then
+      If KeyCode = System.Windows.Forms.Keys.Up Then
          chkHelical.Focus()
       End If
    End Sub
 
    Private Sub chkSpaces_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSpaces.Leave
-      Dim State As Integer
+      Dim State As Integer = chkSpaces.CheckState
       If State = 1 Then
          chkHelical.Focus()
       Else
