@@ -37,12 +37,12 @@ Partial Friend Class frmPostConfig
 			' Assigning SelectedText replaces any selected text, or inserts at the caret when
 			' nothing is selected.
 			txtWindow.SelectedText = My.Computer.Clipboard.GetText
-			' With optSection(2) checked, list entries from 5 on map to SavedSections(entry - 5).
-			' For example, entry 7 is stored in SavedSections(2). Only entries 5 through 200 are
+			' With optSection(2) checked, list entries from 6 on map to SavedSections(entry - 6).
+			' For example, entry 8 is stored in SavedSections(2). Only entries 6 through 200 are
 			' written by the loop.
-			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 4 Then
-				For B = 5 To 200
-					C = B - 5
+			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then
+				For B = 6 To 200
+					C = B - 6
 					If lstSectionList.SelectedIndex = B Then
 						SavedSections(C) = txtWindow.Text
 					End If 
@@ -70,9 +70,9 @@ Partial Friend Class frmPostConfig
 				End If
 			End If 
 			txtWindow.SelectedText = My.Computer.Clipboard.GetText
-			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 4 Then
-				For B = 5 To 200
-					C = B - 5
+			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then
+				For B = 6 To 200
+					C = B - 6
 					If lstSectionList.SelectedIndex = B Then
 						SavedSections(C) = txtWindow.Text
 					End If 
@@ -89,10 +89,12 @@ Partial Friend Class frmPostConfig
 				My.Computer.Clipboard.Clear()
 				My.Computer.Clipboard.SetText("N<%:CALC_CHANGE_TOOL>")
 			End If
-			txtWindow.SelectedText = My.Computer.Clipboard.GetText
-			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 4 Then
-				For B = 5 To 200
-					C = B - 5
+			If optSeq(5).Checked Or optSeq(6).Checked Then
+				txtWindow.SelectedText = My.Computer.Clipboard.GetText
+			End If
+			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then
+				For B = 6 To 200
+					C = B - 6
 					If lstSectionList.SelectedIndex = B Then
 						SavedSections(C) = txtWindow.Text
 					End If 
@@ -110,9 +112,9 @@ Partial Friend Class frmPostConfig
 				My.Computer.Clipboard.SetText(NonModal(Index))
 			End If 
 			txtWindow.SelectedText = My.Computer.Clipboard.GetText
-			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 4 Then
-				For B = 5 To 200
-					C = B - 5
+			If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then
+				For B = 6 To 200
+					C = B - 6
 					If lstSectionList.SelectedIndex = B Then
 						SavedSections(C) = txtWindow.Text
 					End If 
@@ -129,7 +131,11 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub cmdCodeClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCodeClear.Click
 		txtWindow.Text = ""
-		SectionNumber(SectionCount) = ""
+		If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then
+			If lstSectionList.SelectedIndex <= 200 Then SavedSections(lstSectionList.SelectedIndex - 6) = ""
+		Else
+			SectionNumber(SectionCount) = ""
+		End If
 	End Sub
 
 	''' <summary>
@@ -406,6 +412,7 @@ Partial Friend Class frmPostConfig
 		
 ' Falls back to English without loading fonts or setting product visibility.
 ErrorHandler: 
+		FileClose(1)
 		Preferences = "English"
 		Load_Language()
 		FileText = ""
@@ -436,17 +443,19 @@ ErrorHandler:
 		SSTab1.Refresh()
 	End Sub
 	
-	Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+	Private Sub frmPostConfig_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		' Yes is the default button, so Enter saves.
 		Dim Cance As Short = CShort(MsgBox(Msg34 + " ( " + Me.Text + " )", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, ""))
 		If Cance = MsgBoxResult.Yes Then
 			SaveFile()
 		ElseIf Cance = MsgBoxResult.No Then
 		ElseIf Cance = MsgBoxResult.Cancel Then
-			' Cancel returns without saving, relaunching post.exe or ending the process.
-			Exit Sub
+			' Cancel keeps the form open without saving, relaunching post.exe or ending the process.
+			eventArgs.Cancel = True
 		End If
+	End Sub
 
+	Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Direct = My.Application.Info.DirectoryPath()
 		' Keeps only the drive part of the path, for example "C:".
 		Direct = Strings.Left(Direct, 2)
