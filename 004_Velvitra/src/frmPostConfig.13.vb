@@ -312,7 +312,7 @@ ErrHand0:
 		Dim Response As Short
 		' Yes saves and then ends the process, No ends without saving, and Cancel returns to the
 		' editor. End stops the program at once, so form closing events are not raised.
-		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
+		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
 		If Response = MsgBoxResult.Yes Then SaveFile() : End
 		If Response = MsgBoxResult.No Then End
 		If Response = MsgBoxResult.Cancel Then Exit Sub
@@ -339,8 +339,8 @@ ErrHand0:
 		If Index = 2 Then
 			' The command line becomes the viewer path, a space, then the help file path as its
 			' argument.
-			MPSHelpPath = AdobePath & " " & MPSHelpPath
-			Itemid = Shell(MPSHelpPath, AppWinStyle.NormalFocus, False, - 1)
+			Dim HelpCommand As String = AdobePath & " " & MPSHelpPath
+			Itemid = Shell(HelpCommand, AppWinStyle.NormalFocus, False, - 1)
 		End If
 		Exit Sub
 ErrHand0: 
@@ -350,7 +350,7 @@ ErrHand0:
 	Public Sub mnuNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuNew.Click
 		Dim Response As Short
 		Dim Itemid As Integer
-		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
+		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
 		If Response = MsgBoxResult.Yes Then
 			SaveFile()
 		ElseIf Response = MsgBoxResult.No Then
@@ -371,7 +371,7 @@ ErrHand0:
 		
 		' FirstLoad is reset before the prompt, so it stays 0 even when the user cancels.
 		FirstLoad = 0
-		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
+		Response = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "")
 		If Response = MsgBoxResult.Yes Then
 			SaveFile()
 		ElseIf Response = MsgBoxResult.No Then
