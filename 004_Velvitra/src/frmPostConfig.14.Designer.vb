@@ -53,7 +53,7 @@ Partial Class frmPostConfig
 		Me.barFile6.Name = "barFile6"
 		Me.barFile6.Size = New System.Drawing.Size(184, 6)
 		Me.mnuExit.Name = "mnuExit"
-		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+		Me.mnuExit.ShortcutKeys = CType(System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4, System.Windows.Forms.Keys)
 		Me.mnuExit.Size = New System.Drawing.Size(187, 22)
 		Me.mnuExit.Text = "E&xit"
 		Me.barFile7.Name = "barFile7"
