@@ -50,7 +50,7 @@ ReTrySaveAs:
         A = LineInput(1)
         FileClose(1)
 
-        Result = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MsgBoxStyle), Msg13)
+        Result = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo, MsgBoxStyle), Msg13)
         ' 6 is the Yes answer. Any other answer reopens the save dialog.
         If Result = 6 Then
             'continue
@@ -58,6 +58,7 @@ ReTrySaveAs:
             GoTo ReTrySaveAs
         End If
 NewProgram:
+        FileClose(1)
         Cursor = System.Windows.Forms.Cursors.WaitCursor
         Text = Path
         LoadMachine()
@@ -295,7 +296,8 @@ NewProgram:
                         End If
                         If EOF(1) Then Exit For
                     Next count
-                    If EOF(1) Then Exit Do
+                    If EOF(1) And SectionCommand = "No" Then Exit Do
+                    If SectionCommand = "No" Then Continue Do
                 End If
                 ' When the loop above stops on the CALL line, C still holds that line, so it is
                 ' kept here.
@@ -316,7 +318,7 @@ NewProgram:
         FileClose(1)
 
         Attr1 = ""
-        LibPath = NewLibPath
+        LibPath = oldpath
         FileOpen(1, LibPath, OpenMode.Input)
         Do While Not EOF(1)
             ' Read in a string from the file.
@@ -439,11 +441,13 @@ NewProgram:
 PROC_ERR:
         Exit Sub
 
-' Resume Next shows the message and carries on with the next statement, so later steps still run
-' after a failed write.
+' After the message, the open file is closed and the save stops, so no later step runs after a
+' failed file operation.
 FileErrorSaveAs:
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Cursor = System.Windows.Forms.Cursors.Default
+        Exit Sub
 
     End Sub
 
