@@ -202,10 +202,14 @@ Partial Friend Class frmPostConfig
 		txtMiscCode.Text = ":C: FEEDTYPE=2" & vbCrLf
 	End Sub
 	
+	Private blnIprEnterJump As Boolean
+	
 	Private Sub optIpr_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optIpr.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
+			blnIprEnterJump = True
 			optIpm.Focus()
+			blnIprEnterJump = False
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
@@ -214,11 +218,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' This fires on every departure from optIpr, including the Enter-key jump to optIpm in
-	''' optIpr_KeyPress. Each time, it requests focus on optSeq(1).
+	''' This fires on every departure from optIpr. Except for the Enter-key jump to optIpm in
+	''' optIpr_KeyPress, it requests focus on optSeq(1).
 	''' </summary>
 	Private Sub optIpr_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optIpr.Leave
-		optSeq(1).Focus()
+		If Not blnIprEnterJump Then
+			optSeq(1).Focus()
+		End If
 	End Sub
 	
 	Private Sub optMacroCall_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optMacroCall.CheckedChanged
