@@ -511,7 +511,7 @@ Partial Friend Class frmPostConfig
 		
 		' This runs whenever box 2 loses focus, including when Enter in box 2 sends focus to box
 		' 1.
-		If Index = 2 Then
+		If Index = 2 AndAlso Not txtMMisc(1).Focused Then
 			optIpm.Focus()
 		End If
 		
