@@ -248,7 +248,7 @@ Partial Friend Class frmPostConfig
 		SectionName(41) = "*" & vbNewLine & ":SECTION" & "=" & "BACK_BORING_CYCLE" & vbNewLine
 		SectionName(42) = "*" & vbNewLine & ":SECTION" & "=" & "BORE_DWELL_CYCLE" & vbNewLine
 		SectionName(43) = "*" & vbNewLine & ":SECTION" & "=" & "REAM_DWELL_CYCLE" & vbNewLine
-		SectionName(44) = "*" & vbNewLine & ":SECTION" & "=" & "HIGH_SPEED_PECK_CYCLE" & vbNewLine
+		SectionName(44) = "*" & vbNewLine & ":SECTION" & "=" & "HIGH_SPEED_PECKING_CYCLE" & vbNewLine
 		SectionName(45) = "*" & vbNewLine & ":SECTION" & "=" & "REVERSE_TAPPING_CYCLE" & vbNewLine
 		SectionName(46) = "*" & vbNewLine & ":SECTION" & "=" & "RIGID_REVERSE_TAPPING_CYCLE" & vbNewLine
 		SectionName(47) = "*" & vbNewLine & ":SECTION" & "=" & "FINE_BORING_CYCLE" & vbNewLine
@@ -474,40 +474,40 @@ Partial Friend Class frmPostConfig
 		' Index 111 is identical in both header tables, so its form does not change between active
 		' and commented-out output.
 		NoCodeSectionName(111) = "*" & vbNewLine & "*START COMMENTS" & vbNewLine
-		NoCodeSectionName(112) = "*" & vbNewLine & ":SECTION" & "=" & "LINE_MOVE_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(113) = "*" & vbNewLine & ":SECTION" & "=" & "RAPID_MOVE_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(114) = "*" & vbNewLine & ":SECTION" & "=" & "5AXIS_RAPID_MOVE_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(115) = "*" & vbNewLine & ":SECTION" & "=" & "RAPID_PROBE_FROM_TOOL_CHANGE_MILL" & vbNewLine
-		NoCodeSectionName(116) = "*" & vbNewLine & ":SECTION" & "=" & "5AXIS_RAPID_PROBE_FROM_TOOL_CHANGE_MILL" & vbNewLine
-		NoCodeSectionName(117) = "*" & vbNewLine & ":SECTION" & "=" & "RAPID_Z_UP_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(118) = "*" & vbNewLine & ":SECTION" & "=" & "LAST_RAPID_Z_UP_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(119) = "*" & vbNewLine & ":SECTION" & "=" & "RAPID_Z_DOWN_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(120) = "*" & vbNewLine & ":SECTION" & "=" & "FIRST_RAPID_Z_DOWN_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(121) = "*" & vbNewLine & ":SECTION" & "=" & "FEED_Z_PROBE_MILL" & vbNewLine
-		NoCodeSectionName(122) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_SURFACE_X_TOOLPATH" & vbNewLine
-		NoCodeSectionName(123) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_SURFACE_Y_TOOLPATH" & vbNewLine
-		NoCodeSectionName(124) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_SURFACE_Z_TOOLPATH" & vbNewLine
-		NoCodeSectionName(125) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_WEB_X_TOOLPATH" & vbNewLine
-		NoCodeSectionName(126) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_WEB_Y_TOOLPATH" & vbNewLine
-		NoCodeSectionName(127) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_POCKET_X_TOOLPATH" & vbNewLine
-		NoCodeSectionName(128) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_POCKET_Y_TOOLPATH" & vbNewLine
-		NoCodeSectionName(129) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ISLAND_POCKET_X_TOOLPATH" & vbNewLine
-		NoCodeSectionName(130) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ISLAND_POCKET_Y_TOOLPATH" & vbNewLine
-		NoCodeSectionName(131) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_BOSS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(132) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_BORE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(133) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ISLAND_BORE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(134) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_3POINT_BOSS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(135) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_3POINT_BORE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(136) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_3POINT_ISLAND_BORE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(137) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_SINGLE_FACE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(138) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_X_AXIS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(139) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_Y_AXIS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(140) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_4TH_X_AXIS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(141) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_4TH_Y_AXIS_TOOLPATH" & vbNewLine
-		NoCodeSectionName(142) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_4TH_X_AXIS_Z_TOOLPATH" & vbNewLine
-		NoCodeSectionName(143) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ANGLE_4TH_Y_AXIS_Z_TOOLPATH" & vbNewLine
-		NoCodeSectionName(144) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_THREE_POINT_PLANE_TOOLPATH" & vbNewLine
-		NoCodeSectionName(145) = "*" & vbNewLine & ":SECTION" & "=" & "PROBE_ERROR" & vbNewLine
+		NoCodeSectionName(112) = "*" & vbNewLine & "*:SECTION" & "=" & "LINE_MOVE_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(113) = "*" & vbNewLine & "*:SECTION" & "=" & "RAPID_MOVE_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(114) = "*" & vbNewLine & "*:SECTION" & "=" & "5AXIS_RAPID_MOVE_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(115) = "*" & vbNewLine & "*:SECTION" & "=" & "RAPID_PROBE_FROM_TOOL_CHANGE_MILL" & vbNewLine
+		NoCodeSectionName(116) = "*" & vbNewLine & "*:SECTION" & "=" & "5AXIS_RAPID_PROBE_FROM_TOOL_CHANGE_MILL" & vbNewLine
+		NoCodeSectionName(117) = "*" & vbNewLine & "*:SECTION" & "=" & "RAPID_Z_UP_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(118) = "*" & vbNewLine & "*:SECTION" & "=" & "LAST_RAPID_Z_UP_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(119) = "*" & vbNewLine & "*:SECTION" & "=" & "RAPID_Z_DOWN_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(120) = "*" & vbNewLine & "*:SECTION" & "=" & "FIRST_RAPID_Z_DOWN_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(121) = "*" & vbNewLine & "*:SECTION" & "=" & "FEED_Z_PROBE_MILL" & vbNewLine
+		NoCodeSectionName(122) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_SURFACE_X_TOOLPATH" & vbNewLine
+		NoCodeSectionName(123) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_SURFACE_Y_TOOLPATH" & vbNewLine
+		NoCodeSectionName(124) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_SURFACE_Z_TOOLPATH" & vbNewLine
+		NoCodeSectionName(125) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_WEB_X_TOOLPATH" & vbNewLine
+		NoCodeSectionName(126) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_WEB_Y_TOOLPATH" & vbNewLine
+		NoCodeSectionName(127) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_POCKET_X_TOOLPATH" & vbNewLine
+		NoCodeSectionName(128) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_POCKET_Y_TOOLPATH" & vbNewLine
+		NoCodeSectionName(129) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ISLAND_POCKET_X_TOOLPATH" & vbNewLine
+		NoCodeSectionName(130) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ISLAND_POCKET_Y_TOOLPATH" & vbNewLine
+		NoCodeSectionName(131) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_BOSS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(132) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_BORE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(133) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ISLAND_BORE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(134) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_3POINT_BOSS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(135) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_3POINT_BORE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(136) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_3POINT_ISLAND_BORE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(137) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_SINGLE_FACE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(138) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_X_AXIS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(139) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_Y_AXIS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(140) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_4TH_X_AXIS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(141) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_4TH_Y_AXIS_TOOLPATH" & vbNewLine
+		NoCodeSectionName(142) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_4TH_X_AXIS_Z_TOOLPATH" & vbNewLine
+		NoCodeSectionName(143) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ANGLE_4TH_Y_AXIS_Z_TOOLPATH" & vbNewLine
+		NoCodeSectionName(144) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_THREE_POINT_PLANE_TOOLPATH" & vbNewLine
+		NoCodeSectionName(145) = "*" & vbNewLine & "*:SECTION" & "=" & "PROBE_ERROR" & vbNewLine
 		
 	End Sub
 End Class
