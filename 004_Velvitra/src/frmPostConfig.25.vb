@@ -31,6 +31,20 @@ Partial Friend Class frmPostConfig
 		DrillOper(208) = ""
 		DrillOper(228) = ""
 		DrillOper(248) = ""
+		' The option slots of each block are cleared too, so an unticked box leaves no old line.
+		ClearDrillSlots(4, 7)
+		ClearDrillSlots(24, 28)
+		ClearDrillSlots(44, 47)
+		ClearDrillSlots(64, 69)
+		ClearDrillSlots(84, 87)
+		ClearDrillSlots(104, 107)
+		ClearDrillSlots(124, 127)
+		ClearDrillSlots(144, 149)
+		ClearDrillSlots(164, 167)
+		ClearDrillSlots(184, 188)
+		ClearDrillSlots(203, 207)
+		ClearDrillSlots(223, 227)
+		ClearDrillSlots(243, 247)
 		' Each cycle's template starts fresh at the same slot, so the blocks can be rebuilt any
 		' number of times.
 		DrillOper(1) = "*-----------------------------------" & vbCrLf
@@ -141,7 +155,7 @@ Partial Friend Class frmPostConfig
 			DrillOper(69) = ":OPERLIST=rigid tap" & vbCrLf
 		End If
 		If Tap <> "" Then
-			DrillOper(69) = DrillOper(68) & Tap
+			DrillOper(69) = DrillOper(69) & Tap
 		End If
 		DrillOper(70) = ":OPEREND" & vbCrLf
 		
@@ -240,7 +254,7 @@ Partial Friend Class frmPostConfig
 			DrillOper(149) = ":OPERLIST=rigid tap" & vbCrLf
 		End If
 		If RevTap <> "" Then
-			DrillOper(149) = DrillOper(148) & RevTap
+			DrillOper(149) = DrillOper(149) & RevTap
 		End If
 		DrillOper(150) = ":OPEREND" & vbCrLf
 		
@@ -373,6 +387,13 @@ Partial Friend Class frmPostConfig
 			DrillOper(248) = DrillOper(248) & FineBore
 		End If
 		DrillOper(249) = ":OPEREND" & vbCrLf
+	End Sub
+	
+	Private Sub ClearDrillSlots(ByVal first As Integer, ByVal last As Integer)
+		Dim i As Integer
+		For i = first To last
+			DrillOper(i) = ""
+		Next i
 	End Sub
 	
 	''' <summary>
