@@ -243,6 +243,10 @@ Partial Friend Class frmPostConfig
 
 				FileClose(1)
 
+				FileOpen(1, Path, OpenMode.Output, OpenAccess.Default, OpenShare.Default)
+				PrintLine(1, PostString)
+				FileClose(1)
+
 				LibPath = LibPath & txtLibrary.Text
 				' Starts as "Yes", so a library without a CALC_START_OPERATION section gets no
 				' insertion afterwards.
@@ -309,7 +313,8 @@ Partial Friend Class frmPostConfig
 								If EOF(1) Then Exit For
 							Next ParamIndex
 
-							If EOF(1) Then Exit Do
+							If EOF(1) And TiltCircleVarName_A = "No" Then Exit Do
+							If TiltCircleVarName_A = "No" Then Continue Do
 						End If
 						NewString = NewString & Temp & vbNewLine
 					End If
@@ -527,7 +532,7 @@ Partial Friend Class frmPostConfig
 		LibPath = Strings.Left(dlgSaveSave.FileName, path1 - path2)
 		Dim p As Integer
 
-		Dim pathRef As New System.IO.FileInfo(dlgSaveAsSave.FileName)
+		Dim pathRef As New System.IO.FileInfo(dlgSaveSave.FileName)
 
 		DirPath = pathRef.DirectoryName
 
@@ -535,7 +540,7 @@ Partial Friend Class frmPostConfig
 
 		p = Len(DirPath)
 
-		Velvitra.NewPostLibPath = Strings.Right(dlgSaveAsSave.FileName, path2 - p)
+		Velvitra.NewPostLibPath = Strings.Right(dlgSaveSave.FileName, path2 - p)
 
 		'LIB inserted because program was saved as a C++ program, which becomes an SRC
 		'and the save begins searching for SCX which are only SRC
@@ -759,7 +764,8 @@ Partial Friend Class frmPostConfig
 						If EOF(1) Then Exit For
 					Next ParamIndex
 
-					If EOF(1) Then Exit Do
+					If EOF(1) And TiltCircleVarName_A = "No" Then Exit Do
+					If TiltCircleVarName_A = "No" Then Continue Do
 				End If
 				NewString = NewString & Temp & vbNewLine
 			End If
@@ -779,7 +785,7 @@ Partial Friend Class frmPostConfig
 		PrintLine(1, NewString)
 		FileClose(1)
 		NewString = ""
-		LibPath = FileLibPath
+		LibPath = OldLibPath
 
 		FileOpen(1, LibPath, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
 
@@ -897,15 +903,19 @@ Partial Friend Class frmPostConfig
 		Exit Sub
 
 EndSave:
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Exit Sub
 
 
 ERR_Handler:
 
-		' After the message, Resume Next carries on with the following statement, so the remaining
-		' save steps still run after a failed file operation.
+		' After the message, the open file is closed and the save stops, so no remaining save
+		' steps run after a failed file operation.
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
 	End Sub
 
 
