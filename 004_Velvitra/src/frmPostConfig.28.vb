@@ -57,6 +57,7 @@ Partial Friend Class frmPostConfig
 			End If
 		Loop 
 Resume1:
+		FileClose(1)
 		Cursor = System.Windows.Forms.Cursors.WaitCursor
 		Me.Text = Path
 		LoadMachine()
@@ -202,8 +203,8 @@ Resume1:
 		Next Index
 
 		FileOpen(1, Path, OpenMode.Output)
-		' Error_Handler shows a message and resumes at the next statement, so the later library
-		' and kinematics steps still run after a failed write.
+		' Error_Handler shows a message and stops the save, so the later library and kinematics
+		' steps do not run after a failed write.
 		On Error GoTo Error_Handler
 		PrintLine(1, Post)
 
@@ -295,7 +296,8 @@ Resume1:
                         End If
                     Next Index
 
-                    If EOF(1) Then Exit Do
+                    If EOF(1) And WasPresent = "No" Then Exit Do
+                    If WasPresent = "No" Then Continue Do
 
                 End If
                 LibText = LibText & Holdback & vbCrLf
@@ -318,7 +320,7 @@ Resume1:
 		LibText = ""
 		' The second pass applies the same rewrite to attribute B, using txtRotate for the word
 		' addresses.
-		LibPath = PostPath
+		LibPath = PostLongPath
 
 
 		FileOpen(1, LibPath, OpenMode.Input)
@@ -429,7 +431,9 @@ CancelSaveAs:
         Exit Sub
 Error_Handler:
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Cursor = System.Windows.Forms.Cursors.Default
+        Exit Sub
     End Sub
 
     ''' <summary>
