@@ -176,15 +176,15 @@ Partial Friend Class frmPostConfig
 	Private Sub chkCoord_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCoord.Enter
 		'Adds/subtracts chord length to/from the setup string
 		If chkCoord.CheckState Then
-			' Entering the box resets txtCoord the same way, so just moving focus onto the check
-			' box discards a typed chord length.
-			txtCoord.Text = ".01"
+			' Entering the box fills in ".01" only when txtCoord is empty, so a typed chord
+			' length is kept.
+			If txtCoord.Text = "" Then txtCoord.Text = ".01"
 		Else
 			txtCoord.Text = ""
 		End If
 
-		' This builder runs after txtCoord has been reset, so the chord length default written
-		' here is always ".01" when the box is ticked.
+		' When the box is ticked, the chord length default written here is the current
+		' txtCoord text.
 		Setup = "*-----------------------------------" & vbCrLf
 		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
@@ -269,13 +269,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 
 	''' <summary>
-	''' On key codes 24 or 25, focus jumps from the check box to txtCoord so the chord length can be
+	''' On the Up or Down arrow key, focus jumps from the check box to txtCoord so the chord length can be
 	''' typed next.
 	''' </summary>
 	Private Sub chkCoord_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkCoord.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtCoord.Focus()
 		End If
 	End Sub
@@ -458,17 +458,16 @@ Partial Friend Class frmPostConfig
 	Private Sub chkCustomerName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCustomerName.Enter
 		'Adds/subtracts customer name to/from the setup string
 		If chkCustomerName.CheckState Then
-			' Moving focus onto the box also clears the customer name, so a name typed earlier is
-			' lost when focus returns here.
+			' Moving focus onto a ticked box keeps the customer name, so a name typed earlier is
+			' still there when focus returns here.
 			cmdCode(118).Enabled = True
-			txtCustomerName.Text = ""
 		Else
 			cmdCode(118).Enabled = False
 			txtCustomerName.Text = ""
 		End If
 
-		' As in the change handler, the company name default written by this builder is always
-		' empty, because the name was cleared just above.
+		' When the box is ticked, the company name default written by this builder is the
+		' current txtCustomerName text.
 		Setup = "*-----------------------------------" & vbCrLf
 		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
@@ -553,13 +552,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 
 	''' <summary>
-	''' On key codes 24 or 25, focus jumps from the check box to txtCustomerName so the name can be
+	''' On the Up or Down arrow key, focus jumps from the check box to txtCustomerName so the name can be
 	''' typed next.
 	''' </summary>
 	Private Sub chkCustomerName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkCustomerName.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtCustomerName.Focus()
 		End If
 	End Sub
