@@ -39,6 +39,7 @@ Partial Friend Class frmPostConfig
 		
 		' Every pass reuses file number 1, so each FileOpen must come after the previous
 		' FileClose. Opening a number that is still open raises a runtime error.
+		Try
 		FileOpen(1, PostName, OpenMode.Input)
 		
 		' Unchecked before the scan so that a file without a DRILLING block leaves no box ticked
@@ -62,6 +63,7 @@ Partial Friend Class frmPostConfig
 				chkDrill(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkDrill(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					' The jump leaves the outer scan too, so only the first DRILLING block that
 					' reaches :OPEREND is read, and a later block with the same header is never
@@ -123,6 +125,7 @@ OperDrillDone:
 				chkSpotDrill(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkSpotDrill(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperSpotDrillDone
 					' Spot drilling has six boxes: chkSpotDrill(k) matches PostActual(46 + k), 47
@@ -166,6 +169,7 @@ OperSpotDrillDone:
 				chkPeckDrill(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkPeckDrill(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperPeckingDone
 					' chkPeckDrill(k) matches PostActual(52 + k), 53 through 57.
@@ -208,6 +212,7 @@ OperPeckingDone:
 				chkTap(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkTap(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperTapDone
 					' Tapping has six boxes: chkTap(k) matches PostActual(57 + k), 58 through 63.
@@ -249,6 +254,7 @@ OperTapDone:
 				chkBore(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkBore(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperBoringDone
 					' chkBore(k) matches PostActual(63 + k), 64 through 68.
@@ -290,6 +296,7 @@ OperBoringDone:
 				chkSpeedPeck(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkSpeedPeck(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperFastPeckDone
 					' chkSpeedPeck(k) matches PostActual(68 + k), 69 through 73.
@@ -331,6 +338,7 @@ OperFastPeckDone:
 				chkVarPeck(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkVarPeck(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperVarPeckDone
 					' chkVarPeck(k) matches PostActual(73 + k), 74 through 78.
@@ -373,6 +381,7 @@ OperVarPeckDone:
 				chkRevTap(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkRevTap(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperRevTapDone
 					' chkRevTap(k) matches PostActual(78 + k), 79 through 84.
@@ -414,6 +423,7 @@ OperRevTapDone:
 				chkReam(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkReam(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperReamDone
 					' chkReam(k) matches PostActual(84 + k), 85 through 89.
@@ -456,6 +466,7 @@ OperReamDone:
 				chkReamDwell(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkReamDwell(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperReamDwellDone
 					' chkReamDwell(k) matches PostActual(89 + k), 90 through 95.
@@ -499,6 +510,7 @@ OperReamDwellDone:
 				chkBoreDwell(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkBoreDwell(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperBoreDwellDone
 					' chkBoreDwell(k) matches PostActual(95 + k), 96 through 101.
@@ -541,6 +553,7 @@ OperBoreDwellDone:
 				chkBackBore(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkBackBore(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo OperBackBoreDone
 					' Boxes 1-3 pair with PostActual(102-104) and boxes 5-6 with
@@ -583,6 +596,7 @@ OperBackBoreDone:
 				chkFineBore(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkFineBore(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For Count = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					' Exit Do lands on the same FileClose that the labels reach in the other
 					' passes, so the effect matches the GoTo used there.
@@ -608,5 +622,8 @@ OperBackBoreDone:
 			End If
 		Loop 
 		FileClose(1)
+		Finally
+			FileClose(1)
+		End Try
 	End Sub
 End Class
