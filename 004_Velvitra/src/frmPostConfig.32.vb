@@ -30,6 +30,7 @@ Partial Friend Class frmPostConfig
         Lace = ""
         Pencil = ""
 		
+		Try
 		' File number 1 is reused for every pass. Each pass must close it before the next
 		' FileOpen, or that open fails because the number is still in use.
 		FileOpen(1, PostName, OpenMode.Input)
@@ -51,8 +52,9 @@ Partial Friend Class frmPostConfig
                 chkLace(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkLace(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 ' At most ten lines are read after the header. If the file ends inside the block
-                ' before that count or before :OPEREND, LineInput raises an end-of-file error.
+                ' before that count or before :OPEREND, the read stops at the end of the file.
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     ' Exit Do leaves the whole file loop, not just this block, so nothing after
                     ' the first :OPEREND of a lace block is scanned for this type. The :OPEREND
@@ -104,6 +106,7 @@ Partial Friend Class frmPostConfig
                 chkPocket(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkPocket(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(119) Then chkPocket(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -148,6 +151,7 @@ Partial Friend Class frmPostConfig
                 chkProfile(6).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkProfile(7).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(124) Then chkProfile(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -188,6 +192,7 @@ Partial Friend Class frmPostConfig
                 chkMisc(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkMisc(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(131) Then chkMisc(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -226,6 +231,7 @@ Partial Friend Class frmPostConfig
                 chkUV(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkUV(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(136) Then chkUV(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -264,6 +270,7 @@ Partial Friend Class frmPostConfig
                 chkSlice(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSlice(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(141) Then chkSlice(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -302,6 +309,7 @@ Partial Friend Class frmPostConfig
                 chkRough(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkRough(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(146) Then chkRough(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -340,6 +348,7 @@ Partial Friend Class frmPostConfig
                 chkCurve(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkCurve(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(151) Then chkCurve(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -378,6 +387,7 @@ Partial Friend Class frmPostConfig
                 chkTopo(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkTopo(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(156) Then chkTopo(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -416,6 +426,7 @@ Partial Friend Class frmPostConfig
                 chkFree(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkFree(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(161) Then chkFree(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -455,6 +466,7 @@ Partial Friend Class frmPostConfig
                 chkPencil(4).CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkPencil(5).CheckState = System.Windows.Forms.CheckState.Unchecked
                 For g = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = PostActual(161) Then chkPencil(1).CheckState = System.Windows.Forms.CheckState.Checked
@@ -490,6 +502,7 @@ Partial Friend Class frmPostConfig
                 ' in that block are neither checked nor collected. If the block ends early,
                 ' :OPEREND still stops the pass.
                 For g = 1 To 2
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' PostActual(166) and (167) drive chkMacro(1) and (2).
@@ -523,12 +536,13 @@ Partial Friend Class frmPostConfig
         Loop 
         FileClose(1)
 
+        chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Unchecked
         FileOpen(1, PostName, OpenMode.Input)
         Do Until EOF(1)
             Section = LineInput(1)
             ' Matches by prefix, so any text after the operation name still counts. Both boxes are
-            ' only ever ticked here, never cleared, so without this operation they keep whatever
-            ' state they had before the call.
+            ' cleared before this scan, so without this operation they stay unticked.
             If Strings.Left(Section, 25) = ":OPERID=Post Program Stop" Then
                 chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked
                 chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked
@@ -537,5 +551,8 @@ Partial Friend Class frmPostConfig
             End If
         Loop 
         FileClose(1)
+		Finally
+			FileClose(1)
+		End Try
 	End Sub
 End Class
