@@ -1378,14 +1378,14 @@ CheckFile:
 				RecPos = Len(TempStr)
 				cmdCode(7).Text = Strings.Right(TempStr, RecPos - 14)
 				
-				' The file is closed only when the :0001: block was found and fully read. If the
-				' marker is absent, the loop ends at EOF with file 1 still open. The FileOpen at
-				' 1316 then fails on the open number, and the handler closes the file and exits.
-				' In that case none of the captions below are set.
+				' The file is closed here when the :0001: block was found and fully read. If the
+				' marker is absent, the loop ends at EOF and the file is closed after the loop,
+				' so the FileOpen below can reuse number 1.
 				FileClose(1)
 				Exit Do
 			End If
 		Loop 
+		FileClose(1)
 		
 		FileMarker = ":0443:"
 		
