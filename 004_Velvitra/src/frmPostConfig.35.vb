@@ -79,7 +79,12 @@ ReTest:
 				Me.cboMulti.SelectedIndex = 0
 				KinFile = 1
 				
-				On Error GoTo ErrorCheck
+				' The fixed lines of the previous post are cleared, so a truncated file leaves none
+				' of them behind.
+				AxisType = "" : CoordType = "" : SpindleDir(1) = "" : SpindleDir(2) = "" : SpindleDir(3) = ""
+				FirstRotaryDir(1) = "" : FirstRotaryDir(2) = "" : FirstRotaryDir(3) = ""
+				SecondRotaryDir(1) = "" : SecondRotaryDir(2) = "" : SecondRotaryDir(3) = ""
+				On Error GoTo KinError
 				FileOpen(1, s1, OpenMode.Input)
 				' These eleven lines are fixed and positional. Their order must match the order
 				' the kin file is written in.
@@ -264,6 +269,12 @@ ReTest:
 ErrorCheck: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Resume Next
+		
+KinError: 
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		FileClose(1)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
 		
 	End Sub
 	
