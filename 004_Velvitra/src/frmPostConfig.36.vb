@@ -302,7 +302,7 @@ Partial Friend Class frmPostConfig
 		VelvitraExtraSetup(3) = ":ATTRLIST=y max"
 		VelvitraExtraSetup(4) = ":ATTRLIST=z min"
 		VelvitraExtraSetup(5) = ":ATTRLIST=z max"
-		VelvitraExtraSetup(6) = ":SECTI0N=OUTPUT_TOOL"
+		VelvitraExtraSetup(6) = ":SECTION=OUTPUT_TOOL"
 	End Sub
 	
 	''' <summary>
