@@ -309,8 +309,8 @@ Partial Friend Class frmPostConfig
 		
         z = Len(Path)
         For i = 1 To z
-            If Strings.Right(Path, 1) = "\" Then Exit For
-            tstring = Strings.Left(Path, z - i)
+            If Mid(Path, z - i + 1, 1) = "\" Then Exit For
+            tstring = Strings.Right(Path, i)
         Next i
 		
         If tstring = "" Then
@@ -361,7 +361,7 @@ Partial Friend Class frmPostConfig
                 CommandPath = tstring2 & tstring1 & getFile
                 endDir = getFile
                 If Mid(endDir, 2, 1) <> ":" Then
-                    endDir = "?"
+                    endDir = tstring1 & getFile
                 End If
             End If
         End If
