@@ -99,6 +99,7 @@ Top:
 
         Exit Sub
 PostErr:
+        FileClose(1)
         MsgBox(Err.Number, MsgBoxStyle.Critical, "CheckSource")
     End Sub
 
@@ -139,12 +140,16 @@ CheckFound:
         End If
         Exit Sub
 PostErr:
-        ' Only error 52 is handled here. Any other error leaves the sub with BadPath unchanged.
+        ' Error 52 and any other error are treated as a missing file.
         If Err.Number = 52 Then
             Err.Clear()
             FoundIt = ""
             '       Path bad - No file extension so 
             '       display name and actual file - Let user rename file - Throw away path
+            GoTo CheckFound
+        Else
+            Err.Clear()
+            FoundIt = ""
             GoTo CheckFound
         End If
     End Sub
