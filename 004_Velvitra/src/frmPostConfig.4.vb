@@ -123,7 +123,6 @@ Partial Friend Class frmPostConfig
     Private Sub chkDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.Enter
         If chkDate.CheckState Then
             cmdCode(121).Enabled = True
-            txtDate.Text = ""
         Else
             cmdCode(121).Enabled = False
             txtDate.Text = ""
@@ -217,7 +216,7 @@ Partial Friend Class frmPostConfig
         ' KeyData holds the modifier keys above bit 16, and dividing by &H10000 moves them down.
         ' Shift gives 1, Control 2, Alt 4, and Shift+Control 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then txtDate.Focus()
+        If KeyCode = 38 Or KeyCode = 40 Then txtDate.Focus()
     End Sub
 
     Private Sub chkDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDate.KeyPress
