@@ -284,7 +284,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkMinMax.GetIndex(eventSender)
 		' Only these two key codes move focus from a min/max box to its own text box, from index 1
 		' to txtXMin through index 6 to txtZMax.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			If Index = 1 Then txtXMin.Focus()
 			If Index = 2 Then txtXMax.Focus()
 			If Index = 3 Then txtYMin.Focus()
