@@ -115,14 +115,13 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkPartNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartNumber.Enter
 		
-		' This repeats the state-change handler, so focusing the box also resets txtPartNumber to
-		' "1" or to empty before the block is rebuilt.
+		' This repeats the state-change handler, but keeps any typed part number. It only fills in
+		' "1" when the box is ticked and txtPartNumber is empty, before the block is rebuilt.
 		If chkPartNumber.CheckState Then
 			cmdCode(116).Enabled = True
-			txtPartNumber.Text = "1"
+			If txtPartNumber.Text = "" Then txtPartNumber.Text = "1"
 		Else
 			cmdCode(116).Enabled = False
-			txtPartNumber.Text = ""
 		End If
 		
 		
@@ -219,9 +218,9 @@ Partial Friend Class frmPostConfig
 		' Modifier keys sit in the high word of KeyData. Keys.Shift is &H10000, Control is &H20000
 		' and Alt is &H40000, so Ctrl+Shift+A gives &H30041 \ &H10000 = 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Focus jumps to txtPartNumber only for KeyCode 24 or 25. Every other key is left to the
+		' Focus jumps to txtPartNumber only for the Up or Down arrow key. Every other key is left to the
 		' checkbox's normal handling.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtPartNumber.Focus()
 		End If
 	End Sub
