@@ -166,15 +166,13 @@ Partial Friend Class frmPostConfig
 
     ''' <summary>
     ''' Entering the checkbox runs the same logic as a state change. Just moving focus onto it
-    ''' clears txtRevision and regenerates txtSetupCode, even when nothing was toggled.
+    ''' regenerates txtSetupCode, even when nothing was toggled.
     ''' </summary>
     Private Sub chkRevision_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkRevision.Enter
         If chkRevision.CheckState Then
             cmdCode(125).Enabled = True
-            txtRevision.Text = ""
         Else
             cmdCode(125).Enabled = False
-            txtRevision.Text = ""
         End If
 
         ' This build must produce the same text as the one in chkRevision_CheckStateChanged and
@@ -265,7 +263,7 @@ Partial Friend Class frmPostConfig
     End Sub
 
     ''' <summary>
-    ''' Only key codes 24 and 25 move focus to txtRevision. Every other key leaves focus on the
+    ''' Only the Up and Down arrow keys move focus to txtRevision. Every other key leaves focus on the
     ''' checkbox.
     ''' </summary>
     Private Sub chkRevision_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkRevision.KeyDown
@@ -274,7 +272,7 @@ Partial Friend Class frmPostConfig
         ' leaves only the modifiers. For example, Shift gives 1, Ctrl gives 2, Alt gives 4 and
         ' Ctrl+Shift gives 3. The key code itself is below &H10000 and drops out.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then txtRevision.Focus()
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtRevision.Focus()
     End Sub
 
     Private Sub chkRevision_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkRevision.KeyPress
