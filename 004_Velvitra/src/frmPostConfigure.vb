@@ -48,8 +48,8 @@ Partial Friend Class frmPostConfig
 				If Section = SectionActual(LineCount) Then 'check that it is the same as the existing PP
 					'Now look for that line in the prototype.
 					For SaveTemp = 1 To 30
-						Section = LineInput(1)
-						' A line that is "*" or starts with ":S", "**" or "* " ends the section
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
+						' A line that is "*" or starts with ":S", "**" or "* ", or the end of file, ends the section
 						' body. Only up to 30 lines after the header are read.
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 							'If you get here, the section was taken, but contained no m-misc instructions
@@ -84,7 +84,7 @@ NextLineCount:
 			If Section = SectionActual(125) Then 'check that it is the same as the existing PP
 				'Now look for that line in the prototype.
 				For SaveTemp = 1 To 30
-					Section = LineInput(1)
+					If EOF(1) Then Section = "*" Else Section = LineInput(1)
 					If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 						'If you get here, the section was taken, but contained no m-misc instructions
 						SectionNumber(110) = Dummy
@@ -548,12 +548,11 @@ NextRecord:
 				'We are at the part of the postprocessor where the comments start.
 				For CommentCounter = 1 To 500
 					' Hitting end of file before "*END COMMENTS" leaves SectionNumber(111) as
-					' "None" and exits the whole Sub, so sections 127 to 160 below are not loaded.
+					' "None" and goes on to load sections 127 to 160 below.
 					If EOF(1) Then
 						'Take care of the case where you reach the end of file without the end of comments being beind seen.
 						SectionNumber(111) = "None"
-						FileClose(1)
-						Exit Sub
+						GoTo NextStuff
 					End If
 					Section = LineInput(1)
 					If Microsoft.VisualBasic.Left(Section, 13) = "*END COMMENTS" Then
@@ -591,7 +590,7 @@ NextStuff:
 				If Section = SectionActual(N) Then
 					'That means that the comment section is found in the prototype
 					For SaveTemp = 1 To 30
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
 							'If you get here, the section was taken, but contains that operator comment line
 							SectionNumber(N) = Dummy
