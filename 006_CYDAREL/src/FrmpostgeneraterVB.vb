@@ -20,6 +20,7 @@ Partial Friend Class frmPostGenerater
 			Preferences = LineInput(1)
 			FileClose(1)
 		Catch ex As Exception
+			FileClose(1)
 			MsgBox(ex.Message, MsgBoxStyle.OkOnly, "frmpostgenerater.vb - Load")
 			' This also skips opening the machine-type and logo windows.
 			Exit Sub
