@@ -260,7 +260,7 @@ Partial Class frmMachineType
         'mnuExit
         '
         Me.mnuExit.Name = "mnuExit"
-        Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.mnuExit.Size = New System.Drawing.Size(232, 26)
         Me.mnuExit.Text = "E&xit"
         '
