@@ -594,10 +594,12 @@ Partial Friend Class frmMachineType
         ' exits early.
         Controller = "POST"
 
+        Dim INIOpened As Boolean = False
         Try
             ' File number 1 is fixed. The open fails and lands in the Catch if that number is
             ' already in use.
             FileOpen(1, INIPath, OpenMode.Input)
+            INIOpened = True
             ' Only the first line of univ.ini is read, and it is taken as the language preference.
             ' An empty file raises an error here and goes to the Catch.
             Preferences = LineInput(1)
@@ -606,8 +608,9 @@ Partial Friend Class frmMachineType
             Call Load_Language()
         Catch ex As Exception
             ' On any failure in opening, reading or loading the language, the message shows the
-            ' error, Preferences falls back to English, and the rest of Load is skipped, including
-            ' FileClose.
+            ' error, Preferences falls back to English, the file is closed if it was opened, and
+            ' the rest of Load is skipped.
+            If INIOpened Then FileClose(1)
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "frmmachinetype.vb - Load")
             Preferences = "English"
             Exit Sub
