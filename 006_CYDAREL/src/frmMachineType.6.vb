@@ -35,7 +35,7 @@ Partial Friend Class frmMachineType
 	End Sub
     Private Sub optTypeLPunch_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         If eventSender.Checked Then
-            System_Renamed = ":SYSTEM=PLASMA/PUNCH" & vbNewLine
+            System_Renamed = ":SYSTEM=LASER/PUNCH" & vbNewLine
             txtMachType.Text = System_Renamed
         End If
     End Sub
