@@ -7,7 +7,7 @@ Partial Friend Class frmPath
 
     Private Sub cmdBrowse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowse.Click
         Dim RenPath As String = ""
-' Re-entry point for the error handler, which restarts the whole dialog setup from here.
+' Label at the start of the dialog setup.
 Err_Ren:
         On Error GoTo Err_Handler
         'If the path is traverse go to set file extension and set file dialogue box
@@ -69,7 +69,7 @@ Err_Ren:
 
         ' Each branch sets at most one filter, so index 1 is the only entry.
         dlgRenameOpen.FilterIndex = 1
-        dlgRenameOpen.ShowDialog()
+        If dlgRenameOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         dlgRenameOpen.FileName = Replace(dlgRenameOpen.FileName, "/", "\")
         RenPath = dlgRenameOpen.FileName
         If RenPath <> "" Then
@@ -82,12 +82,12 @@ Err_Ren:
         End If
         Exit Sub
 Err_Handler:
-        ' Error 32755 just ends the sub; any other error resumes at Err_Ren.
+        ' Error 32755 just ends the sub; any other error also ends it without retrying.
         If Err.Number = 32755 Then
         Else
             On Error GoTo 0
             On Error Resume Next
-            Resume Err_Ren
+            Exit Sub
         End If
     End Sub
 
@@ -167,6 +167,7 @@ Err_Handler:
         End Select
         LangFileNumber = 0
         FileOpen(1, Filename, OpenMode.Input)
+        LangFileNumber = 1
         Do Until EOF(1)
             FullLine = LineInput(1)
             ' The five lines after the ":0521:" marker must come in this order: title, OK, Cancel,
@@ -175,8 +176,9 @@ Err_Handler:
                 Exit Do
             End If
         Loop
-        ' Label text starts at column 15; the first 14 characters of each line are skipped.
-        Me.Text = Mid(FullLine, 15)
+        ' Label text starts at column 15; the first 14 characters of each line are skipped. Without
+        ' the marker the title is left as it is.
+        If VB.Left(FullLine, 6) = ":0521:" Then Me.Text = Mid(FullLine, 15)
         FullLine = LineInput(1)
         cmdRenameOK.Text = Mid(FullLine, 15)
         FullLine = LineInput(1)
@@ -189,6 +191,7 @@ Err_Handler:
         FileClose(1)
         Exit Sub
 Err_Sub:
+        If LangFileNumber = 1 Then FileClose(1)
         MsgBox(FullLine, MsgBoxStyle.Information, Path)
         Exit Sub
     End Sub
