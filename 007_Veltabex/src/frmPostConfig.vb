@@ -13,7 +13,7 @@ Partial Friend Class frmPostConfig
 		Me.barFile6.Name = "barFile6"
 		Me.barFile6.Size = New System.Drawing.Size(197, 6)
 		Me.mnuExit.Name = "mnuExit"
-		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.None
 		Me.mnuExit.Size = New System.Drawing.Size(200, 22)
 		Me.mnuExit.Text = "E&xit"
 		Me.barFile7.Name = "barFile7"
