@@ -13,9 +13,9 @@ Partial Friend Class frmPostConfig
 			' The cmdCode(116) button is usable only while part number is included.
 			cmdCode(116).Enabled = True
 			' This runs when the checkbox gains focus, not when it is toggled. Each time focus
-			' arrives, the text box is reset: "1" if the box is checked, empty if not. Any part
-			' number typed earlier is replaced.
-			txtPartNumber.Text = "1"
+			' arrives, the text box gets "1" if the box is checked and it is empty, or is emptied
+			' if not. A part number typed earlier is kept while the box is checked.
+			If txtPartNumber.Text = "" Then txtPartNumber.Text = "1"
 		Else
 			cmdCode(116).Enabled = False
 			txtPartNumber.Text = ""
@@ -166,9 +166,9 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-		' Only key codes 24 and 25 move focus to txtPartNumber. All other keys are left to the
+		' Only the Up and Down arrow keys move focus to txtPartNumber. All other keys are left to the
 		' checkbox.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtPartNumber.Focus()
 		End If
 	End Sub
