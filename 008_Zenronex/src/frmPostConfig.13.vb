@@ -307,7 +307,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		' Only these two key codes send focus to the material default box. Modifier keys are not
 		' part of KeyCode, so the same keys with Shift or Ctrl still match.
-		If KeyCode = System.Windows.Forms.Keys.FinalMode Or KeyCode = System.Windows.Forms.Keys.HanjaMode Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupMatDefault.Focus()
 		End If
 	End Sub
