@@ -21,10 +21,10 @@ Partial Friend Class frmPostConfig
 		End If
 		
 		
-		' This must run before the block is built. With the box checked, the ATTRLISTDEF under
-		' "program number" below then reads "1".
+		' This must run before the block is built. With the box checked and the default empty, the
+		' ATTRLISTDEF under "program number" below then reads "1"; a typed default is kept.
 		If chkSetupProNum.CheckState Then
-			txtSetupProDefault.Text = "1"
+			If txtSetupProDefault.Text = "" Then txtSetupProDefault.Text = "1"
 		Else
 			txtSetupProDefault.Text = ""
 		End If
@@ -195,7 +195,7 @@ Partial Friend Class frmPostConfig
         ' and Alt 4, added together when several are held.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtSetupProDefault.Focus()
         End If
 
@@ -486,12 +486,12 @@ Partial Friend Class frmPostConfig
 			
 			c.SelectedText = My.Computer.Clipboard.GetText
 			
-			' For a saved section, list entry i is stored in SavedSections(i - 31). For example,
-			' entry 45 goes to slot 14. Entries above 200 match no pass of the loop and are not
+			' For a saved section, list entry i is stored in SavedSections(i - 32). For example,
+			' entry 45 goes to slot 13. Entries above 200 match no pass of the loop and are not
 			' stored.
-			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 30) Then
-				For i = 31 To 200
-					n = i - 31
+			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 31) Then
+				For i = 32 To 200
+					n = i - 32
 					If lstSectionList.SelectedIndex = i Then SavedSections(n) = c.Text
 				Next 
 			Else
@@ -516,9 +516,9 @@ Partial Friend Class frmPostConfig
 			
 			c.SelectedText = My.Computer.Clipboard.GetText
 			
-			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 14) Then
-				For i = 31 To 200
-					n = i - 31
+			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 31) Then
+				For i = 32 To 200
+					n = i - 32
 					If lstSectionList.SelectedIndex = i Then SavedSections(n) = c.Text
 				Next 
 			Else
@@ -539,9 +539,9 @@ Partial Friend Class frmPostConfig
 			
 			c.SelectedText = My.Computer.Clipboard.GetText
 			
-			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 30) Then
-				For i = 31 To 200
-					n = i - 31
+			If (optSection(2).Checked = True) And (lstSectionList.SelectedIndex > 31) Then
+				For i = 32 To 200
+					n = i - 32
 					If lstSectionList.SelectedIndex = i Then SavedSections(n) = c.Text
 				Next 
 			Else
