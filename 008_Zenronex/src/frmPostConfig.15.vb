@@ -112,6 +112,7 @@ Partial Friend Class frmPostConfig
         Exit Sub
 
 L0:
+        FileClose(1)
         Preferences = "English"
         Load_Language()
 
