@@ -377,6 +377,7 @@ Partial Friend Class frmPostConfig
         NoCodeSectionName(106) = "*" & vbCrLf & "*:SECTION=OUTPUT_DWELL" & vbCrLf
         NoCodeSectionName(107) = "*" & vbCrLf & "*:SECTION=CHANGE_SPEED" & vbCrLf
         NoCodeSectionName(108) = "*" & vbCrLf & "*:SECTION=SHIFT_OFFSET_PRIMARY" & vbCrLf
+        NoCodeSectionName(109) = "*" & vbCrLf & "*:SECTION=SHIFT_OFFSET_SECONDARY" & vbCrLf
         NoCodeSectionName(110) = "*" & vbCrLf & ":SECTION=LINE_MOVE_LATHE_BAXIS" & vbCrLf
         NoCodeSectionName(111) = "*" & vbCrLf & ":SECTION=LINE_LEADIN_MOVE_LATHE_BAXIS" & vbCrLf
         NoCodeSectionName(112) = "*" & vbCrLf & ":SECTION=LINE_LEADOUT_MOVE_LATHE_BAXIS" & vbCrLf
