@@ -23,7 +23,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath
         dlgOpenOpen.FilterIndex = 1
         On Error GoTo CancelButton
-        dlgOpenOpen.ShowDialog()
+        If dlgOpenOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Path = dlgOpenOpen.FileName
         UpdateMenu()
@@ -99,7 +99,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
                     Dim aa As String
                     aa = Microsoft.VisualBasic.Left(Path, 2)
 
-                    On Error GoTo BadFile
+                    On Error GoTo CancelButton
                     ' The launched program receives three lines: the marker, the full path, and
                     ' its first two characters, e.g. "C:" for "C:\posts\a.SRC".
                     FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Output)
@@ -125,7 +125,7 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
                 If Line = "*" & LatheArray(a1) Then
                     Dim aa As String
                     aa = Microsoft.VisualBasic.Left(Path, 2)
-                    On Error GoTo BadFile
+                    On Error GoTo CancelButton
                     FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Output)
                     PrintLine(1, "NO_TEMPLATE")
                     PrintLine(1, Path)
@@ -142,6 +142,8 @@ L1:     dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         End If
         Exit Sub
 CancelButton:
+        FileClose(1)
+        MsgBox(Msg1, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Msg11)
         Exit Sub
 
 BadFile:
