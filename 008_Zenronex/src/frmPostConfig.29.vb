@@ -62,6 +62,7 @@ Partial Friend Class frmPostConfig
                 Exit Do
             ElseIf Section = ":SYSTEM=LATHE4AX" Then
                 opt2Axis.Checked = False
+                opt4Axis.Checked = True
                 chkSignXFront.Enabled = True
                 chkSignIFront.Enabled = True
                 txtMultiTurretLib.Text = "LATHE_MULTI_TURRET.LIB"
@@ -642,15 +643,15 @@ Partial Friend Class frmPostConfig
                     Dim ActualLibName As String
                     PostNameLength = Len(PostName)
                     ReverseLibNameLength = Len(PostNameEmpty)
-                    ' The library file name is taken to be exactly as long as the post file's own
-                    ' name. With the example above this is 14 - 9 = 5, so the last 5 characters of
-                    ' the library line are used, e.g. "B.LIB". A longer or shorter library name
-                    ' comes out cut or padded with text from the directive.
+                    ' The library file name is the text after the last backslash of the library
+                    ' line, or after its "=" when there is no backslash, e.g. "B.LIB".
                     ReverseLibNameLength = PostNameLength - ReverseLibNameLength
                     LibName = PostNameEmpty
                     PostNameLength = Len(LibName) + 9
                     CharCount = Len(Section)
-                    ActualLibName = VB.Right(Section, ReverseLibNameLength)
+                    ReverseLibNameLength = InStrRev(Section, "\")
+                    If ReverseLibNameLength = 0 Then ReverseLibNameLength = InStrRev(Section, "=")
+                    ActualLibName = VB.Mid(Section, ReverseLibNameLength + 1)
 
                     Library = "*-----------------------------------" & vbCrLf
                     ' The stored directive gets the post's folder in front of the bare name, while
@@ -681,7 +682,7 @@ Partial Friend Class frmPostConfig
         If Library = "" Then
             Library = "*-----------------------------------" & vbCrLf
             Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & vbCrLf
-            txtLibrary.Text = ":LIBRARY=ZENRONEX6T.LIB"
+            txtLibrary.Text = "ZENRONEX6T.LIB"
         End If
         FileClose(1)
         FileOpen(1, PostName, OpenMode.Input)
@@ -1154,7 +1155,7 @@ ExitIgnoredAttach:
             lblFront2SubXPreset.Enabled = False
             cmdCode(36).Enabled = False
             Section = LineInput(1)
-            If Section = PostActual(174) Then
+            If Section = PostActual(176) Then
                 chkFront2SubXPreset.CheckState = System.Windows.Forms.CheckState.Checked
                 txtFront2SubXPreset.Enabled = True
                 lblFront2SubXPreset.Enabled = True
