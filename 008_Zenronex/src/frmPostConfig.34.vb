@@ -66,7 +66,7 @@ Partial Friend Class frmPostConfig
 						' This keeps the first two characters of Path. For "C:\jobs\part.tpl" that
 						' gives "C:".
 						TempTemplate = VB.Left(Path, 2)
-						On Error GoTo CannotOpenSource
+						On Error GoTo CannotWriteInfo
 						' postinfo holds three lines: "NO_TEMPLATE", the full template path, and
 						' its first two characters. It is closed before Shell, so it is complete
 						' on disk when the converter reads it.
@@ -97,7 +97,7 @@ Partial Friend Class frmPostConfig
 					If CheckString = "*" & LatheArray(i) Then 'translate lathe
 						Dim TempTemp2 As String
 						TempTemp2 = VB.Left(Path, 2)
-						On Error GoTo CannotOpenSource
+						On Error GoTo CannotWriteInfo
 						FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Output)
 						PrintLine(1, "NO_TEMPLATE")
 						PrintLine(1, Path)
@@ -118,6 +118,11 @@ CannotOpenSource:
 				' Resume Next goes on with the statement after the one that failed. It does not
 				' leave the routine.
 				Resume Next
+CannotWriteInfo: 
+				MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+				' The file is closed and the routine is left, so the converter is not started.
+				FileClose(1)
+				Exit Sub
 			End If
 			Exit Do
 		Loop 
@@ -131,12 +136,12 @@ CannotOpenSource:
 		'Purpose-Update the most recently used file list for quick re-open.
 		Dim i As Short
 		Dim FName As String
-		Dim Filelist(3) As String
+		Dim Filelist() As String = {"File", "File", "File", "File"}
 		Dim DummyList(3) As String
 		Dim PrevText(20) As String
 		
 		FName = My.Application.Info.DirectoryPath & "\univ.ini"
-		On Error GoTo Notthere
+		On Error GoTo ReadFailed
 		FileOpen(1, FName, OpenMode.Input)
 		PrevText(0) = LineInput(1)
 		PrevText(1) = LineInput(1)
@@ -157,6 +162,8 @@ CannotOpenSource:
 		Filelist(2) = LineInput(1)
 		Filelist(3) = LineInput(1)
 		FileClose(1)
+ReadDone:
+		On Error GoTo Notthere
 		' Path always ends up in slot 0, so the first item and the separator can be shown before
 		' the list changes.
 		mnuFileArray(0).Visible = True
@@ -259,6 +266,10 @@ CannotOpenSource:
 		PrintLine(1, Filelist(3))
 		FileClose(1)
 		Exit Sub
+ReadFailed:
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		FileClose(1)
+		Resume ReadDone
 Notthere: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Resume Next
@@ -267,10 +278,10 @@ Notthere:
 	Sub LoadMenu()
 		Dim i As Short
 		Dim FName As String
-		Dim Filelist(3) As String
+		Dim Filelist() As String = {"File", "File", "File", "File"}
 		
 		FName = My.Application.Info.DirectoryPath & "\univ.ini"
-		On Error GoTo Notthere
+		On Error GoTo ReadFailed
 		FileOpen(1, FName, OpenMode.Input)
 		' This skips the same 14 leading settings lines that UpdateMenu copies back, leaving the
 		' recent-file entries.
@@ -294,6 +305,8 @@ Notthere:
 		Filelist(3) = LineInput(1)
 		FileClose(1)
 		
+ReadDone:
+		On Error GoTo Notthere
 		For i = 0 To 3
 			' "File" marks an empty slot. The separator is shown only when at least one slot holds
 			' a path.
@@ -305,6 +318,10 @@ Notthere:
 		Next i
 		
 		Exit Sub
+ReadFailed:
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		FileClose(1)
+		Resume ReadDone
 Notthere: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Resume Next
