@@ -35,6 +35,7 @@ Partial Friend Class frmPostConfig
         ' File number 1 is opened and closed by each pass in turn, so no other code may hold
         ' number 1 open during this call. Every Exit Do lands before the FileClose that follows,
         ' so each pass still closes it.
+        Try
         FileOpen(1, PostName, OpenMode.Input)
 
         ' The boxes are cleared before scanning so they read unchecked when the file has no
@@ -63,6 +64,7 @@ Partial Friend Class frmPostConfig
                 ' At most 20 lines are read per section. If ":OPEREND" is not among them, the pass
                 ' goes back to header scanning from the 21st line, and those lines are not kept.
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     ' Exit Do ends the whole pass, not just this section, and the end marker
                     ' itself is never added to the text.
@@ -106,6 +108,7 @@ Partial Friend Class frmPostConfig
                     chkProfile(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 16
@@ -144,6 +147,7 @@ Partial Friend Class frmPostConfig
                     chkRough(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 17
@@ -181,6 +185,7 @@ Partial Friend Class frmPostConfig
                     chkGroove(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 15
@@ -215,6 +220,7 @@ Partial Friend Class frmPostConfig
                     chkThread(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 15
@@ -250,6 +256,7 @@ Partial Friend Class frmPostConfig
                     chkMisc(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 15
@@ -284,6 +291,7 @@ Partial Friend Class frmPostConfig
                     chkCutoff(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 15
@@ -319,6 +327,7 @@ Partial Friend Class frmPostConfig
                     chkBar(n).CheckState = System.Windows.Forms.CheckState.Unchecked
                 Next n
                 For q = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 1 To 15
@@ -355,6 +364,7 @@ Partial Friend Class frmPostConfig
                 Next n
                 ' Tailstock, spindle and setup sections are read for at most 10 lines each.
                 For q = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     For i = 150 To 150
@@ -392,6 +402,7 @@ Partial Friend Class frmPostConfig
                 chkSpindleOpSpindleCode.CheckState = System.Windows.Forms.CheckState.Unchecked
 
                 For q = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = ":OPERLIST=work coord" Then chkSpindleOpWorkCoord.CheckState = System.Windows.Forms.CheckState.Checked
@@ -426,6 +437,7 @@ Partial Friend Class frmPostConfig
                 chkSetupQuestionsSubWorkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSetupQuestionsCoolant.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For q = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     If Section = ":OPERLIST=abs inc" Then chkSetupQuestionsAbsInc.CheckState = System.Windows.Forms.CheckState.Checked
@@ -447,19 +459,25 @@ Partial Friend Class frmPostConfig
         Loop
         FileClose(1)
 
+        ' Both stop boxes are reset before this scan, so they are checked only when the header is found.
+        chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Unchecked
         FileOpen(1, PostName, OpenMode.Input)
         Do Until EOF(1)
             Section = LineInput(1)
             ' This is a prefix match on the first 25 characters, the exact length of ":OPERID=Post
             ' Program Stop" (8 + 17). A header with anything after that text also counts.
             If Microsoft.VisualBasic.Left(Section, 25) = ":OPERID=Post Program Stop" Then
-                ' This pass only ever ticks boxes 1 and 2. With no stop header, they keep whatever
-                ' state they had before this call.
+                ' Boxes 1 and 2 are ticked here. With no stop header, they stay unchecked from the
+                ' reset before this scan.
                 chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked
                 chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked
                 Exit Do
             End If
         Loop
         FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 End Class
