@@ -150,8 +150,8 @@ Partial Friend Class frmPostConfig
                 LatheOper(HH + 182) = InsOper(HH) & vbNewLine
             End If
         Next
-        If Misc <> "" Then
-            LatheOper(198) = LatheOper(198) & Misc
+        If Cutoff <> "" Then
+            LatheOper(198) = LatheOper(198) & Cutoff
         End If
         LatheOper(199) = ":OPEREND" & vbNewLine 'End cutoff operation
 
