@@ -222,8 +222,8 @@ Partial Friend Class frmPostConfig
 		
 		X = Len(Path)
 		For n = 1 To X Step 1
-			If VB.Right(Path, 1) = "\" Then Exit For
-			Temp = VB.Left(Path, X - n)
+			If VB.Left(VB.Right(Path, n), 1) = "\" Then Exit For
+			Temp = VB.Right(Path, n)
 		Next n
 		
 		If Temp = "" Then
@@ -268,9 +268,9 @@ Partial Friend Class frmPostConfig
 				FilePath = SourceSearch & MessStr
 			Else
 				' For a bare name, CommandPath gets the source folder in front of it. FilePath
-				' keeps the name only if it already starts with a drive.
+				' gets the same folder, and is kept only if it then starts with a drive.
 				CommandPath = LeftChars & Source & MessStr
-				FilePath = MessStr
+				FilePath = Source & MessStr
 				If Mid(FilePath, 2, 1) <> ":" Then
 					FilePath = "?"
 				End If
@@ -404,6 +404,7 @@ RestartCheck:
 FileError: 
 		
 		MsgBox(Err.Number, MsgBoxStyle.Critical, "CheckSource")
+		FileClose(1)
 	End Sub
 	
 	Sub FilesExist()
