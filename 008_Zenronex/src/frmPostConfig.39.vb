@@ -20,7 +20,7 @@ Partial Friend Class frmPostConfig
                         ' and compared with vbYes, vbNo and vbCancel. Cancel has no case here, so
                         ' it neither saves nor launches post.exe. With Msg34 "Save changes?" and
                         ' Text "Post Config", the prompt reads "Save changes? ( Post Config )".
-                        n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "")
+                        n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "")
                     Select Case n
                         Case vbYes
                             ' SaveFile completes before Shell is called. The No branch runs the
@@ -67,12 +67,13 @@ Partial Friend Class frmPostConfig
                                 PID = Shell("""" & System.IO.Path.GetFullPath(TestDirectory & "\post.exe") & """", AppWinStyle.NormalFocus)
                             End If
                     End Select
+                    If n = vbYes Or n = vbNo Then End
 
                 Case "Open Source"
 
                     ' Cancel keeps the current source. Yes saves it before OpenFile runs, and No
                     ' opens without saving.
-                    n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "")
+                    n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "")
                     Select Case n
                         Case vbCancel ' user press Cancel button
 
@@ -96,7 +97,7 @@ Partial Friend Class frmPostConfig
 
                     ' Yes and No both show frmDelete, Yes after saving; Cancel shows nothing. Show
                     ' is modeless, so this handler returns while frmDelete stays open.
-                    n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "")
+                    n = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "")
                     Select Case n
                         Case vbNo ' User press No button
                             frmDelete.Show()
