@@ -255,14 +255,14 @@ Partial Friend Class frmPostConfig
     End Sub
 	
     ''' <summary>
-    ''' Runs the same rebuild as chkCoord_CheckStateChanged when the box gains focus, including the
-    ''' reset of txtCoord to ".01" or "". Just tabbing onto the box therefore discards an edited
+    ''' Runs the same rebuild as chkCoord_CheckStateChanged when the box gains focus. When ticked,
+    ''' txtCoord is set to ".01" only if it is empty, so tabbing onto the box keeps an edited
     ''' chord length. Both copies must be changed together, or the block will differ depending on
     ''' which event fired last.
     ''' </summary>
     Private Sub chkCoord_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCoord.Enter
         If chkCoord.CheckState Then
-            txtCoord.Text = ".01"
+            If txtCoord.Text = "" Then txtCoord.Text = ".01"
         Else
             txtCoord.Text = ""
         End If
