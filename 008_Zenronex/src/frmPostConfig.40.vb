@@ -99,6 +99,11 @@ Partial Friend Class frmPostConfig
             ' The second front setup stays disabled for 6-axis. Only the 8-axis handlers turn it
             ' on.
             fraFront2Setup.Enabled = False
+            cmdFront2MainZPreset.Enabled = False
+            cmdFront2MainXPreset.Enabled = False
+            fraFront2SubSpindle.Enabled = False
+            cmdFront2SubZPreset.Enabled = False
+            cmdCode(36).Enabled = False
 
             chkFilePerTurret.Enabled = True
             chkSeqPerTurret.Enabled = True
@@ -158,6 +163,11 @@ Partial Friend Class frmPostConfig
             fraFront1Setup.Enabled = True
 
             fraFront2Setup.Enabled = False
+            cmdFront2MainZPreset.Enabled = False
+            cmdFront2MainXPreset.Enabled = False
+            fraFront2SubSpindle.Enabled = False
+            cmdFront2SubZPreset.Enabled = False
+            cmdCode(36).Enabled = False
 
             chkFilePerTurret.Enabled = True
             chkSeqPerTurret.Enabled = True
@@ -215,6 +225,11 @@ Partial Friend Class frmPostConfig
             fraFront1Setup.Enabled = True
 
             fraFront2Setup.Enabled = False
+            cmdFront2MainZPreset.Enabled = False
+            cmdFront2MainXPreset.Enabled = False
+            fraFront2SubSpindle.Enabled = False
+            cmdFront2SubZPreset.Enabled = False
+            cmdCode(36).Enabled = False
 
             chkFilePerTurret.Enabled = True
             chkSeqPerTurret.Enabled = True
@@ -309,8 +324,8 @@ Partial Friend Class frmPostConfig
                 cmdFront1SubZPreset.Enabled = True
                 cmdFront1SubXPreset.Enabled = True
                 cmdFront2SubZPreset.Enabled = True
-                ' cmdCode(36) is toggled only in the 8-axis handlers. The 6-axis handlers leave it
-                ' as it was.
+                ' cmdCode(36) is enabled only by the 8-axis handlers. The 6-axis handlers disable
+                ' it.
                 cmdCode(36).Enabled = True
 
             Else
