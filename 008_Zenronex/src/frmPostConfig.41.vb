@@ -389,16 +389,16 @@ Partial Friend Class frmPostConfig
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
         ' The snippet is pasted into c, and then the whole of c.Text is stored, not just the
-        ' snippet. When a section at list index 31 or above is selected under optSection(2), it
-        ' goes to SavedSections(index - 31). For example, index 35 goes to slot 4. Any other
+        ' snippet. When a section at list index 32 or above is selected under optSection(2), it
+        ' goes to SavedSections(index - 32). For example, index 35 goes to slot 3. Any other
         ' selection writes to SectionNumber(SectionCount).
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            ' Only indices 31 to 200 match a pass of this loop, so a selected index above 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            ' Only indices 32 to 200 match a pass of this loop, so a selected index above 200
             ' stores nothing. The loop gives the same result as indexing SavedSections directly
-            ' with SelectedIndex - 31.
-            For I = 31 To 200
+            ' with SelectedIndex - 32.
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -420,10 +420,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(126)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -442,10 +442,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(127)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -464,10 +464,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(132)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -486,10 +486,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(133)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -508,10 +508,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(129)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -530,10 +530,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(134)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -552,10 +552,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(135)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -574,10 +574,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(130)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -596,10 +596,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(131)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -618,10 +618,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(136)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -643,10 +643,10 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(CStr(Module1.NonModal(137)))
         End If
         c.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 30 Then
-            For I = 31 To 200
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
+            For I = 32 To 200
                 If lstSectionList.SelectedIndex = I Then
-                    SavedSections(I - 31) = c.Text
+                    SavedSections(I - 32) = c.Text
                 End If
             Next I
         Else
@@ -779,9 +779,9 @@ Partial Friend Class frmPostConfig
         If chkSpindleOpWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & Chr(13) & Chr(10)
         End If
-        ' This line depends on the form-wide chkWorkSubCoordinates box, not
-        ' chkSpindleOpSubWorkCoord. It is written whenever that option is checked.
-        If chkWorkSubCoordinates.Checked = True Then
+        ' This line depends on chkSpindleOpSubWorkCoord, which can only be checked while the
+        ' form-wide chkWorkSubCoordinates option is on.
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & Chr(13) & Chr(10)
         End If
         ' Coolant and spindle code are read as they stand when this handler runs. This handler
