@@ -22,7 +22,7 @@ Partial Friend Class frmPostConfig
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        If chkWorkSubCoordinates.Checked = True Then
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
 
@@ -52,7 +52,7 @@ Partial Friend Class frmPostConfig
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        If chkWorkSubCoordinates.Checked = True Then
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
 
@@ -81,7 +81,7 @@ Partial Friend Class frmPostConfig
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        If chkWorkSubCoordinates.Checked = True Then
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
 
@@ -252,7 +252,7 @@ Partial Friend Class frmPostConfig
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        If chkWorkSubCoordinates.Checked = True Then
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
 
@@ -268,7 +268,7 @@ Partial Friend Class frmPostConfig
     End Sub
     ''' <summary>
     ''' The program stop block is built from chkOperCW entries 1 and 2 only. Entry 1 adds the tape
-    ''' output line, and entry 2 appends the closing :OPEREND.
+    ''' output line, and entry 2 sets the optional stop label. The block always closes with :OPEREND.
     ''' </summary>
     Private Sub fraProgramOptionalStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fraProgramOptionalStop.Click
         txtAttachCode.Text = ""
@@ -284,8 +284,9 @@ Partial Friend Class frmPostConfig
 
         If chkOperCW(2).Checked = True Then
             lblOptStop.Text = "M01" '- Set Code
-            txtAttachCode.Text = txtAttachCode.Text & ":OPEREND" & vbCrLf
         End If
+
+        txtAttachCode.Text = txtAttachCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
 #End Region
@@ -334,7 +335,7 @@ Partial Friend Class frmPostConfig
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        If chkWorkSubCoordinates.Checked = True Then
+        If chkSpindleOpSubWorkCoord.Checked = True Then
             txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
 
@@ -394,24 +395,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & "*-----------------------------------" & vbCrLf
             ' The controller block takes its default from txtController.Text, with a 60 character
             ' input length like the machine name.
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
-
-            'CONTROLLER
-            Machine = Machine & "*-----------------------------------" & vbCrLf
             Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
             Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
             Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
