@@ -174,11 +174,11 @@ Partial Friend Class frmPostConfig
 
     ''' <summary>
     ''' This is the same build as chkOperationNumber_CheckStateChanged, run when focus arrives. The
-    ''' two must be edited together or the text will depend on which event ran last. Because it runs
-    ''' on focus, it also resets txtOperationNumber to "1" whenever the box is ticked.
+    ''' two must be edited together or the text will depend on which event ran last. When the box is
+    ''' ticked, txtOperationNumber is set to "1" only if it is empty, so a typed number is kept.
     ''' </summary>
     Private Sub chkOperationNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOperationNumber.Enter
-        If chkOperationNumber.CheckState Then cmdCode.Item(120).Enabled = True : txtOperationNumber.Text = "1" Else cmdCode.Item(120).Enabled = False : txtOperationNumber.Text = ""
+        If chkOperationNumber.CheckState Then cmdCode.Item(120).Enabled = True : txtOperationNumber.Text = IIf(txtOperationNumber.Text = "", "1", txtOperationNumber.Text) Else cmdCode.Item(120).Enabled = False : txtOperationNumber.Text = ""
         Setup = "*-----------------------------------" & vbCrLf
         Setup = Setup & ":ATTRNAME=setup" & vbCrLf
         Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
@@ -221,7 +221,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkOperationNumber.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then txtOperationNumber.Focus()
+        If KeyCode = 38 Or KeyCode = 40 Then txtOperationNumber.Focus()
     End Sub
 
 	''' <summary>
@@ -260,6 +260,7 @@ Partial Friend Class frmPostConfig
 		End If
 		' This is a bitwise Or of the two CheckState values. Any non-zero result, from either box
 		' ticked or indeterminate, builds the Post Program Stop block.
+		AttachCW = ""
 		If (chkOperCW.Item(1).CheckState Or chkOperCW.Item(2).CheckState) Then
 			AttachCW = ""
 			AttachCW = "*----------------------------------------------------------" & vbCrLf
