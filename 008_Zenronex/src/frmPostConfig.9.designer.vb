@@ -925,7 +925,7 @@ Partial Class frmPostConfig
 		'mnuExit
 		'
 		Me.mnuExit.Name = "mnuExit"
-		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+		Me.mnuExit.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
 		Me.mnuExit.Size = New System.Drawing.Size(223, 26)
 		Me.mnuExit.Text = "E&xit"
 		'
