@@ -168,14 +168,14 @@ Partial Friend Class frmPostConfig
 	
     ''' <summary>
     ''' This runs when the box gains focus, not when its state changes. Merely tabbing or clicking
-    ''' onto it resets txtPartName to "1" or "" and rebuilds the block, so a default typed earlier
-    ''' is lost even if the tick is unchanged.
+    ''' onto it rebuilds the block. When ticked, txtPartName is set to "1" only if it is empty, so
+    ''' a default typed earlier is kept; when unticked, txtPartName is cleared.
     ''' </summary>
     Private Sub chkPartName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartName.Enter
 		
 		If chkPartName.CheckState Then
 			cmdCode(117).Enabled = True
-			txtPartName.Text = "1"
+			If txtPartName.Text = "" Then txtPartName.Text = "1"
 		Else
 			cmdCode(117).Enabled = False
 			txtPartName.Text = ""
@@ -316,9 +316,9 @@ Partial Friend Class frmPostConfig
 		' VB6 shift mask: Shift 1, Control 2, Alt 4. Example: Ctrl+Shift+A is &H30041, which gives
 		' 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Key codes 24 and 25 hand focus to the text box; any other key leaves focus on the check
-		' box.
-		If KeyCode = 24 Or KeyCode = 25 Then txtPartName.Focus()
+		' The Up and Down arrow keys (38 and 40) hand focus to the text box; any other key leaves
+		' focus on the check box.
+		If KeyCode = 38 Or KeyCode = 40 Then txtPartName.Focus()
 	End Sub
 	
     Private Sub chkPartName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartName.KeyPress
