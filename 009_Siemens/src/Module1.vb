@@ -174,6 +174,7 @@ ByVal dwData As Integer) As Integer
     Public Declare Function RegOpenKeyEx Lib "advapi32.dll" Alias "RegOpenKeyExA" (ByVal hKey As Integer, ByVal lpSubKey As String, ByVal ulOptions As Integer, ByVal samDesired As Integer, ByRef phkResult As Integer) As Integer
     Public Declare Function RegCloseKey Lib "advapi32.dll" (ByVal hKey As Integer) As Integer
     Public Declare Function RegQueryValueEx Lib "advapi32.dll" Alias "RegQueryValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByRef lpData As Integer, ByRef lpcbData As Integer) As Integer
+    Private Declare Function RegQueryValueExStr Lib "advapi32.dll" Alias "RegQueryValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByVal lpData As String, ByRef lpcbData As Integer) As Integer
     Public Declare Function RegEnumKey Lib "advapi32.dll" Alias "RegEnumKeyA" (ByVal hKey As Integer, ByVal dwIndex As Integer, ByVal lpName As String, ByVal cbName As Integer) As Integer
     Public Declare Function RegEnumKeyEx Lib "advapi32.dll" Alias "RegEnumKeyExA" (ByVal hKey As Integer, ByVal dwIndex As Integer, ByVal lpName As String, ByRef lpcbName As Integer, ByVal lpReserved As Integer, ByVal lpClass As String, ByRef lpcbClass As Integer, ByRef lpftLastWriteTime As FILETIME) As Integer
     Public Declare Function GetWindowsDirectory Lib "kernel32" Alias "GetWindowsDirectoryA" (ByVal lpBuffer As String, ByVal nSize As Integer) As Integer
@@ -211,7 +212,7 @@ ByVal dwData As Integer) As Integer
     Public Const KEY_ENUMERATE_SUB_KEYS = &H8
     Public Const KEY_NOTIFY = &H10
     Public Const KEY_CREATE_LINK = &H20
-    Public Const KEY_READ = True
+    Public Const KEY_READ = (STANDARD_RIGHTS_READ Or KEY_QUERY_VALUE Or KEY_ENUMERATE_SUB_KEYS Or KEY_NOTIFY) And (Not SYNCHRONIZE)
     Public Const KEY_WRITE = True
     Public Const KEY_EXECUTE = True
     Public Const KEY_ALL_ACCESS = True
@@ -241,6 +242,7 @@ ByVal dwData As Integer) As Integer
         Dim w As Short
         Dim v As Short
         Dim z1 As Short
+        Dim IniOpen As Boolean
         Dim objRef As Object
         Dim test As Object
         Dim Arraypath() As String
@@ -288,13 +290,13 @@ ByVal dwData As Integer) As Integer
                     'Eventually Key will become blank
                     r(w) = "software\ralbeto\camworks\" + x
                     t(w) = x
+                    ' w advances only for a matching subkey, so r and t stay packed from slot 1.
+                    w = w + 1
                 End If
             End If
-            ' w advances for every enumerated subkey, matched or not, so r and t keep the
-            ' enumeration position.
-            w = w + 1
         Loop While lRes = ERROR_SUCCESS
         RegCloseKey(lKey)
+        lKey = 0
 
         w = 1
         v = 1
@@ -305,11 +307,11 @@ ByVal dwData As Integer) As Integer
             If lRes <> ERROR_SUCCESS Then Exit Sub
             ' Both the "camworks" and the "CWDataPath" values are tried for each edition, so one
             ' edition can add up to two entries, one per folder that holds the editor.
-            lRes = RegQueryValueEx(lKey, "camworks", lNull, lCkey2, 0, lCMAXSKey2)
+            lRes = RegQueryValueExStr(lKey, "camworks", lNull, lCkey2, vbNullString, lCMAXSKey2)
             If lRes = ERROR_SUCCESS Then
                 ' The buffer is sized from the byte count left in lCMAXSKey2 by the query above.
                 lngRet = New String(Chr(0), lCMAXSKey2)
-                lRes = RegQueryValueEx(lKey, "camworks", lNull, lCkey2, lngRet, lCMAXSKey2)
+                lRes = RegQueryValueExStr(lKey, "camworks", lNull, lCkey2, lngRet, lCMAXSKey2)
                 'Trim the string
                 Part1 = Left(lngRet, lCMAXSKey2 - 1)
                 s(v) = Part1 & "machsim\mpseditor\mpseditor.exe"
@@ -317,7 +319,7 @@ ByVal dwData As Integer) As Integer
                 objRef = CreateObject("Scripting.FileSystemObject")
                 test = objRef.FileExists(s(v))
                 If test = True Then
-                    MPSVersion(z1) = t(v)
+                    MPSVersion(z1) = t(w)
                     MPSVersionPath(z1) = s(v)
                     MPSVersionHelpPath(z1) = u(v)
                     ' z1 advances only when the editor file exists, so MPSVersion, MPSVersionPath
@@ -327,10 +329,10 @@ ByVal dwData As Integer) As Integer
                 End If
                 v = v + 1
             End If
-            lRes = RegQueryValueEx(lKey, "CWDataPath", lNull, lCkey2, 0, lCMAXSKey2)
+            lRes = RegQueryValueExStr(lKey, "CWDataPath", lNull, lCkey2, vbNullString, lCMAXSKey2)
             If lRes = ERROR_SUCCESS Then
                 lngRet = New String(Chr(0), lCMAXSKey2)
-                lRes = RegQueryValueEx(lKey, "CWDataPath", lNull, lCkey2, lngRet, lCMAXSKey2)
+                lRes = RegQueryValueExStr(lKey, "CWDataPath", lNull, lCkey2, lngRet, lCMAXSKey2)
                 'Trim the string
                 Part1 = Left(lngRet, lCMAXSKey2 - 1)
                 s(v) = Part1 & "machsim\mpseditor\mpseditor.exe"
@@ -338,13 +340,15 @@ ByVal dwData As Integer) As Integer
                 objRef = CreateObject("Scripting.FileSystemObject")
                 test = objRef.FileExists(s(v))
                 If test = True Then
-                    MPSVersion(z1) = t(v)
+                    MPSVersion(z1) = t(w)
                     MPSVersionPath(z1) = s(v)
                     MPSVersionHelpPath(z1) = u(v)
                     z1 = z1 + 1
                 End If
                 v = v + 1
             End If
+            RegCloseKey(lKey)
+            lKey = 0
             w = w + 1
         Loop
         RegCloseKey(lKey)
@@ -360,11 +364,13 @@ ByVal dwData As Integer) As Integer
                 ' Uses file number 1. The file must hold at least four lines, otherwise LineInput
                 ' raises and the handler ends the sub with the MPS paths still empty.
                 FileOpen(1, Path, OpenMode.Input)
+                IniOpen = True
                 Arraypath(1) = LineInput(1)
                 Arraypath(2) = LineInput(1)
                 Arraypath(3) = LineInput(1)
                 Arraypath(4) = LineInput(1)
                 FileClose(1)
+                IniOpen = False
                 w = 0
                 If Arraypath(2) = "None" Then
                     MPSEditorPath = ""
@@ -401,6 +407,8 @@ ByVal dwData As Integer) As Integer
 ' error.
 ErrorTrap:
         Err.Clear()
+        If IniOpen Then FileClose(1)
+        If lKey <> 0 Then RegCloseKey(lKey)
 
     End Sub
 
@@ -429,6 +437,7 @@ ErrorTrap:
         Dim Part1 As String
         Dim v1 As Short
         Dim z1 As Short
+        Dim IniOpen As Boolean
         Dim objRef As Object
         Dim test As Object
         Dim Arraypath() As String
@@ -471,11 +480,12 @@ ErrorTrap:
                     'Eventually Key will become blank
                     r(v1) = "software\ralbeto\camworks\" + x
                     t(v1) = x
+                    v1 = v1 + 1
                 End If
             End If
-            v1 = v1 + 1
         Loop While lRes = ERROR_SUCCESS
         RegCloseKey(lKey)
+        lKey = 0
 
         v1 = 1
         z1 = 1
@@ -483,10 +493,10 @@ ErrorTrap:
         Do While r(v1) <> ""
             lRes = RegOpenKeyEx(HKEY_LOCAL_MACHINE, r(v1), 0, KEY_READ, lKey)
             If lRes <> ERROR_SUCCESS Then Exit Sub
-            lRes = RegQueryValueEx(lKey, "camworks", lNull, lCkey2, 0, lCMAXSKey2)
+            lRes = RegQueryValueExStr(lKey, "camworks", lNull, lCkey2, vbNullString, lCMAXSKey2)
             If lRes = ERROR_SUCCESS Then
                 lngRet = New String(Chr(0), lCMAXSKey2)
-                lRes = RegQueryValueEx(lKey, "camworks", lNull, lCkey2, lngRet, lCMAXSKey2)
+                lRes = RegQueryValueExStr(lKey, "camworks", lNull, lCkey2, lngRet, lCMAXSKey2)
                 'Trim the string
                 Part1 = Left(lngRet, lCMAXSKey2 - 1)
                 s(z1) = Part1 & "EDM\Posts\CWEdmEditPost.exe"
@@ -495,7 +505,7 @@ ErrorTrap:
                 objRef = CreateObject("Scripting.FileSystemObject")
                 test = objRef.FileExists(s(z1))
                 If test = True Then
-                    EDMVersion(aa) = t(z1)
+                    EDMVersion(aa) = t(v1)
                     EDMVersionPath(aa) = s(z1)
                     EDMVersionSetupPath(aa) = u(z1)
                     EDMVersionHelpPath(aa) = v(z1)
@@ -506,10 +516,10 @@ ErrorTrap:
                 End If
                 z1 = z1 + 1
             End If
-            lRes = RegQueryValueEx(lKey, "CWDataPath", lNull, lCkey2, 0, lCMAXSKey2)
+            lRes = RegQueryValueExStr(lKey, "CWDataPath", lNull, lCkey2, vbNullString, lCMAXSKey2)
             If lRes = ERROR_SUCCESS Then
                 lngRet = New String(Chr(0), lCMAXSKey2)
-                lRes = RegQueryValueEx(lKey, "CWDataPath", lNull, lCkey2, lngRet, lCMAXSKey2)
+                lRes = RegQueryValueExStr(lKey, "CWDataPath", lNull, lCkey2, lngRet, lCMAXSKey2)
                 'Trim the string
                 Part1 = Left(lngRet, lCMAXSKey2 - 1)
                 s(z1) = Part1 & "EDM\Posts\CWEdmEditPost.exe"
@@ -518,7 +528,7 @@ ErrorTrap:
                 objRef = CreateObject("Scripting.FileSystemObject")
                 test = objRef.FileExists(s(z1))
                 If test = True Then
-                    EDMVersion(aa) = t(z1)
+                    EDMVersion(aa) = t(v1)
                     EDMVersionPath(aa) = s(z1)
                     EDMVersionSetupPath(aa) = u(z1)
                     EDMVersionHelpPath(aa) = v(z1)
@@ -526,6 +536,8 @@ ErrorTrap:
                 End If
                 z1 = z1 + 1
             End If
+            RegCloseKey(lKey)
+            lKey = 0
             v1 = v1 + 1
         Loop
         RegCloseKey(lKey)
@@ -539,6 +551,7 @@ ErrorTrap:
                 ' Uses file number 1. The file must hold at least eight lines, otherwise LineInput
                 ' raises and the handler ends the sub with the EDM paths still empty.
                 FileOpen(1, Path, OpenMode.Input)
+                IniOpen = True
                 Arraypath(1) = LineInput(1)
                 Arraypath(2) = LineInput(1)
                 Arraypath(3) = LineInput(1)
@@ -548,6 +561,7 @@ ErrorTrap:
                 Arraypath(7) = LineInput(1)
                 Arraypath(8) = LineInput(1)
                 FileClose(1)
+                IniOpen = False
                 v1 = 0
                 If Arraypath(6) = "None" Then
                     EDMEditorPath = ""
@@ -567,7 +581,7 @@ ErrorTrap:
                             ' 18 characters raises an error and the handler ends the sub.
                             EDMEditorSetupPath = Left(EDMEditorPath, lCkey2 - 18)
                             EDMEditorSetupPath = EDMEditorSetupPath & "\CWEdmMachinesSetup.exe"
-                            EDMHelpPath = Left(EDMEditorPath, lCkey2 - 19)
+                            EDMHelpPath = Left(EDMEditorPath, lCkey2 - 17)
                             EDMHelpPath = EDMHelpPath & "CWEdmPostEditor.chm"
                             test = objRef.FileExists(EDMEditorPath)
                             If test = False Then EDMEditorPath = ""
@@ -586,6 +600,8 @@ ErrorTrap:
 ' error.
 ErrorTrap:
         Err.Clear()
+        If IniOpen Then FileClose(1)
+        If lKey <> 0 Then RegCloseKey(lKey)
 
     End Sub
 
@@ -596,7 +612,7 @@ ErrorTrap:
         Dim lngRet, Part1 As String
         On Error GoTo ErrorTrap '<-on error recovery
         Dim lngRes1 As Integer
-        lngType = ""
+        lngType = 0
         AdobePath = ""
         lngRes1 = RegOpenKeyEx(HKEY_CLASSES_ROOT, "acrobat\shell\open\command\", 0, KEY_READ, lngKeyHandle)
         If lngRes1 <> ERROR_SUCCESS Then
@@ -605,10 +621,10 @@ ErrorTrap:
         End If
         ' The default value of an open command key holds the command line used to open that file
         ' type.
-        lngRes1 = RegQueryValueEx(lngKeyHandle, "", lngCurrentKeyHandle, lngType, 0, lngRes)
+        lngRes1 = RegQueryValueExStr(lngKeyHandle, "", lngCurrentKeyHandle, lngType, vbNullString, lngRes)
         If lngRes1 = ERROR_SUCCESS Then
             lngRet = New String(Chr(0), lngRes)
-            lngRes1 = RegQueryValueEx(lngKeyHandle, "", lngCurrentKeyHandle, lngType, lngRet, lngRes)
+            lngRes1 = RegQueryValueExStr(lngKeyHandle, "", lngCurrentKeyHandle, lngType, lngRet, lngRes)
             'Trim the string
             Part1 = Left(lngRet, lngRes - 9)
             y = 1
