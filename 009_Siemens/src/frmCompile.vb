@@ -383,6 +383,7 @@ ExitThisLine:
         Dim LibName, Newpath, GotName As String
         Dim PtLength As Integer
         Dim X As Object
+        Dim Retried As Boolean
         GotName = ""
 Reopen:
         On Error GoTo Dialog_Error
@@ -434,7 +435,7 @@ Reopen:
             dlgRenameOpen.FileName = LibName
         End If
         dlgRenameOpen.FilterIndex = 1
-        dlgRenameOpen.ShowDialog()
+        If dlgRenameOpen.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         dlgRenameOpen.FileName = Replace(dlgRenameOpen.FileName, "/", "\")
         GotName = dlgRenameOpen.FileName
         If GotName <> "" Then
@@ -449,8 +450,9 @@ Reopen:
         Exit Sub
 Dialog_Error:
         ' Error 32755 is the cancel error of the old common dialog. Any other error runs the
-        ' routine again from Reopen.
-        If Err.Number = 32755 Then Exit Sub
+        ' routine again from Reopen once.
+        If Err.Number = 32755 Or Retried Then Exit Sub
+        Retried = True
         On Error GoTo 0
         On Error Resume Next
         Resume Reopen
@@ -1302,7 +1304,7 @@ ErrorFound:
             FileClose(1)
             If ErrX > 1 Then
                 Me.Hide()
-                Answer = MsgBox(CompileMsg(5), MsgBoxStyle.Information, CompileMsg(2))
+                Answer = MsgBox(CompileMsg(5), MsgBoxStyle.YesNo, CompileMsg(2))
                 If Answer = MsgBoxResult.Yes Then
                     DoneUp = Space(255)
                     k = GetWindowsDirectory(DoneUp, Len(DoneUp))
@@ -1354,12 +1356,14 @@ ErrorFound:
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()
         Exit Sub
-' A missing or unreadable error file shows CompileMsg(7) with its path, and execution then
-' continues at the statement after the failing one.
+' A missing or unreadable error file shows CompileMsg(7) with its path, and the check then
+' ends with the file closed and the form hidden.
 Compile_CheckPoint_Delta:
         If Compiler = "DOS" Then MsgBox(CompileMsg(7) & My.Application.Info.DirectoryPath & "\errors.txt", MsgBoxStyle.Information, CompileMsg(2))
         If Compiler = "Windows" Then MsgBox(CompileMsg(7) & My.Application.Info.DirectoryPath & "\loadfile.err", MsgBoxStyle.Information, CompileMsg(2))
-        Resume Next
+        FileClose(1)
+        Me.Hide()
+        Exit Sub
     End Sub
 
     ''' <summary>
@@ -1500,7 +1504,8 @@ Compile_CheckPoint_Charlie:
         Exit Sub
 
 ErrHandler:
-        Compiler = "Dos"
+        FileClose(1)
+        Compiler = "DOS"
         Exit Sub
     End Sub
 
@@ -1637,8 +1642,8 @@ ErrHandler:
         SafeFileName = ""
         PtLength = Len(PostPath)
         For x = 1 To PtLength
-            If VB.Right(PostPath, 1) = "\" Then Exit For
-            SafeFileName = VB.Left(PostPath, PtLength - x)
+            If Mid(PostPath, PtLength - x + 1, 1) = "\" Then Exit For
+            SafeFileName = VB.Right(PostPath, x)
         Next
 
         ' When the loop leaves SafeFileName empty, the name is taken from the text after the
@@ -1673,7 +1678,7 @@ ErrHandler:
                 DoDrive = DriveToColon & DirChars
             Else
                 CommandPath = Drive & DirectPath & DirChars
-                DoDrive = DirChars
+                DoDrive = DirectPath & DirChars
                 If Mid(DoDrive, 2, 1) <> ":" Then DoDrive = "?"
             End If
         End If
@@ -1741,8 +1746,8 @@ ErrHandler:
 
     ''' <summary>
     ''' Compiles without waiting. For DOS, comp.bat runs in a hidden window, and Shell returns at
-    ''' once. The counting loop of 6,550,000 steps is the only pause before the caller reads
-    ''' errors.txt.
+    ''' once. The routine then waits, keeping the window responsive, until that process ends
+    ''' before the caller reads errors.txt.
     ''' </summary>
     Public Sub Compile_Source_No_Wait()
         Dim success As Short
@@ -1792,9 +1797,17 @@ ErrHandler:
             Dim z As Integer
             RetVal = Shell(BatPath, 0)  ' Run program.
 
-            For z = 1 To 6550000
-                If z Mod 1000 = 0 Then lblCompile.Text = SaveSource
-            Next z
+            Dim BatProc As System.Diagnostics.Process = Nothing
+            Try
+                BatProc = System.Diagnostics.Process.GetProcessById(CInt(RetVal))
+            Catch
+            End Try
+            If Not BatProc Is Nothing Then
+                Do While Not BatProc.HasExited
+                    System.Windows.Forms.Application.DoEvents()
+                    System.Threading.Thread.Sleep(50)
+                Loop
+            End If
         End If
 
         If Compiler = "Windows" Then
