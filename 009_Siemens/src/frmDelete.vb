@@ -38,10 +38,10 @@ Friend Class frmDelete
 			Select Case MsgBox("Delete - " & FileNm & vbCrLf & vbCrLf & "Are You Sure?", vbOKCancel + vbExclamation, "Delete SRC File ")
 				' 1 is the OK result of the vbOKCancel box.
 				Case 1
-					Kill(FileNm)
-                    ' The handler is set only after the source file is gone, so only a failure
-                    ' deleting the .lib file, such as a missing one, jumps to Err2.
                     On Error GoTo Err2
+					Kill(FileNm)
+                    ' A failure deleting either file, such as a missing .lib file, jumps to
+                    ' Err2.
                     Kill(libFile)
 					' make the other things happen to refresh
 					filList.Refresh()
@@ -74,6 +74,7 @@ Err2:
 	End Sub
 	
 	Private Sub drvList_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles drvList.SelectedIndexChanged
+		If UCase(VB.Left(dirList.Path, 2)) <> UCase(VB.Left(drvList.Drive, 2)) Then dirList.Path = drvList.Drive
 		lblDir.Text = dirList.Path
 		filList.Path = dirList.Path
 	End Sub
@@ -106,8 +107,8 @@ Err2:
 			' kill the source file if its not a path control entry
 			Select Case MsgBox("Delete - " & FileNm & vbCrLf & vbCrLf & "Are You Sure?", vbOKCancel + vbExclamation, "Delete SRC File ")
 				Case 1
-					Kill(FileNm)
                     On Error GoTo Err2
+					Kill(FileNm)
                     Kill(libFile)
 					' make the other things happen to refresh
 					filList.Refresh()
