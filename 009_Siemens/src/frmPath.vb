@@ -10,6 +10,7 @@ Friend Class frmPath
 		Dim Ext As String
 		Dim tFile As String
 		Dim LenPath As Integer
+		Dim Retried As Boolean
 		strPlaceHolder = ""
 StartBrowse:
 		On Error GoTo errhand
@@ -69,8 +70,9 @@ StartBrowse:
 			dlgRenameOpen.FileName = tFile
 		End If
 		dlgRenameOpen.FilterIndex = 1
-		dlgRenameOpen.ShowDialog()
-		strPlaceHolder = dlgRenameOpen.FileName
+		If dlgRenameOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+			strPlaceHolder = dlgRenameOpen.FileName
+		End If
 		If strPlaceHolder <> "" Then
 			Dim Temp As String
 			' Keeps the first 9 characters of the typed line as its prefix and replaces the rest
@@ -82,9 +84,10 @@ StartBrowse:
 		End If
 		Exit Sub
 errhand: 
-		' Error 32755 leaves the browse, and any other error restarts from StartBrowse.
+		' Error 32755 leaves the browse, and any other error restarts from StartBrowse once.
 		If Err.Number = 32755 Then
-		Else
+		ElseIf Not Retried Then
+			Retried = True
 			On Error GoTo 0
 			On Error Resume Next
 			Resume StartBrowse
@@ -161,7 +164,7 @@ errhand:
 			End If
 		End While
 		' The first 14 characters of each language line are skipped.
-		Me.Text = Mid(LanguageLine, 15)
+		If VB.Left(LanguageLine, 6) = ":0521:" Then Me.Text = Mid(LanguageLine, 15)
 		LanguageLine = LineInput(1)
 		cmdRenameOK.Text = Mid(LanguageLine, 15)
 		LanguageLine = LineInput(1)
@@ -177,6 +180,7 @@ errhand:
 ErrorHandler:
 		' An unknown Preferences value leaves filename as the folder, so FileOpen fails and lands
 		' here. A missing marker fails at the next LineInput and also lands here.
+		FileClose(1)
 		MsgBox(LanguageLine, MsgBoxStyle.Information, Path)
 	End Sub
 
