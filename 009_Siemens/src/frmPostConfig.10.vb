@@ -191,10 +191,10 @@ Partial Friend Class frmPostConfig
 		' KeyData holds the modifier flags above bit 16, so integer division by &H10000 leaves
 		' only those flags. For example, Shift+Ctrl gives 3 and Alt alone gives 4.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Key codes 24 and 25 jump straight to the material default box so a value can be typed
+		' The Up and Down arrows jump straight to the material default box so a value can be typed
 		' right after ticking. Modifier keys are not checked, so the jump happens with or without
 		' them.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupMatDefault.Focus()
 		End If
 	End Sub
@@ -332,10 +332,10 @@ Partial Friend Class frmPostConfig
 		Else
 			cmdCode(114).Enabled = False
 		End If
-		' Entering the box also resets the default. When the box is ticked, a value typed into
-		' txtSetupProDefault becomes "1" again every time focus returns here.
+		' Entering the box also sets the default. When the box is ticked, an empty
+		' txtSetupProDefault becomes "1", and a value typed into it is kept.
 		If chkSetupProNum.CheckState Then
-			txtSetupProDefault.Text = "1"
+			If txtSetupProDefault.Text = "" Then txtSetupProDefault.Text = "1"
 		Else
 			txtSetupProDefault.Text = ""
 		End If
@@ -421,7 +421,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupProNum_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkSetupProNum.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupProDefault.Focus()
 		End If
 	End Sub
