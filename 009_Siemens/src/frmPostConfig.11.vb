@@ -111,14 +111,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Entering the checkbox runs the same code as a tick change, so tabbing or clicking into it
-	''' while ticked puts "100" back in txtStartSync and replaces anything typed there. The block is
-	''' then rebuilt with "100" as the default.
+	''' Entering the checkbox while ticked puts "100" in txtStartSync only when it is empty, so a
+	''' typed value is kept. The block is then rebuilt with the value in txtStartSync.
 	''' </summary>
 	Private Sub chkStartSync_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkStartSync.Enter
 		If Not chkStartSync.CheckState = 0 Then
 			cmdCode(121).Enabled = True
-			txtStartSync.Text = "100"
+			If txtStartSync.Text = "" Then txtStartSync.Text = "100"
 		Else
 			cmdCode(121).Enabled = False
 			txtStartSync.Text = ""
@@ -528,17 +527,17 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' As with chkStartSync_Enter, entering this box while ticked resets txtUPreset to "-10" and
-	''' rebuilds the setup block.
+	''' As with chkStartSync_Enter, entering this box while ticked puts "-10" in txtUPreset only
+	''' when it is empty, and rebuilds the setup block.
 	''' </summary>
 	Private Sub chkUPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkUPreset.Enter
 		If Not chkUPreset.CheckState = 0 Then
-			txtUPreset.Text = "-10"
+			If txtUPreset.Text = "" Then txtUPreset.Text = "-10"
 		Else
 			txtUPreset.Text = ""
 		End If
 		
-		' This is the same setup block, built again on entry with the value just set in
+		' This is the same setup block, built again on entry with the value in
 		' txtUPreset.
 		Setup = "*-----------------------------------" & vbCrLf
 		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
