@@ -114,14 +114,14 @@ Partial Friend Class frmPostConfig
 	
 	''' <summary>
 	''' Runs every time the W preset box gains focus, including when chkXPreset_KeyPress moves focus
-	''' here on Return. While the box is ticked, that puts "10" back into txtWPreset and rebuilds
-	''' the block with it.
+	''' here on Return. While the box is ticked and txtWPreset is empty, that puts "10" into it, then
+	''' rebuilds the block.
 	''' </summary>
 	Private Sub chkWPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkWPreset.Enter
 		' Same Boolean test as the CheckStateChanged handler, so an Indeterminate box is also
 		' treated as ticked here.
 		If chkWPreset.CheckState Then
-			txtWPreset.Text = "10"
+			If txtWPreset.Text = "" Then txtWPreset.Text = "10"
 		Else
 			txtWPreset.Text = ""
 		End If
@@ -316,12 +316,12 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Fires when the X preset box gains focus. While it is ticked, this resets txtXPreset to "10"
-	''' and rebuilds the block, replacing any typed value.
+	''' Fires when the X preset box gains focus. While it is ticked and txtXPreset is empty, this
+	''' puts "10" into it, then rebuilds the block, keeping any typed value.
 	''' </summary>
 	Private Sub chkXPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkXPreset.Enter
 		If chkXPreset.CheckState Then
-			txtXPreset.Text = "10"
+			If txtXPreset.Text = "" Then txtXPreset.Text = "10"
 		Else
 			txtXPreset.Text = ""
 		End If
