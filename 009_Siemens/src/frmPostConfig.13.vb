@@ -6,10 +6,10 @@ Partial Friend Class frmPostConfig
     ''' ticked attributes, not just the Z preset line.
     ''' </summary>
     Private Sub chkZPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkZPreset.Enter
-        ' The default is set before the block is built, so a ticked Z preset goes out as
-        ' ":ATTRLISTDEF=10".
+        ' The default is set before the block is built, so a ticked Z preset with no value goes
+        ' out as ":ATTRLISTDEF=10".
         If chkZPreset.CheckState <> 0 Then
-            txtZPreset.Text = "10"
+            If txtZPreset.Text = "" Then txtZPreset.Text = "10"
         Else
             txtZPreset.Text = ""
         End If
@@ -78,12 +78,12 @@ Partial Friend Class frmPostConfig
                 My.Computer.Clipboard.SetText(NonModal(Index) + txtCode.Text + ">")
             End If
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
-            ' Entries past row 14 of the second section group are kept in SavedSections. Every
+            ' Entries past row 15 of the second section group are kept in SavedSections. Every
             ' other section is stored in SectionNumber at the slot picked in
             ' lstSectionList_SelectedIndexChanged.
-            If optSection(2).Checked = True And lstSectionList.SelectedIndex > 14 Then
-                For a = 15 To 200
-                    i = a - 15
+            If optSection(2).Checked = True And lstSectionList.SelectedIndex > 15 Then
+                For a = 16 To 200
+                    i = a - 16
                     If lstSectionList.SelectedIndex = a Then SavedSections(i) = txtWindow.Text
                 Next
             Else
@@ -104,9 +104,9 @@ Partial Friend Class frmPostConfig
                 My.Computer.Clipboard.SetText("N<%:CALC_CHANGE_TOOL>")
             End If
             txtWindow.SelectedText = My.Computer.Clipboard.GetText()
-            If optSection(2).Checked = True And lstSectionList.SelectedIndex > 14 Then
-                For a = 15 To 200
-                    i = a - 15
+            If optSection(2).Checked = True And lstSectionList.SelectedIndex > 15 Then
+                For a = 16 To 200
+                    i = a - 16
                     If lstSectionList.SelectedIndex = a Then SavedSections(i) = txtWindow.Text
                 Next
             Else
@@ -125,9 +125,9 @@ Partial Friend Class frmPostConfig
             My.Computer.Clipboard.SetText(NonModal(Index))
         End If
         txtWindow.SelectedText = My.Computer.Clipboard.GetText()
-        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 14 Then
-            For a = 15 To 200
-                i = a - 15
+        If optSection(2).Checked = True And lstSectionList.SelectedIndex > 15 Then
+            For a = 16 To 200
+                i = a - 16
                 If lstSectionList.SelectedIndex = a Then SavedSections(i) = txtWindow.Text
             Next
         Else
@@ -312,6 +312,7 @@ Partial Friend Class frmPostConfig
 
         Exit Sub
 UnivINI:
+        FileClose(1)
         Preferences = "English"
         Load_Language()
         FileC = ""
