@@ -114,7 +114,7 @@ Loop2:
             'If the file already exists then a dialog box appears
             On Error GoTo Already_Exists
             Microsoft.VisualBasic.FileOpen(1, Path, OpenMode.Input)
-            Line = LineInput(1)
+            If Not EOF(1) Then Line = LineInput(1)
             FileClose(1)
             ANSW = MsgBox(Msg3 & Path & vbNewLine & vbNewLine & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, Msg13)
             ' Declining the overwrite goes back to the file dialog instead of leaving.
@@ -387,10 +387,12 @@ Already_Exists:
 Canceled: 
         Exit Sub
 Errs: 
-        ' Resume Next carries on after a failed write, so the remaining steps still run after the
-        ' message.
+        ' A failed read or write ends the save after the message, so no file is rewritten with
+        ' empty or partial content.
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Me.Cursor = Cursors.Default
+        Exit Sub
     End Sub
 
 	Public Sub mnuTurnContents_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuTurnContents.Click
