@@ -184,8 +184,8 @@ Partial Friend Class frmPostConfig
 
 
 	''' <summary>
-	''' Enter is handled for this box in both KeyDown and KeyPress, and the two send focus to
-	''' different controls: chkDate here, chkPartNumber in KeyPress.
+	''' Enter is handled for this box in both KeyDown and KeyPress, and both send focus to
+	''' chkDate.
 	''' </summary>
 	Private Sub txtDate_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDate.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
@@ -197,13 +197,13 @@ Partial Friend Class frmPostConfig
 
 
 	''' <summary>
-	''' Same Enter pattern as the other KeyPress handlers, but this one targets chkPartNumber. The
+	''' Same Enter pattern as the other KeyPress handlers; this one targets chkDate, as KeyDown does. The
 	''' character still passes through unless it is 0.
 	''' </summary>
 	Private Sub txtDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		If KeyAscii = 13 Then
-			chkPartNumber.Focus()
+			chkDate.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
