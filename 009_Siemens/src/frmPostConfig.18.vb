@@ -287,8 +287,7 @@ Partial Friend Class frmPostConfig
         SectionList(38) = "Radius Move"
         SectionList(39) = "Canned X Position"
         SectionList(40) = "Canned Z Position"
-        ' SectionList has no entry at 41, though SectionName(41) and NoCodeSectionName(41) do, so
-        ' code walking SectionList by index gets whatever 41 already held.
+        SectionList(41) = "Output Oper Comment"
         SectionList(42) = "Bar Feeder"
         SectionList(43) = "Tapping cycle"
         SectionList(44) = "System Tapping cycle"
