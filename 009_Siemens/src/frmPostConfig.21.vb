@@ -62,10 +62,9 @@ Retry:
 			SubPathSize = Len(txtLibrary.Text)
 			SavedLibraryPath = txtLibrary.Text
 			MasterLibrary = My.Application.Info.DirectoryPath & "\MasterLibraryFiles\"
-			' Removes as many trailing characters as the library name has, so this is only the
-			' folder when the library name has the same length as the file name in Path. For
-			' example "C:\P\A.SRC" with "A.LIB" gives "C:\P\".
-			LibraryPath = VB.Left(Path, OldSize - SubPathSize)
+			' The folder of Path, whatever the length of the library name. For example "C:\P\A.SRC"
+			' with "B1.LIB" gives "C:\P\".
+			LibraryPath = VB.Left(Path, InStrRev(Path, "\"))
 			NewPostLibPath = SavedLibraryPath
 			NewSavePostPath = Path
 			' NewPostLibPath and NewSavePostPath are set just before this call, and the LIBRARY
@@ -128,8 +127,8 @@ Retry:
 			Next i
 
 			FileOpen(1, Path, OpenMode.Output)
-			' Resume Next in this handler shows the message and then carries on with the next
-			' statement, so the save continues after a failed file step.
+			' This handler shows the message and ends the save, so no file is rewritten with empty
+			' or partial content after a failed file step.
 			On Error GoTo Err_Renamed
 			PrintLine(1, Post)
 			FileClose(1)
@@ -152,6 +151,10 @@ Retry:
 			Loop 
 			FileClose(1)
 			
+			FileOpen(1, Path, OpenMode.Output)
+			PrintLine(1, FinalText)
+			FileClose(1)
+			
 			LibraryPath = LibraryPath & txtLibrary.Text
 			TestString = "Yes"
 			FileOpen(1, LibraryPath, OpenMode.Input)
@@ -166,6 +169,7 @@ Retry:
 						SourceFile = LineInput(1)
 						If SourceFile = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
 							TestString = "Yes"
+							LibraryFilePath = LibraryFilePath & SourceFile & vbNewLine
 							Exit For
 						Else
 							LibraryFilePath = LibraryFilePath & SourceFile & vbNewLine
@@ -271,7 +275,7 @@ Retry:
 			Dim DirStringSize As Integer
 			Dim fiFile As FileInfo = New FileInfo(dlgSaveSave.FileName)
 			dirString = fiFile.DirectoryName
-			dirString = dirString & "\"
+			If VB.Right(dirString, 1) <> "\" Then dirString = dirString & "\"
 			DirStringSize = Len(dirString)
 			' Keeps only the file name. For example "C:\P\A.SRC" with dirString "C:\P\" gives
 			' "A.SRC", then "A.LIB".
@@ -308,7 +312,9 @@ Retry:
 				End If
 				Post = Post & "*" & vbNewLine
 				Post = Post & ":SECTION=" & MscSections(i) & vbNewLine
-				Post = Post & SavedSections(i)
+				If SavedSections(i) <> "None" & vbNewLine Then
+					Post = Post & SavedSections(i)
+				End If
 			Next i
 			
 			If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -382,6 +388,7 @@ Retry:
 						SourceFile = LineInput(1)
 						If SourceFile = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
 							TestString = "Yes"
+							LibraryFilePath = LibraryFilePath & SourceFile & vbNewLine
 							Exit For
 						Else
 							LibraryFilePath = LibraryFilePath & SourceFile & vbNewLine
@@ -435,11 +442,15 @@ Retry:
 		End If
 		
 Err_Exit: 
+		Me.Cursor = Cursors.Default
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Exit Sub
 		
 Err_Renamed: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
+		Me.Cursor = Cursors.Default
+		Exit Sub
 		
 	End Sub
 
