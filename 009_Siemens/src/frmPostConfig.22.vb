@@ -43,9 +43,9 @@ Partial Friend Class frmPostConfig
 				' fails and control jumps to L0 with no prompt.
 				On Error GoTo L0
 				FileOpen(1, Path, OpenMode.Input)
-				FileExist = LineInput(1)
+				If Not EOF(1) Then FileExist = LineInput(1)
 				FileClose(1)
-				k = MsgBox(Msg3 & Path & vbNewLine & vbNewLine & Msg33, vbQuestion + vbYesNo + vbCritical, Msg13)
+				k = MsgBox(Msg3 & Path & vbNewLine & vbNewLine & Msg33, vbQuestion + vbYesNo, Msg13)
 				If k = vbYes Then Exit Do
 			End If
 		Loop 
@@ -186,8 +186,9 @@ L0:
 				LibText = LibText & FileExist & vbNewLine
 				For q2 = 1 To 200
 					FileExist = LineInput(1)
-					' The call line is left out of LibText, and PauseFlag goes back to Yes.
+					' The call line is kept in LibText, and PauseFlag goes back to Yes.
 					If FileExist = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
+						LibText = LibText & FileExist & vbNewLine
 						PauseFlag = "Yes"
 						Exit For
 					End If
@@ -242,7 +243,9 @@ L1:
 		Exit Sub
 L2: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
+		Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
 	End Sub
 	
 	Sub CutFile()
