@@ -8,6 +8,7 @@ Partial Friend Class frmPostConfig
 	''' is closed before every reopen.
 	''' </summary>
 	Public Sub InsertHeader()
+		On Error GoTo PROC_ERR
 		
 		' These fill PostActual, IgnoredAttach and IgnoredSetup, which every comparison below
 		' reads. They must run before any pass.
@@ -40,6 +41,7 @@ Partial Friend Class frmPostConfig
 		Dim z2 As Short
 		Dim I As Object
 		Dim J As Integer
+		Dim AttrPending As Boolean
 		
 		Dim Right2 As String
 		Dim Right3 As String
@@ -412,7 +414,7 @@ Partial Friend Class frmPostConfig
 					PostNameCopy = Right3
 					z2 = Len(PostNameCopy) + 9
 					CharCount = Len(Section)
-					Right2 = Microsoft.VisualBasic.Right(Section, I)
+					Right2 = Mid(Section, Math.Max(InStrRev(Section, "\"), InStrRev(Section, "=")) + 1)
 					' The text written back begins with a separator comment line, and each line
 					' ends in CR LF.
 					Library = "*-----------------------------------" & Chr(13) & Chr(10)
@@ -426,7 +428,7 @@ Partial Friend Class frmPostConfig
 		If Library = "" Then
 			Library = "*-----------------------------------" & Chr(13) & Chr(10)
 			Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & Chr(13) & Chr(10)
-			txtLibrary.Text = ":LIBRARY=ZENRONEX6T.LIB"
+			txtLibrary.Text = "ZENRONEX6T.LIB"
 		End If
 		Call FileClose(1)
 		
@@ -459,13 +461,15 @@ Partial Friend Class frmPostConfig
 		
 		Do While Not EOF(1)
 			Section = LineInput(1)
-			' Only the first attachable block is read, up to :ATTREND. The inner loop has no
-			' end-of-file test, so a block without :ATTREND raises an error at the end of the
-			' file.
+			' Only the first attachable block is read, up to :ATTREND or the end of the file.
 			If Section = ":ATTRNAME=attachable" Then
 				Do
 					z1 = 0
-					Section = LineInput(1)
+					If Not AttrPending Then
+						If EOF(1) Then Exit Do
+						Section = LineInput(1)
+					End If
+					AttrPending = False
 					If Section = ":ATTREND" Then
 						Exit Do
 					ElseIf Mid(Section, 2, 9) = "ATTRLIST=" Then
@@ -485,11 +489,14 @@ Partial Friend Class frmPostConfig
 							'THIS IS A QUESTION NOT ON "IgnoredAttach"  Matrix so write it to the list
 							AttachQuestion = AttachQuestion & Section & Chr(13) & Chr(10)
 							'TO SEE THE PROMPT UNDERNEATH
+							If EOF(1) Then Exit Do
 							Section = LineInput(1)
-							' The line after a kept prompt is consumed either way. It is added
-							' only if it is the default line, and it is never tested for :ATTREND.
+							' The line after a kept prompt is added if it is the default line.
+							' Any other line is handled on the next pass of the loop.
 							If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
 								AttachQuestion = AttachQuestion & Section & Chr(13) & Chr(10)
+							Else
+								AttrPending = True
 							End If
 						End If
 					End If
@@ -753,7 +760,11 @@ Partial Friend Class frmPostConfig
 			If Section = ":ATTRNAME=setup" Then
 				Do
 					z1 = 0
-					Section = LineInput(1)
+					If Not AttrPending Then
+						If EOF(1) Then Exit Do
+						Section = LineInput(1)
+					End If
+					AttrPending = False
 					If Section = ":ATTREND" Then
 						Exit Do
 					ElseIf Mid(Section, 2, 9) = "ATTRLIST=" Then
@@ -771,9 +782,12 @@ Partial Friend Class frmPostConfig
 							'THIS IS A QUESTION NOT ON "IgnoredSetup"  Matrix so write it to the list
 							SetupQuestion = SetupQuestion & Section & Chr(13) & Chr(10)
 							'TO SEE THE PROMPT UNDERNEATH
+							If EOF(1) Then Exit Do
 							Section = LineInput(1)
 							If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
 								SetupQuestion = SetupQuestion & Section & Chr(13) & Chr(10)
+							Else
+								AttrPending = True
 							End If
 						End If
 					End If
