@@ -319,6 +319,7 @@ Partial Class frmPostConfig
         For i = 1 To 2 'Back then Fore
             If i = 1 Then Setting = BackRed
             If i = 2 Then Setting = ForeRed
+            ColorIndex = 0
             If Setting = "0" Then ColorIndex = 0
             If Setting = "1" Then ColorIndex = 1
             If Setting = "2" Then ColorIndex = 2
