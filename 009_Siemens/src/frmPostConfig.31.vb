@@ -203,10 +203,10 @@ Partial Friend Class frmPostConfig
 		On Error GoTo ERR1
 		MLength = Len(Path)
 		For X = 1 To MLength
-			If Strings.Right(Path, 1) = "\" Then
+			If Mid(Path, MLength - X + 1, 1) = "\" Then
 				Exit For
 			End If
-			FolderName = Strings.Left(Path, MLength - X)
+			FolderName = Strings.Right(Path, X)
 		Next X
 		If FolderName = "" Then
 			RLength = Len(CommandPath)
@@ -244,7 +244,7 @@ Partial Friend Class frmPostConfig
 				SearchTerm = Fnam & Rpath2
 			Else
 				CommandPath = RightPath & SourcePath & Rpath2
-				SearchTerm = Rpath2
+				SearchTerm = SourcePath & Rpath2
 				If Mid(SearchTerm, 2, 1) <> ":" Then
 					SearchTerm = "?"
 				End If
@@ -380,6 +380,7 @@ l0:
 		End If
 		Exit Sub
 ERR1: 
+		FileClose(1)
 		MsgBox(Err().Number, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "CheckSource")
 	End Sub
 	
@@ -417,11 +418,14 @@ l0:
 		Exit Sub
 ERR1: 
 		' Error 52 from Dir counts as a missing file and goes to the path prompt. Any other error
-		' leaves the routine without a message.
+		' is shown and stops the scan.
 		If Err().Number = 52 Then
 			Err().Clear()
 			FileEx = ""
 			GoTo l0
+		Else
+			BadPath = 2
+			MsgBox(Err().Number, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "FilesExist")
 		End If
 	End Sub
 End Class
