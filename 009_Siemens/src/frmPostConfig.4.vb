@@ -107,12 +107,12 @@ Partial Friend Class frmPostConfig
 	
 	''' <summary>
 	''' Entering the checkbox repeats the state-change work, so the output is refreshed on focus as
-	''' well as on a tick. This body must stay identical to chkCoord_CheckStateChanged, or the
-	''' output would depend on which event fired last.
+	''' well as on a tick, except that a ticked box fills only an empty txtCoord, so a typed value
+	''' is kept.
 	''' </summary>
 	Private Sub chkCoord_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCoord.Enter
 		If chkCoord.CheckState Then
-			txtCoord.Text = ".01"
+			If txtCoord.Text = "" Then txtCoord.Text = ".01"
 		Else
 			txtCoord.Text = ""
 		End If
@@ -308,13 +308,12 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Focusing the box repeats the state-change work, including clearing txtCustomerName. This
-	''' body must match chkCustomerName_CheckStateChanged.
+	''' Focusing the box repeats the state-change work, but clears txtCustomerName only while the
+	''' box is unticked, so a typed name is kept.
 	''' </summary>
 	Private Sub chkCustomerName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCustomerName.Enter
 		If chkCustomerName.CheckState Then
 			cmdCode(118).Enabled = True
-			txtCustomerName.Text = ""
 		Else
 			cmdCode(118).Enabled = False
 			txtCustomerName.Text = ""
@@ -401,12 +400,12 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Only the two Keys values tested below act here, and both move focus to txtCustomerName.
+	''' Up and Down move focus to txtCustomerName; Enter is left to KeyPress.
 	''' </summary>
 	Private Sub chkCustomerName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkCustomerName.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = System.Windows.Forms.Keys.FinalMode Or KeyCode = System.Windows.Forms.Keys.HanjaMode Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtCustomerName.Focus()
 		End If
 	End Sub
