@@ -3,8 +3,8 @@ Option Explicit On
 Partial Friend Class frmPostConfig
 	Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' This runs when the checkbox receives focus, not when its tick changes. It resets the program
-    ''' id default and rebuilds the whole setup block, so tabbing through the box discards any
+    ''' This runs when the checkbox receives focus, not when its tick changes. It fills an empty program
+    ''' id default and rebuilds the whole setup block, so tabbing through the box keeps any
     ''' edited default.
     ''' </summary>
     Private Sub chkProName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProName.Enter
@@ -14,11 +14,11 @@ Partial Friend Class frmPostConfig
         Else
             cmdCode(114).Enabled = False
         End If
-        ' Ticked writes "1" into txtProName and unticked clears it. Any value typed there is
-        ' replaced on every focus entry, and that value is what goes into the program id
+        ' Ticked writes "1" into an empty txtProName and unticked clears it. A value typed there is
+        ' kept on focus entry, and that value is what goes into the program id
         ' ATTRLISTDEF below.
         If chkProName.CheckState Then
-            txtProName.Text = "1"
+            If txtProName.Text = "" Then txtProName.Text = "1"
         Else
             txtProName.Text = ""
         End If
@@ -114,12 +114,12 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' KeyCode is the Keys value narrowed to Short. Only codes 24 and 25 move focus to txtProName.
+    ''' KeyCode is the Keys value narrowed to Short. Up and Down move focus to txtProName.
     ''' </summary>
     Private Sub chkProName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtProName.Focus()
         End If
     End Sub
@@ -298,13 +298,12 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' Same as the state-change handler, but it fires on focus. Tabbing into the checkbox also
-    ''' wipes the revision text and rebuilds the setup block.
+    ''' Like the state-change handler, but it fires on focus. Tabbing into the checkbox keeps a
+    ''' ticked revision text and rebuilds the setup block.
     ''' </summary>
     Private Sub chkRevision_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkRevision.Enter
         If chkRevision.CheckState Then
             cmdCode(125).Enabled = True
-            txtRevision.Text = ""
         Else
             cmdCode(125).Enabled = False
             txtRevision.Text = ""
