@@ -231,8 +231,8 @@ Friend Class frmPreferences
         FileName = My.Application.Info.DirectoryPath & "\univ.ini"
         ' Every reader and writer in this form uses file number 1, so each must close it before
         ' the next FileOpen(1, ...).
-        FileOpen(1, FileName, OpenMode.Output)
         On Error GoTo Err_cmdApply_Click
+        FileOpen(1, FileName, OpenMode.Output)
 
         ' The new CTL and master ATR paths are taken from the text boxes, not from Previous(1) and
         ' Previous(3).
@@ -273,11 +273,14 @@ Friend Class frmPreferences
         FileClose(1)
         GoTo Exit_cmdApply_Click
 
-' Resume Next carries on after the line that failed. The remaining lines are still attempted and
-' the cursor is reset at Exit_cmdApply_Click.
+' The error is reported, file number 1 is closed and the remaining lines are skipped. The cursor
+' is reset at Exit_cmdApply_Click.
 Err_cmdApply_Click: 
+        Message = Err.Description
+        Title = Me.Text
         MsgBox(Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly, Title)
-        Resume Next
+        FileClose(1)
+        Resume Exit_cmdApply_Click
 Exit_cmdApply_Click: 
         Me.Cursor = Cursors.Default
 
@@ -344,8 +347,8 @@ ErrorHandlerBrowse2:
     End Sub
 	
     ''' <summary>
-    ''' Writes the same lines as cmdApply_Click. After an error, Resume Next lets the body run on to
-    ''' the cursor reset and Exit Sub.
+    ''' Writes the same lines as cmdApply_Click. After an error, the handler reports it, closes file
+    ''' number 1 and resets the cursor.
     ''' </summary>
     Private Sub cmdSavePref_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSavePref.Click
         Dim I As Short
@@ -386,8 +389,8 @@ ErrorHandlerBrowse2:
         End If
 
         FileName = My.Application.Info.DirectoryPath & "\univ.ini"
-        FileOpen(1, FileName, OpenMode.Output)
         On Error GoTo Err_cmdSavePref_Click
+        FileOpen(1, FileName, OpenMode.Output)
 
         PrintLine(1, Preferences)
         PrintLine(1, Previous(0))
@@ -428,8 +431,12 @@ ErrorHandlerBrowse2:
         Exit Sub
 
 Err_cmdSavePref_Click: 
+        Message = Err.Description
+        Title = Me.Text
         MsgBox(Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly, Title)
-        Resume Next
+        FileClose(1)
+        Me.Cursor = Cursors.Default
+        Exit Sub
 
     End Sub
 	
@@ -488,7 +495,7 @@ Err_cmdSavePref_Click:
             ReturnTo = ""
             File1 = My.Application.Info.DirectoryPath & "\univ.ini"
             ' Any read failure jumps to Err_frmPreferences_Load, including a univ.ini with fewer
-            ' than 18 lines. That label only checks optEnglish, so the path, font and colour
+            ' than 18 lines. That label closes the file and checks optEnglish, so the path, font and colour
             ' controls keep whatever they already held.
             On Error GoTo Err_frmPreferences_Load
             FileOpen(1, File1, OpenMode.Input)
@@ -675,6 +682,7 @@ Err_cmdSavePref_Click:
             Exit Sub
 
 Err_frmPreferences_Load: 
+            FileClose(1)
             optEnglish.Checked = True
         End If
 
@@ -881,6 +889,7 @@ Err_frmPreferences_Load:
             Exit Sub
 
 Err_frmPreferences_GotFocus: 
+            FileClose(1)
             optEnglish.Checked = True
         End If
 
@@ -1093,6 +1102,7 @@ Err_frmPreferences_GotFocus:
             Exit Sub
 
 Err_frmPreferences_Load: 
+            FileClose(1)
             optEnglish.Checked = True
         End If
 
@@ -1383,8 +1393,8 @@ Err_frmPreferences_Load:
         Me.Cursor = Cursors.WaitCursor
 
         File1 = My.Application.Info.DirectoryPath & "\univ.ini"
-        FileOpen(1, File1, OpenMode.Output)
         On Error GoTo Err_SaveUnivINI
+        FileOpen(1, File1, OpenMode.Output)
 
         PrintLine(1, Previous(7))
         PrintLine(1, Previous(0))
@@ -1410,8 +1420,12 @@ Err_frmPreferences_Load:
         Exit Sub
 
 Err_SaveUnivINI: 
+        Message = Err.Description
+        Title = Me.Text
         MsgBox(Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly, Title)
-        Resume Next
+        FileClose(1)
+        Me.Cursor = Cursors.Default
+        Exit Sub
 
     End Sub
 	
