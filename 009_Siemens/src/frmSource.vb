@@ -19,9 +19,9 @@ Friend Class frmSource
 	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
 		
 		' Lowercased, so the path handed to frmPreferences is always in lower case.
-		BrowseDir = LCase(filList.Path & "\" & filList.FileName)
+		If txtFileName.Text <> "" Then
 		
-		If BrowseDir <> "" Then
+			BrowseDir = LCase(filList.Path & "\" & txtFileName.Text)
 			frmPreferences.lblMasterPath.Text = SaveMasterPath & " = " & BrowseDir
 			frmPreferences.txtEnterNewMaster.Text = BrowseDir
 			frmPreferences.txtEnterNewMaster.Refresh()
@@ -111,7 +111,10 @@ Friend Class frmSource
             End If
         Next
         ' Runs after the split so the drive comes from the new folder, for example "c:\".
-        drvList.Drive = VB.Left(dirList.Path, 3)
+        First2 = dirList.Path
+        drvList.Drive = VB.Left(First2, 3)
+        dirList.Path = First2
+        filList.Path = First2
         ' Set after the drive because the drive handler also writes lblDir. This shows the full
         ' stored path.
         lblDir.Text = BD
@@ -152,7 +155,10 @@ Friend Class frmSource
                 Exit For
             End If
         Next
-        drvList.Drive = VB.Left(dirList.Path, 3)
+        First2 = dirList.Path
+        drvList.Drive = VB.Left(First2, 3)
+        dirList.Path = First2
+        filList.Path = First2
         lblDir.Text = BD
         Load_Language()
         txtFileName.Focus()
@@ -193,7 +199,10 @@ Friend Class frmSource
                 Exit For
             End If
         Next
-        drvList.Drive = VB.Left(dirList.Path, 3)
+        First2 = dirList.Path
+        drvList.Drive = VB.Left(First2, 3)
+        dirList.Path = First2
+        filList.Path = First2
         lblDir.Text = BD
         Load_Language()
     End Sub
@@ -284,6 +293,7 @@ Friend Class frmSource
 		
 ' Also reached when a tag is missing, because LineInput past the end raises an error.
 Errproc: 
+		FileClose(1)
 		MsgBox(Buff, MsgBoxStyle.Information, MyDir)
 		
 	End Sub
