@@ -130,5 +130,6 @@ Friend Class frmBrowse
 		Exit Sub
 LoadLanguage_err: 
 		MsgBox(Temp, MsgBoxStyle.Information, FileName)
+		FileClose(1)
 	End Sub
 End Class
