@@ -7,7 +7,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtYSpindleDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtYSpindleDirection.Leave
 		
-		If txtYSpindleDirection.Text = "" Then txtYSpindleDirection.Text = "0.000000" : txtYSpindleDirection.Refresh()
+		If Not IsNumeric(txtYSpindleDirection.Text) Then txtYSpindleDirection.Text = "0.000000" : txtYSpindleDirection.Refresh()
 		If txtYSpindleDirection.Text <> "" Then txtYSpindleDirection.Text = FormatNumber(txtYSpindleDirection.Text, 6)
 		
 	End Sub
@@ -88,10 +88,9 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtZFirstRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtZFirstRotaryDirection.Leave
 		
-		' The default is set before formatting, so the second check always sees text; FormatNumber
-		' needs text that converts to a number, and a lone "-" or a second "." reaches it
-		' unchanged and raises InvalidCastException.
-		If txtZFirstRotaryDirection.Text = "" Then txtZFirstRotaryDirection.Text = "0.000000" : txtZFirstRotaryDirection.Refresh()
+		' The default replaces empty or non-numeric text before formatting, so the second check
+		' always sees text that FormatNumber can convert to a number.
+		If Not IsNumeric(txtZFirstRotaryDirection.Text) Then txtZFirstRotaryDirection.Text = "0.000000" : txtZFirstRotaryDirection.Refresh()
 		' Six decimals follow regional settings and may add group separators, so 1234.5 becomes
 		' "1,234.500000".
 		If txtZFirstRotaryDirection.Text <> "" Then txtZFirstRotaryDirection.Text = FormatNumber(txtZFirstRotaryDirection.Text, 6)
@@ -163,7 +162,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtZSecondRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtZSecondRotaryDirection.Leave
 		
-		If txtZSecondRotaryDirection.Text = "" Then txtZSecondRotaryDirection.Text = "0.000000" : txtZSecondRotaryDirection.Refresh()
+		If Not IsNumeric(txtZSecondRotaryDirection.Text) Then txtZSecondRotaryDirection.Text = "0.000000" : txtZSecondRotaryDirection.Refresh()
 		If txtZSecondRotaryDirection.Text <> "" Then txtZSecondRotaryDirection.Text = FormatNumber(txtZSecondRotaryDirection.Text, 6)
 		
 	End Sub
@@ -234,7 +233,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	Private Sub txtZSpindleDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtZSpindleDirection.Leave
 		
 		' Unlike the other direction fields, an empty Z spindle direction defaults to 1, not 0.
-		If txtZSpindleDirection.Text = "" Then txtZSpindleDirection.Text = "1.000000" : txtZSpindleDirection.Refresh()
+		If Not IsNumeric(txtZSpindleDirection.Text) Then txtZSpindleDirection.Text = "1.000000" : txtZSpindleDirection.Refresh()
 		If txtZSpindleDirection.Text <> "" Then txtZSpindleDirection.Text = FormatNumber(txtZSpindleDirection.Text, 6)
 		
 	End Sub
