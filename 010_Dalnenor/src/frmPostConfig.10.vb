@@ -107,7 +107,6 @@ Partial Friend Class frmPostConfig
 	Private Sub chkRevision_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkRevision.Enter
 		If chkRevision.CheckState Then
 			cmdCode(124).Enabled = True
-			txtRevision.Text = ""
 		Else
 			cmdCode(124).Enabled = False
 			txtRevision.Text = ""
@@ -184,7 +183,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 24) Or (KeyCode = 25) Then
+		If (KeyCode = 38) Or (KeyCode = 40) Then
 			txtRevision.Focus()
 		End If
 	End Sub
@@ -470,10 +469,8 @@ Partial Friend Class frmPostConfig
 	
 	
 	Private Sub chkSetupMat_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupMat.Enter
-		If chkSetupThick.CheckState Then
-			txtSetupThickDefault.Text = ".125"
-		Else
-			txtSetupThickDefault.Text = ""
+		If chkSetupMat.CheckState = System.Windows.Forms.CheckState.Unchecked Then
+			txtSetupMatDefault.Text = ""
 		End If
 		' Same setup block again. The list and its order must match the other builders.
 		Setup = "*-----------------------------------" & vbCrLf
@@ -548,7 +545,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 24) Or (KeyCode = 25) Then
+		If (KeyCode = 38) Or (KeyCode = 40) Then
 			txtSetupMatDefault.Focus()
 		End If
 	End Sub
