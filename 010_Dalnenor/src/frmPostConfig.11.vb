@@ -261,8 +261,8 @@ Partial Friend Class frmPostConfig
 		' a Short.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
-			' Key codes 24 and 25 send focus to the matching default box.
-			Case 24, 25
+			' The Up and Down arrow keys send focus to the matching default box.
+			Case 38, 40
 				txtSetupProDefault.Focus()
 		End Select
 	End Sub
@@ -281,7 +281,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	Private Sub chkSetupThick_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupThick.CheckStateChanged
 
-		' Checking, or even entering, this box overwrites any thickness typed into
+		' Checking this box overwrites any thickness typed into
 		' txtSetupThickDefault with ".125", and the block below is built from that reset value.
 		If chkSetupThick.CheckState Then
 			txtSetupThickDefault.Text = ".125"
@@ -385,11 +385,12 @@ Partial Friend Class frmPostConfig
 	End Sub
 	Private Sub chkSetupThick_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupThick.Enter
 
-		' Runs on every focus entry, so tabbing through resets the thickness default as well.
+		' Runs on every focus entry, so the thickness default is left as the user typed it.
+		Dim ThickDefault As Object
 		If chkSetupThick.CheckState Then
-			txtSetupThickDefault.Text = ".125"
+			ThickDefault = ".125"
 		Else
-			txtSetupThickDefault.Text = ""
+			ThickDefault = ""
 		End If
 
 
@@ -490,7 +491,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
-			Case 24, 25
+			Case 38, 40
 				txtSetupThickDefault.Focus()
 		End Select
 	End Sub
