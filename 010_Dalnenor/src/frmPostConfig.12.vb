@@ -320,13 +320,13 @@ Partial Friend Class frmPostConfig
 			End If
 			txtWindow.SelectedText = My.Computer.Clipboard.GetText()
 			' A saved section is used only when option 2 is checked and the list selection is past
-			' index 4. Otherwise the text goes to the current section slot.
-			If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 4 Then
-				' Matches the selected list index and stores the text under that index minus 9.
-				' For example, list index 12 goes to SavedSections(3). A selection above 200
-				' stores nothing.
-				For li_line = 5 To 200
-					lg_section = li_line - 9
+			' index 5. Otherwise the text goes to the current section slot.
+			If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 5 Then
+				' Matches the selected list index and stores the text under that index minus 6,
+				' the six fixed rows before the saved sections. For example, list index 9 goes to
+				' SavedSections(3). A selection above 200 stores nothing.
+				For li_line = 6 To 200
+					lg_section = li_line - 6
 					If lstSectionList.SelectedIndex = li_line Then SavedSections(lg_section) = txtWindow.Text
 				Next li_line
 			Else
@@ -347,9 +347,9 @@ Partial Friend Class frmPostConfig
 				' If neither option is checked, the clipboard keeps its previous text and that
 				' text is inserted.
 				txtWindow.SelectedText = My.Computer.Clipboard.GetText()
-				If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 4 Then
-					For li_line = 5 To 200
-						lg_section = li_line - 9
+				If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 5 Then
+					For li_line = 6 To 200
+						lg_section = li_line - 6
 						If lstSectionList.SelectedIndex = li_line Then SavedSections(lg_section) = txtWindow.Text
 					Next li_line
 				Else
@@ -366,9 +366,9 @@ Partial Friend Class frmPostConfig
 					My.Computer.Clipboard.SetText(NonModal(index))
 				End If
 				txtWindow.SelectedText = My.Computer.Clipboard.GetText()
-				If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 4 Then
-					For li_line = 5 To 200
-						lg_section = li_line - 9
+				If optSection.Item(2).Checked And lstSectionList.SelectedIndex > 5 Then
+					For li_line = 6 To 200
+						lg_section = li_line - 6
 						If lstSectionList.SelectedIndex = li_line Then SavedSections(lg_section) = txtWindow.Text
 					Next li_line
 				Else
