@@ -158,6 +158,7 @@ Partial Friend Class frmPostConfig
         STemp = ""
         Exit Sub
 Defaults:
+        FileClose(1)
         Preferences = "English"
         Load_Language()
         STemp = ""
@@ -430,16 +431,16 @@ Defaults:
         ' block may change nothing visible.
         If optProbing.Checked = False Then
             If optSection(2).Checked = True Then
-                ' Under optSection(2), rows from 9 upward bypass SectionCount and read MscSections
-                ' and SavedSections at SelectedIndex minus 9, so row 12 shows element 3. Rows 6 to
-                ' 8 have no mapping above and show whatever SectionCount last held. The loop only
-                ' matches rows 9 to 200, so a higher row leaves the label and text unchanged here.
-                If lstSectionList.SelectedIndex > 8 Then
+                ' Under optSection(2), rows from 6 upward (past the six fixed rows) bypass
+                ' SectionCount and read MscSections and SavedSections at SelectedIndex minus 6, so
+                ' row 9 shows element 3. The loop only matches rows 6 to 200, so a higher row
+                ' leaves the label and text unchanged here.
+                If lstSectionList.SelectedIndex > 5 Then
                     Dim x As Short
                     x = 0
-                    For cnt = 9 To 200
+                    For cnt = 6 To 200
                         If lstSectionList.SelectedIndex = cnt Then
-                            x = cnt - 9
+                            x = cnt - 6
                             lblSection.Text = Msg35 & ": " & MscSections(x)
                             txtWindow.Text = SavedSections(x)
                             Exit For
@@ -473,12 +474,12 @@ Defaults:
         Else
             If optCylindrical.Checked = False Then
                 If optSection(2).Checked = True Then
-                    If lstSectionList.SelectedIndex > 8 Then
+                    If lstSectionList.SelectedIndex > 5 Then
                         Dim x As Short
                         x = 0
-                        For cnt = 9 To 200
+                        For cnt = 6 To 200
                             If lstSectionList.SelectedIndex = cnt Then
-                                x = cnt - 9
+                                x = cnt - 6
                                 lblSection.Text = Msg35 & ": " & MscSections(x)
                                 txtWindow.Text = SavedSections(x)
                                 Exit For
@@ -506,12 +507,12 @@ Defaults:
 
             If optWorldCoordinates.Checked = False Then
                 If optSection(2).Checked = True Then
-                    If lstSectionList.SelectedIndex > 8 Then
+                    If lstSectionList.SelectedIndex > 5 Then
                         Dim x As Short
                         x = 0
-                        For cnt = 9 To 200
+                        For cnt = 6 To 200
                             If lstSectionList.SelectedIndex = cnt Then
-                                x = cnt - 9
+                                x = cnt - 6
                                 lblSection.Text = Msg35 & ": " & MscSections(x)
                                 txtWindow.Text = SavedSections(x)
                                 Exit For
