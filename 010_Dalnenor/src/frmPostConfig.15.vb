@@ -67,6 +67,9 @@ GetLibPath:
 		FileClose(1)
 		
 Error_Renamed:
+		On Error GoTo -1
+		On Error GoTo UserBreak2
+		FileClose(1)
 		Me.Cursor = Cursors.WaitCursor
 		
 		Me.Text = Path ' Change Form's current File
@@ -108,9 +111,10 @@ Error_Renamed:
 		' originally within '\Library\'  now user's master library area. . .
 
 		Dim temp_savepost_leng As Integer
-		Dim dirName As String = New System.IO.FileInfo(dlgSaveAsSave.FileName).DirectoryName & "\" 'add the backslash
+		Dim dirName As String = New System.IO.FileInfo(dlgSaveAsSave.FileName).DirectoryName
+		If Microsoft.VisualBasic.Right(dirName, 1) <> "\" Then dirName = dirName & "\" 'add the backslash
 		temp_savepost_leng = Len(dirName)
-		' DirectoryName has no trailing backslash, hence the one added above. For
+		' DirectoryName has no trailing backslash except at a drive root, hence the one added above. For
 		' "C:\Posts\Mill.SRC" the directory part is 9 characters, leaving "Mill.SRC", which
 		' becomes "Mill.LIB".
 		NewPostLibPath = Microsoft.VisualBasic.Right(dlgSaveAsSave.FileName, Lengthen - temp_savepost_leng)
@@ -348,7 +352,7 @@ Error_Renamed:
 						If EOF(1) Then Exit For
 					Next l
 					
-					If EOF(1) Then Exit Do
+					If StartOpC = "No" Then Continue Do
 				End If
 				AttributeList = AttributeList & b & vbCrLf
 			End If
@@ -368,12 +372,12 @@ Error_Renamed:
 		
 		
 		AttributeList = ""
-		t = AttrPath
+		t = WholePathNoLib
 		FileOpen(1, t, OpenMode.Input)
 		Do While EOF(1) = False
 			b = LineInput(1)
-			' Same rebuild for the B axis from the rotation text boxes. This pass reads AttrPath
-			' and overwrites the library file written above.
+			' Same rebuild for the B axis from the rotation text boxes. This pass reads the library
+			' file written above and rewrites it.
 			If b = ":ATTRNAME=B" Then
 				AttributeList = AttributeList & b & vbCrLf
 				AttributeList = AttributeList & ":ATTRTYPE=POST" & vbCrLf
