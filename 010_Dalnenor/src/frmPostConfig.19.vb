@@ -575,5 +575,6 @@ Partial Friend Class frmPostConfig
 			Machine = Machine & ":ATTRUSED=1" & vbCrLf
 			Machine = Machine & ":ATTREND" & vbCrLf
 		End If
+		txtMachCode.Text = Machine
 	End Sub
 End Class
