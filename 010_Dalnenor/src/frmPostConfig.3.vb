@@ -84,7 +84,7 @@ Partial Friend Class frmPostConfig
         barFile6.Name = "barFile6"
         barFile6.Size = New System.Drawing.Size(184, 6)
         mnuExit.Name = "mnuExit"
-        mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+        mnuExit.ShortcutKeys = System.Windows.Forms.Keys.None
         mnuExit.Size = New System.Drawing.Size(187, 22)
         mnuExit.Text = "E&xit"
         barFile7.Name = "barFile7"
