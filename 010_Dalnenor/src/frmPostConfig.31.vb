@@ -295,9 +295,9 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub txtMMisc_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtMMisc.Leave
 		Dim Index As Short = txtMMisc.GetIndex(eventSender)
-		' Leaving index 2 sends focus on to optIpm. Leaving index 1 lets focus go where the user
-		' sent it.
-		If Index = 2 Then
+		' Leaving index 2 sends focus on to optIpm unless focus is going to index 1. Leaving
+		' index 1 lets focus go where the user sent it.
+		If Index = 2 And Not txtMMisc(1).Focused Then
 			optIpm.Focus()
 		End If
 	End Sub
@@ -492,7 +492,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Same setup block as the other two TextChanged handlers, but its list ends at revision.
+	''' Same setup block as the other two TextChanged handlers, including head length and max arc dev.
 	''' </summary>
 	Private Sub txtPartNumber_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtPartNumber.TextChanged
 		
@@ -552,9 +552,17 @@ Partial Friend Class frmPostConfig
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		
-		' This handler stops after revision, so head length and max arc dev are left out of
-		' txtSetupCode when the part number was the last of the three fields to change. The
-		' operation-number and part-name handlers include them.
+		If chkHeadLength.CheckState Then
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
+		End If
+		If chkMaxArcDeviation.CheckState Then
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
+		End If
+		
+		' Like the operation-number and part-name handlers, this one includes head length and
+		' max arc dev.
 		Setup = Setup & ":ATTRUSED=1" & vbCrLf
 		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
 		Setup = Setup & ":ATTREND" & vbCrLf
