@@ -73,8 +73,8 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRSEL=N" & vbCrLf
 		Machine = Machine & ":ATTRINLEN=10" & vbCrLf
 		Machine = Machine & ":ATTRSHORT=Traverse Rate" & vbCrLf
-		' The traverse text is read when focus arrives. Anything typed afterwards reaches Machine
-		' only on the next Enter. For example, "400" here gives the line ":ATTRDEFAULT=400".
+		' The traverse text is read when focus arrives and again when it leaves, so anything typed
+		' reaches Machine. For example, "400" here gives the line ":ATTRDEFAULT=400".
 		Machine = Machine & ":ATTRDEFAULT=" & txtTraverse.Text & vbCrLf
 		Machine = Machine & ":ATTREND" & vbCrLf
 		
@@ -249,6 +249,7 @@ Partial Friend Class frmPostConfig
 	''' field.
 	''' </summary>
 	Private Sub txtTraverse_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtTraverse.Leave
+		txtTraverse_Enter(eventSender, eventArgs)
 		txtMachineName.Focus()
 	End Sub
 End Class
