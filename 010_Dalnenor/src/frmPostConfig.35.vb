@@ -319,17 +319,17 @@ Friend Partial Class frmPostConfig
 
         If chkLibraryVersion.CheckState = 1 Then
             Machine = Machine & "*-----------------------------------" & vbNewLine
-            Machine = Machine & ":ATTRNAME=VERSION DATE" & vbNewLine
+            Machine = Machine & ":ATTRNAME=LIBRARY VERSION" & vbNewLine
             Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
             Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbNewLine
             Machine = Machine & ":ATTRSEL=N" & vbNewLine
             Machine = Machine & ":ATTRINLEN=30" & vbNewLine
-            Machine = Machine & ":ATTRSHORT=Version Date" & vbNewLine
+            Machine = Machine & ":ATTRSHORT=Library Version" & vbNewLine
 			
-            Machine = Machine & ":ATTRDEFAULT=7-12-2018" & vbNewLine
+            Machine = Machine & ":ATTRDEFAULT=" & txtLibraryVersion.Text & vbNewLine
             Machine = Machine & ":CODETYPE=FORMAT" & vbNewLine
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|VERSION|DATE=" & vbNewLine
-            Machine = Machine & ":VAR=VERSION DATE" & vbNewLine
+            Machine = Machine & ":WORD_ADDRESS_BEF=|(|LIBRARY|VERSION=" & vbNewLine
+            Machine = Machine & ":VAR=LIBRARY_VERSION" & vbNewLine
             Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbNewLine
             Machine = Machine & ":LEFT_PLACES=0" & vbNewLine
             Machine = Machine & ":RIGHT_PLACES=0" & vbNewLine
