@@ -292,10 +292,10 @@ Partial Class frmPostConfig
         ' previous section's slot.
         If optSection(2).Checked = True And lstSectionList.SelectedIndex > 5 Then 'This routine handles infrequently used sections.
             For x = 6 To 200
-                ' Each list position maps to a SavedSections slot nine lower; for example, list
-                ' position 12 is stored in SavedSections(3). Positions past 200 match no pass of
-                ' the loop and are not stored.
-                z = x - 9
+                ' Each list position maps to a SavedSections slot six lower, past the six fixed
+                ' rows; for example, list position 9 is stored in SavedSections(3). Positions past
+                ' 200 match no pass of the loop and are not stored.
+                z = x - 6
                 If lstSectionList.SelectedIndex = x Then SavedSections(z) = txtWindow.Text
             Next x
         Else
