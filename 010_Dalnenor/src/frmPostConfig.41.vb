@@ -53,6 +53,9 @@ LegalPath:
 		Buffer = LineInput(1)
 		FileClose(1)
 OpenError:
+		On Error GoTo -1
+		On Error GoTo CantBuild
+		FileClose(1)
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 		Me.Text = Path
 		LoadMachine()
@@ -350,7 +353,7 @@ OpenError:
 						SaveBuffer = SaveBuffer & Buffer & vbCrLf
 						If EOF(1) Then Exit For
 					Next
-					If EOF(1) Then Exit Do
+					If FindCalcStopCode = "No" Then Continue Do
 				End If
 				SaveBuffer = SaveBuffer & Buffer & vbCrLf
 			End If
@@ -368,7 +371,7 @@ OpenError:
 		FileClose(1)
 
 		SaveBuffer = ""
-		NewPost = SearchFileLoad
+		NewPost = OldPost
 		FileOpen(1, NewPost, OpenMode.Input)
 		Do Until EOF(1)
 			Buffer = LineInput(1)
@@ -476,10 +479,12 @@ OpenError:
 		Exit Sub
 CantLoad:
 		Exit Sub
-' Shows the message, then Resume Next carries on after the statement that failed.
+' Shows the message, closes the file and stops the save.
 CantBuild:
 		MsgBox(Msg1, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal + MsgBoxStyle.OKOnly, Msg11)
-		Resume Next
+		FileClose(1)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
 	End Sub
 
 
@@ -499,7 +504,7 @@ CantBuild:
 
 		'copy current text
 		My.Computer.Clipboard.Clear()
-		My.Computer.Clipboard.SetText(txtWindow.SelectedText)
+		If txtWindow.SelectedText <> "" Then My.Computer.Clipboard.SetText(txtWindow.SelectedText)
 
 		txtWindow.SelectedText = ""
 		' Stores the edited window back in the current section so a later save writes it.
