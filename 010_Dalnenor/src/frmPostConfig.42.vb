@@ -968,11 +968,10 @@ Partial Friend Class frmPostConfig
                     TempLength = Len(TempFileName) + 9
 
                     CharCount = Len(Section)
-                    ' The library name is taken as the last TempCount characters of the :LIBRARY
-                    ' line, which is as many characters as the post file name has. For example,
-                    ' post file MILL1.SRC (9 characters) with ":LIBRARY=ABCDE.LIB" gives
-                    ' "ABCDE.LIB".
-                    _Library = VB.Right(Section, TempCount)
+                    ' The library name is taken as the file name after the "=" and any folder of the
+                    ' :LIBRARY line. For example, ":LIBRARY=.\ABCDE.LIB" gives "ABCDE.LIB".
+                    _Library = Mid(Section, InStr(Section, "=") + 1)
+                    _Library = Mid(_Library, InStrRev(_Library, "\") + 1)
 
                     Library = "*-----------------------------------" & vbCrLf
                     ' The library is written with the post file's folder in front, so it is looked
@@ -1041,12 +1040,14 @@ Partial Friend Class frmPostConfig
 						If AttachValid = 1 Then
 							AttachQuestion = AttachQuestion & Section & vbCrLf
 							' The line after a kept entry is always consumed and is appended only
-							' when it is an ATTRLISTDEF line. If that line is ":ATTREND", it is
-							' not seen as the end of the block and reading continues past it.
+							' when it is an ATTRLISTDEF line. If that line is ":ATTREND", it ends
+							' the block.
 							Section = LineInput(1)
 							''UPGRADE_WARNING: Mid has been changed to behave as its VB6 equivalent. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="92AFF2BF-D34D-404F-ABC0-0B56EC8D94BC"'
 							If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
 								AttachQuestion = AttachQuestion & Section & vbCrLf
+							ElseIf Section = ":ATTREND" Then
+								Exit Do
 							End If
 						End If
 					End If
