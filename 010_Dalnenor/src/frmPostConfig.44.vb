@@ -35,6 +35,7 @@ Partial Friend Class frmPostConfig
 		BackBore = ""
 		FineBore = ""
 		GunDrill = ""
+		MillOperSetup = ""
 
 		' Each section gets its own pass from the top of the file, so the order of sections in the
 		' post file does not matter.
@@ -63,8 +64,9 @@ Partial Friend Class frmPostConfig
 				' a late :OPEREND, are read by the outer loop, which only tests for the header. So
 				' they are neither ticked nor collected.
 				For count = 1 To 10
-					' There is no EOF test inside this loop. If the file ends fewer than ten lines
-					' after the header with no :OPEREND, LineInput raises an end-of-file error.
+					' If the file ends fewer than ten lines after the header with no :OPEREND, the
+					' pass ends there as if the section had closed.
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					' Exit Do leaves the outer file loop, not only the For, so the first section
@@ -125,6 +127,7 @@ Partial Friend Class frmPostConfig
 				chkSpotDrill(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -169,6 +172,7 @@ Partial Friend Class frmPostConfig
 				chkPeckDrill(4).CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkPeckDrill(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -212,6 +216,7 @@ Partial Friend Class frmPostConfig
 				chkTap(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -254,6 +259,7 @@ Partial Friend Class frmPostConfig
 				chkBore(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -295,6 +301,7 @@ Partial Friend Class frmPostConfig
 				chkSpeedPeck(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -336,6 +343,7 @@ Partial Friend Class frmPostConfig
 				chkVarPeck(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -379,6 +387,7 @@ Partial Friend Class frmPostConfig
 				chkRevTap(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -421,6 +430,7 @@ Partial Friend Class frmPostConfig
 				chkReam(5).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -464,6 +474,7 @@ Partial Friend Class frmPostConfig
 				chkReamDwell(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -508,6 +519,7 @@ Partial Friend Class frmPostConfig
 				chkBoreDwell(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -552,6 +564,7 @@ Partial Friend Class frmPostConfig
 				chkBackBore(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -599,6 +612,7 @@ Partial Friend Class frmPostConfig
 				chkFineBore(6).CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -644,6 +658,7 @@ Partial Friend Class frmPostConfig
 				chkGunYToolChangePos.CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
@@ -690,6 +705,7 @@ Partial Friend Class frmPostConfig
 				chkMillOperCoolant.CheckState = System.Windows.Forms.CheckState.Unchecked
 
 				For count = 1 To 10
+					If EOF(1) Then Exit Do
 					Section = LineInput(1)
 
 					If Section = ":OPEREND" Then Exit Do
