@@ -292,10 +292,12 @@ Partial Friend Class frmPostConfig
             ' A first line that matches no known header ends the open silently.
             Exit Do
 Ouch:
-            ' Resume Next continues with the statement after the one that failed, so parsing goes
-            ' on with whatever values were already read.
+            ' A failed read closes the file and ends the open, so parsing does not go on past
+            ' the line that failed.
             MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-            Resume Next
+            FileClose(1)
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            Exit Do
 SkipOut:
         Loop
 
@@ -455,7 +457,7 @@ OuchFile:
 		' Make the recent file list visible
 		For ix = 0 To 3
 			' Slots still holding "File" stay hidden.
-			If mfilename(ix) <> "File" Then
+			If mfilename(ix) <> "File" AndAlso mfilename(ix) <> "" Then
 				mnuFileArray(ix).Text = mfilename(ix)
 				mnuFileArray(ix).Visible = True
 				barFile7.Visible = True
