@@ -553,10 +553,8 @@ Partial Friend Class frmPostConfig
 
 	Private Sub chkCoord_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCoord.Enter
 
-		' Entering the box also resets txtCoord, even without a state change.
-		If chkCoord.CheckState Then
-			txtCoord.Text = ".01"
-		Else
+		' Entering the box empties txtCoord only when unchecked; a chord length typed earlier is kept.
+		If chkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtCoord.Text = ""
 		End If
 
@@ -638,7 +636,7 @@ Partial Friend Class frmPostConfig
 		' 4, and Shift+Control 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		' Only these two key codes move focus to the chord length box.
-		If KeyCode = System.Windows.Forms.Keys.FinalMode Or KeyCode = System.Windows.Forms.Keys.HanjaMode Then
+		If KeyCode = System.Windows.Forms.Keys.Return Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtCoord.Focus()
 		End If
 	End Sub
