@@ -107,7 +107,7 @@ Partial Friend Class frmPostConfig
             txtHeaderCode.Text = ":ALLOW_GUN_DRILLING" & "=TRUE"
             fraGunDrilling.Enabled = True
             chkGunLongCode.Enabled = True
-            chkGunCoolant.Enabled = False
+            chkGunCoolant.Enabled = True
             chkGunDrillingCannedCycles.Enabled = True
             ' GunDrillingCoolant is 1 while chkCoolantGunDrilling is unticked.
             If GunDrillingCoolant = 1 Then
