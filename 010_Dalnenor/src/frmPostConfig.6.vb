@@ -82,6 +82,14 @@ Partial Friend Class frmPostConfig
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
+		If chkHeadLength.CheckState Then
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
+		End If
+		If chkMaxArcDeviation.CheckState Then
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
+		End If
 		' These three closing lines are written whatever is checked, and ATTREND ends the block.
 		Setup = Setup & ":ATTRUSED=1" & vbCrLf
 		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
@@ -93,13 +101,12 @@ Partial Friend Class frmPostConfig
 	
 	''' <summary>
 	''' Runs when the box receives focus, so the preview matches the current boxes even before
-	''' anything is toggled. Entering the box also clears any company name already typed.
+	''' anything is toggled. A company name already typed is kept while the box is checked.
 	''' </summary>
 	Private Sub chkCustomerName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCustomerName.Enter
 		
 		If chkCustomerName.CheckState Then
 			cmdCode(118).Enabled = True
-			txtCustomerName.Text = ""
 		Else
 			cmdCode(118).Enabled = False
 			txtCustomerName.Text = ""
@@ -175,7 +182,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Key codes 24 and 25 send focus from the box to its text box. Any other key is left to the
+	''' The Up and Down arrow keys send focus from the box to its text box. Any other key is left to the
 	''' box.
 	''' </summary>
 	Private Sub chkCustomerName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkCustomerName.KeyDown
@@ -185,7 +192,7 @@ Partial Friend Class frmPostConfig
 		' &H30000 \ &H10000 = 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 24) Or (KeyCode = 25) Then
+		If (KeyCode = 38) Or (KeyCode = 40) Then
 			txtCustomerName.Focus()
 		End If
 		
@@ -295,14 +302,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Entering the date box clears any date already typed and rebuilds the block so the preview is
-	''' current.
+	''' Entering the date box keeps a date already typed while checked and rebuilds the block so the
+	''' preview is current.
 	''' </summary>
 	Private Sub chkDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.Enter
 		
 		If chkDate.CheckState Then
 			cmdCode(121).Enabled = True
-			txtDate.Text = ""
 		Else
 			cmdCode(121).Enabled = False
 			txtDate.Text = ""
@@ -378,13 +384,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Key codes 24 and 25 send focus to the date text box.
+	''' The Up and Down arrow keys send focus to the date text box.
 	''' </summary>
 	Private Sub chkDate_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkDate.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 24) Or (KeyCode = 25) Then
+		If (KeyCode = 38) Or (KeyCode = 40) Then
 			txtDate.Focus()
 		End If
 		
