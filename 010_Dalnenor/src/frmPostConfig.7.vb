@@ -532,11 +532,9 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
     Private Sub chkOperationNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOperationNumber.Enter
-		' Entering the box runs the same reset as a check change, so tabbing into it also puts 1
-		' back into txtOperationNumber when it is checked. Keep both handlers in step.
+		' Entering the box keeps an operation number already typed while it is checked.
 		If chkOperationNumber.CheckState <> 0 Then
 			cmdCode(120).Enabled = True
-			txtOperationNumber.Text = "1"
 		Else
 			cmdCode(120).Enabled = False
 			txtOperationNumber.Text = ""
@@ -613,9 +611,9 @@ Partial Friend Class frmPostConfig
 	Private Sub chkOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkOperationNumber.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' KeyCode 24 or 25 sends focus to the operation number text box. Other keys are left to
+		' The Up or Down arrow key sends focus to the operation number text box. Other keys are left to
 		' the default handling.
-		If KeyCode = 24 Or KeyCode = 25 Then txtOperationNumber.Focus()
+		If KeyCode = 38 Or KeyCode = 40 Then txtOperationNumber.Focus()
 	End Sub
 	
     Private Sub chkOperationNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOperationNumber.KeyPress
@@ -658,6 +656,8 @@ Partial Friend Class frmPostConfig
 			AttachCW = AttachCW & ":OPERID=Post Program Stop" & vbCrLf
 			AttachCW = AttachCW & ":OPERLIST=tape output" & vbCrLf
 			AttachCW = AttachCW & ":OPEREND" & vbCrLf
+		Else 
+			AttachCW = ""
 		End If 
 		txtAttachCode.Text = AttachCW
 	End Sub
