@@ -166,14 +166,13 @@ Partial Friend Class frmPostConfig
     End Sub
 
     ''' <summary>
-    ''' This focus handler repeats the CheckStateChanged work. Merely tabbing onto the box therefore
-    ''' empties any programmer name already typed and rebuilds txtSetupCode.
+    ''' This focus handler repeats the CheckStateChanged work. Merely tabbing onto the box rebuilds
+    ''' txtSetupCode and keeps a programmer name already typed while the box is checked.
     ''' </summary>
     Private Sub chkProgrammer_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProgrammer.Enter
 
         If chkProgrammer.CheckState Then
             cmdCode.Item(119).Enabled = True
-            txtProgrammer.Text = ""
         Else
             cmdCode.Item(119).Enabled = False
             txtProgrammer.Text = ""
@@ -270,9 +269,9 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        ' Only KeyCode 24 or 25 sends focus to the text box; every other key goes to the
+        ' Only the Up or Down arrow key sends focus to the text box; every other key goes to the
         ' checkbox's normal handling.
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtProgrammer.Focus()
         End If
 
@@ -399,8 +398,8 @@ Partial Friend Class frmPostConfig
     End Sub
 
     ''' <summary>
-    ''' Entering the box also resets txtProName to "1" (or to empty when unchecked), which replaces
-    ''' any program id typed earlier.
+    ''' Entering the box empties txtProName only when unchecked; a program id typed earlier is kept
+    ''' while the box is checked.
     ''' </summary>
     Private Sub chkProName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProName.Enter
         If chkProName.CheckState Then
@@ -408,9 +407,7 @@ Partial Friend Class frmPostConfig
         Else
             cmdCode.Item(114).Enabled = False
         End If
-        If chkProName.CheckState Then
-            txtProName.Text = "1"
-        Else
+        If chkProName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             txtProName.Text = ""
         End If
 
@@ -503,7 +500,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtProName.Focus()
         End If
 
