@@ -274,7 +274,7 @@ Partial Friend Class frmPostConfig
 		SectionName(41) = "*" & vbCrLf & ":SECTION=BACK_BORING_CYCLE" & vbCrLf
 		SectionName(42) = "*" & vbCrLf & ":SECTION=BORE_DWELL_CYCLE" & vbCrLf
 		SectionName(43) = "*" & vbCrLf & ":SECTION=REAM_DWELL_CYCLE" & vbCrLf
-		SectionName(44) = "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECK_CYCLE" & vbCrLf
+		SectionName(44) = "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf
 		SectionName(45) = "*" & vbCrLf & ":SECTION=REVERSE_TAPPING_CYCLE" & vbCrLf
 		SectionName(46) = "*" & vbCrLf & ":SECTION=RIGID_REVERSE_TAPPING_CYCLE" & vbCrLf
 		SectionName(47) = "*" & vbCrLf & ":SECTION=FINE_BORING_CYCLE" & vbCrLf
