@@ -563,10 +563,10 @@ Partial Public Class frmPostConfig
 		For i = 1 To lngTemp
 			'pull off the path name character by character
 			' unless path ends in \
-			If Strings.Right(Path,1) = "\" Then Exit For
-			' i never exceeds lngTemp, so the length given to Left stays at zero or above and this
+			If Mid(Path, lngTemp - i + 1, 1) = "\" Then Exit For
+			' i never exceeds lngTemp, so the length given to Right stays within Path and this
 			' line cannot raise.
-			TempPath = Strings.Left(Path, lngTemp - i)
+			TempPath = Strings.Right(Path, i)
 		Next i
 		
 		'If an existing path, skip, otherwise strip path from command
@@ -624,10 +624,10 @@ Partial Public Class frmPostConfig
 				TempName = CName & ComName
 			Else
 				' A remainder with no backslash is a bare file name, so it is joined straight onto
-				' OldPath.
+				' OldPath, and is checked there.
 				CommandPath = CommName & OldPath & ComName
 				'put it back together
-				TempName = ComName
+				TempName = OldPath & ComName
 				If Mid(TempName, 2, 1) <> ":" Then
 					TempName = "?"
 				End If
