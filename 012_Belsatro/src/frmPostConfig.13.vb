@@ -19,11 +19,10 @@ Partial Public Class frmPostConfig
 OpenDialog:
 		dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
 		dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath
-		' A cancelled dialog leaves FileName empty; the open below then fails and this handler
-		' exits without a message.
-		On Error GoTo Cancel_Handler
+		' A cancelled dialog ends here; a source that cannot be opened shows Msg1.
+		On Error GoTo Open_Handler
 		dlgOpenOpen.FileName = ""
-		dlgOpenOpen.ShowDialog()
+		If dlgOpenOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
 		Path = dlgOpenOpen.FileName
 
@@ -82,7 +81,7 @@ OpenPost:
 				If Line1 = "*" & MillArray(I) Then
 					' For "C:\Posts\X.SRC" this gives "C:".
 					ToolAxesName = Microsoft.VisualBasic.Left(Path, 2)
-					On Error GoTo Err_Handler
+					On Error GoTo Post_Handler
 					' The launched program reads postinfo as three lines: NO_TEMPLATE, the source
 					' path, and the first two characters of that path.
 					FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Output)
@@ -109,7 +108,7 @@ OpenPost:
 			For I = 1 To 2
 				If Line1 = "*" & LatheArray(I) Then
 					ToolAxesName = Microsoft.VisualBasic.Left(Path, 2)
-					On Error GoTo Err_Handler
+					On Error GoTo Post_Handler
 					FileOpen(1, My.Application.Info.DirectoryPath & "\postinfo", OpenMode.Output)
 					PrintLine(1, "NO_TEMPLATE")
 					PrintLine(1, Path)
@@ -133,6 +132,15 @@ Err_Handler:
 		' Execution carries on after the failed statement, so a failed read leaves Line1 empty and
 		' the checks below run on it.
 		Resume Next
+
+Post_Handler:
+		FileClose(1)
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		Exit Sub
+
+Open_Handler:
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		Exit Sub
 	End Sub
 
 	Sub OpenKINFile()
@@ -175,6 +183,7 @@ Err_Handler:
 			FirstLoad = 1
 			KinFile = 1
 
+			On Error GoTo Kin_Handler
 			FileOpen(1, KinPath, OpenMode.Input)
 
 
@@ -396,29 +405,29 @@ Label3_9:
 			If Temp1 = "1" Then _optCoord_2.Checked = True
 
 
-			' Each direction is cut to its first eight characters, so "1.000000 * X" shows as
-			' "1.000000", but a negative value loses a digit: "-1.000000" becomes "-1.00000".
-			Temp1 = Microsoft.VisualBasic.Left(SpindleDir(1), 8)
+			' Each direction is cut to its first eight characters, or nine when it starts with a
+			' minus sign, so "1.000000 * X" shows as "1.000000" and "-1.000000" keeps all digits.
+			Temp1 = DirText(SpindleDir(1))
 			txtXSpindleDirection.Text = Temp1
-			Temp1 = Microsoft.VisualBasic.Left(SpindleDir(2), 8)
+			Temp1 = DirText(SpindleDir(2))
 			txtYSpindleDirection.Text = Temp1
-			Temp1 = Microsoft.VisualBasic.Left(SpindleDir(3), 8)
+			Temp1 = DirText(SpindleDir(3))
 			txtZSpindleDirection.Text = Temp1
 
 
-			Temp1 = Microsoft.VisualBasic.Left(FirstRotaryDir(1), 8)
+			Temp1 = DirText(FirstRotaryDir(1))
 			txtXFirstRotaryDirection.Text = Temp1
-			Temp1 = Microsoft.VisualBasic.Left(FirstRotaryDir(2), 8)
+			Temp1 = DirText(FirstRotaryDir(2))
 			txtYFirstRotaryDirection.Text = Temp1
-			Temp1 = Microsoft.VisualBasic.Left(FirstRotaryDir(3), 8)
+			Temp1 = DirText(FirstRotaryDir(3))
 			txtZFirstRotaryDirection.Text = Temp1
 
-			Temp1 = Microsoft.VisualBasic.Left(SecondRotaryDir(1), 8)
+			Temp1 = DirText(SecondRotaryDir(1))
 			txtXSecondRotaryDirection.Text = Temp1
-			Temp1 = Microsoft.VisualBasic.Left(SecondRotaryDir(2), 8)
+			Temp1 = DirText(SecondRotaryDir(2))
 			txtYSecondRotaryDirection.Text = Temp1
 
-			Temp1 = Microsoft.VisualBasic.Left(SecondRotaryDir(3), 8)
+			Temp1 = DirText(SecondRotaryDir(3))
 			txtZSecondRotaryDirection.Text = Temp1
 
 
@@ -469,5 +478,15 @@ Label3_9:
 			MachineSimulator = "TableTable"
 			cboMachSim.Items.Add(MachineSimulator)
 		End If
+		Exit Sub
+
+Kin_Handler:
+		FileClose(1)
+		Err.Raise(Err.Number)
 	End Sub
+
+	Private Function DirText(ByVal Value As String) As String
+		If Microsoft.VisualBasic.Left(Value, 1) = "-" Then Return Microsoft.VisualBasic.Left(Value, 9)
+		Return Microsoft.VisualBasic.Left(Value, 8)
+	End Function
 End Class
