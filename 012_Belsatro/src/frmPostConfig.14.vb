@@ -92,9 +92,9 @@ Partial Public Class frmPostConfig
 				' If a section is longer, the For ends and the outer Do resumes looking for the id
 				' header, so the rest of that section is skipped. If another matching header
 				' follows, its block is read and the boxes are reset again. If the file ends
-				' inside these 20 lines before :OPEREND, LineInput reads past the end and raises
-				' an error.
+				' inside these 20 lines before :OPEREND, the For ends there and so does the scan.
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					' Exit Do leaves the whole file scan, not just this For. Only the first
 					' LATHE_DRILLING section in the file is read, and any later section with the
@@ -192,6 +192,7 @@ Partial Public Class frmPostConfig
 				chkProfileXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -276,6 +277,7 @@ Partial Public Class frmPostConfig
                 chkRoughXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
 
                 For x = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
 
@@ -362,6 +364,7 @@ Partial Public Class frmPostConfig
 				chkGrooveXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -440,6 +443,7 @@ Partial Public Class frmPostConfig
 				chkThreadXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -518,6 +522,7 @@ Partial Public Class frmPostConfig
 				chkMiscXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -596,6 +601,7 @@ Partial Public Class frmPostConfig
 				chkCutoffXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -678,6 +684,7 @@ Partial Public Class frmPostConfig
 				chkBarXGuageLength.CheckState = System.Windows.Forms.CheckState.Unchecked
                 
 				For x = 1 To 20
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
                     
@@ -740,6 +747,7 @@ Partial Public Class frmPostConfig
                 ' each, including :OPEREND. The same Exit Do rule means only the first matching
                 ' section is read.
                 For x = 1 To 10
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
 
@@ -783,6 +791,7 @@ Partial Public Class frmPostConfig
 				' call.
 				fraSubSpindleOperations.Enabled = True
 				For x = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
 					' These options are matched against fixed :OPERLIST= text instead of
@@ -833,6 +842,7 @@ Partial Public Class frmPostConfig
 				fraMillTurnSetupOperations.Enabled = True
                 
 				For x = 1 To 10
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then Exit Do
 					' The same whole-line rule applies here, so the setup "work coord" and "sub
@@ -857,7 +867,9 @@ Partial Public Class frmPostConfig
 		Loop 
 		FileClose(1)
 
-        ' No boxes are reset before this scan, so the stop flags are only ever turned on here.
+        ' Both stop boxes are reset before this scan, so they are checked only when the header is found.
+        chkProgramStop.CheckState = System.Windows.Forms.CheckState.Unchecked
+        chkOptionalStop.CheckState = System.Windows.Forms.CheckState.Unchecked
         FileOpen(1, PostName, OpenMode.Input)
 		Do While EOF(1) = False
             Section = LineInput(1)
@@ -866,9 +878,8 @@ Partial Public Class frmPostConfig
             ' Program Stop". This makes the test a prefix match, so any text after the id still
             ' counts. A shorter line is returned whole and simply fails to match.
             If Microsoft.VisualBasic.Left(Section, 25) = ":OPERID=Post Program Stop" Then
-                ' Both stop boxes are set together from the one header. Neither is cleared
-                ' anywhere in this method, so if the header is absent they keep whatever state
-                ' they had before the call.
+                ' Both stop boxes are set together from the one header. If the header is absent
+                ' they stay unchecked from the reset before the scan.
                 chkProgramStop.CheckState = System.Windows.Forms.CheckState.Checked
                 chkOptionalStop.CheckState = System.Windows.Forms.CheckState.Checked
                 ' Scanning stops at the first matching header, and nothing after it is read.
