@@ -258,7 +258,7 @@ Partial Class frmPostConfig
         SectionActual(41) = ":SECTION=BACK_BORING_CYCLE"
         SectionActual(42) = ":SECTION=BORE_DWELL_CYCLE"
         SectionActual(43) = ":SECTION=REAM_DWELL_CYCLE"
-        SectionActual(44) = ":SECTION=HIGH_SPEED_PECK_CYCLE"
+        SectionActual(44) = ":SECTION=HIGH_SPEED_PECKING_CYCLE"
         SectionActual(45) = ":SECTION=REVERSE_TAPPING_CYCLE"                 '45
         SectionActual(46) = ":SECTION=RIGID_REVERSE_TAPPING_CYCLE"
         SectionActual(47) = ":SECTION=FINE_BORING_CYCLE"
@@ -273,7 +273,7 @@ Partial Class frmPostConfig
         SectionActual(56) = ":SECTION=PAT_BACK_BORING_CYCLE"
         SectionActual(57) = ":SECTION=PAT_BORE_DWELL_CYCLE"
         SectionActual(58) = ":SECTION=PAT_REAM_DWELL_CYCLE"
-        SectionActual(59) = ":SECTION=PAT_HIGH_SPEED_PECK_CYCLE"
+        SectionActual(59) = ":SECTION=PAT_HIGH_SPEED_PECKING_CYCLE"
         SectionActual(60) = ":SECTION=PAT_REVERSE_TAPPING_CYCLE"               '60
         SectionActual(61) = ":SECTION=PAT_RIGID_REVERSE_TAPPING_CYCLE"
         SectionActual(62) = ":SECTION=PAT_FINE_BORING_CYCLE"
