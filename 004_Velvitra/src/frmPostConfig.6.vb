@@ -110,13 +110,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	''' <summary>
 	''' This runs the same steps as the CheckStateChanged handler whenever focus enters the box.
-	''' While the box is ticked, txtOperationNumber is reset to "1" and any value typed there is
-	''' replaced.
+	''' While the box is ticked, an empty txtOperationNumber is set to "1" and a value typed there
+	''' is kept.
 	''' </summary>
 	Private Sub chkOperationNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOperationNumber.Enter
 		If chkOperationNumber.CheckState Then
 			cmdCode(120).Enabled = True
-			txtOperationNumber.Text = "1"
+			If txtOperationNumber.Text = "" Then txtOperationNumber.Text = "1"
 		Else
 			cmdCode(120).Enabled = False
 			txtOperationNumber.Text = ""
@@ -206,7 +206,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkOperationNumber.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtOperationNumber.Focus()
 		End If
 	End Sub
@@ -465,12 +465,12 @@ Partial Friend Class frmPostConfig
 	End Sub
 	''' <summary>
 	''' Entering the box by focus repeats the CheckStateChanged steps. While the box is ticked,
-	''' txtPartName is reset to "1" and any value typed there is replaced.
+	''' an empty txtPartName is set to "1" and a value typed there is kept.
 	''' </summary>
 	Private Sub chkPartName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartName.Enter
 		If chkPartName.CheckState Then
 			cmdCode(117).Enabled = True
-			txtPartName.Text = "1"
+			If txtPartName.Text = "" Then txtPartName.Text = "1"
 		Else
 			cmdCode(117).Enabled = False
 			txtPartName.Text = ""
@@ -560,7 +560,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkPartName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkPartName.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtPartName.Focus()
 		End If
 	End Sub
