@@ -117,7 +117,6 @@ Partial Friend Class frmPostConfig
 	Private Sub chkProgrammer_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProgrammer.Enter
 		If chkProgrammer.CheckState Then
             cmdCode(119).Enabled = True
-            txtProgrammer.Text = ""
         Else
             cmdCode(119).Enabled = False
             txtProgrammer.Text = ""
@@ -213,7 +212,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkProgrammer_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProgrammer.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtProgrammer.Focus()
         End If
     End Sub
@@ -436,7 +435,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkProName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtProName.Focus()
         End If
     End Sub
