@@ -5,16 +5,16 @@ Partial Friend Class frmPostConfig
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>
-	''' Entering the material box rebuilds the whole setup block. Before that, it resets the
-	''' thickness default to ".125" when thickness is checked, or to empty when not, so a typed
-	''' thickness is lost. The same block is built in four other handlers, so a change to the line
+	''' Entering the material box rebuilds the whole setup block. Before that, it sets an empty
+	''' thickness default to ".125" when thickness is checked, or clears it when not, so a typed
+	''' thickness is kept. The same block is built in four other handlers, so a change to the line
 	''' order or keys here must be made in all of them.
 	''' </summary>
 	Private Sub chkSetupMat_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupMat.Enter
 		' With Option Strict Off, CheckState converts to Boolean. Unchecked is False, while both
 		' Checked and Indeterminate count as set.
 		If chkSetupThick.CheckState Then
-			txtSetupThickDefault.Text = ".125"
+			If txtSetupThickDefault.Text = "" Then txtSetupThickDefault.Text = ".125"
 		Else
 			txtSetupThickDefault.Text = ""
 		End If
@@ -115,9 +115,9 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupMat_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkSetupMat.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Only key codes 24 and 25 move focus to the material default box; every other key is left
+		' Only the Up and Down arrow keys move focus to the material default box; every other key is left
 		' to the control.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupMatDefault.Focus()
 		End If
 	End Sub
@@ -372,8 +372,8 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupProNum_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkSetupProNum.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Key codes 24 and 25 move focus to the program number default box.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		' The Up and Down arrow keys move focus to the program number default box.
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupProDefault.Focus()
 		End If
 	End Sub
@@ -484,11 +484,11 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Entering the thickness box resets the default the same way, replacing any typed value.
+	''' Entering the thickness box sets an empty default the same way, keeping any typed value.
 	''' </summary>
 	Private Sub chkSetupThick_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupThick.Enter
 		If chkSetupThick.CheckState Then
-			txtSetupThickDefault.Text = ".125"
+			If txtSetupThickDefault.Text = "" Then txtSetupThickDefault.Text = ".125"
 		Else
 			txtSetupThickDefault.Text = ""
 		End If
@@ -578,8 +578,8 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupThick_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkSetupThick.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Key codes 24 and 25 move focus to the thickness default box.
-		If KeyCode = 24 Or KeyCode = 25 Then
+		' The Up and Down arrow keys move focus to the thickness default box.
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupThickDefault.Focus()
 		End If
 	End Sub
