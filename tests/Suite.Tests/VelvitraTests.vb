@@ -217,4 +217,43 @@ Public Class VelvitraTests
         Assert.Equal("kept", Clipboard.GetText())
         Shut(f)
     End Sub
+
+    ''' <summary>Save of a template rewrites the A attribute from the tilt boxes into the new .LIB; the
+    ''' pass for attribute B must read that new library, not the template's.</summary>
+    <Fact>
+    Public Sub TemplateSaveKeepsTheTiltAttributeInTheNewLibrary()
+        Dim f = Open("*ISO", template:="EXTERNAL_TEMPLATE")
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf & ":ATTRNAME=A" & vbCrLf &
+            ":WORD_ADDRESS_BEF=|X" & vbCrLf & ":WORD_ADDRESS_AFT=|Y" & vbCrLf & ":ATTREND" & vbCrLf)
+        f.txtTilt(1).Text = "A1"
+        f.txtTilt(2).Text = "A2"
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "copy.src"))
+            f.mnuSave_Click(Nothing, EventArgs.Empty)
+        End Using
+        Assert.Contains(":WORD_ADDRESS_BEF=|A1", Lines("copy.LIB"))
+        Assert.Contains(":WORD_ADDRESS_AFT=|A2", Lines("copy.LIB"))
+        Shut(f)
+    End Sub
+
+    ''' <summary>The high speed peck section is written under its one name and read back into its slot.</summary>
+    <Fact>
+    Public Sub HighSpeedPeckSectionIsSavedAndReopened()
+        Dim f = Open("*ISO")
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(5).Checked = True
+        f.lstSectionList.SelectedIndex = 5
+        f.txtWindow.Text = ":T:<G:83><EOL>" & vbCrLf
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Contains(":SECTION=HIGH_SPEED_PECKING_CYCLE", Lines("post.src"))
+        Shut(f)
+        Dim g = Open(Nothing)
+        g.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        g.optSection(5).Checked = True
+        g.lstSectionList.SelectedIndex = 5
+        Assert.Equal(":T:<G:83><EOL>" & vbCrLf, g.txtWindow.Text)
+        Shut(g)
+    End Sub
 End Class
