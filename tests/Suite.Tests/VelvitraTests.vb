@@ -256,4 +256,34 @@ Public Class VelvitraTests
         Assert.Equal(":T:<G:83><EOL>" & vbCrLf, g.txtWindow.Text)
         Shut(g)
     End Sub
+
+    ''' <summary>A code button in a misc section of the program start group writes into that section only.</summary>
+    <Fact>
+    Public Sub CodeButtonInAMiscSectionLeavesTheNextOneAlone()
+        Dim f = Open("*ISO", extra:=":SECTION=FOO" & vbCrLf & ":T:F1<EOL>" & vbCrLf & "*" & vbCrLf & ":SECTION=BAR" & vbCrLf & ":T:B1<EOL>" & vbCrLf & "*" & vbCrLf)
+        f.SSTab1.SelectedIndex = 9
+        Application.DoEvents()
+        f.optSection(2).Checked = True
+        Assert.Equal("FOO", f.lstSectionList.Items(6))
+        f.lstSectionList.SelectedIndex = 6
+        f.cmdCode(1).PerformClick()
+        f.lstSectionList.SelectedIndex = 7
+        Assert.Equal(":T:B1<EOL>" & vbCrLf, f.txtWindow.Text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>File > Open of a post without the program stop operation clears both stop boxes.</summary>
+    <Fact>
+    Public Sub OpeningAPostWithoutStopsClearsTheStopBoxes()
+        Dim f = Open("*ISO", extra:="*" & vbCrLf & ":OPERID=Post Program Stop" & vbCrLf & ":OPERLIST=tape output" & vbCrLf & ":OPEREND" & vbCrLf)
+        Assert.True(f.chkOperCW(1).Checked)
+        Dim two = Second("*ISO")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, two)
+            f.OpenFile()
+        End Using
+        Assert.False(f.chkOperCW(1).Checked)
+        Assert.False(f.chkOperCW(2).Checked)
+        Shut(f)
+    End Sub
 End Class
