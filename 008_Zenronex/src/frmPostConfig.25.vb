@@ -528,10 +528,9 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	Private Sub txtWindow_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles c.TextChanged
-		' Only indices 32 to 200 store anything here, into SavedSections(index - 32); for example
-		' index 40 goes to SavedSections(8). Indices 16 to 31 and above 200 match nothing in the
-		' loop and also skip the Else, so their text is not kept.
-		If optSection(2).Checked = True And lstSectionList.SelectedIndex > 15 Then
+		' Indices 32 to 200 store into SavedSections(index - 32); for example index 40 goes to
+		' SavedSections(8). Indices above 200 match nothing in the loop, so their text is not kept.
+		If optSection(2).Checked = True And lstSectionList.SelectedIndex > 31 Then
 			Dim x As Short
 			Dim j As Integer
 			For j = 32 To 200
