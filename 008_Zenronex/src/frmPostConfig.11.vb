@@ -10,9 +10,6 @@ Partial Friend Class frmPostConfig
             ' The code button follows the checkbox, so it is usable only while the programmer
             ' field is ticked.
             cmdCode(119).Enabled = True
-            ' The text is cleared in both branches, so the programmer entry this handler writes
-            ' always has an empty default.
-            txtProgrammer.Text = ""
         Else
             cmdCode(119).Enabled = False
             txtProgrammer.Text = ""
@@ -198,9 +195,9 @@ Partial Friend Class frmPostConfig
         ' The modifier flags occupy the bits from &H10000 upward, and integer division keeps only
         ' those. Shift+A is &H10041 and gives 1. Ctrl+Shift+A is &H30041 and gives 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' Key codes 24 and 25 move focus to the matching text box, and the checkbox keeps its
-        ' state.
-        If KeyCode = 24 Or KeyCode = 25 Then txtProgrammer.Focus()
+        ' The Up and Down arrow keys (38 and 40) move focus to the matching text box, and the
+        ' checkbox keeps its state.
+        If KeyCode = 38 Or KeyCode = 40 Then txtProgrammer.Focus()
     End Sub
 
 
@@ -395,7 +392,7 @@ Partial Friend Class frmPostConfig
     End Sub
     ''' <summary>
     ''' Also runs each time the checkbox gains focus. While it is ticked, tabbing or clicking into
-    ''' it resets txtProName to "1" and discards any value typed there.
+    ''' it sets txtProName to "1" only if it is empty, so a value typed there is kept.
     ''' </summary>
     Private Sub chkProName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProName.Enter
         If chkProName.CheckState Then
@@ -405,7 +402,7 @@ Partial Friend Class frmPostConfig
         End If
 
         If chkProName.CheckState Then
-            txtProName.Text = "1"
+            If txtProName.Text = "" Then txtProName.Text = "1"
         Else
             txtProName.Text = ""
         End If
@@ -573,8 +570,8 @@ Partial Friend Class frmPostConfig
     Private Sub chkProName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' Key codes 24 and 25 move focus to txtProName.
-        If KeyCode = 24 Or KeyCode = 25 Then txtProName.Focus()
+        ' The Up and Down arrow keys (38 and 40) move focus to txtProName.
+        If KeyCode = 38 Or KeyCode = 40 Then txtProName.Focus()
     End Sub
 
 
