@@ -186,12 +186,11 @@ Partial Friend Class frmPostConfig
     ''' <summary>
     ''' This handler produces the same output as the CheckStateChanged handler. The two bodies have
     ''' to change together, or the setup text will differ depending on whether the box was clicked
-    ''' or only focused. Focusing the box also wipes any customer name already typed.
+    ''' or only focused. Focusing the ticked box keeps a customer name already typed.
     ''' </summary>
     Private Sub chkCustomerName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkCustomerName.Enter
         If chkCustomerName.CheckState Then
             cmdCode(118).Enabled = True
-            txtCustomerName.Text = ""
         Else
             cmdCode(118).Enabled = False
             txtCustomerName.Text = ""
@@ -347,7 +346,7 @@ Partial Friend Class frmPostConfig
         ' Integer division of KeyData by &H10000 drops the key code and leaves the modifier bits:
         ' 1 for Shift, 2 for Control and 4 for Alt. Shift plus Control gives 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtCustomerName.Focus()
         End If
     End Sub
