@@ -163,7 +163,6 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.Enter
 		If chkDate.CheckState Then
 			cmdCode(121).Enabled = True
-			txtDate.Text = ""
 		Else
 			cmdCode(121).Enabled = False
 			txtDate.Text = ""
@@ -297,13 +296,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Moves focus to txtDate for key codes 24 and 25 only. Shift is computed from the modifier
+	''' Moves focus to txtDate for the Up and Down arrow keys (38 and 40) only. Shift is computed from the modifier
 	''' bits of KeyData but is not used to choose the action.
 	''' </summary>
 	Private Sub chkDate_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkDate.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then txtDate.Focus()
+		If KeyCode = 38 Or KeyCode = 40 Then txtDate.Focus()
 	End Sub
 	
 	''' <summary>
