@@ -169,14 +169,13 @@ Partial Friend Class frmPostConfig
 	
 	''' <summary>
 	''' Runs the same rebuild as a tick change whenever the box takes focus, so clicking or tabbing
-	''' onto it also clears txtRevision and regenerates txtSetupCode. Keep the two bodies identical,
+	''' onto it also regenerates txtSetupCode; a ticked box keeps the revision typed in txtRevision. Keep the two bodies identical,
 	''' or the Setup block will depend on which event built it last.
 	''' </summary>
 	Private Sub chkRevision_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkRevision.Enter
 		
 		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(125).Enabled = True
-			txtRevision.Text = ""
 		Else
 			cmdCode(125).Enabled = False
 			txtRevision.Text = ""
