@@ -395,12 +395,12 @@ Partial Friend Class frmPostConfig
 	
 	''' <summary>
 	''' Runs when focus enters the box and rebuilds the same setup block as the check handler, so
-	''' the preview matches the current boxes on arrival. Its first step also resets txtMaxrpm, so a
-	''' value typed there becomes 3000 again whenever this box is entered while ticked.
+	''' the preview matches the current boxes on arrival. Its first step sets txtMaxrpm to 3000 only
+	''' if it is empty, so a value typed there is kept when this box is entered while ticked.
 	''' </summary>
 	Private Sub chkMaxrpm_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMaxrpm.Enter
 		If chkMaxrpm.CheckState <> 0 Then
-			txtMaxrpm.Text = "3000"
+			If txtMaxrpm.Text = "" Then txtMaxrpm.Text = "3000"
 		Else
 			txtMaxrpm.Text = ""
 		End If
