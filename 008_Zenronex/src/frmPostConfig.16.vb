@@ -52,7 +52,7 @@ ErrHandler3:
         linex = LineInput(1)
         FileClose(1)
         ' If an existing file is present with this name, give user chance to cancel
-        Response = MsgBox(Msg3 & PATH & vbNewLine & vbNewLine & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, Msg13)
+        Response = MsgBox(Msg3 & PATH & vbNewLine & vbNewLine & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
         If Response = MsgBoxResult.No Then GoTo ErrHandler3
 ErrHandler2:
         Me.Cursor = Cursors.WaitCursor
@@ -345,6 +345,7 @@ ErrHandler2:
                     linex = LineInput(1)
                     If linex = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then ' is there an optional stop
                         CmpString4 = "Yes"
+                        String2 = String2 & linex & vbCrLf
                         Exit For
                     End If
                     String2 = String2 & linex & vbCrLf
@@ -507,6 +508,11 @@ ERRRORLOAD:
             fraRear2Setup.Enabled = False
             fraFront1Setup.Enabled = False
             fraFront2Setup.Enabled = False
+            cmdFront2MainZPreset.Enabled = False
+            cmdFront2MainXPreset.Enabled = False
+            fraFront2SubSpindle.Enabled = False
+            cmdFront2SubZPreset.Enabled = False
+            cmdCode(36).Enabled = False
             chkFilePerTurret.Checked = False
             chkFilePerTurret.Enabled = False
             chkSeqPerTurret.Checked = False
