@@ -17,6 +17,11 @@ Partial Friend Class frmPostConfig
 			fraRear2Setup.Enabled = False
 			fraFront1Setup.Enabled = False
 			fraFront2Setup.Enabled = False
+			cmdFront2MainZPreset.Enabled = False
+			cmdFront2MainXPreset.Enabled = False
+			fraFront2SubSpindle.Enabled = False
+			cmdFront2SubZPreset.Enabled = False
+			cmdCode(36).Enabled = False
 			chkFilePerTurret.Checked = False
 			chkFilePerTurret.Enabled = False
 			chkSeqPerTurret.Checked = False
@@ -57,6 +62,11 @@ Partial Friend Class frmPostConfig
 			fraRear2Setup.Enabled = False
 			fraFront1Setup.Enabled = True
 			fraFront2Setup.Enabled = False
+			cmdFront2MainZPreset.Enabled = False
+			cmdFront2MainXPreset.Enabled = False
+			fraFront2SubSpindle.Enabled = False
+			cmdFront2SubZPreset.Enabled = False
+			cmdCode(36).Enabled = False
 			chkFilePerTurret.Enabled = True
 			chkSeqPerTurret.Enabled = True
 			chkSignXFront.Enabled = True
@@ -98,6 +108,11 @@ Partial Friend Class frmPostConfig
 			fraRear2Setup.Enabled = False
 			fraFront1Setup.Enabled = True
 			fraFront2Setup.Enabled = False
+			cmdFront2MainZPreset.Enabled = False
+			cmdFront2MainXPreset.Enabled = False
+			fraFront2SubSpindle.Enabled = False
+			cmdFront2SubZPreset.Enabled = False
+			cmdCode(36).Enabled = False
 			chkFilePerTurret.Enabled = True
 			chkSeqPerTurret.Enabled = True
 			chkSignXFront.Enabled = True
