@@ -179,6 +179,53 @@ Public Class ZenronexTests
         Assert.DoesNotContain(Lines("post.src"), Function(l) l.StartsWith("None"))
     End Sub
 
+    ''' <summary>Each lathe operation keeps its own extra lines: Save writes the cutoff section's
+    ''' extra line under LATHE_CUTOFF, not the misc section's.</summary>
+    <Fact>
+    Public Sub CutoffKeepsItsOwnExtraLinesOnSave()
+        CopyTemplate("post")
+        Dim file = Path.Combine(dir, "post.src")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace(":OPERID=LATHE_MISC" & vbCrLf, ":OPERID=LATHE_MISC" & vbCrLf & ":OPERLIST=misc extra" & vbCrLf).Replace(":OPERID=LATHE_CUTOFF" & vbCrLf, ":OPERID=LATHE_CUTOFF" & vbCrLf & ":OPERLIST=cutoff extra" & vbCrLf))
+        Dim f = Open("post")
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Contains(":OPERID=LATHE_MISC" & vbCrLf & ":OPERLIST=misc extra" & vbCrLf & ":OPEREND", text)
+        Assert.Contains(":OPERID=LATHE_CUTOFF" & vbCrLf & ":OPERLIST=cutoff extra" & vbCrLf & ":OPEREND", text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>The library version box writes a LIBRARY VERSION attribute with the typed version,
+    ''' and reopening ticks the box and shows that version again.</summary>
+    <Fact>
+    Public Sub LibraryVersionIsSavedAndReopened()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.chkLibraryVersion.Checked = True
+        f.txtLibraryVersion.Text = "5"
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Shut(f)
+        Dim g = Open("post")
+        Assert.True(g.chkLibraryVersion.Checked)
+        Assert.Equal("5", g.txtLibraryVersion.Text)
+        Shut(g)
+    End Sub
+
+    ''' <summary>A code button used on a fixed Misc section past row 15 (row 20, Add Rear Sync Code)
+    ''' stores the code in that section, and Save writes it.</summary>
+    <Fact>
+    Public Sub CodeButtonOnALaterMiscSectionIsSaved()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.SSTab1.SelectedIndex = 9
+        f.optSection(1).Checked = True
+        f.optSection(2).Checked = True
+        f.lstSectionList.SelectedIndex = 20
+        f.cmdCode(1).PerformClick()
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Contains(":SECTION=ADD_REAR_SYNC_CODE" & vbCrLf & ":T:", File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
     ''' <summary>Opening a *SIEMENST source hands it to SIEMENST.exe through postinfo.</summary>
     <Fact>
     Public Sub ASiemensSourceIsHandedToSiemens()
