@@ -331,12 +331,13 @@ TrySave:
 					SeqRegFound = "No"
 					Outp = (Outp & Input & vbCrLf)
 					' Scans at most 200 lines after the CALC_START_OPERATION header. A
-					' CALL(CALC_POST_PROGRAM_STOP) line found here ends the scan and is not copied
-					' into Outp. The lines after it are copied by the outer loop.
+					' CALL(CALC_POST_PROGRAM_STOP) line found here is copied into Outp and ends the
+					' scan. The lines after it are copied by the outer loop.
 					For X = 1 To 200
 						Input = LineInput(1)
 						If Input = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
 							SeqRegFound = "Yes"
+							Outp = (Outp & Input & vbCrLf)
 							Exit For
 						Else
 							Outp = (Outp & Input & vbCrLf)
@@ -751,6 +752,7 @@ SaveSaveFile:
 					Input = LineInput(1)
 					If Input = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
 						SeqRegFound = "Yes"
+						Outp = (Outp & Input & vbCrLf)
 						Exit For
 					Else
 						Outp = (Outp & Input & vbCrLf)
