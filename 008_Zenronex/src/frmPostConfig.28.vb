@@ -528,11 +528,12 @@ End If
             f = f & s & vbCrLf
 
 
-            ' A match leaves the loop before that line is appended to f.
+            ' A match is appended to f and then leaves the loop.
             For I = 1 To 200
                 s = LineInput(1)
                 If s = ":C: CALL(CALC_POST_PROGRAM_STOP)" Then
                     newstring = "Yes"
+                    f = f & s & vbCrLf
                     Exit For
                 End If
                 f = f & s & vbCrLf
