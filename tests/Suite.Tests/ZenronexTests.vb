@@ -226,6 +226,48 @@ Public Class ZenronexTests
         Shut(f)
     End Sub
 
+    ''' <summary>The library's start section calls the program stop: Save and Save As keep that
+    ''' call line in the library they write.</summary>
+    <Fact>
+    Public Sub SaveAndSaveAsKeepTheLibraryProgramStopCall()
+        CopyTemplate("post")
+        Dim call_ = ":C: CALL(CALC_POST_PROGRAM_STOP)"
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), String.Join(vbCrLf, {"*", ":SECTION=CALC_START_OPERATION", "*", "*   Start of an operation", ":C: SETON()", call_, ":C: SETOFF()", "*", ""}))
+        Dim f = Open("post")
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.Single(Lines("post.LIB").Where(Function(l) l = call_))
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "other.src"))
+            f.mnuSaveAs_Click(Nothing, EventArgs.Empty)
+        End Using
+        Assert.Single(Lines("other.LIB").Where(Function(l) l = call_))
+        Shut(f)
+    End Sub
+
+    ''' <summary>After a post with program stops, File > Open of a post without them clears both
+    ''' stop boxes, so Save adds no stop to it.</summary>
+    <Fact>
+    Public Sub OpeningAPostWithoutStopsClearsTheStopBoxes()
+        CopyTemplate("post")
+        CopyTemplate("plain")
+        Dim f = Open("post")
+        f.chkOperCW(1).Checked = True
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "post.src"))
+            f.OpenFile()
+        End Using
+        Assert.True(f.chkOperCW(1).Checked)
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "plain.src"))
+            f.OpenFile()
+        End Using
+        Assert.False(f.chkOperCW(1).Checked OrElse f.chkOperCW(2).Checked)
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Assert.DoesNotContain(":OPERID=Post Program Stop", File.ReadAllText(Path.Combine(dir, "plain.src")))
+        Shut(f)
+    End Sub
+
     ''' <summary>Opening a *SIEMENST source hands it to SIEMENST.exe through postinfo.</summary>
     <Fact>
     Public Sub ASiemensSourceIsHandedToSiemens()
