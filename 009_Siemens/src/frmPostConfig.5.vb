@@ -113,7 +113,6 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.Enter
 		If chkDate.CheckState <> 0 Then
 			cmdCode(121).Enabled = True
-			txtDate.Text = ""
 		Else
 			cmdCode(121).Enabled = False
 			txtDate.Text = ""
@@ -204,8 +203,8 @@ Partial Friend Class frmPostConfig
 		' moves them down. For example, Shift (&H10000) gives 1, Control (&H20000) gives 2, Alt
 		' (&H40000) gives 4, and Shift+Control gives 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' Only these two key codes send focus to the date text box. Every other key is left alone.
-		If KeyCode = System.Windows.Forms.Keys.FinalMode Or KeyCode = System.Windows.Forms.Keys.HanjaMode Then
+		' Only the Up and Down arrows send focus to the date text box. Every other key is left alone.
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtDate.Focus()
 		End If
 	End Sub
