@@ -111,8 +111,8 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
     ''' <summary>
-    ''' Focus entering the box rebuilds the same block and reapplies the default, so a typed maximum
-    ''' rpm is reset to 3000 whenever this box is entered while ticked. The setup block is built
+    ''' Focus entering the box rebuilds the same block and puts the default 3000 into an empty
+    ''' maximum rpm box while ticked, keeping a typed value. The setup block is built
     ''' identically here, in chkMaxrpm_CheckStateChanged and in
     ''' chkOperationNumber_CheckStateChanged. The copies must keep the same items in the same order,
     ''' or txtSetupCode will depend on which handler ran last.
@@ -121,7 +121,7 @@ Partial Friend Class frmPostConfig
         ' CBool and Convert.ToBoolean treat any nonzero CheckState as true, which matches the
         ' implicit conversion in the state-change handler.
         If CBool(chkMaxrpm.CheckState) Then
-            txtMaxrpm.Text = "3000"
+            If txtMaxrpm.Text = "" Then txtMaxrpm.Text = "3000"
         Else
             txtMaxrpm.Text = ""
         End If
