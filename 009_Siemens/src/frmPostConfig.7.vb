@@ -6,12 +6,12 @@ Partial Friend Class frmPostConfig
 #End Region
     Private Sub chkOperationNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOperationNumber.Enter
 
-        ' This runs when focus enters the check box, not when its state changes. Every visit while
-        ' it is ticked resets the operation text to 1 and discards whatever was typed there, and
-        ' every visit while it is clear empties the text.
+        ' This runs when focus enters the check box, not when its state changes. A visit while it
+        ' is ticked puts 1 into an empty operation text and keeps a typed one, and every visit
+        ' while it is clear empties the text.
         If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             cmdCode(120).Enabled = True
-            txtOperationNumber.Text = "1"
+            If txtOperationNumber.Text = "" Then txtOperationNumber.Text = "1"
         Else
             cmdCode(120).Enabled = False
             txtOperationNumber.Text = ""
@@ -108,9 +108,9 @@ Partial Friend Class frmPostConfig
     Private Sub chkOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkOperationNumber.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' Only key codes 24 and 25 move focus into the paired text box; other keys are left to the
+        ' Only the Up and Down arrows move focus into the paired text box; other keys are left to the
         ' check box.
-        If (KeyCode = 24) Or (KeyCode = 25) Then
+        If (KeyCode = System.Windows.Forms.Keys.Up) Or (KeyCode = System.Windows.Forms.Keys.Down) Then
             txtOperationNumber.Focus()
         End If
     End Sub
@@ -378,13 +378,13 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' Same as the state-change handler but fired on focus entry. A visit while ticked resets the
-    ''' job name text to 1, discarding any edit.
+    ''' Same as the state-change handler but fired on focus entry. A visit while ticked puts 1 into
+    ''' an empty job name text and keeps any edit.
     ''' </summary>
     Private Sub chkPartName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartName.Enter
         If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             cmdCode(117).Enabled = True
-            txtPartName.Text = "1"
+            If txtPartName.Text = "" Then txtPartName.Text = "1"
         Else
             cmdCode(117).Enabled = False
             txtPartName.Text = ""
@@ -472,8 +472,8 @@ Partial Friend Class frmPostConfig
     Private Sub chkPartName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkPartName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' Only key codes 24 and 25 move focus into the job name text box.
-        If (KeyCode = 24) Or (KeyCode = 25) Then
+        ' Only the Up and Down arrows move focus into the job name text box.
+        If (KeyCode = System.Windows.Forms.Keys.Up) Or (KeyCode = System.Windows.Forms.Keys.Down) Then
             txtPartName.Focus()
         End If
     End Sub
