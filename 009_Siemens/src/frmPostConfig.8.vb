@@ -4,9 +4,9 @@ Partial Friend Class frmPostConfig
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>
-	''' Every time this box gains focus, the part number default is reset: "1" when ticked, empty
-	''' when not. That reset happens before the rebuild below, so the part number line always
-	''' carries the value just set, not anything typed earlier.
+	''' Every time this box gains focus, the part number default is set: "1" in an empty box when
+	''' ticked, empty when not. That happens before the rebuild below, so a typed part number is
+	''' kept in the part number line.
 	''' </summary>
 	Private Sub chkPartNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartNumber.Enter
 		' Under Option Strict Off the CheckState enum converts to Boolean. Unchecked is 0 and
@@ -14,7 +14,7 @@ Partial Friend Class frmPostConfig
 		If chkPartNumber.CheckState Then
 			' cmdCode(116) is enabled only while the part number box is ticked.
 			cmdCode(116).Enabled = True
-			txtPartNumber.Text = "1"
+			If txtPartNumber.Text = "" Then txtPartNumber.Text = "1"
 		Else
 			cmdCode(116).Enabled = False
 			txtPartNumber.Text = ""
@@ -114,12 +114,12 @@ Partial Friend Class frmPostConfig
     End Sub
 	
 	''' <summary>
-	''' Key handling for the part number box: the two key codes below send focus to its text box.
+	''' Key handling for the part number box: Up and Down send focus to its text box.
 	''' </summary>
 	Private Sub chkPartNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkPartNumber.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtPartNumber.Focus()
 		End If
 	End Sub
@@ -426,13 +426,12 @@ Partial Friend Class frmPostConfig
     End Sub
 	
 	''' <summary>
-	''' Entering this box clears the programmer text before the rebuild, so the programmer line
-	''' written here always has an empty default.
+	''' Entering this box clears the programmer text before the rebuild only while it is unticked,
+	''' so a typed programmer is kept in the programmer line.
 	''' </summary>
 	Private Sub chkProgrammer_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProgrammer.Enter
 		If chkProgrammer.CheckState Then
 			cmdCode(119).Enabled = True
-			txtProgrammer.Text = ""
 		Else
 			cmdCode(119).Enabled = False
 			txtProgrammer.Text = ""
@@ -518,12 +517,12 @@ Partial Friend Class frmPostConfig
     End Sub
 	
 	''' <summary>
-	''' The two key codes below send focus into the programmer text box.
+	''' Up and Down send focus into the programmer text box.
 	''' </summary>
 	Private Sub chkProgrammer_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProgrammer.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 24 Or KeyCode = 25 Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtProgrammer.Focus()
 		End If
 	End Sub
