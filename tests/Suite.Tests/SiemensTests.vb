@@ -149,6 +149,33 @@ Public Class SiemensTests
         Assert.Contains(":SECTION=INIT_TOOL_CHANGE_LATHE" & vbCrLf & "(TC)" & vbCrLf & ":T:<N><G:00><EOL>" & vbCrLf, File.ReadAllText(source))
     End Sub
 
+    <Fact>
+    Public Sub SaveKeepsTheProgramStopCallOfTheLibrary()
+        Dim libFile = work & "\siemens840d.LIB"
+        File.WriteAllLines(libFile, {"* siemens840d.LIB", ":SECTION=CALC_START_OPERATION", ":C: A", ":C: B", ":C: CALL(CALC_POST_PROGRAM_STOP)", ":C: C"})
+        Dim f = Open(source)
+        f.mnuSave.PerformClick()
+        Assert.Single(File.ReadAllLines(libFile), Function(l) l = ":C: CALL(CALC_POST_PROGRAM_STOP)")
+    End Sub
+
+    <Fact>
+    Public Sub ATypedProgramNumberIsKeptWhenItsBoxGetsFocus()
+        Dim f = Open(source)
+        f.chkSetupProNum.CheckState = CheckState.Checked
+        f.txtSetupProDefault.Text = "100"
+        GetType(Control).GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.chkSetupProNum, {EventArgs.Empty})
+        f.mnuSave.PerformClick()
+        Assert.Contains(":ATTRLIST=program number" & vbCrLf & ":ATTRLISTDEF=100" & vbCrLf, File.ReadAllText(source))
+    End Sub
+
+    <Fact>
+    Public Sub ASourceNamedUnlikeItsLibraryShowsTheLibraryName()
+        Dim other = work & "\t.src"
+        File.Copy(source, other)
+        Dim f = Open(other)
+        Assert.Equal("siemens840d.LIB", f.txtLibrary.Text)
+    End Sub
+
     ''' <summary>
     ''' A source whose first line names another controller is handed to that controller's exe through
     ''' postinfo, and the program ends.
