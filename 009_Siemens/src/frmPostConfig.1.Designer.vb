@@ -822,7 +822,7 @@ Partial Class frmPostConfig
 		'mnuExit
 		'
 		Me.mnuExit.Name = "mnuExit"
-		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.None
 		Me.mnuExit.Size = New System.Drawing.Size(187, 22)
 		Me.mnuExit.Text = "E&xit"
 		'
