@@ -335,12 +335,14 @@ Partial Friend Class frmPostConfig
 			End If
 		Loop 
 		FileClose(1)
+		chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Unchecked
+		chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Unchecked
 		FileOpen(1, PostName, OpenMode.Input)
 		Do While Not EOF(1)
 			Section = LineInput(1)
 			' Only the first 25 characters are compared, so any text after the ID still matches.
-			' Both stop boxes are ticked, but they are never cleared here when the block is
-			' absent.
+			' Both stop boxes are cleared before the scan and ticked only when the block is
+			' found.
 			If Strings.Left(Section, 25) = ":OPERID=Post Program Stop" Then
 				chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked
 				chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked
