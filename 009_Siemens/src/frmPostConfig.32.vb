@@ -56,6 +56,9 @@ Partial Friend Class frmPostConfig
                     ' User chose Cancel.
                     Exit Sub
                 End If
+                ' Yes and No end the program as Exit and closing the window do, so the closing
+                ' prompt is not asked again and post.exe is not launched a second time.
+                End
             Case "Open Source"
                 response = MsgBox((Msg34) & " ( " & Me.Text & " )", vbExclamation + vbYesNoCancel, "")
                 ' SaveFile runs before OpenFile, so the current source is written before the
