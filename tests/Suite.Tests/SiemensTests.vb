@@ -176,6 +176,38 @@ Public Class SiemensTests
         Assert.Equal("siemens840d.LIB", f.txtLibrary.Text)
     End Sub
 
+    <Fact>
+    Public Sub SavingASourceNamedUnlikeItsLibraryAddsTheStopCallToThatLibrary()
+        Dim libFile = work & "\siemens840d.LIB"
+        File.WriteAllLines(libFile, {"* siemens840d.LIB", ":SECTION=CALC_START_OPERATION", ":C: A", ":C: B", ":C: C", ":C: D"})
+        Dim other = work & "\t.src"
+        File.Copy(source, other)
+        Dim f = Open(other)
+        Using New DialogWatcher("OK")
+            f.mnuSave.PerformClick()
+        End Using
+        Assert.Contains(":C: CALL(CALC_POST_PROGRAM_STOP)", File.ReadAllLines(libFile))
+    End Sub
+
+    <Fact>
+    Public Sub ASourceWithoutStopsOpenedAfterTickingAStopShowsNoStops()
+        Dim other = work & "\b\siemens840d.src"
+        Directory.CreateDirectory(work & "\b")
+        File.Copy(source, other)
+        File.Copy(work & "\siemens840d.LIB", work & "\b\siemens840d.LIB")
+        Dim f = Open(source)
+        f.chkOperCW(1).CheckState = CheckState.Checked
+        ' A recent-file entry opens the other source in the same editor.
+        Module1.Path = other
+        Module1.OldSource = other
+        Using New DialogWatcher("OK")
+            f.QuickFileOpen()
+        End Using
+        Assert.Equal(CheckState.Unchecked, f.chkOperCW(1).CheckState)
+        f.mnuSave.PerformClick()
+        Assert.DoesNotContain(":OPERID=Post Program Stop", File.ReadAllText(other))
+    End Sub
+
     ''' <summary>
     ''' A source whose first line names another controller is handed to that controller's exe through
     ''' postinfo, and the program ends.
