@@ -105,13 +105,12 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' This runs on focus entry as well as on check changes. Just moving onto the checkbox resets
-    ''' txtPartName to "1" or to empty and rebuilds the setup block.
+    ''' This runs on focus entry. Moving onto the checkbox empties txtPartName only when unchecked
+    ''' and rebuilds the setup block.
     ''' </summary>
     Private Sub chkPartName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartName.Enter
         If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             cmdCode(117).Enabled = True
-            txtPartName.Text = "1"
         Else
             cmdCode(117).Enabled = False
             txtPartName.Text = ""
@@ -186,7 +185,7 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' Key codes 24 and 25 move focus to the part-name text box. KeyCode carries no modifier bits,
+    ''' The Up and Down arrow keys move focus to the part-name text box. KeyCode carries no modifier bits,
     ''' so these keys match with or without Shift, Ctrl or Alt held.
     ''' </summary>
     Private Sub chkPartName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkPartName.KeyDown
@@ -194,7 +193,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
 
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtPartName.Focus()
         End If
 
@@ -307,13 +306,12 @@ Partial Friend Class frmPostConfig
         txtSetupCode.Text = Setup
     End Sub
     ''' <summary>
-    ''' This also fires when the checkbox gains focus, so entering it resets txtPartNumber and
+    ''' This fires when the checkbox gains focus; it empties txtPartNumber only when unchecked and
     ''' rebuilds the setup block even if nothing was clicked.
     ''' </summary>
     Private Sub chkPartNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkPartNumber.Enter
         If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             cmdCode(116).Enabled = True
-            txtPartNumber.Text = "1"
         Else
             cmdCode(116).Enabled = False
             txtPartNumber.Text = ""
@@ -392,9 +390,9 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
 
-        ' KeyCode carries no modifier bits, so codes 24 and 25 send focus to the part number text
+        ' KeyCode carries no modifier bits, so the Up and Down arrow keys send focus to the part number text
         ' box whatever modifiers are held.
-        If KeyCode = 24 Or KeyCode = 25 Then
+        If KeyCode = 38 Or KeyCode = 40 Then
             txtPartNumber.Focus()
         End If
 
