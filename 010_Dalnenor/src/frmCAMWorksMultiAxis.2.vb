@@ -102,9 +102,9 @@ Partial Friend Class frmCAMWorksMultiAxis
 	End Sub
 	
 	Private Sub txtBasePointY_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBasePointY.Leave
-		' An empty box gets its default when focus leaves. For the base point coordinates the
+		' An empty or non-numeric box gets its default when focus leaves. For the base point coordinates the
 		' default is 0.
-		If txtBasePointY.Text = "" Then
+		If Not IsNumeric(txtBasePointY.Text) Then
 			txtBasePointY.Text = "0.000000"
 			' Refresh repaints the default at once, before the formatting below replaces the text
 			' again.
@@ -114,8 +114,8 @@ Partial Friend Class frmCAMWorksMultiAxis
 		' decimals. For example, "12.5" becomes "12.500000". Grouping and the decimal symbol
 		' follow the current regional settings.
 		If txtBasePointY.Text <> "" Then
-			' FormatNumber converts the text to a number first. Text that is not a number, such as
-			' a lone "-" kept by the key filter, makes this call raise an exception.
+			' FormatNumber converts the text to a number first; a lone "-" kept by the key filter
+			' was replaced by the default above.
 			txtBasePointY.Text = FormatNumber(txtBasePointY.Text, 6)
 		End If
 	End Sub
@@ -194,7 +194,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtBasePointZ_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBasePointZ.Leave
 		' An empty Z coordinate defaults to 0, like Y.
-		If txtBasePointZ.Text = "" Then
+		If Not IsNumeric(txtBasePointZ.Text) Then
 			txtBasePointZ.Text = "0.000000"
 			txtBasePointZ.Refresh()
 		End If
@@ -278,7 +278,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	Private Sub txtFirstMax_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtFirstMax.Leave
 		' Each limit box is checked on its own. Neither handler compares the minimum with the
 		' maximum, so a minimum above the maximum is accepted. An empty maximum becomes 100000.
-		If txtFirstMax.Text = "" Then
+		If Not IsNumeric(txtFirstMax.Text) Then
 			txtFirstMax.Text = "100000.000000"
 			txtFirstMax.Refresh()
 		End If
@@ -362,7 +362,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	Private Sub txtFirstMin_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtFirstMin.Leave
 		' An empty minimum becomes -100000, so the default range for the first axis is -100000 to
 		' 100000, symmetric about 0.
-		If txtFirstMin.Text = "" Then
+		If Not IsNumeric(txtFirstMin.Text) Then
 			txtFirstMin.Text = "-100000.000000"
 			txtFirstMin.Refresh()
 		End If
@@ -445,7 +445,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtSecondMax_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSecondMax.Leave
 		' The second axis uses the same default maximum as the first, 100000.
-		If txtSecondMax.Text = "" Then
+		If Not IsNumeric(txtSecondMax.Text) Then
 			txtSecondMax.Text = "100000.000000"
 			txtSecondMax.Refresh()
 		End If
@@ -528,7 +528,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtSecondMin_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSecondMin.Leave
 		' The second axis uses the same default minimum as the first, -100000.
-		If txtSecondMin.Text = "" Then
+		If Not IsNumeric(txtSecondMin.Text) Then
 			txtSecondMin.Text = "-100000.000000"
 			txtSecondMin.Refresh()
 		End If
@@ -707,7 +707,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	Private Sub txtXFirstRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtXFirstRotaryDirection.Leave
 		' With the Y box's default of 0, an empty first rotary direction becomes (1, 0). The
 		' second rotary direction defaults to (0, 1).
-		If txtXFirstRotaryDirection.Text = "" Then
+		If Not IsNumeric(txtXFirstRotaryDirection.Text) Then
 			txtXFirstRotaryDirection.Text = "1.000000"
 			txtXFirstRotaryDirection.Refresh()
 		End If
@@ -791,7 +791,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtXSecondRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtXSecondRotaryDirection.Leave
 		' 0 here and 1 in the Y box give the default second rotary direction (0, 1).
-		If txtXSecondRotaryDirection.Text = "" Then
+		If Not IsNumeric(txtXSecondRotaryDirection.Text) Then
 			txtXSecondRotaryDirection.Text = "0.000000"
 			txtXSecondRotaryDirection.Refresh()
 		End If
@@ -874,7 +874,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtXSpindleDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtXSpindleDirection.Leave
 		' An empty X part of the spindle direction becomes 0.
-		If txtXSpindleDirection.Text = "" Then
+		If Not IsNumeric(txtXSpindleDirection.Text) Then
 			txtXSpindleDirection.Text = "0.000000"
 			txtXSpindleDirection.Refresh()
 		End If
@@ -958,7 +958,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtYFirstRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtYFirstRotaryDirection.Leave
 		' 0 here and 1 in the X box give the default first rotary direction (1, 0).
-		If txtYFirstRotaryDirection.Text = "" Then
+		If Not IsNumeric(txtYFirstRotaryDirection.Text) Then
 			txtYFirstRotaryDirection.Text = "0.000000"
 			txtYFirstRotaryDirection.Refresh()
 		End If
@@ -1042,7 +1042,7 @@ Partial Friend Class frmCAMWorksMultiAxis
 	
 	Private Sub txtYSecondRotaryDirection_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtYSecondRotaryDirection.Leave
 		' An empty Y part of the second rotary direction becomes 1.
-		If txtYSecondRotaryDirection.Text = "" Then
+		If Not IsNumeric(txtYSecondRotaryDirection.Text) Then
 			txtYSecondRotaryDirection.Text = "1.000000"
 			txtYSecondRotaryDirection.Refresh()
 		End If
