@@ -491,9 +491,9 @@ GoodOpen:
 	
 	Private Sub txtBasePointX_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBasePointX.Leave
 		
-		' An empty box becomes zero so that FormatNumber always gets a number. For example, "2.5"
+		' An empty or non-numeric box becomes zero so that FormatNumber always gets a number. For example, "2.5"
 		' is shown as "2.500000".
-		If (txtBasePointX.Text = "") Then
+		If Not IsNumeric(txtBasePointX.Text) Then
 			txtBasePointX.Text = "0.000000"
 			txtBasePointX.Refresh()
 		End If
