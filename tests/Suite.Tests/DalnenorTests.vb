@@ -236,4 +236,68 @@ Public Class DalnenorTests
         Shut(f)
         File.Delete(machsim)
     End Sub
+
+    ''' <summary>The rows after the six fixed ones of the second section group are the post's own extra sections.</summary>
+    <Fact>
+    Public Sub ExtraSectionRowShowsItsTextAndKeepsACodeButton()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
+            "*" & vbCrLf & ":SECTION=MY_EXTRA" & vbCrLf & "G04 P1" & vbCrLf & "*" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        f.SSTab1.SelectedIndex = f.SSTab1.TabCount - 1
+        f.optSection(2).Checked = True
+        Assert.Equal("MY_EXTRA", f.lstSectionList.Items(6))
+        f.lstSectionList.SelectedIndex = 6
+        Assert.Equal("G04 P1" & vbCrLf, f.txtWindow.Text)
+        f.txtWindow.SelectionStart = f.txtWindow.Text.Length
+        f.cmdCode(9).PerformClick()
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains(":SECTION=MY_EXTRA" & vbCrLf & "G04 P1" & vbCrLf & "<G:00>", File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub HighSpeedPeckingSectionIsReadAndSavedOnce()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
+            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf & "*" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Dim lines = File.ReadAllText(Path.Combine(dir, "post.src")).Split({vbCrLf}, StringSplitOptions.None)
+        Assert.Equal(1, lines.Count(Function(l) l = ":SECTION=HIGH_SPEED_PECKING_CYCLE"))
+        Assert.Equal("G83 Q1", lines(Array.IndexOf(lines, ":SECTION=HIGH_SPEED_PECKING_CYCLE") + 1))
+        Assert.DoesNotContain("*:SECTION=HIGH_SPEED_PECKING_CYCLE", lines)
+        Shut(f)
+    End Sub
+
+    <Fact>
+    Public Sub LibraryNameIsTakenWholeWhateverItsLength()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\millbase.LIB" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "millbase.LIB"), "* millbase.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        Assert.Equal("millbase.LIB", f.txtLibrary.Text)
+        Shut(f)
+    End Sub
+
+    ''' <summary>A lone minus sign left in a direction or base point box becomes the box's default when focus leaves.</summary>
+    <Fact>
+    Public Sub MultiAxisBoxLeftWithALoneMinusGetsItsDefault()
+        Dim f = Open("*FADALM", Kin)
+        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
+        d.Show()
+        Application.DoEvents()
+        Dim onLeave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        d.txtZSpindleDirection.Text = "-"
+        onLeave.Invoke(d.txtZSpindleDirection, {EventArgs.Empty})
+        Assert.Equal("1.000000", d.txtZSpindleDirection.Text)
+        d.txtBasePointY.Text = "-"
+        onLeave.Invoke(d.txtBasePointY, {EventArgs.Empty})
+        Assert.Equal("0.000000", d.txtBasePointY.Text)
+        Shut(d)
+        Shut(f)
+    End Sub
 End Class
