@@ -256,7 +256,7 @@ Partial Friend Class frmPostConfig
 								End If
 								If EOF(1) Then Exit For
 							Next n
-							If EOF(1) Then Exit Do
+							If StopFlag = "No" Then Continue Do
 						End If
 						k = k & LineIn & vbCrLf
 					End If
@@ -578,7 +578,7 @@ Partial Friend Class frmPostConfig
 						End If
 						If EOF(1) Then Exit For
 					Next n
-					If EOF(1) Then Exit Do
+					If StopFlag = "No" Then Continue Do
 				End If
 				k = k & LineIn & vbCrLf
 			End If
