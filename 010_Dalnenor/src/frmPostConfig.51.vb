@@ -325,8 +325,8 @@ Partial Friend Class frmPostConfig
 		
 		LIndex = Len(Path)
 		For PIndex = 1 To LIndex
-			If VB.Right(Path, 1) = "\" Then GoTo CPathSkip1
-			SubPath = VB.Left(Path, LIndex - PIndex)
+			If Mid(Path, LIndex - PIndex + 1, 1) = "\" Then GoTo CPathSkip1
+			SubPath = VB.Right(Path, PIndex)
 		Next PIndex
 CPathSkip1: 
 		' With SubPath empty, it becomes CommandPath minus its first nine characters. A
@@ -372,7 +372,7 @@ CPathSkip1:
 			FilePath = PathCode & LLine
 		Else 
 			CommandPath = CPath & SourcePath & LLine
-			FilePath = LLine
+			FilePath = SourcePath & LLine
 			If Mid(FilePath, 2, 1) <> ":" Then FilePath = "?"
 		End If
 		
