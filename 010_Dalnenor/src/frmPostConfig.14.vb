@@ -72,7 +72,7 @@ ErrSub:
 
         ' Yes saves and then ends, No ends, Cancel returns, and any other answer also ends the
         ' program.
-        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question, "")
+        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, "")
         If Ans = MsgBoxResult.Yes Then
             SaveFile()
             End
@@ -114,7 +114,7 @@ ErrSub:
 
         Dim X As Integer
 
-        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question, "")
+        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, "")
         If Ans = MsgBoxResult.Yes Then
             SaveFile()
         ElseIf Ans = MsgBoxResult.No Then
@@ -133,7 +133,7 @@ ErrSub:
         FirstLoad = 0
         Dim Ans As Short
 
-        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question, "")
+        Ans = MsgBox(Msg34 & " ( " & Text & " )", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, "")
         If Ans = MsgBoxResult.Yes Then
             SaveFile()
         ElseIf Ans = MsgBoxResult.No Then
