@@ -48,10 +48,10 @@ Partial Friend Class frmPostConfig
                     ' Only blocks that end within 30 lines are stored. A block still open after 30
                     ' lines is not stored, and the slot keeps its previous value.
                     For StepCount = 1 To 30
-                        Section = LineInput(1)
-                        ' A block ends at a line that is exactly "*" or starts with ":S", "**" or
-                        ' "* ". Each kept line gets vbCrLf appended, so stored text ends with a
-                        ' line break. An empty block is stored as "None".
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
+                        ' A block ends at the end of the file or at a line that is exactly "*" or
+                        ' starts with ":S", "**" or "* ". Each kept line gets vbCrLf appended, so
+                        ' stored text ends with a line break. An empty block is stored as "None".
                         If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -81,7 +81,7 @@ NextSection:
                 Section = LineInput(1)
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -109,7 +109,7 @@ NextSection2:
             ' The block under header 116 is stored in slot 101, not 116.
             If Section = SectionActual(116) Then
                 For StepCount = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(101) = Dummy
                         If Dummy = "" Then
@@ -315,6 +315,7 @@ NextSection8:
                 If Dummy = "1" Then chkSmallArc.CheckState = System.Windows.Forms.CheckState.Checked
                 ' The tolerance sits on the line right after the small arc marker and is taken
                 ' from character 24 onward.
+                If EOF(1) Then Exit Do
                 Section = LineInput(1) 'Use the next EOB Line to get the tolerance
                 CharCount = Len(Section) - 23
                 txtArcRound.Text = Mid(Section, 24, CharCount)
@@ -517,7 +518,7 @@ NextSection8:
             ' means the header is present rather than that a section was ignored.
             If Section = SectionActual(115) Then
                 For StepCount = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(100) = Dummy
                         If Dummy = "" Then
@@ -598,7 +599,7 @@ NextSection4:
             ' read again into slots 103, 104 and 105.
             If Section = SectionActual(118) Then
                 For StepCount = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(103) = Dummy
                         If Dummy = "" Then
@@ -624,7 +625,7 @@ NextSection5:
             Section = LineInput(1)
             If Section = SectionActual(119) Then
                 For StepCount = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(104) = Dummy
                         If Dummy = "" Then
@@ -652,7 +653,7 @@ NextSection6:
             Section = LineInput(1)
             If Section = SectionActual(121) Then
                 For StepCount = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                         SectionNumber(105) = Dummy
                         If Dummy = "" Then
@@ -682,7 +683,7 @@ NextSection7:
                 Section = LineInput(1)
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -712,7 +713,7 @@ NextSection9:
                 Section = LineInput(1)
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -742,7 +743,7 @@ NextSection10:
                 Section = LineInput(1)
                 If Section = SectionActual(i) Then
                     For StepCount = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Strings.Left(Section, 2) = ":S" Or Strings.Left(Section, 2) = "**" Or Strings.Left(Section, 2) = "* " Then
                             SectionNumber(i) = Dummy
                             If Dummy = "" Then
