@@ -274,6 +274,20 @@ Public Class DalnenorTests
         Shut(f)
     End Sub
 
+    ''' <summary>A post whose last section runs to the end of the file opens with that section's code, which a save keeps.</summary>
+    <Fact>
+    Public Sub SectionEndingTheFileIsReadAndSaved()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
+            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains(":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf, File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
     <Fact>
     Public Sub LibraryNameIsTakenWholeWhateverItsLength()
         File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\millbase.LIB" & vbCrLf)
