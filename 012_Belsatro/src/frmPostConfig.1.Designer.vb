@@ -387,7 +387,7 @@ Partial Class frmPostConfig
 		Me.mnuECEditor.Text = "EC Post Editor"
 		Me.barFile6.Name = "barFile6"
 		Me.barFile6.Size = New System.Drawing.Size(220, 6)
-		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.F1
+		Me.mnuExit.ShortcutKeys = System.Windows.Forms.Keys.None
 		Me.mnuExit.Name = "mnuExit"
 		Me.mnuExit.Size = New System.Drawing.Size(223, 22)
 		Me.mnuExit.Text = "E&xit"
