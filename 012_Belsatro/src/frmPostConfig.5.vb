@@ -132,6 +132,7 @@ Partial Public Class frmPostConfig
         Datafile = ""
         Exit Sub
 L0:
+        FileClose(1)
         Preferences = "English"
         Datafile = ""
     End Sub
