@@ -588,6 +588,7 @@ Top:
 
 ' Shows only the error number and ends the check without a retry.
 ErrorHandler:
+        FileClose(1)
         MsgBox(Err.Number, MsgBoxStyle.Critical, "CheckSource")
         Exit Sub
     End Sub
