@@ -42,6 +42,9 @@ FileErr:
             Err.Clear()
             FileLoop$ = ""
             GoTo FileChk
+        Else
+            BadPath = 2
+            MsgBox(Err.Number, MsgBoxStyle.Critical, "FilesExist")
         End If
 
     End Sub
@@ -56,7 +59,7 @@ FileErr:
         ' univ.ini must sit in the application folder.
         UFile$ = My.Application.Info.DirectoryPath & "\" & "univ.ini" ' Get the user file name with full path
         On Error GoTo bye
-        ' Resume Next in the handler continues at the statement after the one that failed.
+        ' The handler shows the message once, closes the file and leaves, so no entry is shown.
         FileOpen(1, UFile$, OpenMode.Input) ' Open the file
         Dummy = LineInput(1) ' Skip the first fourteen lines of univ.ini
         Dummy = LineInput(1)
@@ -106,7 +109,8 @@ Bottom:
         Exit Sub
 bye:
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Exit Sub
 
     End Sub
     Public Sub LoadFonts()
