@@ -70,13 +70,13 @@ Partial Public Class frmPostConfig
             ' If the file exists, then it asks if you want to over write it
             '****************************************************
             On Error GoTo dlgfilecheck2Error
-            ' A file that opens and yields a line counts as existing and needs a Yes to be
+            ' A file that opens, even an empty one, counts as existing and needs a Yes to be
             ' overwritten, while No goes back to the dialog. If the open fails, the jump to
             ' dlgfilecheck2Error carries on with the save.
             FileOpen(1, Path, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-            KW = LineInput(1)
+            If Not EOF(1) Then KW = LineInput(1)
             FileClose(1)
-            idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, Msg13)
+            idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
             If idx = MsgBoxResult.Yes Then
             Else
                 GoTo 33
@@ -190,8 +190,8 @@ dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
             Post = Post & GMcodeArrays
 
             FileOpen(1, Path, OpenMode.Output, OpenAccess.Default, OpenShare.Default)
-            ' From here on a failed step shows Msg1, and Resume Next carries on with the following
-            ' statement, so the remaining writes still run.
+            ' From here on a failed step shows Msg1 and ends the save, so no file is rewritten with
+            ' empty or partial content.
             On Error GoTo SavingError
             PrintLine(1, Post)
             FileClose(1)
@@ -302,7 +302,9 @@ dlgSaveAsSaveError:
         '######################################################
 SavingError:
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Cursor = System.Windows.Forms.Cursors.Default
+        Exit Sub
     End Sub
 
     Public Sub SaveSource()
@@ -360,9 +362,9 @@ Again:
             ' This is the same existence check as in SaveSourceAs. Yes falls through to
             ' FileChanged, No reopens the dialog, and a failed open jumps to FileChanged.
             FileOpen(1, Path, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-            KW = LineInput(1)
+            If Not EOF(1) Then KW = LineInput(1)
             FileClose(1)
-            idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, Msg13)
+            idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
             If idx = MsgBoxResult.Yes Then
             Else
                 GoTo Again
@@ -560,11 +562,11 @@ Skip:
         ' to Path but takes the library names from the last file chosen in dlgSaveAsSave.
         On Error GoTo FileChanged
         FileOpen(1, Path, OpenMode.Input, OpenAccess.Default, OpenShare.Default)        ' Tries to open the source file.
-        KW = LineInput(1)           ' Read line of data from the file.
+        If Not EOF(1) Then KW = LineInput(1)           ' Read line of data from the file.
         FileClose(1)
 
         ' Saving under the current name still needs a Yes; No ends the sub with nothing written.
-        idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, Msg13)
+        idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
         If idx = MsgBoxResult.Yes Then
         Else
             Exit Sub
@@ -762,8 +764,10 @@ Out:
 
 dlgFileOpenError2:
 
-        ' This shows Msg1, and Resume Next continues with the statement after the one that failed.
+        ' This shows Msg1 and ends the save, so no file is rewritten with empty or partial content.
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-        Resume Next
+        FileClose(1)
+        Cursor = System.Windows.Forms.Cursors.Default
+        Exit Sub
     End Sub
 End Class
