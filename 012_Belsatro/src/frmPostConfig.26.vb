@@ -896,11 +896,12 @@ Partial Public Class frmPostConfig
                         lineLength = Len(FS) + 9
 
                         CharCount = Len(Section)
-                        ' Takes as many trailing characters of the library line as the post's file
-                        ' name is long. With the example above, that is the last 6 characters of
-                        ' Section. The library is then rebuilt as the post's own folder plus those
-                        ' characters.
-                        FS2 = Microsoft.VisualBasic.Right(Section, length)
+                        ' Takes the library file name: the text after the last backslash of the
+                        ' library line, or after its "=" when there is no backslash. The library is
+                        ' then rebuilt as the post's own folder plus that name.
+                        CharCount = InStrRev(Section, "\")
+                        If CharCount = 0 Then CharCount = InStrRev(Section, "=")
+                        FS2 = Mid(Section, CharCount + 1)
                         ' Library becomes a two-line block ending in CR LF: a separator line, then
                         ' ":LIBRARY=" with the folder and name.
                         Library = "*-----------------------------------" & Chr(13) + Chr(10)
@@ -912,13 +913,12 @@ Partial Public Class frmPostConfig
                 End If
             End If
         Loop
-        ' If no usable library line was found, fall back to ZENRONEX6T.LIB. In this case txtLibrary
-        ' gets the whole ":LIBRARY=" text, while a found library puts only the trailing name in
-        ' txtLibrary.
+        ' If no usable library line was found, fall back to ZENRONEX6T.LIB. As for a found library,
+        ' txtLibrary gets only the file name.
         If Library = "" Then
             Library = "*-----------------------------------" & Chr(13) + Chr(10)
             Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & Chr(13) + Chr(10)
-            txtLibrary.Text = ":LIBRARY=ZENRONEX6T.LIB"
+            txtLibrary.Text = "ZENRONEX6T.LIB"
         End If
         FileClose(1)
 
