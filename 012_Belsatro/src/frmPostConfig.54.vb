@@ -108,9 +108,8 @@ Partial Public Class frmPostConfig
 
         Dim r As Integer
         ' OkCancel (1) Or AbortRetryIgnore (2) gives 3, the YesNoCancel button set, which is why
-        ' only Yes, No and Cancel are tested below. Question (32) Or Critical (16) gives 48, so
-        ' the icon shown is the exclamation icon, not a question mark.
-        r = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        ' only Yes, No and Cancel are tested below. The icon is the question mark.
+        r = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Module1.Control = Me.Text
             Call SaveSource()
@@ -160,7 +159,7 @@ Partial Public Class frmPostConfig
     Private Sub mnuClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuClose.Click
 
         Dim r As Integer
-        r = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        r = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Module1.Control = Me.Text
             Call SaveSource()
@@ -199,7 +198,7 @@ Partial Public Class frmPostConfig
 
         ' This runs after the form has already closed. Exit Sub on Cancel only returns from the
         ' handler; the form does not reappear.
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Module1.Control = Me.Text
             Call SaveSource()
@@ -236,7 +235,7 @@ Partial Public Class frmPostConfig
 
     Private Sub mnuOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOpen.Click
 
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         ' On Yes, the save runs first, so OpenSource sees the saved state. Cancel leaves the
         ' current file open.
         If r = MsgBoxResult.Yes Then
@@ -256,7 +255,7 @@ Partial Public Class frmPostConfig
 
     Private Sub Open_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Open.Click
 
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
             PostName = ""
@@ -284,7 +283,7 @@ Partial Public Class frmPostConfig
 
     Private Sub Delete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Delete.Click
 
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         ' frmDelete is shown modeless, so this handler returns at once. Any save on Yes happens
         ' before the delete form appears.
         If r = MsgBoxResult.Yes Then
@@ -302,7 +301,7 @@ Partial Public Class frmPostConfig
 
     Private Sub mnuDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDelete.Click
 
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
             frmDelete.Show()
@@ -346,7 +345,7 @@ L0:
 
     Private Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click
 
-        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.Critical, "")
+        Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         ' Exit saves on Yes, then ends without relaunching post.exe, unlike the close handlers.
         If r = MsgBoxResult.Yes Then
             Call SaveSource()
