@@ -275,4 +275,41 @@ Public Class BelsatroTests
         Assert.Equal("KEEP", Clipboard.GetText())
         Assert.Equal("ABC", f.txtWindow.Text)
     End Sub
+
+    ''' <summary>A kin file beside the source with a negative direction: the field shows all its digits.</summary>
+    <Fact>
+    Public Sub KinNegativeDirectionKeepsAllDigits()
+        File.WriteAllLines(Path.Combine(work, Name & ".kin"), {"0 * 5 Axis Type", "0 * XYZ Coordinate Type", "-1.000000 * X Spindle Direction", "0.000000 * Y", "0.000000 * Z", "1.000000 * X", "0.000000 * Y", "0.000000 * Z", "0.000000 * X", "1.000000 * Y", "0.000000 * Z"})
+        Dim f = Open(source)
+        Assert.Equal("-1.000000", f.txtXSpindleDirection.Text)
+    End Sub
+
+    ''' <summary>A source whose library has a name of another length than its own: the library box shows that name.</summary>
+    <Fact>
+    Public Sub LibraryOfAnotherNameLengthIsShownWhole()
+        Dim mt = work & "\mt.src"
+        File.Copy(source, mt)
+        Dim f = Open(mt)
+        Assert.Equal(Name & ".LIB", f.txtLibrary.Text)
+    End Sub
+
+    ''' <summary>A source saved with the program stop, then one without it opened in the same window: the stop boxes come back clear.</summary>
+    <Fact>
+    Public Sub StopBoxesClearForASourceWithoutTheStop()
+        Dim other = Second()
+        Dim f = Open(source)
+        f.chkProgramStop.Checked = True
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Dim g = Open(source)
+        Assert.True(g.chkProgramStop.Checked)
+        Using w As New DialogWatcher("No")
+            w.OnForm = Sub(d) Accept(d, other)
+            g.mnuOpen.PerformClick()
+        End Using
+        Assert.Equal(other.Replace("/", "\"), g.Text)
+        Assert.False(g.chkProgramStop.Checked)
+        Assert.False(g.chkOptionalStop.Checked)
+    End Sub
 End Class
