@@ -64,6 +64,7 @@ Partial Public Class frmPostConfig
 				chkPocketXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkPocketYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					' The jump leaves the whole file loop, so only the first block that reaches
 					' ":OPEREND" is used. Later blocks with the same OPERID are never read.
@@ -118,6 +119,7 @@ Partial Public Class frmPostConfig
 				chkLaceXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkLaceYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1245
 					For x = 1 To 6 '#Of Categories
@@ -162,6 +164,7 @@ Partial Public Class frmPostConfig
 				chkMillProfileXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkMillProfileYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1256
 					' Profile has eight categories, not six, so it uses slots 21 to 28. The two
@@ -205,6 +208,7 @@ Partial Public Class frmPostConfig
 				chkMillMiscXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkMillMiscYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1267
 					For x = 1 To 6 '#Of Categories
@@ -244,6 +248,7 @@ Partial Public Class frmPostConfig
 				chkSliceXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkSliceYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1278
 					For x = 1 To 6 '#Of Categories
@@ -284,6 +289,7 @@ Partial Public Class frmPostConfig
 				chkMultiaxisXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkMultiaxisYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1289
 					For x = 1 To 6 '#Of Categories
@@ -322,6 +328,7 @@ Partial Public Class frmPostConfig
 				chkCurveXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkCurveYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1290
 					For x = 1 To 6 '#Of Categories
@@ -362,6 +369,7 @@ Partial Public Class frmPostConfig
 				chkFreeXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkFreeYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1301
 					For x = 1 To 6 '#Of Categories
@@ -400,6 +408,7 @@ Partial Public Class frmPostConfig
 				chkMillRoughXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkMillRoughYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1312
 					For x = 1 To 6 '#Of Categories
@@ -439,6 +448,7 @@ Partial Public Class frmPostConfig
 				chkTopoXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkTopoYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1323
 					For x = 1 To 6 '#Of Categories
@@ -478,6 +488,7 @@ Partial Public Class frmPostConfig
 				chkPencilXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				chkPencilYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
 				For y = 1 To 20 'sets range for number of Factors in Feature - 1
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1334
 					For x = 1 To 6 '#Of Categories
@@ -520,6 +531,7 @@ Partial Public Class frmPostConfig
 				' This block reads at most 10 lines after its OPERID line, not 20 as the milling
 				' blocks do.
 				For y = 1 To 10 ':Range for Number of Values in Feature - 1 should be larger in most cases.
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1345
 					' These four tests are independent. Each line is compared with all four texts,
@@ -569,6 +581,7 @@ Partial Public Class frmPostConfig
 				' As with the spindle block, at most 10 lines are read before the outer loop takes
 				' over again.
 				For y = 1 To 10 ':Range for Number of Values in Feature - 1 should be larger in most cases.
+					If EOF(1) Then Exit For
 					Section = LineInput(1)
 					If Section = ":OPEREND" Then GoTo 1356
 					' Setup matches ":OPERLIST=abs inc" as well. Spindle code is not matched here,
