@@ -66,8 +66,9 @@ Partial Public Class frmPostConfig
                 ' the terminator go back to the outer loop, which compares them with the header
                 ' and keeps scanning to the end of the file.
                 For LineIn = 1 To 20
-                    ' If the file ends before :OPEREND appears, this LineInput reads past end of
-                    ' file and raises an error.
+                    ' If the file ends before :OPEREND appears, the For ends there and so does
+                    ' the scan.
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     ' Exit Do also leaves the outer scan, so only the first DRILLING section in
                     ' the file is read. A later section with the same header is never reached.
@@ -129,6 +130,7 @@ Partial Public Class frmPostConfig
                 chkSpotDrillXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSpotDrillYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Spot drilling has seven slots, MillPostActual(121) to (127). Dwell is slot
@@ -178,6 +180,7 @@ Partial Public Class frmPostConfig
                 chkTapYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkTapRigid.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Tapping has seven slots, indices 131 to 137. The order follows drilling,
@@ -225,6 +228,7 @@ Partial Public Class frmPostConfig
                 chkRevTapYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkRevTapRigid.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Reverse tapping has indices 141 to 147, in the same slot order as tapping,
@@ -271,6 +275,7 @@ Partial Public Class frmPostConfig
                 chkPeckDrillXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkPeckDrillYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Pecking has six slots, indices 151 to 156, in the same order as drilling.
@@ -315,6 +320,7 @@ Partial Public Class frmPostConfig
                 chkSpeedPeckXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSpeedPeckYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' High-speed pecking has six slots, indices 161 to 166, in the drilling order.
@@ -357,6 +363,7 @@ Partial Public Class frmPostConfig
                 chkVarPeckXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkVarPeckYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Variable pecking has six slots, indices 171 to 176, in the drilling order.
@@ -401,6 +408,7 @@ Partial Public Class frmPostConfig
                 chkGunXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkGunYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Gun drilling has six slots, indices 181 to 186, in the drilling order.
@@ -447,6 +455,7 @@ Partial Public Class frmPostConfig
                 chkBackBoreXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkBackBoreYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Back boring has seven slots, indices 191 to 197. Shift is slot 5, which
@@ -494,6 +503,7 @@ Partial Public Class frmPostConfig
                 chkBoreDwellXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkBoreDwellYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Bore dwell has seven slots, indices 201 to 207. Dwell is slot 5, as in spot
@@ -539,6 +549,7 @@ Partial Public Class frmPostConfig
                 chkFineBoreXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkFineBoreYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Fine boring has seven slots, indices 211 to 217. Shift is slot 5, as in back
@@ -585,6 +596,7 @@ Partial Public Class frmPostConfig
                 chkBoreXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkBoreYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Boring has six slots, indices 221 to 226, in the drilling order.
@@ -630,6 +642,7 @@ Partial Public Class frmPostConfig
                 chkReamDwellXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkReamDwellYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Reaming dwell has seven slots, indices 231 to 237. Dwell is slot 5, and the
@@ -673,6 +686,7 @@ Partial Public Class frmPostConfig
                 chkReamXToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkReamYToolPos.CheckState = System.Windows.Forms.CheckState.Unchecked
                 For LineIn = 1 To 20
+                    If EOF(1) Then Exit For
                     Section = LineInput(1)
                     If Section = ":OPEREND" Then Exit Do
                     ' Reaming has six slots, indices 241 to 246. The cycle bases step by ten from
