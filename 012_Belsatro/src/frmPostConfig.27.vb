@@ -46,9 +46,10 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnStartProgramSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
-                        ' A body ends at a line that is "*" or starts with ":S", "**" or "* ". The
-                        ' ":S" case means the next ":SECTION" header also ends it.
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
+                        ' A body ends at a line that is "*" or starts with ":S", "**" or "* ", or
+                        ' at the end of the file, which reads as "*". The ":S" case means the next
+                        ' ":SECTION" header also ends it.
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             ' The value is stored only when a terminator is met within 30 body
                             ' lines. A header with no body lines becomes "None".
@@ -78,7 +79,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnToolChangeSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnToolChangeSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -106,7 +107,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnRapidMoveSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnRapidMoveSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -133,7 +134,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnFeedMoveSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnFeedMoveSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -160,7 +161,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnCannedCycleSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnCannedCycleSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -194,7 +195,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnSystemCycleSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnSystemCycleSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -221,7 +222,7 @@ Partial Public Class frmPostConfig
                 Section = LineInput(1)
                 If Section = TurnMiscSectionActual(i) Then
                     For b = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             TurnMiscSectionNumber(i) = Dummy
                             If Dummy = "" Then
@@ -653,7 +654,7 @@ Partial Public Class frmPostConfig
 
             If Section = ":SECTION=OUTPUT_OPER_COMMENT" Then
                 For b = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                         SectionNumber(41) = Dummy
                         If Dummy = "" Then
