@@ -31,9 +31,10 @@ Partial Public Class frmPostConfig
 					' At most 30 body lines are read. If no end marker shows up by then, nothing
 					' is stored from this pass and the outer scan carries on from the next line.
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						' A body ends at a line that is exactly "*" or starts with ":S", "**", "*
-						' " or "*-". A line such as "*X" is kept as body text.
+						' " or "*-", or at the end of the file, which reads as "*". A line such as
+						' "*X" is kept as body text.
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillToolChangeSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -69,7 +70,7 @@ lbl02:
 				If Section = MillRapidMoveSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillRapidMoveSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -101,7 +102,7 @@ lbl05:
 				If Section = MillFeedMoveSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillFeedMoveSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -133,7 +134,7 @@ lbl08:
 				If Section = MillRapidDrillSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillRapidDrillSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -165,7 +166,7 @@ lbl11:
 				If Section = MillCannedCycleSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillCannedCycleSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -197,7 +198,7 @@ lbl14:
 				If Section = MillMiscSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillMiscSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -229,7 +230,7 @@ lbl17:
 				If Section = MillSubSpindleSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillSubSpindleSectionNumber(i) = Dummy
 							If Dummy = "" Then
@@ -261,7 +262,7 @@ lbl20:
 				If Section = MillProbeSectionActual(i) Then
 					c = 1
 					Do 
-						Section = LineInput(1)
+						If EOF(1) Then Section = "*" Else Section = LineInput(1)
 						If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Or Microsoft.VisualBasic.Left(Section, 2) = "*-" Then
 							MillProbeSectionNumber(i) = Dummy
 							If Dummy = "" Then
