@@ -312,4 +312,23 @@ Public Class BelsatroTests
         Assert.False(g.chkProgramStop.Checked)
         Assert.False(g.chkOptionalStop.Checked)
     End Sub
+
+    ''' <summary>A source whose last section runs to the end of the file without its closing "*":
+    ''' that section loads its text, and the sections read after it load too.</summary>
+    <Fact>
+    Public Sub SectionEndingTheFileLoadsWithTheRest()
+        Dim text = File.ReadAllText(source)
+        Dim tape = ":SECTION=START_OF_TAPE" & vbCrLf & ":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf
+        Assert.Contains(tape & "*" & vbCrLf, text)
+        File.WriteAllText(source, text.Replace(tape & "*" & vbCrLf, "") & tape)
+        Dim f = Open(source)
+        Pick(f, 14)
+        f.optProgramStart.Checked = True
+        f.lstSectionList.SelectedIndex = f.lstSectionList.Items.IndexOf("Start Of Tape")
+        Assert.Equal(":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf, f.txtWindow.Text)
+        Pick(f, 15)
+        f.optMillTool.Checked = True
+        f.MillSectionList.SelectedIndex = 0
+        Assert.Contains("<M:06>", f.txtMillSections.Text)
+    End Sub
 End Class
