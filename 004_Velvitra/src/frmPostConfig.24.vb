@@ -187,6 +187,8 @@ Partial Friend Class frmPostConfig
 	Sub LoadMill()
 
 		'Blank all fields
+		' A slot that an earlier call filled from a box now unticked is emptied with the rest.
+		System.Array.Clear(MillOper, 0, MillOper.Length)
         MillOper(7) = ""
 		' Each of these slots is either appended to below or written only under a condition.
 		' Clearing them stops text from an earlier call from being appended twice or left behind
@@ -207,18 +209,6 @@ Partial Friend Class frmPostConfig
 		MillOper(226) = ""
 		MillOper(227) = ""
 		MillOper(228) = ""
-		MillOper(3) = "" : MillOper(4) = "" : MillOper(5) = "" : MillOper(6) = ""
-		MillOper(22) = "" : MillOper(23) = "" : MillOper(24) = "" : MillOper(25) = ""
-		MillOper(42) = "" : MillOper(43) = "" : MillOper(44) = "" : MillOper(45) = "" : MillOper(46) = "" : MillOper(47) = ""
-		MillOper(62) = "" : MillOper(63) = "" : MillOper(64) = "" : MillOper(65) = ""
-		MillOper(82) = "" : MillOper(83) = "" : MillOper(84) = "" : MillOper(85) = ""
-		MillOper(102) = "" : MillOper(103) = "" : MillOper(104) = "" : MillOper(105) = ""
-		MillOper(122) = "" : MillOper(123) = "" : MillOper(124) = "" : MillOper(125) = ""
-		MillOper(142) = "" : MillOper(143) = "" : MillOper(144) = "" : MillOper(145) = ""
-		MillOper(162) = "" : MillOper(163) = "" : MillOper(164) = "" : MillOper(165) = ""
-		MillOper(182) = "" : MillOper(183) = "" : MillOper(184) = "" : MillOper(185) = ""
-		MillOper(202) = "" : MillOper(203) = "" : MillOper(204) = "" : MillOper(205) = ""
-		MillOper(222) = ""
 
 		'Draws in the proper codes for the selected section.
 		MillOper(1) = "*-----------------------------------" & vbCrLf

@@ -16,6 +16,8 @@ Partial Friend Class frmPostConfig
 	''' range.
 	''' </summary>
 	Public Sub LoadDrill()
+		' A slot that an earlier call filled from a box now unticked is emptied with the rest.
+		System.Array.Clear(DrillOper, 0, DrillOper.Length)
 		' These slots get the cycle's extra text appended further down. Clearing them first means
 		' a second call starts from an empty string instead of adding the text again.
 		DrillOper(8) = ""
@@ -31,20 +33,6 @@ Partial Friend Class frmPostConfig
 		DrillOper(208) = ""
 		DrillOper(228) = ""
 		DrillOper(248) = ""
-		' The option slots of each block are cleared too, so an unticked box leaves no old line.
-		ClearDrillSlots(4, 7)
-		ClearDrillSlots(24, 28)
-		ClearDrillSlots(44, 47)
-		ClearDrillSlots(64, 69)
-		ClearDrillSlots(84, 87)
-		ClearDrillSlots(104, 107)
-		ClearDrillSlots(124, 127)
-		ClearDrillSlots(144, 149)
-		ClearDrillSlots(164, 167)
-		ClearDrillSlots(184, 188)
-		ClearDrillSlots(203, 207)
-		ClearDrillSlots(223, 227)
-		ClearDrillSlots(243, 247)
 		' Each cycle's template starts fresh at the same slot, so the blocks can be rebuilt any
 		' number of times.
 		DrillOper(1) = "*-----------------------------------" & vbCrLf
@@ -387,13 +375,6 @@ Partial Friend Class frmPostConfig
 			DrillOper(248) = DrillOper(248) & FineBore
 		End If
 		DrillOper(249) = ":OPEREND" & vbCrLf
-	End Sub
-	
-	Private Sub ClearDrillSlots(ByVal first As Integer, ByVal last As Integer)
-		Dim i As Integer
-		For i = first To last
-			DrillOper(i) = ""
-		Next i
 	End Sub
 	
 	''' <summary>
