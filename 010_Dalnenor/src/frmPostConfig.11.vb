@@ -386,12 +386,6 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupThick_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSetupThick.Enter
 
 		' Runs on every focus entry, so the thickness default is left as the user typed it.
-		Dim ThickDefault As Object
-		If chkSetupThick.CheckState Then
-			ThickDefault = ".125"
-		Else
-			ThickDefault = ""
-		End If
 
 
 		Setup = "*-----------------------------------" & vbCrLf
