@@ -258,10 +258,12 @@ Public Class DalnenorTests
         Shut(f)
     End Sub
 
+    ''' <summary>A post whose last section, the high speed pecking cycle, runs to the end of the file:
+    ''' it is read into its own slot with its code, and a save writes it once, not also as a commented header.</summary>
     <Fact>
-    Public Sub HighSpeedPeckingSectionIsReadAndSavedOnce()
+    Public Sub HighSpeedPeckingSectionEndingTheFileIsReadAndSavedOnce()
         File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf & "*" & vbCrLf)
+            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
         Dim f = Start("post.src")
         Using w As New DialogWatcher("OK")
@@ -271,20 +273,6 @@ Public Class DalnenorTests
         Assert.Equal(1, lines.Count(Function(l) l = ":SECTION=HIGH_SPEED_PECKING_CYCLE"))
         Assert.Equal("G83 Q1", lines(Array.IndexOf(lines, ":SECTION=HIGH_SPEED_PECKING_CYCLE") + 1))
         Assert.DoesNotContain("*:SECTION=HIGH_SPEED_PECKING_CYCLE", lines)
-        Shut(f)
-    End Sub
-
-    ''' <summary>A post whose last section runs to the end of the file opens with that section's code, which a save keeps.</summary>
-    <Fact>
-    Public Sub SectionEndingTheFileIsReadAndSaved()
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
-        Using w As New DialogWatcher("OK")
-            f.SaveFile()
-        End Using
-        Assert.Contains(":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf, File.ReadAllText(Path.Combine(dir, "post.src")))
         Shut(f)
     End Sub
 
