@@ -31,6 +31,8 @@ Partial Public Class frmPostConfig
 		Freeform = ""
 		Lace = ""
 		Pencil = ""
+		MillSpindleOp = ""
+		MillOperSetup = ""
 		
 		' File number 1 is reused by every scan, so each scan closes it before opening it again.
 		' Opening a file number that is already open raises an error.
@@ -547,7 +549,7 @@ Partial Public Class frmPostConfig
 						chk = 1
 						If Section = IgnoredOperQuestions(x) Then chk = 0 : Exit For
 					Next x
-					If chk = 1 Then MillSpindleOp = LatheSpindleOp & Section & vbCrLf
+					If chk = 1 Then MillSpindleOp = MillSpindleOp & Section & vbCrLf
 				Next y
 			End If
 		Loop 
@@ -594,7 +596,7 @@ Partial Public Class frmPostConfig
 						chk = 1
 						If Section = IgnoredOperQuestions(x) Then chk = 0 : Exit For
 					Next x
-					If chk = 1 Then MillOperSetup = LatheOperSetup & Section & vbCrLf
+					If chk = 1 Then MillOperSetup = MillOperSetup & Section & vbCrLf
 				Next y
 			End If
 		Loop 
