@@ -324,9 +324,11 @@ Partial Public Class frmPostConfig
         Exit Sub
 FileError:
         MsgBox("File Error", MsgBoxStyle.Exclamation, "Editor")
-        ' Resume Next carries on with the statement after the one that failed, so the remaining
-        ' reads and FileClose are still tried.
-        Resume Next
+        ' After the message the remaining reads are skipped and the file is closed if it was opened.
+        Resume FileDone
+FileDone:
+        On Error Resume Next
+        FileClose(1)
     End Sub
 End Class
 ' End of the frmPostConfig sub-class
