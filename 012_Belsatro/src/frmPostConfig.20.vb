@@ -178,7 +178,7 @@ Partial Public Class frmPostConfig
             MiscPostParam = MiscPostParam & "*" & vbCrLf
             MiscPostParam = MiscPostParam & "* if NOT_USING_MULTIPLE_FILES=YES then This determines if outputting seq numbers per turret or not, if set to YES the it will resequence" & vbCrLf
             MiscPostParam = MiscPostParam & "* at the start of a new turret. NOT_USING_MULTIPLE_FILES=NO then this post variable does not need to be set." & vbCrLf
-            If chkSeqPerTurret.Checked = True Then
+            If chkSeqPerTurret.Checked = False Then
                 MiscPostParam = MiscPostParam & ":C: SEQ_NUMBERS_PER_TURRET=NO" & vbCrLf
             Else
                 MiscPostParam = MiscPostParam & ":C: SEQ_NUMBERS_PER_TURRET=YES" & vbCrLf
