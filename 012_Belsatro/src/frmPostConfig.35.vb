@@ -253,23 +253,6 @@ Partial Public Class frmPostConfig
         Machine &= ":ATTRUSED=1" & vbCrLf
         Machine &= ":ATTREND" & vbCrLf
 
-        Machine &= "*-----------------------------------" & vbCrLf
-        Machine &= ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine &= ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine &= ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine &= ":ATTRSEL=N" & vbCrLf
-        Machine &= ":ATTRINLEN=60" & vbCrLf
-        Machine &= ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine &= ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine &= ":CODETYPE=FORMAT" & vbCrLf
-        Machine &= ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-        Machine &= ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine &= ":LEFT_PLACES=0" & vbCrLf
-        Machine &= ":RIGHT_PLACES=0" & vbCrLf
-        Machine &= ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine &= ":ATTRUSED=1" & vbCrLf
-        Machine &= ":ATTREND" & vbCrLf
-
         ' The traverse block here must stay identical to the one in the traverse handler, since
         ' either handler may be the last to build Machine.
         Machine &= "*-----------------------------------" & vbCrLf
