@@ -11,7 +11,7 @@ Partial Public Class frmPostConfig
     ''' setting SA(LAX) to -1 or 1. Whatever the box held before is lost.
     ''' </summary>
     Private Sub chkSignXFront_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkSignXFront.CheckedChanged
-        If chkSignX.Checked = True Then
+        If chkSignXFront.Checked = True Then
             ' The section header has to precede its :C: line, so it is written first and the
             ' calculation line is appended after a CRLF.
             txtMiscCode.Text = ":SECTION=CALC_FRONT" & vbCrLf
