@@ -76,28 +76,28 @@ Partial Public Class frmPostConfig
                 cmdG98G99Mill.Visible = True
             End If
             If optB.Checked Then
-                cmdG92Mill.Visible = False
-                cmdG20Mill.Visible = False
-                cmdG21Mill.Visible = False
-                cmdG20G21Mill.Visible = False
-                cmdG94Mill.Visible = False
-                cmdG95Mill.Visible = False
-                cmdG94G95Mill.Visible = False
-                cmdG90Mill.Visible = False
-                cmdG91Mill.Visible = False
-                cmdG90G91Mill.Visible = False
+                cmdG92Mill.Visible = True
+                cmdG20Mill.Visible = True
+                cmdG21Mill.Visible = True
+                cmdG20G21Mill.Visible = True
+                cmdG94Mill.Visible = True
+                cmdG95Mill.Visible = True
+                cmdG94G95Mill.Visible = True
+                cmdG90Mill.Visible = True
+                cmdG91Mill.Visible = True
+                cmdG90G91Mill.Visible = True
             End If
             If optC.Checked Then
-                cmdG92Mill.Visible = False
-                cmdG70Mill.Visible = False
-                cmdG71Mill.Visible = False
-                cmdG70G71Mill.Visible = False
-                cmdG94Mill.Visible = False
-                cmdG95Mill.Visible = False
-                cmdG94G95Mill.Visible = False
-                cmdG90Mill.Visible = False
-                cmdG91Mill.Visible = False
-                cmdG90G91Mill.Visible = False
+                cmdG92Mill.Visible = True
+                cmdG70Mill.Visible = True
+                cmdG71Mill.Visible = True
+                cmdG70G71Mill.Visible = True
+                cmdG94Mill.Visible = True
+                cmdG95Mill.Visible = True
+                cmdG94G95Mill.Visible = True
+                cmdG90Mill.Visible = True
+                cmdG91Mill.Visible = True
+                cmdG90G91Mill.Visible = True
             End If
         End If
         ' The turning code page uses the same edit command and undo handling as the mill page, but
