@@ -185,7 +185,7 @@ Partial Public Class frmPostConfig
             If chkAllowBaxisOffsetRear.Checked = True Then
                 MillSectionList.Items.Add("Rapid Down Baxis")
                 MillSectionList.Items.Add("First Rapid Z Down Baxis")
-                MillSectionList.Items.Add("Rapid Z Up Face Polar")
+                MillSectionList.Items.Add("Rapid Up Baxis")
                 MillSectionList.Items.Add("Last Rapid Up Baxis")
                 MillSectionList.Items.Add("Rapid Face Baxis")
                 If chkMillAdvancedEntryRetract.Checked Then
@@ -234,7 +234,7 @@ Partial Public Class frmPostConfig
                 MillSectionList.Items.Add("Line Leadout OD Fixed")
                 MillSectionList.Items.Add("Arc OD Fixed")
             End If
-            MillSectionList.Items.Add("Feed Z Face Free")
+            MillSectionList.Items.Add("Feed X OD Free")
             MillSectionList.Items.Add("Line OD Free")
             MillSectionList.Items.Add("Line Leadin OD Free")
             MillSectionList.Items.Add("Line Leadout OD Free")
