@@ -839,9 +839,9 @@ Partial Public Class frmPostConfig
 				txtMillSections.Text = MillRapidMoveSectionNumber(104)
 			End If
 			
-			' The item text is matched literally as written here, including the ending "Mil". The
-			' list entry must read the same for slot 105 to load.
-			If MillSectionList.SelectedItem.ToString = "Rapid Z From TC Face Fixed Mil" Then
+			' The item text is matched literally, so the list entry must read the same for slot
+			' 105 to load.
+			If MillSectionList.SelectedItem.ToString = "Rapid Z From TC Face Fixed Mill" Then
 				lblMillSection.Text = MillRapidMoveSectionActual(105)
 				MillRapidMoveCount = 105
 				txtMillSections.Text = MillRapidMoveSectionNumber(105)
@@ -967,9 +967,8 @@ Partial Public Class frmPostConfig
 				txtMillSections.Text = MillRapidMoveSectionNumber(125)
 			End If
 			
-			' This is also matched literally, with the ending "Mil". The list entry must agree for
-			' slot 126 to load.
-			If MillSectionList.SelectedItem.ToString = "Rapid X From TC Baxis Mil" Then
+			' This is also matched literally. The list entry must agree for slot 126 to load.
+			If MillSectionList.SelectedItem.ToString = "Rapid X From TC Baxis Mill" Then
 				lblMillSection.Text = MillRapidMoveSectionActual(126)
 				MillRapidMoveCount = 126
 				txtMillSections.Text = MillRapidMoveSectionNumber(126)
@@ -2378,7 +2377,7 @@ Partial Public Class frmPostConfig
 				txtMillSections.Text = MillProbeSectionNumber(19)
 			End If
 			
-			If MillSectionList.SelectedItem.ToString = "Last Rapid Z Up Face Fixed Probe" Then
+			If MillSectionList.SelectedItem.ToString = "Last Rapid Z Up Face Free Probe" Then
 				lblMillSection.Text = MillProbeSectionActual(20)
 				MillProbeCount = 20
 				txtMillSections.Text = MillProbeSectionNumber(20)
@@ -2566,7 +2565,7 @@ Partial Public Class frmPostConfig
 				txtMillSections.Text = MillProbeSectionNumber(49)
 			End If
 			
-			If MillSectionList.SelectedItem.ToString = "Probe Web X Toolpath" Then
+			If MillSectionList.SelectedItem.ToString = "Probe Web Y Toolpath" Then
 				lblMillSection.Text = MillProbeSectionActual(50)
 				MillProbeCount = 50
 				txtMillSections.Text = MillProbeSectionNumber(50)
