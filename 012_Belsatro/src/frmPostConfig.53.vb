@@ -11,7 +11,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Z_SPINDLE_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtZSpindleDirection.Text = "") Then
+		If (Not IsNumeric(txtZSpindleDirection.Text)) Then
 			' THE Z COMPONENT OF THE SPINDLE DIRECTION DEFAULTS TO 1.
 			txtZSpindleDirection.Text = "1.000000"
 			txtZSpindleDirection.Refresh()
@@ -22,7 +22,7 @@ Partial Public Class frmPostConfig
 		If (txtZSpindleDirection.Text <> "") Then
 			' FORMATNUMBER ROUNDS TO SIX PLACES, SO "0.1234567" BECOMES "0.123457" AND "-1"
 			' BECOMES "-1.000000". PARSING FOLLOWS THE CURRENT REGIONAL SETTINGS. TEXT THAT IS NOT
-			' A NUMBER, SUCH AS A LONE "-" OR ".", MAKES THIS CALL THROW.
+			' A NUMBER, SUCH AS A LONE "-" OR ".", GETS THE DEFAULT ABOVE INSTEAD.
 			txtZSpindleDirection.Text = FormatNumber(txtZSpindleDirection.Text, 6)
 		End If
 		
@@ -132,7 +132,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...X_FIRST_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtXFirstRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtXFirstRotaryDirection.Text)) Then
 			' WITH Y AND Z DEFAULTING TO 0, THE FIRST ROTARY AXIS DEFAULTS TO THE UNIT VECTOR
 			' (1,0,0).
 			txtXFirstRotaryDirection.Text = "1.000000"
@@ -143,7 +143,7 @@ Partial Public Class frmPostConfig
 		
 		If (txtXFirstRotaryDirection.Text <> "") Then
 			' SIX-DECIMAL ROUNDING AS IN THE SPINDLE FIELD. A LONE "-" OR "." LEFT BY THE KEY
-			' FILTER MAKES THIS CALL THROW.
+			' FILTER GETS THE DEFAULT ABOVE INSTEAD.
 			txtXFirstRotaryDirection.Text = FormatNumber(txtXFirstRotaryDirection.Text, 6)
 		End If
 		
@@ -231,7 +231,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Y_FIRST_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtYFirstRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtYFirstRotaryDirection.Text)) Then
 			' THE Y COMPONENT OF THE FIRST ROTARY AXIS DEFAULTS TO 0.
 			txtYFirstRotaryDirection.Text = "0.000000"
 			txtYFirstRotaryDirection.Refresh()
@@ -326,7 +326,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Z_FIRST_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtZFirstRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtZFirstRotaryDirection.Text)) Then
 			' THE Z COMPONENT OF THE FIRST ROTARY AXIS DEFAULTS TO 0.
 			txtZFirstRotaryDirection.Text = "0.000000"
 			txtZFirstRotaryDirection.Refresh()
@@ -421,7 +421,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...X_SECOND_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtXSecondRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtXSecondRotaryDirection.Text)) Then
 			' WITH Y DEFAULTING TO 1 AND Z TO 0, THE SECOND ROTARY AXIS DEFAULTS TO THE UNIT
 			' VECTOR (0,1,0).
 			txtXSecondRotaryDirection.Text = "0.000000"
@@ -520,7 +520,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Y_SECOND_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtYSecondRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtYSecondRotaryDirection.Text)) Then
 			' THE Y COMPONENT OF THE SECOND ROTARY AXIS DEFAULTS TO 1.
 			txtYSecondRotaryDirection.Text = "1.000000"
 			txtYSecondRotaryDirection.Refresh()
@@ -615,7 +615,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Z_SECOND_ROTARY_DIRECTION VARIABLE (BLANK INPUT)
 		
-		If (txtZSecondRotaryDirection.Text = "") Then
+		If (Not IsNumeric(txtZSecondRotaryDirection.Text)) Then
 			' THE Z COMPONENT OF THE SECOND ROTARY AXIS DEFAULTS TO 0.
 			txtZSecondRotaryDirection.Text = "0.000000"
 			txtZSecondRotaryDirection.Refresh()
@@ -710,7 +710,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...X_BASEPOINT VARIABLE (BLANK INPUT)
 		
-		If (txtBasePointX.Text = "") Then
+		If (Not IsNumeric(txtBasePointX.Text)) Then
 			' WITH Y AND Z ALSO DEFAULTING TO 0, THE BASE POINT DEFAULTS TO THE ORIGIN (0,0,0).
 			txtBasePointX.Text = "0.000000"
 			txtBasePointX.Refresh()
@@ -806,7 +806,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Y_BASEPOINT VARIABLE (BLANK INPUT)
 		
-		If (txtBasePointY.Text = "") Then
+		If (Not IsNumeric(txtBasePointY.Text)) Then
 			txtBasePointY.Text = "0.000000"
 			txtBasePointY.Refresh()
 		End If
@@ -900,7 +900,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...Z_BASEPOINT VARIABLE (BLANK INPUT)
 		
-		If (txtBasePointZ.Text = "") Then
+		If (Not IsNumeric(txtBasePointZ.Text)) Then
 			txtBasePointZ.Text = "0.000000"
 			txtBasePointZ.Refresh()
 		End If
@@ -995,7 +995,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...FIRST_AXIS_MINIMUM VARIABLE (BLANK INPUT)
 		
-		If (txtFirstMin.Text = "") Then
+		If (Not IsNumeric(txtFirstMin.Text)) Then
 			' A BLANK FIRST AXIS MINIMUM DEFAULTS TO -100000. THE MAXIMUM DEFAULTS TO +100000.
 			txtFirstMin.Text = "-100000.000000"
 			txtFirstMin.Refresh()
@@ -1092,7 +1092,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...FIRST_AXIS_MAXIMUM VARIABLE (BLANK INPUT)
 		
-		If (txtFirstMax.Text = "") Then
+		If (Not IsNumeric(txtFirstMax.Text)) Then
 			' A BLANK FIRST AXIS MAXIMUM DEFAULTS TO 100000, THE MIRROR OF THE MINIMUM DEFAULT.
 			txtFirstMax.Text = "100000.000000"
 			txtFirstMax.Refresh()
@@ -1187,7 +1187,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...SECOND_AXIS_MINIMUM VARIABLE (BLANK INPUT)
 		
-		If (txtSecondMin.Text = "") Then
+		If (Not IsNumeric(txtSecondMin.Text)) Then
 			' THE SECOND AXIS LIMITS USE THE SAME DEFAULTS AS THE FIRST AXIS, -100000 HERE AND
 			' 100000 FOR THE MAXIMUM.
 			txtSecondMin.Text = "-100000.000000"
@@ -1283,7 +1283,7 @@ Partial Public Class frmPostConfig
 		'HANDLES ERRONIOUS DATA INPUT FOR THE ...
 		'...SECOND_AXIS_MAXIMUM VARIABLE (BLANK INPUT)
 		
-		If (txtSecondMax.Text = "") Then
+		If (Not IsNumeric(txtSecondMax.Text)) Then
 			' A BLANK SECOND AXIS MAXIMUM DEFAULTS TO 100000.
 			txtSecondMax.Text = "100000.000000"
 			txtSecondMax.Refresh()
