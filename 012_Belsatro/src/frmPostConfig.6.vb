@@ -100,8 +100,8 @@ Partial Public Class frmPostConfig
         TurnRapidMoveSectionList(7) = "Rapid Move Lathe Z"
         TurnRapidMoveSectionList(8) = "Rapid Move Lathe X From TC"
         TurnRapidMoveSectionList(9) = "Rapid Move Lathe Z From TC"
-        TurnRapidMoveSectionList(10) = "Rapid From Tool Change Lathe X"
-        TurnRapidMoveSectionList(11) = "Rapid From Tool Change Lathe Z"
+        TurnRapidMoveSectionList(10) = "Rapid To Tool Change Lathe X"
+        TurnRapidMoveSectionList(11) = "Rapid To Tool Change Lathe Z"
 
         TurnFeedMoveSectionList(1) = "Line Leadin Move Lathe"
         TurnFeedMoveSectionList(2) = "Line Leadin Move Lathe Baxis"
