@@ -627,8 +627,8 @@ Partial Public Class frmPostConfig
         MillProbeSectionList(63) = "Probe Angle Y Axis Toolpath"
         MillProbeSectionList(64) = "Probe Angle 4th X Axis Toolpath"
         MillProbeSectionList(65) = "Probe Angle 4th Y Axis Toolpath"
-        MillProbeSectionList(66) = "Probe Angle 4th Y Axis Toolpath"
-        MillProbeSectionList(67) = "Probe Angle 4th X Axis Toolpath"
+        MillProbeSectionList(66) = "Probe Angle 4th X Axis Z Toolpath"
+        MillProbeSectionList(67) = "Probe Angle 4th Y Axis Z Toolpath"
         MillProbeSectionList(68) = "Probe Three Point Plane Toolpath"
         MillProbeSectionList(69) = "Probe Error"
 
