@@ -98,7 +98,7 @@ Public Class frmFeedsSpeedsAxialEdit
                 MaterialFeedSpeedService.AddAxialDOC(MaterialID, ToolNameID, MachineDutyID, OpID, 150.0, 100.0)
             End If
         ElseIf axialMeasureID > 0 Then ' Update the database according to the ID passed.
-            If MaterialID = 0 Or ToolNameID = 0 Or MachineDutyID = 0 Then
+            If MaterialID <> 0 And ToolNameID <> 0 And MachineDutyID <> 0 Then
                 MaterialFeedSpeedService.UpdateAxialDOC(axialMeasureID, MaterialID, ToolNameID, MachineDutyID, OpID, CDbl(axialPercentBuried), CDbl(feedRatePercent))
             Else
                 MaterialFeedSpeedService.UpdateAxialDOC(axialMeasureID, CDbl(axialPercentBuried), CDbl(feedRatePercent))

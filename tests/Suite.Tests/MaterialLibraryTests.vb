@@ -57,8 +57,8 @@ Public Class MaterialLibraryTests
         edit.Show()
         Assert.Equal(150D, CType(edit.Controls.Find("nudAxialPercentBuried", True)(0), NumericUpDown).Value)
         Assert.Equal({"1 5 6 7 8 40 80", "2 5 6 7 8 120 90"}, Save(edit, 120, 90))
-        ' Opened without the material, tool and duty, the row takes the IDs given.
-        Assert.Equal({"1 0 0 0 9 45 80", "2 5 6 7 8 120 90"}, Save(New frmFeedsSpeedsAxialEdit(1), 45, 80))
+        ' Opened without the material, tool and duty, the row keeps its IDs and takes the values.
+        Assert.Equal({"1 5 6 7 8 45 80", "2 5 6 7 8 120 90"}, Save(New frmFeedsSpeedsAxialEdit(1), 45, 80))
     End Sub
 
     <Fact>
