@@ -84,6 +84,9 @@ Partial Public Class frmPostConfig
 
 ' This label is reached both after Yes and by the error jump when the file does not exist.
 dlgfilecheck2Error:   'If it doesn't exist, you get invited to continue.
+            ' The error jump leaves its handler active, so it is reset before the save goes on.
+            On Error GoTo -1
+            On Error GoTo SavingError
             Cursor = System.Windows.Forms.Cursors.WaitCursor
             Text = Path
 
@@ -373,6 +376,8 @@ Again:
             GoTo Skip
         End If
 FileChanged:   'If it doesn't exist, you get invited to continue.
+        On Error GoTo -1
+        On Error GoTo dlgFileOpenError2
         Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' PRODUCE /BELSATRO OUTPUT
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -558,12 +563,12 @@ FileChanged:   'If it doesn't exist, you get invited to continue.
 
         '###################################
 Skip:
-        ' If Path cannot be opened for input, control goes to FileChanged. That writes the source
-        ' to Path but takes the library names from the last file chosen in dlgSaveAsSave.
-        On Error GoTo FileChanged
+        ' If Path cannot be opened for input, the save still goes on under Path in this branch.
+        On Error Resume Next
         FileOpen(1, Path, OpenMode.Input, OpenAccess.Default, OpenShare.Default)        ' Tries to open the source file.
         If Not EOF(1) Then KW = LineInput(1)           ' Read line of data from the file.
         FileClose(1)
+        On Error GoTo dlgFileOpenError2
 
         ' Saving under the current name still needs a Yes; No ends the sub with nothing written.
         idx = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
