@@ -502,7 +502,7 @@ Partial Public Class frmPostConfig
                 If Dummy = "2" Then
                     optArcAbsoluteCenter.Checked = False
                     optArcIncStartCenter.Checked = False
-                    optArcIncStartCenter.Checked = True
+                    optArcAbsIncStartCenter.Checked = True
                     optArcIncCenterStart.Checked = False
                 End If
 
@@ -691,7 +691,7 @@ Partial Public Class frmPostConfig
             ' Do, so the last matching pair wins.
             If Mid(Section, 1, 18) = ":C: MC(M_PARTS_IN)" Then
                 txtTailIn.Text = Mid(Section, 26, 2)
-                Section = LineInput(1)
+                If EOF(1) Then Section = "" Else Section = LineInput(1)
                 txtTailOut.Text = Mid(Section, 26, 2)
             End If
 
