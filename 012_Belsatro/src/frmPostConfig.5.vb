@@ -185,19 +185,19 @@ L0:
         For i = 232 To 231 + 36
             AllSectionActual(i) = MillFeedMoveSectionActual(i - 231)
         Next
-        For i = 267 To 267 + 71
+        For i = 268 To 267 + 71
             AllSectionActual(i) = MillRapidDrillSectionActual(i - 267)
         Next
-        For i = 338 To 338 + 77
+        For i = 339 To 338 + 77
             AllSectionActual(i) = MillCannedCycleSectionActual(i - 338)
         Next
-        For i = 415 To 415 + 11
+        For i = 416 To 415 + 11
             AllSectionActual(i) = MillMiscSectionActual(i - 415)
         Next
-        For i = 426 To 426 + 23
+        For i = 427 To 426 + 23
             AllSectionActual(i) = MillSubSpindleSectionActual(i - 426)
         Next
-        For i = 449 To 449 + 69
+        For i = 450 To 449 + 69
             AllSectionActual(i) = MillProbeSectionActual(i - 449)
         Next
     End Sub
