@@ -693,7 +693,7 @@ ErrorTrap:
         Exit Sub
 FileError:
         MsgBox("File Error", MsgBoxStyle.Exclamation, "Editor")
-        Resume Next
+        FileClose(1)
     End Sub
 
 End Module
