@@ -331,4 +331,53 @@ Public Class BelsatroTests
         f.MillSectionList.SelectedIndex = 0
         Assert.Contains("<M:06>", f.txtMillSections.Text)
     End Sub
+
+    ''' <summary>Arc center 2 and resequencing per turret are saved as chosen, and the arc center
+    ''' reopens as saved.</summary>
+    <Fact>
+    Public Sub ArcCenterAndTurretSequenceSaveAsChosen()
+        Dim f = Open(source)
+        f.opt4Axis.Checked = True
+        f.optArcAbsIncStartCenter.Checked = True
+        f.chkSeqPerTurret.Checked = True
+        Using New DialogWatcher("Yes")
+            f.mnuSave.PerformClick()
+        End Using
+        Dim text = File.ReadAllText(source)
+        Assert.Contains(":C: AIC = 2" & vbCrLf, text)
+        Assert.Contains(":C: SEQ_NUMBERS_PER_TURRET=YES" & vbCrLf, text)
+        Assert.True(Open(source).optArcAbsIncStartCenter.Checked)
+    End Sub
+
+    ''' <summary>Save As to a new name when the source's library is gone: the save stops with its
+    ''' message instead of failing out of the menu.</summary>
+    <Fact>
+    Public Sub SaveAsWithoutTheLibraryShowsTheSaveMessage()
+        Dim f = Open(source)
+        File.Delete(Path.Combine(work, Name & ".LIB"))
+        Using w As New DialogWatcher("Yes")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(work, "copy.src"))
+            f.mnsSaveAs.PerformClick()
+            Assert.Single(w.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>A lone "-" left in a multiaxis number box takes the box's default on leaving it.</summary>
+    <Fact>
+    Public Sub LoneMinusInAMultiaxisBoxTakesTheDefault()
+        Dim f = Open(source)
+        f.txtBasePointX.Text = "-"
+        GetType(frmPostConfig).GetMethod("txtBasePointX_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtBasePointX, EventArgs.Empty})
+        Assert.Equal("0.000000", f.txtBasePointX.Text)
+    End Sub
+
+    ''' <summary>Control type B shows its mill code buttons on the mill section page.</summary>
+    <Fact>
+    Public Sub ControlTypeBShowsItsMillCodeButtons()
+        Dim f = Open(source)
+        f.optB.Checked = True
+        Pick(f, 15)
+        Assert.True(f.cmdG92Mill.Visible)
+        Assert.False(f.cmdG50Mill.Visible)
+    End Sub
 End Class
