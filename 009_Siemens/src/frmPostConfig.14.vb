@@ -121,6 +121,8 @@ Loop2:
             If ANSW <> vbYes Then GoTo Loop2
         End If
 Already_Exists: 
+        On Error GoTo -1
+        On Error GoTo Errs
         Me.Cursor = Cursors.WaitCursor
         Me.Text = Path
 
