@@ -50,6 +50,8 @@ Partial Friend Class frmPostConfig
 			End If
 		Loop 
 L0:
+		On Error GoTo -1
+		On Error GoTo L2
 		Cursor = System.Windows.Forms.Cursors.WaitCursor
 		Me.Text = Path
 		LoadMachine()
