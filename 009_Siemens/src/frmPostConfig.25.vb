@@ -32,9 +32,10 @@ Partial Friend Class frmPostConfig
                 Section = LineInput(1)
                 If Section = SectionActual(J) Then
                     For M = 1 To 30
-                        Section = LineInput(1)
-                        ' A body ends at a line that is "*" or starts with ":S", "**" or "* "; at
-                        ' most 30 body lines are read per section.
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
+                        ' A body ends at a line that is "*" or starts with ":S", "**" or "* ", or
+                        ' at the end of the file, which reads as "*"; at most 30 body lines are
+                        ' read per section.
                         If Section = "*" Or
                            Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
                            Microsoft.VisualBasic.Left(Section, 2) = "**" Or
@@ -66,7 +67,7 @@ NextSection1:
                 Section = LineInput(1)
                 If Section = SectionActual(J) Then
                     For M = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or
                            Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
                            Microsoft.VisualBasic.Left(Section, 2) = "**" Or
@@ -318,6 +319,7 @@ NextSection2:
                 If Dummy = "1" Then chkSmallArc.CheckState = System.Windows.Forms.CheckState.Checked
                 ' The line right after NO_SMALL_ARC= is taken as the arc rounding value from
                 ' character 24 on, without checking its key.
+                If EOF(1) Then Exit Do
                 Section = LineInput(1)
                 CharCount = CShort(Len(Section) - 23)
                 txtArcRound.Text = Mid(Section, 24, CharCount)
@@ -387,7 +389,7 @@ NextSection2:
             Section = LineInput(1)
             If Section = SectionActual(54) Then
                 For M = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or
                        Microsoft.VisualBasic.Left(Section, 2) = ":S" Or
                        Microsoft.VisualBasic.Left(Section, 2) = "**" Or
@@ -423,7 +425,7 @@ NextSection:
             ' line is always read as the PARTS_OUT code. The last occurrence in the file wins.
             If Mid(Section, 1, 18) = ":C: MC(M_PARTS_IN)" Then
                 txtTailIn.Text = Mid(Section, 26, 2)
-                Section = LineInput(1)
+                If EOF(1) Then Section = "" Else Section = LineInput(1)
                 txtTailOut.Text = Mid(Section, 26, 2)
             End If
         Loop
