@@ -109,6 +109,7 @@ openerr:
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
         Exit Sub
 readerr:
+        FileClose(1)
         Exit Sub
 converterr:
     End Sub
@@ -227,6 +228,7 @@ isthere:
 
 
 menuerr:
+        FileClose(1)
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
         Exit Sub
     End Sub
@@ -266,6 +268,7 @@ menuerr:
         Next
         Exit Sub
 menuerr:
+        FileClose(1)
         MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
     End Sub
     ''' <summary>
