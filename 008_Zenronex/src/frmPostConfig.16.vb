@@ -49,12 +49,14 @@ ErrHandler3:
         ' overwrite prompt. Opening successfully means the file exists, so the user is asked
         ' first.
         FileOpen(1, PATH, OpenMode.Input)
-        linex = LineInput(1)
+        If Not EOF(1) Then linex = LineInput(1)
         FileClose(1)
         ' If an existing file is present with this name, give user chance to cancel
         Response = MsgBox(Msg3 & PATH & vbNewLine & vbNewLine & Msg33, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Msg13)
         If Response = MsgBoxResult.No Then GoTo ErrHandler3
 ErrHandler2:
+        On Error GoTo -1
+        On Error GoTo ERRRORLOAD
         Me.Cursor = Cursors.WaitCursor
         Me.Text = PATH
         '
@@ -459,9 +461,10 @@ ErrHandler2:
 ErrHandler:
         Exit Sub
 ERRRORLOAD:
-		' Resume Next carries on with the statement after the failing one, so the save continues
-		' after the message.
-		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11) : Resume Next
+		' The save ends after the message, so no file is rewritten with empty or partial content.
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
+		FileClose(1)
+		Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>
