@@ -56,7 +56,7 @@ If Template <> "TEMPLATE" Then
         ' error that jumps to Err_Print and saves at once. An existing file falls through to the
         ' overwrite prompt below.
         FileOpen(1, Path, OpenMode.Input)
-        LineString = LineInput(1)
+        If Not EOF(1) Then LineString = LineInput(1)
         FileClose(1)
 
         Dim Response As Short = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, Msg13)
@@ -67,6 +67,8 @@ Loop
 
 
 Err_Print:
+    On Error GoTo -1
+    On Error GoTo Err_Header
 
     Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
@@ -676,10 +678,10 @@ SaveDone:
     Exit Sub
 
 Err_Header:
-    ' Resume Next carries on after the failing statement, so the remaining save steps still run
-    ' after the message.
+    ' The save ends after the message, so no file is rewritten with empty or partial content.
     MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-    Resume Next
+    FileClose(1)
+    Me.Cursor = System.Windows.Forms.Cursors.Default
 
 
 
