@@ -31,8 +31,8 @@ Partial Friend Class frmPostConfig
                 Section = LineInput(1)
                 If Section = SectionActual(c) Then
                     For d = 1 To 30
-                        Section = LineInput(1)
-                        ' A body ends at a lone "*" or at a line starting ":S", "**" or "* ". Exit
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
+                        ' A body ends at a lone "*", the end of the file or a line starting ":S", "**" or "* ". Exit
                         ' Do then stops the file scan, so the first matching header wins. After 30
                         ' lines with no end marker, the scan goes on, and a later copy of the
                         ' header adds more text.
@@ -75,7 +75,7 @@ Partial Friend Class frmPostConfig
                 Section = LineInput(1)
                 If Section = SectionActual(c) Then
                     For d = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(c - 3) = Dummy
                             If (Dummy = "") Then
@@ -101,7 +101,7 @@ Partial Friend Class frmPostConfig
                 Section = LineInput(1)
                 If Section = SectionActual(c) Then
                     For d = 1 To 30
-                        Section = LineInput(1)
+                        If EOF(1) Then Section = "*" Else Section = LineInput(1)
                         If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                             SectionNumber(c - 3) = Dummy
                             If (Dummy = "") Then
@@ -460,7 +460,7 @@ Partial Friend Class frmPostConfig
             Section = LineInput(1)
             If Section = SectionActual(54) Then
                 For d = 1 To 30
-                    Section = LineInput(1)
+                    If EOF(1) Then Section = "*" Else Section = LineInput(1)
                     If Section = "*" Or Microsoft.VisualBasic.Left(Section, 2) = ":S" Or Microsoft.VisualBasic.Left(Section, 2) = "**" Or Microsoft.VisualBasic.Left(Section, 2) = "* " Then
                         SectionNumber(41) = Dummy
                         If Dummy = "" Then
