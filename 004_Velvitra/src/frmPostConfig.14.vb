@@ -58,6 +58,8 @@ ReTrySaveAs:
             GoTo ReTrySaveAs
         End If
 NewProgram:
+        On Error GoTo -1
+        On Error GoTo FileErrorSaveAs
         FileClose(1)
         Cursor = System.Windows.Forms.Cursors.WaitCursor
         Text = Path
