@@ -57,6 +57,8 @@ Partial Friend Class frmPostConfig
 			End If
 		Loop 
 Resume1:
+		On Error GoTo -1
+		On Error GoTo Error_Handler
 		FileClose(1)
 		Cursor = System.Windows.Forms.Cursors.WaitCursor
 		Me.Text = Path
