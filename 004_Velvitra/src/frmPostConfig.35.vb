@@ -398,7 +398,7 @@ SkipAllThis:
 		
 ErrorCheck: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
 		
 	End Sub
 	
@@ -447,7 +447,7 @@ ErrorCheck:
 		
 ErrorCheck: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
 		
 	End Sub
 	
