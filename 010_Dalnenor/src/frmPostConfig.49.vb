@@ -421,7 +421,7 @@ WriteIni:
 		Exit Sub
 OuchFile: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
 	End Sub
 	
 	Sub LoadMenu()
@@ -467,7 +467,7 @@ OuchFile:
 		Exit Sub
 OuchFile: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		Resume Next
+		FileClose(1)
 	End Sub
 	
 	Sub Ignored_Sections()
