@@ -117,6 +117,7 @@ Exit Sub
 SaveError: 
 		' Only the error number is shown. Any read or parse failure ends the check without setting
 		' BadPath.
+		FileClose(1)
 		MsgBox(Err.Number, MsgBoxStyle.Critical, "CheckSource")
 	End Sub
 	
