@@ -19,6 +19,7 @@ Partial Friend Class frmPostConfig
 		Macro = ""
 		Lace = ""
 		Pencil = ""
+		Probe = ""
 		
 		FileOpen(1, PostName, OpenMode.Input)
 		chkLace(1).CheckState = System.Windows.Forms.CheckState.Unchecked
