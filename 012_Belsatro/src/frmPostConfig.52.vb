@@ -1489,19 +1489,19 @@ Partial Public Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' An empty field becomes "0.000000". The second If then runs as well, since the text is no
+	''' An empty or non-numeric field becomes "0.000000". The second If then runs as well, since the text is no
 	''' longer empty, and formats it again to the same value.
 	''' </summary>
 	Private Sub txtXSpindleDirection_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtXSpindleDirection.Leave
-		If txtXSpindleDirection.Text = "" Then
+		If Not IsNumeric(txtXSpindleDirection.Text) Then
 			txtXSpindleDirection.Text = "0.000000"
 			txtXSpindleDirection.Refresh()
 		End If
 		If txtXSpindleDirection.Text <> "" Then
 			' FormatNumber fixes six decimals: "2.5" becomes "2.500000" and "-3" becomes
 			' "-3.000000". Digit grouping and the decimal symbol follow the regional settings, so
-			' 1234.5 can come out as "1,234.500000". Text that cannot convert to a number makes
-			' this call throw.
+			' 1234.5 can come out as "1,234.500000". Text that is not a number, such as a lone
+			' "-" or ".", gets the default above instead.
 			txtXSpindleDirection.Text = FormatNumber(txtXSpindleDirection.Text, 6, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 		End If
 	End Sub
@@ -1577,7 +1577,7 @@ Partial Public Class frmPostConfig
 	''' Same empty-to-zero rule and six-decimal formatting as the X field.
 	''' </summary>
 	Private Sub txtYSpindleDirection_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYSpindleDirection.Leave
-		If txtYSpindleDirection.Text = "" Then
+		If Not IsNumeric(txtYSpindleDirection.Text) Then
 			txtYSpindleDirection.Text = "0.000000"
 			txtYSpindleDirection.Refresh()
 		End If
