@@ -286,4 +286,20 @@ Public Class VelvitraTests
         Assert.False(f.chkOperCW(2).Checked)
         Shut(f)
     End Sub
+
+    ''' <summary>Save As to a new name when the library beside the opened source is gone: the save stops with
+    ''' its one message instead of failing out of the menu.</summary>
+    <Fact>
+    Public Sub SaveAsWithoutTheSourceLibraryShowsTheSaveMessage()
+        Dim f = Open("*ISO")
+        File.Delete(Path.Combine(dir, "post.LIB"))
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "copy.src"))
+            f.mnuSaveAs.PerformClick()
+            Assert.Single(w.Messages)
+            Assert.EndsWith(": " & f.Msg1, w.Last)
+        End Using
+        Assert.False(File.Exists(Path.Combine(dir, "copy.LIB")))
+        Shut(f)
+    End Sub
 End Class
