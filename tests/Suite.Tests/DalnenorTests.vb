@@ -302,4 +302,55 @@ Public Class DalnenorTests
         Shut(d)
         Shut(f)
     End Sub
+
+    ''' <summary>A univ.ini of only its first lines is reported once on opening, and a File > Open leaves it as it was.</summary>
+    <Fact>
+    Public Sub ShortUnivIniIsReportedOnceAndKeptByOpen()
+        Dim univ = BesideProgram("univ.ini")
+        Dim lines = File.ReadAllLines(univ).Take(4).ToArray()
+        File.WriteAllLines(univ, lines)
+        Try
+            File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf)
+            File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+            Dalnenor.Module1.Template = "NO_TEMPLATE"
+            Dalnenor.Module1.Control = dir & "\post.src"
+            Dalnenor.Module1.MachineSimulator = ""
+            Dim f As New Dalnenor.frmPostConfig()
+            Using w As New DialogWatcher("OK")
+                f.Show()
+                Application.DoEvents()
+                Assert.Single(w.Messages)
+            End Using
+            File.WriteAllText(Path.Combine(dir, "other.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\other.LIB" & vbCrLf)
+            File.WriteAllText(Path.Combine(dir, "other.LIB"), "* other.LIB" & vbCrLf)
+            Using w As New DialogWatcher("OK")
+                w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "other.src"))
+                f.OpenFile()
+            End Using
+            Assert.EndsWith("other.src", f.Text)
+            Assert.Equal(lines, File.ReadAllLines(univ))
+            Shut(f)
+        Finally
+            File.Delete(univ)
+        End Try
+    End Sub
+
+    ''' <summary>A probing post opened again through File > Open saves its probing questions once.</summary>
+    <Fact>
+    Public Sub ProbingPostOpenedAgainSavesItsQuestionsOnce()
+        Dim univ = BesideProgram("univ.ini")
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
+            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_PROBING" & vbCrLf & ":OPERLIST=probe feed" & vbCrLf & ":OPEREND" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "post.src"))
+            f.OpenFile()
+            f.SaveFile()
+        End Using
+        Dim lines = File.ReadAllLines(Path.Combine(dir, "post.src"))
+        Assert.Equal(1, lines.Count(Function(l) l = ":OPERLIST=probe feed"))
+        Shut(f)
+        File.Delete(univ)
+    End Sub
 End Class
