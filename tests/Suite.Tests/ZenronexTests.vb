@@ -278,4 +278,42 @@ Public Class ZenronexTests
         Assert.Equal({"NO_TEMPLATE", siemens, "/t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
         Assert.True(File.Exists(Path.Combine(app, "started")))
     End Sub
+
+    ''' <summary>Save As to a new name after the open source's library was deleted shows its one
+    ''' error message and ends the save.</summary>
+    <Fact>
+    Public Sub SaveAsWithoutTheOldLibraryShowsOneMessage()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        File.Delete(Path.Combine(dir, "post.LIB"))
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "other.src"))
+            f.mnuSaveAs_Click(Nothing, EventArgs.Empty)
+            Assert.Single(w.Messages)
+        End Using
+        Shut(f)
+    End Sub
+
+    ''' <summary>A source whose last section runs to the end of the file without its closing "*":
+    ''' that section loads its text, and a section read after it loads too.</summary>
+    <Fact>
+    Public Sub SectionEndingTheFileLoadsWithTheRest()
+        CopyTemplate("post")
+        Dim file = Path.Combine(dir, "post.src")
+        Dim text = IO.File.ReadAllText(file)
+        Dim body = ":T:%<EOL>" & vbCrLf & ":T:O<""%4LT"":program_number><EOL>" & vbCrLf & ":T:<N><G:ENGMET><G:40><G:99><EOL>" & vbCrLf
+        Dim tape = ":SECTION=START_OF_TAPE" & vbCrLf & body
+        Assert.Contains(tape & "*" & vbCrLf, text)
+        ' This end of tape stops with M02, so its text can only come from this file.
+        IO.File.WriteAllText(file, text.Replace(tape & "*" & vbCrLf, "").Replace(":T:<N><M:30><EOL>", ":T:<N><M:02><EOL>") & tape)
+        Dim f = Open("post")
+        f.SSTab1.SelectedIndex = 9
+        f.optSection(1).Checked = True
+        f.optSection(2).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        Assert.Equal(body, f.c.Text)
+        f.lstSectionList.SelectedIndex = 13
+        Assert.Contains(":T:<N><M:02><EOL>", f.c.Text)
+        Shut(f)
+    End Sub
 End Class
