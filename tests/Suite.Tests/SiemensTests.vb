@@ -221,4 +221,52 @@ Public Class SiemensTests
         Assert.Equal({"NO_TEMPLATE", fanuc, "/t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
         Assert.True(File.Exists(Path.Combine(app, "started")))
     End Sub
+
+    ''' <summary>Save As to a new name when the source's library is gone: the save stops with its one message.</summary>
+    <Fact>
+    Public Sub SaveAsWithoutTheLibraryShowsTheSaveMessage()
+        Dim f = Open(source)
+        File.Delete(work & "\siemens840d.LIB")
+        Using w As New DialogWatcher("OK")
+            w.OnForm = Sub(d) Accept(d, Path.Combine(work, "copy.src"))
+            f.mnuSaveAs.PerformClick()
+            Assert.Single(w.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>A last section running to the end of the file without its "*": it loads, and the sections read after it load too.</summary>
+    <Fact>
+    Public Sub SectionEndingTheFileLoadsWithTheRest()
+        Dim text = File.ReadAllText(source)
+        Dim tape = "*:SECTION=START_OF_TAPE" & vbCrLf & "*" & vbCrLf
+        Dim tool = "*:SECTION=INIT_TOOL_CHANGE_LATHE" & vbCrLf
+        Assert.Contains(tape, text)
+        Assert.Contains(tool, text)
+        ' Start of tape moves to the end without its "*"; the tool change, read after it, gets a body.
+        text = text.Replace(tape, "").Replace(tool, ":SECTION=INIT_TOOL_CHANGE_LATHE" & vbCrLf & ":T:<N><M:06><EOL>" & vbCrLf)
+        File.WriteAllText(source, text & ":SECTION=START_OF_TAPE" & vbCrLf & ":T:%<EOL>" & vbCrLf)
+        ' With univ.ini beside the program, the open has no box of its own to show.
+        Dim univ = Path.Combine(appDir, "univ.ini")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "data", "univ.ini"), univ, True)
+        Module1.Template = "NO_TEMPLATE"
+        Module1.Control = source
+        Dim f As New frmPostConfig()
+        forms.Add(f)
+        Try
+            Using w As New DialogWatcher("OK")
+                f.Show()
+                Application.DoEvents()
+                Assert.Empty(w.Messages)
+            End Using
+        Finally
+            File.Delete(univ)
+        End Try
+        f.SSTab1.SelectedIndex = 9
+        f.optSection(2).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        Assert.Equal(":T:%<EOL>" & vbCrLf, f.txtWindow.Text)
+        f.optSection(1).Checked = True
+        f.lstSectionList.SelectedIndex = 0
+        Assert.Equal(":T:<N><M:06><EOL>" & vbCrLf, f.txtWindow.Text)
+    End Sub
 End Class
