@@ -325,9 +325,6 @@ Partial Public Class frmPostConfig
 FileError:
         MsgBox("File Error", MsgBoxStyle.Exclamation, "Editor")
         ' After the message the remaining reads are skipped and the file is closed if it was opened.
-        Resume FileDone
-FileDone:
-        On Error Resume Next
         FileClose(1)
     End Sub
 End Class
