@@ -1,4 +1,0 @@
-Partial Class frmMachineType
-    Inherits System.Windows.Forms.Form
-
-End Class
