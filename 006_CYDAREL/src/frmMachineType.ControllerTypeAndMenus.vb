@@ -391,7 +391,7 @@ MenuEntry: Dialogpath = mnuFileArray(Index).Text
         If Dir(Dialogpath) = "" Then
             ' Dir returns an empty string when the file does not exist, which covers recent-file
             ' entries that point to deleted files.
-            MsgBox(Msg1, 48, Msg11)
+            MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
             Exit Sub
         Else
 
@@ -404,7 +404,7 @@ MenuEntry: Dialogpath = mnuFileArray(Index).Text
             ' The first line of a source file identifies its post. A file whose header starts with
             ' "*     Universal" is rejected here and the user is sent to the file dialog instead.
             If Microsoft.VisualBasic.Left(FileString, 15) = "*     Universal" Then
-                MsgBox(Msg2, 0, Msg12)
+                MsgBox(Msg2, MsgBoxStyle.OkOnly, Msg12)
                 GoTo GetFile
             End If
 
@@ -462,7 +462,7 @@ MenuEntry: Dialogpath = mnuFileArray(Index).Text
 
 NoFile: Exit Sub
 
-ErrorHndl: MsgBox(Msg1, 48, Msg11)
+ErrorHndl: MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 
         ' After the message, execution continues with the statement following the one that failed.
         Resume Next
@@ -558,7 +558,7 @@ Restart:
         If Microsoft.VisualBasic.Left(FileString, 9) = "*BELSATRO" Then MachineMatchFlag = 1
 
         If MachineMatchFlag = 0 Then
-            MsgBox(Msg2, 0, Msg12)
+            MsgBox(Msg2, MsgBoxStyle.OkOnly, Msg12)
             ' The dialog is shown again for an unrecognised file, so the user must pick a valid
             ' one or cancel.
             GoTo Restart
@@ -600,7 +600,7 @@ Restart:
 
 Quit: Exit Sub
 FileError:
-        MsgBox(Msg1, 48, Msg11)
+        MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 
         Resume Next
 

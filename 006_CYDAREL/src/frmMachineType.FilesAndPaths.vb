@@ -35,7 +35,7 @@ StartOver:
         If Strings.Left(Temp, 9) = "*SIEMENST" Then AllowPost = 1
         If Strings.Left(Temp, 9) = "*BELSATRO" Then AllowPost = 1
         If AllowPost = 0 Then
-            MsgBox(Msg2, 0, Msg12)
+            MsgBox(Msg2, MsgBoxStyle.OkOnly, Msg12)
             GoTo StartOver
         End If
 CheckFile:
