@@ -293,7 +293,7 @@ OpenFile_Error:
 		'ERROR HANDLER
 		Exit Sub
 OpenFile_Error1: 
-		MsgBox(Msg1, 48, Msg11)
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Resume Next
 	End Sub
 End Class

@@ -37,7 +37,7 @@ GetName:
 		If Strings.Left(FirstLine, 15) = "*     Universal" Then
 			' A Universal post is refused with an OK-only box, and the user is asked for another
 			' file.
-			MsgBox(Msg2, 0, Msg12)
+			MsgBox(Msg2, MsgBoxStyle.OKOnly, Msg12)
 			GoTo GetName
 		End If
 		'only check source if were not loading an external template
@@ -271,7 +271,7 @@ ErrorHandler:
 		Exit Sub
 ErrorHand: 
 		'Display error message if the file can not be found
-		MsgBox(Msg1, 48, Msg11)
+		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Resume Next
 	End Sub
 	
