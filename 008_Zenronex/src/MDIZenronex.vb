@@ -1,6 +1,6 @@
 ''' <summary>
-''' The MDI parent that frmPostConfig puts itself into (frmPostConfig.2.vb New) and sizes itself to
-''' (frmPostConfig_Resize).
+''' The MDI parent that frmPostConfig puts itself into (New, in
+''' frmPostConfig.ConstructorAndMenus.Designer.vb) and sizes itself to (frmPostConfig_Resize).
 ''' </summary>
 Friend Class MDIZenronex
 	Inherits System.Windows.Forms.Form
