@@ -50,9 +50,9 @@ ReTrySaveAs:
         A = LineInput(1)
         FileClose(1)
 
-        Result = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo, MsgBoxStyle), Msg13)
-        ' 6 is the Yes answer. Any other answer reopens the save dialog.
-        If Result = 6 Then
+        Result = MsgBox(Msg3 & Path & vbCrLf & vbCrLf & Msg33, MsgBoxStyle.Question + MsgBoxStyle.YesNo, Msg13)
+        ' Any other answer than Yes reopens the save dialog.
+        If Result = MsgBoxResult.Yes Then
             'continue
         Else
             GoTo ReTrySaveAs
