@@ -229,7 +229,7 @@ Partial Friend Class frmPostConfig
 		Examp = Me.Handle.ToInt32
 		' Help files are looked up in the application folder, not the current directory.
 		Dim Hlp As String = My.Application.Info.DirectoryPath & "\postref.chm"
-		objList = HtmlHelp(Examp, Hlp, CInt(0), 0)
+		objList = HtmlHelp(Examp, Hlp, HH_HELP_FINDER, 0)
 	End Sub
 	
 	Public Sub mnuCompile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCompile.Click
@@ -241,7 +241,7 @@ Partial Friend Class frmPostConfig
 		Dim objList As Integer
 		Examp = Me.Handle.ToInt32
 		Dim Hlp As String = My.Application.Info.DirectoryPath & "\mill.chm"
-		objList = HtmlHelp(Examp, Hlp, CInt(0), 0)
+		objList = HtmlHelp(Examp, Hlp, HH_HELP_FINDER, 0)
 	End Sub
 	
 	Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
@@ -305,7 +305,7 @@ ErrHand0:
 		Dim objList As Integer
 		Examp = Me.Handle.ToInt32
 		Dim Hlp As String = My.Application.Info.DirectoryPath & "\edmpostref.chm"
-		objList = HtmlHelp(Examp, Hlp, CInt(0), 0)
+		objList = HtmlHelp(Examp, Hlp, HH_HELP_FINDER, 0)
 	End Sub
 	
 	Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click

@@ -350,7 +350,7 @@ L0:
         HWnd = Me.Handle.ToInt32
         HFile = My.Application.Info.DirectoryPath & "\postref.chm"
 
-        ReturnVal = HtmlHelp(HWnd, HFile, 0, 0)
+        ReturnVal = HtmlHelp(HWnd, HFile, HH_HELP_FINDER, 0)
     End Sub
 
     Public Sub mnuCompile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCompile.Click
@@ -366,7 +366,7 @@ L0:
         HWnd = Me.Handle.ToInt32
         HFile = My.Application.Info.DirectoryPath & "\mill.chm"
 
-        ReturnVal = HtmlHelp(HWnd, HFile, 0, 0)
+        ReturnVal = HtmlHelp(HWnd, HFile, HH_HELP_FINDER, 0)
 
     End Sub
 
@@ -418,7 +418,7 @@ L0:
         HWnd = Me.Handle.ToInt32
         HFile = My.Application.Info.DirectoryPath & "\edmpostref.chm"
 
-        ReturnVal = HtmlHelp(HWnd, HFile, 0, 0)
+        ReturnVal = HtmlHelp(HWnd, HFile, HH_HELP_FINDER, 0)
     End Sub
 
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuExit.Click

@@ -451,7 +451,7 @@ skipper:
     Public Sub mnuAllCommands_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAllCommands.Click
         Dim Str As String
         Str = My.Application.Info.DirectoryPath & "\postref.chm"
-        HtmlHelp(Me.Handle.ToInt32, Str, 0, 0)
+        HtmlHelp(Me.Handle.ToInt32, Str, HH_HELP_FINDER, 0)
     End Sub
     Public Sub mnuCompile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCompile.Click
         frmCompile.Show()
@@ -459,7 +459,7 @@ skipper:
     Public Sub mnuContents_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuContents.Click
         Dim Str As String
         Str = My.Application.Info.DirectoryPath & "\mill.chm"
-        HtmlHelp(Me.Handle.ToInt32, Str, 0, 0)
+        HtmlHelp(Me.Handle.ToInt32, Str, HH_HELP_FINDER, 0)
     End Sub
     Public Sub mnuCopy_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCopy.Click
         If txtWindow.SelectedText = "" Then Exit Sub
@@ -501,7 +501,7 @@ Run_Err:
     Public Sub mnuEDMPostReference_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEDMPostReference.Click
         Dim Str As String
         Str = My.Application.Info.DirectoryPath & "\edmpostref.chm"
-        HtmlHelp(Me.Handle.ToInt32, Str, 0, 0)
+        HtmlHelp(Me.Handle.ToInt32, Str, HH_HELP_FINDER, 0)
     End Sub
     ''' <summary>
     ''' Yes saves and ends, No ends without saving, and Cancel returns to the editor. Because End
