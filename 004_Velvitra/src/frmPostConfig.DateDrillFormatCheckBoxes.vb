@@ -216,7 +216,7 @@ Partial Friend Class frmPostConfig
         ' KeyData holds the modifier keys above bit 16, and dividing by &H10000 moves them down.
         ' Shift gives 1, Control 2, Alt 4, and Shift+Control 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Or KeyCode = 40 Then txtDate.Focus()
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtDate.Focus()
     End Sub
 
     Private Sub chkDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDate.KeyPress

@@ -346,7 +346,7 @@ Partial Friend Class frmPostConfig
         ' Integer division of KeyData by &H10000 drops the key code and leaves the modifier bits:
         ' 1 for Shift, 2 for Control and 4 for Alt. Shift plus Control gives 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtCustomerName.Focus()
         End If
     End Sub

@@ -296,13 +296,13 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	''' <summary>
-	''' Moves focus to txtDate for the Up and Down arrow keys (38 and 40) only. Shift is computed from the modifier
+	''' Moves focus to txtDate for the Up and Down arrow keys only. Shift is computed from the modifier
 	''' bits of KeyData but is not used to choose the action.
 	''' </summary>
 	Private Sub chkDate_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkDate.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 38 Or KeyCode = 40 Then txtDate.Focus()
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtDate.Focus()
 	End Sub
 	
 	''' <summary>

@@ -221,7 +221,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkOperationNumber.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Or KeyCode = 40 Then txtOperationNumber.Focus()
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtOperationNumber.Focus()
     End Sub
 
 	''' <summary>

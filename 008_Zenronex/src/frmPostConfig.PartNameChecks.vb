@@ -316,9 +316,9 @@ Partial Friend Class frmPostConfig
 		' VB6 shift mask: Shift 1, Control 2, Alt 4. Example: Ctrl+Shift+A is &H30041, which gives
 		' 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		' The Up and Down arrow keys (38 and 40) hand focus to the text box; any other key leaves
+		' The Up and Down arrow keys hand focus to the text box; any other key leaves
 		' focus on the check box.
-		If KeyCode = 38 Or KeyCode = 40 Then txtPartName.Focus()
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtPartName.Focus()
 	End Sub
 	
     Private Sub chkPartName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartName.KeyPress

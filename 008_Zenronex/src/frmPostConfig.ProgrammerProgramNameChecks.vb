@@ -195,9 +195,9 @@ Partial Friend Class frmPostConfig
         ' The modifier flags occupy the bits from &H10000 upward, and integer division keeps only
         ' those. Shift+A is &H10041 and gives 1. Ctrl+Shift+A is &H30041 and gives 3.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' The Up and Down arrow keys (38 and 40) move focus to the matching text box, and the
+        ' The Up and Down arrow keys move focus to the matching text box, and the
         ' checkbox keeps its state.
-        If KeyCode = 38 Or KeyCode = 40 Then txtProgrammer.Focus()
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtProgrammer.Focus()
     End Sub
 
 
@@ -570,8 +570,8 @@ Partial Friend Class frmPostConfig
     Private Sub chkProName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkProName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' The Up and Down arrow keys (38 and 40) move focus to txtProName.
-        If KeyCode = 38 Or KeyCode = 40 Then txtProName.Focus()
+        ' The Up and Down arrow keys move focus to txtProName.
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtProName.Focus()
     End Sub
 
 

@@ -195,7 +195,7 @@ Partial Friend Class frmPostConfig
         ' and Alt 4, added together when several are held.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtSetupProDefault.Focus()
         End If
 

@@ -192,7 +192,7 @@ Partial Friend Class frmPostConfig
 		' &H30000 \ &H10000 = 3.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 38) Or (KeyCode = 40) Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtCustomerName.Focus()
 		End If
 		
@@ -390,7 +390,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 38) Or (KeyCode = 40) Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtDate.Focus()
 		End If
 		

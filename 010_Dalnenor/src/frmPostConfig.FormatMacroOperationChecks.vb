@@ -613,7 +613,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		' The Up or Down arrow key sends focus to the operation number text box. Other keys are left to
 		' the default handling.
-		If KeyCode = 38 Or KeyCode = 40 Then txtOperationNumber.Focus()
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then txtOperationNumber.Focus()
 	End Sub
 	
     Private Sub chkOperationNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOperationNumber.KeyPress

@@ -193,7 +193,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
 
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtPartName.Focus()
         End If
 
@@ -392,7 +392,7 @@ Partial Friend Class frmPostConfig
 
         ' KeyCode carries no modifier bits, so the Up and Down arrow keys send focus to the part number text
         ' box whatever modifiers are held.
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtPartNumber.Focus()
         End If
 

@@ -271,7 +271,7 @@ Partial Friend Class frmPostConfig
 
         ' Only the Up or Down arrow key sends focus to the text box; every other key goes to the
         ' checkbox's normal handling.
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtProgrammer.Focus()
         End If
 
@@ -500,7 +500,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = 38 Or KeyCode = 40 Then
+        If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
             txtProName.Focus()
         End If
 

@@ -183,7 +183,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 38) Or (KeyCode = 40) Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtRevision.Focus()
 		End If
 	End Sub
@@ -545,7 +545,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If (KeyCode = 38) Or (KeyCode = 40) Then
+		If KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Down Then
 			txtSetupMatDefault.Focus()
 		End If
 	End Sub
