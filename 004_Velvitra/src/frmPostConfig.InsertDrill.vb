@@ -621,7 +621,6 @@ OperBackBoreDone:
 				Next Count
 			End If
 		Loop 
-		FileClose(1)
 		Finally
 			FileClose(1)
 		End Try

@@ -475,7 +475,6 @@ Partial Friend Class frmPostConfig
                 Exit Do
             End If
         Loop
-        FileClose(1)
         Finally
             FileClose(1)
         End Try
