@@ -262,7 +262,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
 			' The Up and Down arrow keys send focus to the matching default box.
-			Case 38, 40
+			Case System.Windows.Forms.Keys.Up, System.Windows.Forms.Keys.Down
 				txtSetupProDefault.Focus()
 		End Select
 	End Sub
@@ -485,7 +485,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
-			Case 38, 40
+			Case System.Windows.Forms.Keys.Up, System.Windows.Forms.Keys.Down
 				txtSetupThickDefault.Focus()
 		End Select
 	End Sub
