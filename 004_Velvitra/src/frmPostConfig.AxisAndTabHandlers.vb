@@ -388,7 +388,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtArcRound_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtArcRound.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter (13) moves focus on to the small-arc check box instead of staying in the text box.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             chkSmallArc.Focus()
         End If
         ' The key is written back unchanged, and a KeyAscii of 0 marks the key as handled so it is

@@ -90,7 +90,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
 		' KeyAscii 13 is Enter, which moves focus on to txtMillHome.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtMillHome.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -243,7 +243,7 @@ Partial Friend Class frmPostConfig
 		' is &H2000D, giving 2.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkCoord.Focus()
 		End If
 	End Sub
@@ -357,7 +357,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkCustomerName.Focus()
 		End If
 	End Sub
@@ -471,14 +471,14 @@ Partial Friend Class frmPostConfig
 		
 		' txtDate_KeyPress also reacts to Enter, and KeyPress follows KeyDown for the same key. So
 		' this focus change to chkDate comes first and the move to chkPartNumber comes second.
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkDate.Focus()
 		End If
 	End Sub
 	Private Sub txtDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkPartNumber.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -528,7 +528,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub txtLibrary_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtLibrary.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves on to cboMillTools, the same target the Leave handler uses.
 			cboMillTools.Focus()
 		End If

@@ -47,7 +47,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkBoreDwell_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkBoreDwell.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkBoreDwell.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkBoreDwell(2).Focus()
 			If Index = 2 Then chkBoreDwell(3).Focus()
 			If Index = 3 Then chkBoreDwell(4).Focus()
@@ -345,7 +345,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkCurve_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCurve.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkCurve.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkCurve(2).Focus()
 			If Index = 2 Then chkCurve(3).Focus()
 			If Index = 3 Then chkCurve(4).Focus()
@@ -568,7 +568,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkCustomerName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCustomerName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkPartNumber.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

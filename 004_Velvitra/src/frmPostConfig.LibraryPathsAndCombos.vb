@@ -268,7 +268,7 @@ Partial Friend Class frmPostConfig
     Private Sub cboGlobal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles cboGlobal.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = cboGlobal.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter moves focus through items 1, 2, 3 and back to 1.
             If Index = 1 Then cboGlobal.Item(2).Focus()
             If Index = 2 Then cboGlobal.Item(3).Focus()
@@ -382,7 +382,7 @@ Partial Friend Class frmPostConfig
     End Sub
     Private Sub cboMillTools_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles cboMillTools.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter moves focus on to chkSlice item 1.
             chkSlice.Item(1).Focus()
         End If
@@ -523,7 +523,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkBore.GetIndex(eventSender)
 
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter cycles focus through items 1 to 5 and back to 1.
             If Index = 1 Then chkBore.Item(2).Focus()
             If Index = 2 Then chkBore.Item(3).Focus()

@@ -145,7 +145,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtMachineName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMachineName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtController.Focus()
 		End If
 		
@@ -425,7 +425,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
 		' Enter moves focus on to the traverse box; the key itself is passed on unchanged.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtTraverse.Focus()
 		End If
 		
@@ -490,7 +490,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = txtMMisc.GetIndex(eventSender)
 		
 		' Enter moves between the two boxes, from 1 to 2 and from 2 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				txtMMisc(2).Focus()
 			End If

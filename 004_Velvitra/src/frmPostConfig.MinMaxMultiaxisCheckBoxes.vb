@@ -52,7 +52,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkMacroRotate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMacroRotate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkMacroRotate.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter cycles focus 1, 2, 3 and back to 1.
 			If Index = 1 Then chkMacroRotate.Item(2).Focus()
 			If Index = 2 Then chkMacroRotate.Item(3).Focus()
@@ -298,7 +298,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkMinMax.GetIndex(eventSender)
 		' Enter walks the six boxes in order. The last box passes focus to chkRevision instead of
 		' wrapping back to the first.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkMinMax.Item(2).Focus()
 			If Index = 2 Then chkMinMax.Item(3).Focus()
 			If Index = 3 Then chkMinMax.Item(4).Focus()
@@ -423,7 +423,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkMMisc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMMisc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkMMisc.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkMMisc.Item(2).Focus()
 			If Index = 2 Then chkMMisc.Item(3).Focus()
 			If Index = 3 Then chkMMisc.Item(1).Focus()
@@ -587,7 +587,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkNumFormat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkNumFormat.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkNumFormat.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkNumFormat.Item(2).Focus()
 			If Index = 2 Then chkNumFormat.Item(3).Focus()
 			If Index = 3 Then chkNumFormat.Item(1).Focus()

@@ -214,7 +214,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Character 13 is the Enter key; it moves focus to chkDate, which gives a fixed Enter
 		' order through the form.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkDate.Focus()
 		End If
 		' The character is written back unchanged, so the key is swallowed only when it is
@@ -295,12 +295,12 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkOperCW.GetIndex(eventSender)
 		' Enter moves from chkOperCW(1) to chkOptStop and from chkOperCW(2) to chkProStop.
 		If Index = 1 Then
-			If KeyAscii = 13 Then
+			If KeyAscii = System.Windows.Forms.Keys.Return Then
 				chkOptStop.Focus()
 			End If
 		End If
 		If Index = 2 Then
-			If KeyAscii = 13 Then
+			If KeyAscii = System.Windows.Forms.Keys.Return Then
 				chkProStop.Focus()
 			End If
 		End If
@@ -361,7 +361,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkOptStop_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOptStop.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter from chkOptStop goes to chkOperCW(2), whose own Enter goes on to chkProStop.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkOperCW(2).Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -567,7 +567,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkPartName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus on to chkProgrammer.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkProgrammer.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

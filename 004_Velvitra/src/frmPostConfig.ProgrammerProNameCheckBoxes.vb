@@ -226,7 +226,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkProgrammer_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProgrammer.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkOperationNumber.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -447,7 +447,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkProName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkSetupMat.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -514,7 +514,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkProStop_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProStop.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkOperCW(1).Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -589,7 +589,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkReam_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkReam.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkReam.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 chkReam(2).Focus()
             End If

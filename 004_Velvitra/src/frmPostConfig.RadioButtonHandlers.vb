@@ -92,7 +92,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArc.GetIndex(eventSender)
 		' Enter (ASCII 13) moves focus to the other arc option, toggling between the two buttons.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optArc(2).Focus()
 			End If
@@ -148,7 +148,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArcCenter.GetIndex(eventSender)
 		' Enter steps focus through options 1 to 4 and wraps from 4 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optArcCenter(2).Focus()
 			End If
@@ -183,7 +183,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optIpm_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optIpm.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus to optIpr, and optIpr's own handler sends it back here.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			optIpr.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -206,7 +206,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub optIpr_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optIpr.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			blnIprEnterJump = True
 			optIpm.Focus()
 			blnIprEnterJump = False
@@ -252,7 +252,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optMacroCall_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optMacroCall.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optMacroCall.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optMacroCall(2).Focus()
 			End If
@@ -319,7 +319,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optQuad.GetIndex(eventSender)
 		' Enter steps focus through options 1 to 5 and wraps from 5 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optQuad(2).Focus()
 			End If
@@ -580,7 +580,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optSeq.GetIndex(eventSender)
 		' Enter steps focus through options 1 to 6 and wraps from 6 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optSeq(2).Focus()
 			End If

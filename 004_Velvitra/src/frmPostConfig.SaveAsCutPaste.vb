@@ -188,7 +188,7 @@ Resume1:
 		Next Index
 
 		' A CheckState of 1 is Checked.
-		If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then
+		If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
 			Post = Post & "*" & vbCrLf
 			Post = Post & ":SECTION=OPTIONAL_STOP" & vbCrLf
 			Post = Post & ":T:<N><M:01><EOL>" & vbCrLf
@@ -398,7 +398,7 @@ Resume1:
 		' The kinematics file is written only when chkMulti is unchecked and the first cboMulti
 		' entry is selected. It uses the source name with a "kin" extension and a fixed 19-line
 		' order, so readers depend on this line order.
-		If chkMulti.CheckState <> 1 Then
+		If chkMulti.CheckState <> System.Windows.Forms.CheckState.Checked Then
 			If cboMulti.SelectedIndex = 0 Then
 
                 PathLength = Len(Path)

@@ -186,7 +186,7 @@ NewProgram:
             Post = Post & SavedSections(count)
         Next
         ' CheckState 1 is Checked. Either option adds an OPTIONAL_STOP section emitting M01.
-        If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then
+        If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
             Post = Post + "*" + vbCrLf
             Post = Post + ":SECTION=OPTIONAL_STOP" + vbCrLf
             Post = Post + ":T:<N><M:01><EOL>" + vbCrLf
@@ -402,7 +402,7 @@ NewProgram:
 
         ' The kinematics file is written only outside bulk save and when the first cboMulti entry
         ' is selected.
-        If chkMulti.CheckState <> 1 Then 'keeps kin file from getting generated during bulk save as operation
+        If chkMulti.CheckState <> System.Windows.Forms.CheckState.Checked Then 'keeps kin file from getting generated during bulk save as operation
             If cboMulti.SelectedIndex = 0 Then
                 FlNmLen = Len(Path)
                 ' e.g. "C:\Posts\Mill.SRC" gives "C:\Posts\Mill.kin".

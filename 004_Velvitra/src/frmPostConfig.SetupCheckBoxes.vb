@@ -126,7 +126,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Code 13 is the carriage return from Enter. It moves focus to the thickness box, the next
 		' stop in the Enter chain.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkSetupThick.Focus()
 		End If
 		' The character is written back unchanged. Only a code of 0 marks the key handled, so the
@@ -381,7 +381,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupProNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupProNum.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves on to the program id box.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkProName.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -587,7 +587,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupThick_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupThick.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves on from thickness to the customer name box.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkCustomerName.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

@@ -148,7 +148,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = txtSeq.GetIndex(eventSender)
         ' Enter cycles focus through the three sequence boxes, 1 to 2 to 3 and back to 1.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 txtSeq(2).Focus()
             End If
@@ -272,7 +272,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' KeyCode excludes modifiers, so Enter moves focus to the matching checkbox whether or not
         ' Shift, Ctrl or Alt is held.
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkSetupMat.Focus()
             Exit Sub
         End If
@@ -372,7 +372,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtSetupProDefault_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtSetupProDefault.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkSetupProNum.Focus()
             Exit Sub
         End If
@@ -473,7 +473,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtSetupThickDefault_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtSetupThickDefault.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkSetupThick.Focus()
             Exit Sub
         End If
