@@ -13,24 +13,24 @@ Partial Friend Class frmPostConfig
 		txtSpecialCode.Text = "*-----------------------------------" & vbNewLine
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_CUTOFF" & vbNewLine
 		
-		' CheckState <> 0 counts Indeterminate as ticked as well as Checked. Lines come out in
+		' CheckState <> Unchecked counts Indeterminate as ticked as well as Checked. Lines come out in
 		' index order, not in the order the boxes were ticked. For example, ticking 3 and 12 gives
 		' the separator, OPERID, "coolant", "z tool change", then OPEREND. Index 0 is never read.
-		If chkCutoff(1).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbNewLine
-		If chkCutoff(2).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbNewLine
-		If chkCutoff(3).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbNewLine
-		If chkCutoff(4).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbNewLine
-		If chkCutoff(5).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbNewLine
-		If chkCutoff(6).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbNewLine
-		If chkCutoff(7).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbNewLine
-		If chkCutoff(8).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbNewLine
-		If chkCutoff(9).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbNewLine
-		If chkCutoff(10).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=work coord" & vbNewLine
-		If chkCutoff(11).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=sub work coord" & vbNewLine
-		If chkCutoff(12).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbNewLine
-        If chkCutoff(13).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbNewLine
-        If chkCutoff(14).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbNewLine
-        If chkCutoff(15).CheckState <> 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbNewLine
+		If chkCutoff(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbNewLine
+		If chkCutoff(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbNewLine
+		If chkCutoff(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbNewLine
+		If chkCutoff(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbNewLine
+		If chkCutoff(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbNewLine
+		If chkCutoff(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbNewLine
+		If chkCutoff(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbNewLine
+		If chkCutoff(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbNewLine
+		If chkCutoff(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbNewLine
+		If chkCutoff(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=work coord" & vbNewLine
+		If chkCutoff(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=sub work coord" & vbNewLine
+		If chkCutoff(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbNewLine
+        If chkCutoff(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbNewLine
+        If chkCutoff(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbNewLine
+        If chkCutoff(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbNewLine
 
 		' OPEREND is written even when no box is ticked, so an empty selection still yields a
 		' three-line block: separator, OPERID, OPEREND.
@@ -46,21 +46,21 @@ Partial Friend Class frmPostConfig
 		
 		' Same pattern as the cutoff block: indices 1 to 15, fixed order, and any non-zero
 		' CheckState counts as ticked.
-		If chkBar(1).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar x rapid" & vbNewLine
-		If chkBar(2).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar x depth" & vbNewLine
-		If chkBar(3).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z rapid" & vbNewLine
-		If chkBar(4).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z depth" & vbNewLine
-		If chkBar(5).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z pullout" & vbNewLine
-		If chkBar(6).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar feed" & vbNewLine
-		If chkBar(7).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar tool" & vbNewLine
-		If chkBar(8).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar dwell" & vbNewLine
-		If chkBar(9).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar type" & vbNewLine
-		If chkBar(10).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=turret rotation" & vbNewLine
-		If chkBar(11).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=chuck pressure" & vbNewLine
-        If chkBar(12).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=z tool change" & vbNewLine
-        If chkBar(13).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=x tool change" & vbNewLine
-        If chkBar(14).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=z guage length" & vbNewLine
-        If chkBar(15).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=x guage length" & vbNewLine
+		If chkBar(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar x rapid" & vbNewLine
+		If chkBar(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar x depth" & vbNewLine
+		If chkBar(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z rapid" & vbNewLine
+		If chkBar(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z depth" & vbNewLine
+		If chkBar(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar z pullout" & vbNewLine
+		If chkBar(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar feed" & vbNewLine
+		If chkBar(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar tool" & vbNewLine
+		If chkBar(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar dwell" & vbNewLine
+		If chkBar(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=bar type" & vbNewLine
+		If chkBar(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=turret rotation" & vbNewLine
+		If chkBar(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=chuck pressure" & vbNewLine
+        If chkBar(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=z tool change" & vbNewLine
+        If chkBar(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=x tool change" & vbNewLine
+        If chkBar(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=z guage length" & vbNewLine
+        If chkBar(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=x guage length" & vbNewLine
 
 		txtOptionalCode.Text = txtOptionalCode.Text & ":OPEREND" & vbNewLine
 	End Sub
@@ -73,7 +73,7 @@ Partial Friend Class frmPostConfig
 		
 		' Only chkTail(1) is read. The OPERID and OPEREND lines are written whether or not it is
 		' ticked.
-		If chkTail(1).CheckState <> 0 Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=tail stock" & vbNewLine
+		If chkTail(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=tail stock" & vbNewLine
 		
 		txtOptionalCode.Text = txtOptionalCode.Text & ":OPEREND" & vbNewLine
 	End Sub

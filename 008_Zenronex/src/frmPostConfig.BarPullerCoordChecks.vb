@@ -66,7 +66,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkBar_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkBar.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkBar.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then chkBar(2).Focus()
 			If Index = 2 Then chkBar(3).Focus()
             If Index = 3 Then chkBar(4).Focus()
@@ -406,7 +406,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkCoord_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCoord.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then chkProgrammer.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Return Then chkProgrammer.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
             eventArgs.Handled = True

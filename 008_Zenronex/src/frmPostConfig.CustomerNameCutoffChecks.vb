@@ -353,7 +353,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkCustomerName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCustomerName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' 13 is the carriage return sent by Enter, which moves focus on to chkProgrammer.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkProgrammer.Focus()
         End If
         ' The character is written back from KeyAscii, so changing KeyAscii above changes the key
@@ -485,7 +485,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkCutoff_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCutoff.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkCutoff.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 chkCutoff(2).Focus()
             End If

@@ -491,7 +491,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDrill_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDrill.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkDrill.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkDrill(2).Focus()
 			End If
@@ -633,7 +633,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkDualSpindle_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDualSpindle.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtMaxLine.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

@@ -15,49 +15,49 @@ Partial Friend Class frmPostConfig
 		' repeatedly never duplicates lines.
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_GROOVING" & vbCrLf
-		If chkGroove.Item(1).CheckState <> 0 Then
+		If chkGroove.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkGroove.Item(2).CheckState <> 0 Then
+		If chkGroove.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkGroove.Item(3).CheckState <> 0 Then
+		If chkGroove.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkGroove.Item(4).CheckState <> 0 Then
+		If chkGroove.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkGroove.Item(5).CheckState <> 0 Then
+		If chkGroove.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkGroove.Item(6).CheckState <> 0 Then
+		If chkGroove.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkGroove.Item(7).CheckState <> 0 Then
+		If chkGroove.Item(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkGroove.Item(8).CheckState <> 0 Then
+		If chkGroove.Item(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If chkGroove.Item(9).CheckState <> 0 Then
+		If chkGroove.Item(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkGroove.Item(10).CheckState <> 0 Then
+		If chkGroove.Item(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
-		If chkGroove.Item(11).CheckState <> 0 Then
+		If chkGroove.Item(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=sub work coord" & vbCrLf
 		End If
-		If chkGroove.Item(12).CheckState <> 0 Then
+		If chkGroove.Item(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkGroove.Item(13).CheckState <> 0 Then
+		If chkGroove.Item(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkGroove.Item(14).CheckState <> 0 Then
+		If chkGroove.Item(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkGroove.Item(15).CheckState <> 0 Then
+		If chkGroove.Item(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		' OPEREND is written even when nothing is ticked, so the block always has its closing
@@ -74,49 +74,49 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkGroove.GetIndex(eventSender)
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_GROOVING" & vbCrLf
-		If chkGroove.Item(1).CheckState <> 0 Then
+		If chkGroove.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkGroove.Item(2).CheckState <> 0 Then
+		If chkGroove.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkGroove.Item(3).CheckState <> 0 Then
+		If chkGroove.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkGroove.Item(4).CheckState <> 0 Then
+		If chkGroove.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkGroove.Item(5).CheckState <> 0 Then
+		If chkGroove.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkGroove.Item(6).CheckState <> 0 Then
+		If chkGroove.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkGroove.Item(7).CheckState <> 0 Then
+		If chkGroove.Item(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkGroove.Item(8).CheckState <> 0 Then
+		If chkGroove.Item(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If chkGroove.Item(9).CheckState <> 0 Then
+		If chkGroove.Item(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkGroove.Item(10).CheckState <> 0 Then
+		If chkGroove.Item(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
-		If chkGroove.Item(11).CheckState <> 0 Then
+		If chkGroove.Item(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=sub work coord" & vbCrLf
 		End If
-		If chkGroove.Item(12).CheckState <> 0 Then
+		If chkGroove.Item(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkGroove.Item(13).CheckState <> 0 Then
+		If chkGroove.Item(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkGroove.Item(14).CheckState <> 0 Then
+		If chkGroove.Item(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkGroove.Item(15).CheckState <> 0 Then
+		If chkGroove.Item(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
@@ -129,7 +129,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkGroove_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkGroove.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkGroove.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkGroove.Item(2).Focus()
 			End If
@@ -197,12 +197,12 @@ Partial Friend Class frmPostConfig
 		If Me.Cursor Is Cursors.Help Then Exit Sub
 		' Cleared first so the two lines replace the previous ones rather than following them.
 		txtHeaderCode.Text = ""
-		If chkIntFormat.Item(1).CheckState <> 0 Then
+		If chkIntFormat.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If
-		If chkIntFormat.Item(2).CheckState <> 0 Then
+		If chkIntFormat.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
@@ -217,12 +217,12 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkIntFormat.GetIndex(eventSender)
 		If Me.Cursor Is Cursors.Help Then Exit Sub
 		txtHeaderCode.Text = ""
-		If chkIntFormat.Item(1).CheckState <> 0 Then
+		If chkIntFormat.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If
-		If chkIntFormat.Item(2).CheckState <> 0 Then
+		If chkIntFormat.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
@@ -234,7 +234,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkIntFormat.GetIndex(eventSender)
 		' In help mode Enter does not move focus; otherwise it alternates between the two boxes.
 		If Me.Cursor IsNot Cursors.Help Then
-			If KeyAscii = 13 Then
+			If KeyAscii = System.Windows.Forms.Keys.Return Then
 				If Index = 1 Then
 					chkIntFormat.Item(2).Focus()
 				End If
@@ -255,7 +255,7 @@ Partial Friend Class frmPostConfig
 	''' it, overwriting whatever was typed there.
 	''' </summary>
 	Private Sub chkMaxrpm_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMaxrpm.CheckStateChanged
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMaxrpm.Text = "3000"
 		Else
 			txtMaxrpm.Text = ""
@@ -271,118 +271,118 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		' Entries appear in this fixed order whatever order the boxes were ticked in. Each ticked
 		' box adds a name line followed at once by its default line.
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			' Each ATTRLISTDEF line copies the text box as typed. An empty box gives a bare
 			' ":ATTRLISTDEF=", and a line break inside the text would split the entry across
 			' lines.
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If chkRear1MainZPreset.CheckState <> 0 Then
+		If chkRear1MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1MainZPreset.Text & vbCrLf
 		End If
-		If chkRear1SubZPreset.CheckState <> 0 Then
+		If chkRear1SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1SubZPreset.Text & vbCrLf
 		End If
-		If chkRear1MainXPreset.CheckState <> 0 Then
+		If chkRear1MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1MainXPreset.Text & vbCrLf
 		End If
-		If chkRear1SubXPreset.CheckState <> 0 Then
+		If chkRear1SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1SubXPreset.Text & vbCrLf
 		End If
-		If chkFront1MainZPreset.CheckState <> 0 Then
+		If chkFront1MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1MainZPreset.Text & vbCrLf
 		End If
-		If chkFront1SubZPreset.CheckState <> 0 Then
+		If chkFront1SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1SubZPreset.Text & vbCrLf
 		End If
-		If chkFront1MainXPreset.CheckState <> 0 Then
+		If chkFront1MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1MainXPreset.Text & vbCrLf
 		End If
-		If chkFront1SubXPreset.CheckState <> 0 Then
+		If chkFront1SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1SubXPreset.Text & vbCrLf
 		End If
-		If chkRear2MainZPreset.CheckState <> 0 Then
+		If chkRear2MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2MainZPreset.Text & vbCrLf
 		End If
-		If chkRear2SubZPreset.CheckState <> 0 Then
+		If chkRear2SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 sub z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2SubZPreset.Text & vbCrLf
 		End If
-		If chkRear2MainXPreset.CheckState <> 0 Then
+		If chkRear2MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2MainXPreset.Text & vbCrLf
 		End If
-		If chkRear2SubXPreset.CheckState <> 0 Then
+		If chkRear2SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 sub x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2SubXPreset.Text & vbCrLf
 		End If
-		If chkFront2MainZPreset.CheckState <> 0 Then
+		If chkFront2MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2MainZPreset.Text & vbCrLf
 		End If
-		If chkFront2SubZPreset.CheckState <> 0 Then
+		If chkFront2SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 sub w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2SubZPreset.Text & vbCrLf
 		End If
-		If chkFront2MainXPreset.CheckState <> 0 Then
+		If chkFront2MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2MainXPreset.Text & vbCrLf
 		End If
-		If chkFront2SubXPreset.CheckState <> 0 Then
+		If chkFront2SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 sub u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2SubXPreset.Text & vbCrLf
 		End If
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -399,7 +399,7 @@ Partial Friend Class frmPostConfig
 	''' if it is empty, so a value typed there is kept when this box is entered while ticked.
 	''' </summary>
 	Private Sub chkMaxrpm_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMaxrpm.Enter
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			If txtMaxrpm.Text = "" Then txtMaxrpm.Text = "3000"
 		Else
 			txtMaxrpm.Text = ""
@@ -410,115 +410,115 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If chkRear1MainZPreset.CheckState <> 0 Then
+		If chkRear1MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1MainZPreset.Text & vbCrLf
 		End If
-		If chkRear1SubZPreset.CheckState <> 0 Then
+		If chkRear1SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1SubZPreset.Text & vbCrLf
 		End If
-		If chkRear1MainXPreset.CheckState <> 0 Then
+		If chkRear1MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1MainXPreset.Text & vbCrLf
 		End If
-		If chkRear1SubXPreset.CheckState <> 0 Then
+		If chkRear1SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear1SubXPreset.Text & vbCrLf
 		End If
-		If chkFront1MainZPreset.CheckState <> 0 Then
+		If chkFront1MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1MainZPreset.Text & vbCrLf
 		End If
-		If chkFront1SubZPreset.CheckState <> 0 Then
+		If chkFront1SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1SubZPreset.Text & vbCrLf
 		End If
-		If chkFront1MainXPreset.CheckState <> 0 Then
+		If chkFront1MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1MainXPreset.Text & vbCrLf
 		End If
-		If chkFront1SubXPreset.CheckState <> 0 Then
+		If chkFront1SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=sub u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront1SubXPreset.Text & vbCrLf
 		End If
-		If chkRear2MainZPreset.CheckState <> 0 Then
+		If chkRear2MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2MainZPreset.Text & vbCrLf
 		End If
-		If chkRear2SubZPreset.CheckState <> 0 Then
+		If chkRear2SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 sub z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2SubZPreset.Text & vbCrLf
 		End If
-		If chkRear2MainXPreset.CheckState <> 0 Then
+		If chkRear2MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2MainXPreset.Text & vbCrLf
 		End If
-		If chkRear2SubXPreset.CheckState <> 0 Then
+		If chkRear2SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=rear2 sub x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRear2SubXPreset.Text & vbCrLf
 		End If
-		If chkFront2MainZPreset.CheckState <> 0 Then
+		If chkFront2MainZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2MainZPreset.Text & vbCrLf
 		End If
-		If chkFront2SubZPreset.CheckState <> 0 Then
+		If chkFront2SubZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 sub w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2SubZPreset.Text & vbCrLf
 		End If
-		If chkFront2MainXPreset.CheckState <> 0 Then
+		If chkFront2MainXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2MainXPreset.Text & vbCrLf
 		End If
-		If chkFront2SubXPreset.CheckState <> 0 Then
+		If chkFront2SubXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=front2 sub u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtFront2SubXPreset.Text & vbCrLf
 		End If
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -529,7 +529,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkMaxrpm_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMaxrpm.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter jumps to chkPartNumber, the entry that follows maximum rpm in the setup block.
 			chkPartNumber.Focus()
 		End If
@@ -548,49 +548,49 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkMisc.GetIndex(eventSender)
 		txtTurningCode.Text = "*-----------------------------------" & vbCrLf
 		txtTurningCode.Text = txtTurningCode.Text & ":OPERID=LATHE_MISC" & vbCrLf
-		If chkMisc.Item(1).CheckState <> 0 Then
+		If chkMisc.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkMisc.Item(2).CheckState <> 0 Then
+		If chkMisc.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkMisc.Item(3).CheckState <> 0 Then
+		If chkMisc.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkMisc.Item(4).CheckState <> 0 Then
+		If chkMisc.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkMisc.Item(5).CheckState <> 0 Then
+		If chkMisc.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkMisc.Item(6).CheckState <> 0 Then
+		If chkMisc.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkMisc.Item(7).CheckState <> 0 Then
+		If chkMisc.Item(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkMisc.Item(8).CheckState <> 0 Then
+		If chkMisc.Item(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If chkMisc.Item(9).CheckState <> 0 Then
+		If chkMisc.Item(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkMisc.Item(10).CheckState <> 0 Then
+		If chkMisc.Item(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
-		If chkMisc.Item(11).CheckState <> 0 Then
+		If chkMisc.Item(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=sub work coord" & vbCrLf
 		End If
-		If chkMisc.Item(12).CheckState <> 0 Then
+		If chkMisc.Item(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkMisc.Item(13).CheckState <> 0 Then
+		If chkMisc.Item(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkMisc.Item(14).CheckState <> 0 Then
+		If chkMisc.Item(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkMisc.Item(15).CheckState <> 0 Then
+		If chkMisc.Item(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtTurningCode.Text = txtTurningCode.Text & ":OPEREND" & vbCrLf

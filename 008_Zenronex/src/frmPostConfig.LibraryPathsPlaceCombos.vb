@@ -177,7 +177,7 @@ Partial Friend Class frmPostConfig
 		Dim index As Short = cboGlobal.GetIndex(eventSender)
 		
 		' If the user presses the enter key, move the focus.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves the focus through the boxes in a loop: 1 to 2, 2 to 3, 3 back to 1.
 			If index = 1 Then
 				cboGlobal(2).Focus()

@@ -258,7 +258,7 @@ ErrHandler2:
         Next J
         ' CheckState 1 is Checked. Either box emits both the M00 program stop and the M01 optional
         ' stop sections.
-        If (chkOperCW(1).CheckState = 1) Or (chkOperCW(2).CheckState = 1) Then 'if opt stop recalled
+        If (chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked) Or (chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked) Then 'if opt stop recalled
             Post = Post & "*" & vbCrLf
             Post = Post & ":SECTION=PROGRAM_STOP" & vbCrLf
             Post = Post & ":T:<N><M:00><EOL>" & vbCrLf

@@ -46,7 +46,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkMisc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMisc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkMisc.GetIndex(eventSender)
-		If KeyAscii = 13 Then 
+		If KeyAscii = System.Windows.Forms.Keys.Return Then 
 			If Index = 1 Then chkMisc.Item(2).Focus()
 			If Index = 2 Then chkMisc.Item(3).Focus()
 			If Index = 3 Then chkMisc.Item(4).Focus()
@@ -102,7 +102,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkNumFormat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkNumFormat.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkNumFormat.GetIndex(eventSender)
-		If KeyAscii = 13 Then 
+		If KeyAscii = System.Windows.Forms.Keys.Return Then 
 			If Index = 1 Then chkNumFormat.Item(2).Focus()
 			If Index = 2 Then chkNumFormat.Item(3).Focus()
 			If Index = 3 Then chkNumFormat.Item(1).Focus()
@@ -229,7 +229,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkOperationNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOperationNumber.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkMaxrpm.Focus
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

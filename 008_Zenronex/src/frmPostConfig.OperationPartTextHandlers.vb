@@ -191,7 +191,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' 13 is the Enter key code. Only KeyCode is tested, so Shift+Enter or Ctrl+Enter also
         ' moves focus.
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkOperationNumber.Focus()
         End If
     End Sub
@@ -364,7 +364,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtPartName_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPartName.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkPartName.Focus()
         End If
     End Sub
@@ -527,7 +527,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtPartNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPartNumber.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 13 Then
+        If KeyCode = System.Windows.Forms.Keys.Return Then
             chkPartNumber.Focus()
         End If
     End Sub

@@ -183,7 +183,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optArc_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optArc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArc.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optArc(2).Focus()
 			If Index = 2 Then optArc(1).Focus()
 		End If
@@ -229,7 +229,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optArcCenter_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optArcCenter.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArcCenter.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optArcCenter(2).Focus()
 			If Index = 2 Then optArcCenter(3).Focus()
 			If Index = 3 Then optArcCenter(4).Focus()
@@ -260,7 +260,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub optDiam_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optDiam.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			optRad.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -319,7 +319,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optQuad_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optQuad.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optQuad.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optQuad(2).Focus()
 			If Index = 2 Then optQuad(3).Focus()
 			If Index = 3 Then optQuad(4).Focus()
@@ -344,7 +344,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub optRad_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optRad.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			optDiam.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -565,7 +565,7 @@ Partial Friend Class frmPostConfig
 	Private Sub optSeq_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optSeq.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optSeq.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optSeq(2).Focus()
 			If Index = 2 Then optSeq(3).Focus()
 			If Index = 3 Then optSeq(4).Focus()

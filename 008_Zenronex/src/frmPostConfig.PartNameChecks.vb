@@ -324,7 +324,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkPartName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus to chkCustomerName, but the key is not marked handled.
-		If KeyAscii = 13 Then chkCustomerName.Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then chkCustomerName.Focus()
 		' Writing KeyAscii back follows the VB6 convention where a zero key code cancels the key.
 		' Here only a NUL character reaches the Handled branch.
 		eventArgs.KeyChar = Chr(KeyAscii)

@@ -178,7 +178,7 @@ Partial Friend Class frmPostConfig
 
 		' Enter moves focus from part number to part name, giving a keyboard path through the
 		' fields.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkPartName.Focus()
 		End If
 
@@ -260,7 +260,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkProfile.GetIndex(eventSender)
 
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter steps focus to the next profile box, and 16 wraps to 1. For example, Enter on
 			' box 7 moves to box 8, and Enter on box 16 moves to box 1. Any other index leaves
 			' focus where it is.

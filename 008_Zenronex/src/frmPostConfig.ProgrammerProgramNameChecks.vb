@@ -579,7 +579,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter (carriage return, 13) moves focus on to the material checkbox. The key itself
         ' still passes through unchanged.
-        If KeyAscii = 13 Then chkSetupMat.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Return Then chkSetupMat.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub

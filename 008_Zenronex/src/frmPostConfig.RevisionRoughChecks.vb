@@ -314,7 +314,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkRevision_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkRevision.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter (code 13) on the revision box sends focus to chkSetupProNum.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkSetupProNum.Focus()
 		End If
 		' KeyAscii is never changed after it is read, so the key passes through unaltered, Enter
@@ -408,7 +408,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkRough_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkRough.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkRough.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkRough(2).Focus()
 			End If

@@ -260,7 +260,7 @@ TrySave:
 			Next
 			' CheckState 1 is Checked. Either box adds the PROGRAM_STOP (M00) and OPTIONAL_STOP
 			' (M01) sections.
-			If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then
+			If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
 				Post = Post & "*" & vbCrLf
 				Post = Post & ":SECTION=PROGRAM_STOP" & vbCrLf
 				Post = Post & ":T:<N><M:00><EOL>" & vbCrLf
@@ -670,7 +670,7 @@ SaveSaveFile:
 				Post = Post & SavedSections(X)
 			End If
 		Next 
-		If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then
+		If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
 			Post = Post & "*" & vbCrLf
 			Post = Post & ":SECTION=PROGRAM_STOP" & vbCrLf
 			Post = Post & ":T:<N><M:00><EOL>" & vbCrLf

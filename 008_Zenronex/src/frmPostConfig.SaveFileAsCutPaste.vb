@@ -411,7 +411,7 @@ End If
     '----------------------------------
 
     'Only send optional stop or program stop section  if connected to subprogram
-    If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then
+    If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then
         Post = Post & "*" & vbCrLf
         Post = Post & ":SECTION=PROGRAM_STOP" & vbCrLf
         Post = Post & ":T:<N><M:00><EOL>" & vbCrLf

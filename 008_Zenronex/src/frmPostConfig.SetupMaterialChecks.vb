@@ -317,7 +317,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkSetupMat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupMat.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkCoord.Focus()
 		End If
 		' The character is written back unchanged. Only a key whose code is 0 is marked handled

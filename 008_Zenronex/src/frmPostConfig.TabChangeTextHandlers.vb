@@ -149,7 +149,7 @@ Partial Friend Class frmPostConfig
 			cmdCode(26).Enabled = False
 			cmdCode(36).Enabled = False
 			' A test of <> 0 counts both Checked (1) and Indeterminate (2) as on.
-			If chkMaxrpm.CheckState <> 0 Then
+			If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				cmdCode(26).Enabled = True
 			End If
 			
@@ -452,7 +452,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtArcRound_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtArcRound.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = Keys.Return Then
 			chkSmallArc.Focus()
 		End If
 		
@@ -707,7 +707,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtController_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtController.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = Keys.Return Then
 			txtTraverse.Focus()
 		End If
 		

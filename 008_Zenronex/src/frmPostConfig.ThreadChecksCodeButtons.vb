@@ -205,7 +205,7 @@ Partial Friend Class frmPostConfig
         ' Enter (13) moves focus to the program name box so the setup fields can be stepped
         ' through from the keyboard.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then chkProName.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Return Then chkProName.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         ' A zero character is marked handled so the key is swallowed.
         If KeyAscii = 0 Then
@@ -280,7 +280,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkSmallArc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSmallArc.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Focus is moved only when the rounding field is visible, because a hidden control
             ' cannot take focus.
             If txtArcRound.Visible Then txtArcRound.Focus()
@@ -333,7 +333,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkSpaces_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSpaces.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
@@ -436,7 +436,7 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = chkThread.GetIndex(eventSender)
         ' Enter steps focus through the threading boxes in index order, and box 15 wraps back to
         ' box 1.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then chkThread(2).Focus()
             If Index = 2 Then chkThread(3).Focus()
             If Index = 3 Then chkThread(4).Focus()
