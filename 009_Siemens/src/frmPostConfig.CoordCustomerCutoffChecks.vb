@@ -201,7 +201,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkCoord_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCoord.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkProgrammer.Focus()
         End If
         ' KeyAscii is written back and 0 marks the key handled. This keeps the convention where
@@ -416,7 +416,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub chkCustomerName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCustomerName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkProgrammer.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -554,7 +554,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkCutoff.GetIndex(eventSender)
 		' Exactly one of these tests can match a given index, so at most one Focus call runs per
 		' keystroke.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkCutoff(2).Focus()
 			End If

@@ -8,7 +8,7 @@ Partial Friend Class frmPostConfig
 	''' shows it in txtSetupCode. Any other option's handler that writes Setup replaces this text.
 	''' </summary>
 	Private Sub chkDate_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.CheckStateChanged
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			' cmdCode(121) can be used only while the date option is ticked.
 			cmdCode(121).Enabled = True
 			' txtDate is emptied whether the box is ticked or not. The date line below therefore
@@ -30,71 +30,71 @@ Partial Friend Class frmPostConfig
 		' Each ticked option adds its name line followed at once by its default line, so the two
 		' always stay paired. The default is copied from the text box as typed, so an empty box
 		' gives ":ATTRLISTDEF=" with nothing after it.
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If chkZPreset.CheckState <> 0 Then
+		If chkZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If chkXPreset.CheckState <> 0 Then
+		If chkXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If chkWPreset.CheckState <> 0 Then
+		If chkWPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If chkUPreset.CheckState <> 0 Then
+		If chkUPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If chkStartSync.CheckState <> 0 Then
+		If chkStartSync.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -111,7 +111,7 @@ Partial Friend Class frmPostConfig
 	''' matches the current ticks. A change to the attribute list has to be made in both handlers.
 	''' </summary>
 	Private Sub chkDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDate.Enter
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(121).Enabled = True
 		Else
 			cmdCode(121).Enabled = False
@@ -123,71 +123,71 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If chkZPreset.CheckState <> 0 Then
+		If chkZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If chkXPreset.CheckState <> 0 Then
+		If chkXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If chkWPreset.CheckState <> 0 Then
+		If chkWPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If chkUPreset.CheckState <> 0 Then
+		If chkUPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If chkStartSync.CheckState <> 0 Then
+		If chkStartSync.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -212,7 +212,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDate.KeyPress
 		' Enter arrives as character 13 and moves focus on to the starting sync option.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkStartSync.Focus()
 		End If
 		' The character is written back unchanged. Only a value of 0 marks the key handled, so
@@ -225,7 +225,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkDebug_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDebug.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves focus on to cboLatheTools.
 			cboLatheTools.Focus()
 		End If
@@ -243,55 +243,55 @@ Partial Friend Class frmPostConfig
 		' focus last replaces the other's text entirely.
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_DRILLING" & vbCrLf
-		If chkDrill(1).CheckState <> 0 Then
+		If chkDrill(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkDrill(2).CheckState <> 0 Then
+		If chkDrill(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkDrill(3).CheckState <> 0 Then
+		If chkDrill(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkDrill(4).CheckState <> 0 Then
+		If chkDrill(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkDrill(5).CheckState <> 0 Then
+		If chkDrill(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkDrill(6).CheckState <> 0 Then
+		If chkDrill(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkDrill(7).CheckState <> 0 Then
+		If chkDrill(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkDrill(8).CheckState <> 0 Then
+		If chkDrill(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
 		' Tapping cycle exists only in the drilling list. Because of that, every drill index above
 		' 8 is one higher than the matching grooving index, for example parts catcher is
 		' chkDrill(10) but chkGroove(9).
-		If chkDrill(9).CheckState <> 0 Then
+		If chkDrill(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tapping cycle" & vbCrLf
 		End If
-		If chkDrill(10).CheckState <> 0 Then
+		If chkDrill(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkDrill(11).CheckState <> 0 Then
+		If chkDrill(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If chkDrill(12).CheckState <> 0 Then
+		If chkDrill(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If chkDrill(13).CheckState <> 0 Then
+		If chkDrill(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkDrill(14).CheckState <> 0 Then
+		If chkDrill(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkDrill(15).CheckState <> 0 Then
+		If chkDrill(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkDrill(16).CheckState <> 0 Then
+		If chkDrill(16).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		' OPEREND closes the block even when no box is ticked. The result is then just the
@@ -307,52 +307,52 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkDrill.GetIndex(eventSender)
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_DRILLING" & vbCrLf
-		If chkDrill(1).CheckState <> 0 Then
+		If chkDrill(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkDrill(2).CheckState <> 0 Then
+		If chkDrill(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkDrill(3).CheckState <> 0 Then
+		If chkDrill(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkDrill(4).CheckState <> 0 Then
+		If chkDrill(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkDrill(5).CheckState <> 0 Then
+		If chkDrill(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkDrill(6).CheckState <> 0 Then
+		If chkDrill(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkDrill(7).CheckState <> 0 Then
+		If chkDrill(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkDrill(8).CheckState <> 0 Then
+		If chkDrill(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If chkDrill(9).CheckState <> 0 Then
+		If chkDrill(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tapping cycle" & vbCrLf
 		End If
-		If chkDrill(10).CheckState <> 0 Then
+		If chkDrill(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkDrill(11).CheckState <> 0 Then
+		If chkDrill(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If chkDrill(12).CheckState <> 0 Then
+		If chkDrill(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If chkDrill(13).CheckState <> 0 Then
+		If chkDrill(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkDrill(14).CheckState <> 0 Then
+		If chkDrill(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkDrill(15).CheckState <> 0 Then
+		If chkDrill(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkDrill(16).CheckState <> 0 Then
+		If chkDrill(16).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
@@ -364,7 +364,7 @@ Partial Friend Class frmPostConfig
 		' Enter walks the drill boxes from 1 to 16 in order and wraps from 16 back to 1, so focus
 		' never leaves the group this way. A box added past 16 needs its own step and a new wrap
 		' target.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkDrill(2).Focus()
 			End If
@@ -425,7 +425,7 @@ Partial Friend Class frmPostConfig
 	''' lines written by the integer format handlers, and they wipe this one.
 	''' </summary>
 	Private Sub chkDualSpindle_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDualSpindle.CheckStateChanged
-		If chkDualSpindle.CheckState <> 0 Then
+		If chkDualSpindle.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = ":DUAL_SPINDLE=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = ":DUAL_SPINDLE=FALSE" & vbCrLf
@@ -436,7 +436,7 @@ Partial Friend Class frmPostConfig
 	''' Same as the CheckStateChanged handler, so focusing the box shows its current flag.
 	''' </summary>
 	Private Sub chkDualSpindle_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDualSpindle.Enter
-		If chkDualSpindle.CheckState <> 0 Then
+		If chkDualSpindle.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = ":DUAL_SPINDLE=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = ":DUAL_SPINDLE=FALSE" & vbCrLf
@@ -445,7 +445,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkDualSpindle_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDualSpindle.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves focus on to txtMaxLine.
 			txtMaxLine.Focus()
 		End If
@@ -459,51 +459,51 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkGroove.GetIndex(eventSender)
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_GROOVING" & vbCrLf
-		If chkGroove(1).CheckState <> 0 Then
+		If chkGroove(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkGroove(2).CheckState <> 0 Then
+		If chkGroove(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkGroove(3).CheckState <> 0 Then
+		If chkGroove(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkGroove(4).CheckState <> 0 Then
+		If chkGroove(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkGroove(5).CheckState <> 0 Then
+		If chkGroove(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkGroove(6).CheckState <> 0 Then
+		If chkGroove(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkGroove(7).CheckState <> 0 Then
+		If chkGroove(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkGroove(8).CheckState <> 0 Then
+		If chkGroove(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
 		' From here on, the grooving indices run one behind the drilling ones, because grooving
 		' has no tapping cycle.
-		If chkGroove(9).CheckState <> 0 Then
+		If chkGroove(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkGroove(10).CheckState <> 0 Then
+		If chkGroove(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If chkGroove(11).CheckState <> 0 Then
+		If chkGroove(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If chkGroove(12).CheckState <> 0 Then
+		If chkGroove(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkGroove(13).CheckState <> 0 Then
+		If chkGroove(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkGroove(14).CheckState <> 0 Then
+		If chkGroove(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkGroove(15).CheckState <> 0 Then
+		If chkGroove(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		' As with drilling, OPEREND is written even when nothing is ticked.
@@ -517,49 +517,49 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkGroove.GetIndex(eventSender)
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_GROOVING" & vbCrLf
-		If chkGroove(1).CheckState <> 0 Then
+		If chkGroove(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If chkGroove(2).CheckState <> 0 Then
+		If chkGroove(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If chkGroove(3).CheckState <> 0 Then
+		If chkGroove(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If chkGroove(4).CheckState <> 0 Then
+		If chkGroove(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If chkGroove(5).CheckState <> 0 Then
+		If chkGroove(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If chkGroove(6).CheckState <> 0 Then
+		If chkGroove(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If chkGroove(7).CheckState <> 0 Then
+		If chkGroove(7).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If chkGroove(8).CheckState <> 0 Then
+		If chkGroove(8).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If chkGroove(9).CheckState <> 0 Then
+		If chkGroove(9).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If chkGroove(10).CheckState <> 0 Then
+		If chkGroove(10).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If chkGroove(11).CheckState <> 0 Then
+		If chkGroove(11).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If chkGroove(12).CheckState <> 0 Then
+		If chkGroove(12).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If chkGroove(13).CheckState <> 0 Then
+		If chkGroove(13).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If chkGroove(14).CheckState <> 0 Then
+		If chkGroove(14).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If chkGroove(15).CheckState <> 0 Then
+		If chkGroove(15).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
@@ -569,7 +569,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkGroove.GetIndex(eventSender)
 		' Grooving has 15 boxes, so Enter wraps from 15 back to 1, not from 16.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkGroove(2).Focus()
 			End If
@@ -631,12 +631,12 @@ Partial Friend Class frmPostConfig
 		' Both flags are always written, TRUE or FALSE, leading first and then trailing. Any dual
 		' spindle line already in the box is cleared.
 		txtHeaderCode.Text = ""
-		If chkIntFormat(1).CheckState <> 0 Then
+		If chkIntFormat(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If
-		If chkIntFormat(2).CheckState <> 0 Then
+		If chkIntFormat(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
@@ -648,12 +648,12 @@ Partial Friend Class frmPostConfig
 		' Same Help cursor rule as in the CheckStateChanged handler.
 		If Me.Cursor Is System.Windows.Forms.Cursors.Help Then Exit Sub
 		txtHeaderCode.Text = ""
-		If chkIntFormat(1).CheckState <> 0 Then
+		If chkIntFormat(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If
-		If chkIntFormat(2).CheckState <> 0 Then
+		If chkIntFormat(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
@@ -666,7 +666,7 @@ Partial Friend Class frmPostConfig
 		' Under the Help cursor, Enter does not move focus either. The character is still written
 		' back below.
 		If Me.Cursor IsNot System.Windows.Forms.Cursors.Help Then
-			If KeyAscii = 13 Then
+			If KeyAscii = System.Windows.Forms.Keys.Return Then
 				' With only two boxes, Enter switches focus back and forth between 1 and 2.
 				If Index = 1 Then
 					chkIntFormat(2).Focus()

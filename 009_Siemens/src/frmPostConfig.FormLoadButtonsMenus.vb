@@ -8,7 +8,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkZPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkZPreset.Enter
         ' The default is set before the block is built, so a ticked Z preset with no value goes
         ' out as ":ATTRLISTDEF=10".
-        If chkZPreset.CheckState <> 0 Then
+        If chkZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
             If txtZPreset.Text = "" Then txtZPreset.Text = "10"
         Else
             txtZPreset.Text = ""
@@ -21,23 +21,23 @@ Partial Friend Class frmPostConfig
         ' In a single-line If, statements joined by colons all belong to the If, so each ticked
         ' attribute adds an ATTRLIST line and its ATTRLISTDEF line as a pair. The block lists them
         ' in the order of these lines.
-        If chkSetupProNum.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=program number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
-        If chkProName.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=program id" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
-        If chkSetupMat.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=material" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
-        If chkCoord.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=chord length" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
-        If chkZPreset.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=z preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
-        If chkXPreset.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=x preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
-        If chkWPreset.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=w preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
-        If chkUPreset.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=u preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
-        If chkMaxrpm.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
-        If chkPartNumber.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=part number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
-        If chkPartName.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=job name" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
-        If chkCustomerName.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=company name" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
-        If chkProgrammer.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=programmer" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
-        If chkOperationNumber.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=operation description" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
-        If chkDate.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=date" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
-        If chkStartSync.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
-        If chkRevision.CheckState <> 0 Then Setup = Setup & ":ATTRLIST=revision" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
+        If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=program number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
+        If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=program id" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
+        If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=material" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
+        If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=chord length" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
+        If chkZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=z preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
+        If chkXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=x preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
+        If chkWPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=w preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
+        If chkUPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=u preset" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
+        If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
+        If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=part number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
+        If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=job name" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
+        If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=company name" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
+        If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=programmer" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
+        If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=operation description" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
+        If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=date" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
+        If chkStartSync.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
+        If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then Setup = Setup & ":ATTRLIST=revision" & vbCrLf : Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
         ' The block always closes with ATTRUSED, ATTRDEFAULT and ATTREND, even when no attribute
         ' is ticked.
         Setup = Setup & ":ATTRUSED=1" & vbCrLf
@@ -49,7 +49,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus to the X preset box, so the preset boxes can be stepped through from
         ' the keyboard.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkXPreset.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)

@@ -390,9 +390,8 @@ Partial Friend Class frmPostConfig
 		OperType = "Drill"
 		InsertOper()
 		For A = 1 To 16
-			' CheckState <> 0 treats Indeterminate the same as Checked, because only Unchecked
-			' equals 0.
-			If chkDrill(A).CheckState <> 0 Then
+			' CheckState <> Unchecked treats Indeterminate the same as Checked.
+			If chkDrill(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				' Question A goes to slot A + 2. For example, question 5 goes to slot 7.
 				LatheOper(A + 2) = InsOper(A) & vbCrLf
 			End If
@@ -408,7 +407,7 @@ Partial Friend Class frmPostConfig
 		InsertOper()
 		' The profiling block starts at slot 31 with questions in 33 to 48.
 		For A = 1 To 16
-			If chkProfile(A).CheckState <> 0 Then
+			If chkProfile(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 32) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -424,7 +423,7 @@ Partial Friend Class frmPostConfig
 		' With 17 roughing questions, question 17 lands in slot 79, directly before the custom
 		' slot 80.
 		For A = 1 To 17
-			If chkRough(A).CheckState <> 0 Then
+			If chkRough(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 62) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -438,7 +437,7 @@ Partial Friend Class frmPostConfig
 		OperType = "Standard"
 		InsertOper()
 		For A = 1 To 15
-			If chkGroove(A).CheckState <> 0 Then
+			If chkGroove(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 92) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -452,7 +451,7 @@ Partial Friend Class frmPostConfig
 		OperType = "Standard"
 		InsertOper()
 		For A = 1 To 15
-			If chkThread(A).CheckState <> 0 Then
+			If chkThread(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 122) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -466,7 +465,7 @@ Partial Friend Class frmPostConfig
 		OperType = "Standard"
 		InsertOper()
 		For A = 1 To 15
-			If chkMisc(A).CheckState <> 0 Then
+			If chkMisc(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 152) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -480,7 +479,7 @@ Partial Friend Class frmPostConfig
 		OperType = "Standard"
 		InsertOper()
 		For A = 1 To 15
-			If chkCutoff(A).CheckState <> 0 Then
+			If chkCutoff(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(A + 182) = InsOper(A) & vbCrLf
 			End If
 		Next A
@@ -492,7 +491,7 @@ Partial Friend Class frmPostConfig
 		' The bar puller block is written only when at least one of its 15 boxes is ticked.
 		' Otherwise any kept bar-puller custom lines are not written either.
 		For A = 1 To 15
-			If chkBar(A).CheckState <> 0 Then
+			If chkBar(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				n = 1
 			End If
 		Next A
@@ -502,7 +501,7 @@ Partial Friend Class frmPostConfig
 			OperType = "Bar"
 			InsertOper()
 			For A = 1 To 15
-				If chkBar(A).CheckState <> 0 Then
+				If chkBar(A).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 					LatheOper(A + 212) = InsOper(A) & vbCrLf
 				End If
 			Next A
@@ -514,12 +513,12 @@ Partial Friend Class frmPostConfig
 		
 		' The tailstock block uses slots 241 to 245 and is written only when its single box is
 		' ticked.
-		If chkTail(1).CheckState <> 0 Then
+		If chkTail(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			LatheOper(241) = "*-----------------------------------" & vbCrLf
 			LatheOper(242) = ":OPERID=Tailstock" & vbCrLf
 			OperType = "Tail"
 			InsertOper()
-			If chkTail(1).CheckState <> 0 Then
+			If chkTail(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				LatheOper(243) = InsOper(1) & vbCrLf
 			End If
 			If Tail <> "" Then

@@ -19,12 +19,12 @@ Partial Friend Class frmPostConfig
 		If optArcCenter(2).Checked = True Then MiscPostParam = MiscPostParam & ":C: AIC=1" & vbCrLf
 		If optArcCenter(3).Checked = True Then MiscPostParam = MiscPostParam & ":C: AIC=2" & vbCrLf
 		If optArcCenter(4).Checked = True Then MiscPostParam = MiscPostParam & ":C: AIC=3" & vbCrLf
-		If chkSignX.CheckState <> 0 Then
+		If chkSignX.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			MiscPostParam = MiscPostParam & ":C: SX=(-1)" & vbCrLf
 		Else
 			MiscPostParam = MiscPostParam & ":C: SX=1" & vbCrLf
 		End If
-		If chkSignI.CheckState <> 0 Then
+		If chkSignI.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			MiscPostParam = MiscPostParam & ":C: SI=(-1)" & vbCrLf
 		Else
 			MiscPostParam = MiscPostParam & ":C: SI=1" & vbCrLf
@@ -40,7 +40,7 @@ Partial Friend Class frmPostConfig
 		If optSeq(6).Checked = True Then MiscPostParam = MiscPostParam & ":C: SEQ_CONFIG=5" & vbCrLf
 		' The rounding point from the text box is used only when small arcs are suppressed.
 		' Otherwise the fixed value .00005 is written.
-		If chkSmallArc.CheckState <> 0 Then
+		If chkSmallArc.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			MiscPostParam = MiscPostParam & ":C: NO_SMALL_ARC=YES" & vbCrLf
 			MiscPostParam = MiscPostParam & ":C: ARC_ROUNDING_POINT=" & txtArcRound.Text & vbCrLf
 		Else
@@ -67,7 +67,7 @@ Partial Friend Class frmPostConfig
 		If SaveTemplate = "EXTERNAL_TEMPLATE" Then MiscPostParam = MiscPostParam & InitCodes
 		' With debugging on, the DEBUG section comes first in MiscSections, ahead of
 		' BEFORE_ATTRIBUTES.
-		If chkDebug.CheckState <> 0 Then
+		If chkDebug.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			MiscSections = "*" & vbCrLf & ":SECTION=DEBUG" & vbCrLf
 			MiscSections = MiscSections & ":T:<DEBUG><EOL>" & vbCrLf
 			MiscSections = MiscSections & "*" & vbCrLf & ":SECTION=BEFORE_ATTRIBUTES" & vbCrLf
@@ -102,12 +102,12 @@ Partial Friend Class frmPostConfig
 			MiscSections = MiscSections & "*" & vbCrLf
 			' The front turret inverts the main sign. Checked gives SX=(1) here against SX=(-1) in
 			' CALC_INIT_CODES, and unchecked gives -1 here against 1 there.
-			If chkSignX.CheckState <> 0 Then
+			If chkSignX.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				MiscSections = MiscSections & ":C: SX=(1)" & vbCrLf
 			Else
 				MiscSections = MiscSections & ":C: SX=(-1)" & vbCrLf
 			End If
-			If chkSignI.CheckState <> 0 Then
+			If chkSignI.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				MiscSections = MiscSections & ":C: SI=(1)" & vbCrLf
 			Else
 				MiscSections = MiscSections & ":C: SI=(-1)" & vbCrLf
@@ -122,12 +122,12 @@ Partial Friend Class frmPostConfig
 			MiscSections = MiscSections & "*" & vbCrLf
 			' The rear turret keeps the signs of CALC_INIT_CODES. With chkSignX checked, SX is -1
 			' both here and in the main block, while the front turret section above writes 1.
-			If chkSignX.CheckState <> 0 Then
+			If chkSignX.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				MiscSections = MiscSections & ":C: SX=(-1)" & vbCrLf
 			Else
 				MiscSections = MiscSections & ":C: SX=(1)" & vbCrLf
 			End If
-			If chkSignI.CheckState <> 0 Then
+			If chkSignI.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				MiscSections = MiscSections & ":C: SI=(-1)" & vbCrLf
 			Else
 				MiscSections = MiscSections & ":C: SI=(1)" & vbCrLf
@@ -162,67 +162,67 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If chkZPreset.CheckState <> 0 Then
+		If chkZPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If chkXPreset.CheckState <> 0 Then
+		If chkXPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If chkWPreset.CheckState <> 0 Then
+		If chkWPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If chkUPreset.CheckState <> 0 Then
+		If chkUPreset.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If chkMaxrpm.CheckState <> 0 Then
+		If chkMaxrpm.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If chkStartSync.CheckState <> 0 Then
+		If chkStartSync.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
@@ -245,11 +245,11 @@ Partial Friend Class frmPostConfig
 			Attach = Attach & ":ATTRTYPE=LIST" & vbCrLf
 			Attach = Attach & ":ATTRSEL=N" & vbCrLf
 			Attach = Attach & ":ATTRTITLE=Attachable" & vbCrLf
-			If chkProStop.CheckState <> 0 Then
+			If chkProStop.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				Attach = Attach & ":ATTRLIST=program stop" & vbCrLf
 				Attach = Attach & ":ATTRLISTDEF=1" & vbCrLf
 			End If
-			If chkOptStop.CheckState <> 0 Then
+			If chkOptStop.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				Attach = Attach & ":ATTRLIST=optional stop" & vbCrLf
 				Attach = Attach & ":ATTRLISTDEF=1" & vbCrLf
 			End If

@@ -86,7 +86,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtController_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtController.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtTraverse.Focus()
 		End If
 		' KeyAscii is not changed in this handler, so the character is written back unchanged. It
@@ -107,7 +107,7 @@ Partial Friend Class frmPostConfig
 		' Dividing by &H10000 drops the key code and leaves the modifier bits. For example,
 		' Shift+Enter gives KeyData &H1000D, and &H1000D \ &H10000 = 1.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkCustomerName.Focus()
 		End If
 	End Sub
@@ -190,7 +190,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtDate_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtDate.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkDate.Focus()
 		End If
 	End Sub
@@ -202,7 +202,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkDate.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -299,7 +299,7 @@ Partial Friend Class frmPostConfig
 
 	Private Sub txtLibrary_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtLibrary.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Index 1 must exist in the optSeq array, or this call fails.
 			optSeq(1).Focus()
 		End If
@@ -446,7 +446,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtMachineName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMachineName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtController.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -560,7 +560,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtOperationNumber_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtOperationNumber.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			chkOperationNumber.Focus()
 		End If
 	End Sub

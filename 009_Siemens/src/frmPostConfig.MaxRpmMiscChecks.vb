@@ -211,7 +211,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkMaxrpm_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMaxrpm.KeyPress
         Dim KeyAscii As Short = Microsoft.VisualBasic.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkPartNumber.Focus()
         End If
         ' The key is written back unchanged. Only a character code of 0 is marked handled.
@@ -393,7 +393,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkNumFormat_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkNumFormat.KeyPress
         Dim KeyAscii As Short = Microsoft.VisualBasic.Asc(eventArgs.KeyChar)
         Dim Index As Short = chkNumFormat.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then chkNumFormat(2).Focus()
             If Index = 2 Then chkNumFormat(3).Focus()
             If Index = 3 Then chkNumFormat(1).Focus()

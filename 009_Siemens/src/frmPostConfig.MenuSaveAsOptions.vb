@@ -482,7 +482,7 @@ Errs:
 		
 		' Enter (13) moves focus to the next button in the group, wrapping from the last back to
 		' the first.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optArc(2).Focus()
 			If Index = 2 Then optArc(1).Focus()
 		End If
@@ -517,7 +517,7 @@ Errs:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArcCenter.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optArcCenter(2).Focus()
 			If Index = 2 Then optArcCenter(3).Focus()
 			If Index = 3 Then optArcCenter(4).Focus()
@@ -543,7 +543,7 @@ Errs:
 	Private Sub optDiam_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optDiam.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then optRad.Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then optRad.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -576,7 +576,7 @@ Errs:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optMacroCall.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optMacroCall(2).Focus()
 			If Index = 2 Then optMacroCall(1).Focus()
 		End If
@@ -639,7 +639,7 @@ Errs:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optQuad.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then optQuad(2).Focus()
 			If Index = 2 Then optQuad(3).Focus()
 			If Index = 3 Then optQuad(4).Focus()
@@ -665,7 +665,7 @@ Errs:
 	Private Sub optRad_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optRad.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then optDiam.Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then optDiam.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True

@@ -117,7 +117,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkOperationNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOperationNumber.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus on to chkMaxrpm, forming a keyboard chain through the options.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkMaxrpm.Focus()
         End If
         ' The character is written back as read. A code of 0 marks the keystroke as handled so it
@@ -208,12 +208,12 @@ Partial Friend Class frmPostConfig
         ' Enter on chkOperCW(1) jumps to chkOptStop, and Enter on chkOperCW(2) jumps to
         ' chkProStop.
         If Index = 1 Then
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 chkOptStop.Focus()
             End If
         End If
         If Index = 2 Then
-            If KeyAscii = 13 Then
+            If KeyAscii = System.Windows.Forms.Keys.Return Then
                 chkProStop.Focus()
             End If
         End If
@@ -277,7 +277,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkOptStop_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOptStop.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter continues the chain into chkOperCW(2), whose Enter leads on to chkProStop.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkOperCW(2).Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -480,7 +480,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkPartName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus on to chkCustomerName in the keyboard chain.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkCustomerName.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)

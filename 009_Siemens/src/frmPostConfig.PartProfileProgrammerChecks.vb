@@ -127,7 +127,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkPartNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkPartNumber.KeyPress
 		' Asc gives the character code; 13 is the Enter key.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves on to the job name box, the next field in the keyboard chain.
 			chkPartName.Focus()
 		End If
@@ -274,7 +274,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkProfile_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProfile.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkProfile.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkProfile(2).Focus()
 			End If
@@ -529,7 +529,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkProgrammer_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProgrammer.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter jumps from the programmer box to the z preset box.
 			chkZPreset.Focus()
 		End If

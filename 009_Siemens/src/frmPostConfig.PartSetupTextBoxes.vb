@@ -103,7 +103,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' KeyCode 13 is Keys.Return. Modifiers are not checked, so Shift+Enter or Ctrl+Enter also
         ' moves focus.
-        If KeyCode = 13 Then chkPartName.Focus()
+        If KeyCode = Keys.Return Then chkPartName.Focus()
     End Sub
 
     ''' <summary>
@@ -183,7 +183,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Enter moves to chkPartNumber, the box that decides whether this field is written.
-        If KeyCode = 13 Then chkPartNumber.Focus()
+        If KeyCode = Keys.Return Then chkPartNumber.Focus()
     End Sub
 
     ''' <summary>
@@ -263,7 +263,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Enter moves to chkProgrammer, the box that decides whether this field is written.
-        If KeyCode = 13 Then chkProgrammer.Focus()
+        If KeyCode = Keys.Return Then chkProgrammer.Focus()
     End Sub
 
     ''' <summary>
@@ -343,7 +343,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Enter moves to chkProName, the box that decides whether this field is written.
-        If KeyCode = 13 Then chkProName.Focus()
+        If KeyCode = Keys.Return Then chkProName.Focus()
     End Sub
 
     ''' <summary>
@@ -447,7 +447,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtSeq_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtSeq.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = txtSeq.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             If Index = 1 Then txtSeq(2).Focus()
             If Index = 2 Then txtSeq(3).Focus()
             If Index = 3 Then txtSeq(1).Focus()
@@ -552,7 +552,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Enter moves to chkSetupMat, the box that decides whether this field is written.
-        If KeyCode = 13 Then chkSetupMat.Focus()
+        If KeyCode = Keys.Return Then chkSetupMat.Focus()
     End Sub
 
     ''' <summary>
@@ -632,7 +632,7 @@ Partial Friend Class frmPostConfig
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' Enter moves to chkSetupProNum, the box that decides whether this field is written.
-        If KeyCode = 13 Then chkSetupProNum.Focus()
+        If KeyCode = Keys.Return Then chkSetupProNum.Focus()
     End Sub
 
     ''' <summary>

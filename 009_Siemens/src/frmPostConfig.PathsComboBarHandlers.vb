@@ -218,7 +218,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = cboGlobal.GetIndex(eventSender)
         ' Enter moves focus through the combos in order 1, 2, 3 and wraps back to 1.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 cboGlobal(2).Focus()
             End If
@@ -279,7 +279,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
         ' Enter hands focus on to the first sequence option.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             optSeq(1).Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -474,7 +474,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkBar.GetIndex(eventSender)
         ' Enter walks focus through the checkboxes from 1 to 15 and wraps from 15 back to 1.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 chkBar(2).Focus()
             End If

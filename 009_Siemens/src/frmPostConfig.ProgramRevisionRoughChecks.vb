@@ -128,7 +128,7 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkProName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkSetupMat.Focus()
         End If
         ' The character is written back from KeyAscii, so changing KeyAscii above replaces the
@@ -198,7 +198,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkProStop_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProStop.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus into the chkOperCW array at element 1.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkOperCW(1).Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -390,7 +390,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus to chkSetupProNum, whose entry is the first one written in the setup
         ' block.
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             chkSetupProNum.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -532,7 +532,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkRough_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkRough.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkRough.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             If Index = 1 Then
                 chkRough(2).Focus()
             End If

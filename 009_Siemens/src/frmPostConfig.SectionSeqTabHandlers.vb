@@ -184,7 +184,7 @@ Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = optSeq.GetIndex(eventSender)
 
 ' Enter moves focus through the six options in a cycle: 6 goes back to 1.
-If KeyAscii = 13 Then
+If KeyAscii = System.Windows.Forms.Keys.Return Then
     If Index = 1 Then optSeq(2).Focus()
     If Index = 2 Then optSeq(3).Focus()
     If Index = 3 Then optSeq(4).Focus()
@@ -502,7 +502,7 @@ End Sub
 Private Sub txtArcRound_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtArcRound.KeyPress
 Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 ' Enter moves focus on to the small arc checkbox.
-If KeyAscii = 13 Then chkSmallArc.Focus()
+If KeyAscii = System.Windows.Forms.Keys.Return Then chkSmallArc.Focus()
 eventArgs.KeyChar = Chr(KeyAscii)
 If KeyAscii = 0 Then
     eventArgs.Handled = True

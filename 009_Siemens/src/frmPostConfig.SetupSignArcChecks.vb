@@ -204,7 +204,7 @@ Partial Friend Class frmPostConfig
 		' typing.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves from material to chord length, following the order of the setup block.
-		If KeyAscii = 13 Then chkCoord.Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then chkCoord.Focus()
 		' The character is written back unchanged, so the key still reaches the check box.
 		eventArgs.KeyChar = Chr(KeyAscii)
 		' Only a zero KeyAscii swallows the key. Any handler step that sets it to 0 above this
@@ -429,7 +429,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupProNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupProNum.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves from program number to program id, following the order of the setup block.
-		If KeyAscii = 13 Then chkProName.Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then chkProName.Focus()
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
@@ -498,7 +498,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkSmallArc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSmallArc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves into the rounding box only if it is visible, since focusing a hidden
 			' control would leave focus where it is.
 			If txtArcRound.Visible Then txtArcRound.Focus()
@@ -553,7 +553,7 @@ Partial Friend Class frmPostConfig
 	
 	Private Sub chkSpaces_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSpaces.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then

@@ -6,7 +6,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkStartSync_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkStartSync.CheckStateChanged
 		' CheckState 0 is Unchecked. An Indeterminate box therefore counts as ticked here and in
 		' every test below.
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(121).Enabled = True
 			' The default must be written before the block is rebuilt below, because the starting
 			' sync entry reads txtStartSync.Text. Ticking always overwrites a typed value with
@@ -27,76 +27,76 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If Not chkSetupProNum.CheckState = 0 Then
+		If Not chkSetupProNum.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			' The text box value is copied as it stands. An empty box gives ":ATTRLISTDEF=" with
 			' nothing after it, and a line break typed into the box splits the entry across lines.
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If Not chkProName.CheckState = 0 Then
+		If Not chkProName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If Not chkSetupMat.CheckState = 0 Then
+		If Not chkSetupMat.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If Not chkCoord.CheckState = 0 Then
+		If Not chkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If Not chkZPreset.CheckState = 0 Then
+		If Not chkZPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If Not chkXPreset.CheckState = 0 Then
+		If Not chkXPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If Not chkWPreset.CheckState = 0 Then
+		If Not chkWPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If Not chkMaxrpm.CheckState = 0 Then
+		If Not chkMaxrpm.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If Not chkPartNumber.CheckState = 0 Then
+		If Not chkPartNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If Not chkPartName.CheckState = 0 Then
+		If Not chkPartName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If Not chkCustomerName.CheckState = 0 Then
+		If Not chkCustomerName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If Not chkProgrammer.CheckState = 0 Then
+		If Not chkProgrammer.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If Not chkOperationNumber.CheckState = 0 Then
+		If Not chkOperationNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If Not chkDate.CheckState = 0 Then
+		If Not chkDate.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		' Example: with only this box ticked, the block is the five header lines, then
 		' ":ATTRLIST=starting sync number" and ":ATTRLISTDEF=100", then the three closing lines,
 		' ten lines in all, each ending in vbCrLf.
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If Not chkRevision.CheckState = 0 Then
+		If Not chkRevision.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -115,7 +115,7 @@ Partial Friend Class frmPostConfig
 	''' typed value is kept. The block is then rebuilt with the value in txtStartSync.
 	''' </summary>
 	Private Sub chkStartSync_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkStartSync.Enter
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(121).Enabled = True
 			If txtStartSync.Text = "" Then txtStartSync.Text = "100"
 		Else
@@ -129,71 +129,71 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If Not chkSetupProNum.CheckState = 0 Then
+		If Not chkSetupProNum.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If Not chkProName.CheckState = 0 Then
+		If Not chkProName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If Not chkSetupMat.CheckState = 0 Then
+		If Not chkSetupMat.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If Not chkCoord.CheckState = 0 Then
+		If Not chkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If Not chkZPreset.CheckState = 0 Then
+		If Not chkZPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If Not chkXPreset.CheckState = 0 Then
+		If Not chkXPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If Not chkWPreset.CheckState = 0 Then
+		If Not chkWPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If Not chkMaxrpm.CheckState = 0 Then
+		If Not chkMaxrpm.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If Not chkPartNumber.CheckState = 0 Then
+		If Not chkPartNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If Not chkPartName.CheckState = 0 Then
+		If Not chkPartName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If Not chkCustomerName.CheckState = 0 Then
+		If Not chkCustomerName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If Not chkProgrammer.CheckState = 0 Then
+		If Not chkProgrammer.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If Not chkOperationNumber.CheckState = 0 Then
+		If Not chkOperationNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If Not chkDate.CheckState = 0 Then
+		If Not chkDate.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If Not chkRevision.CheckState = 0 Then
+		If Not chkRevision.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -207,7 +207,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus to chkRevision, the entry after starting sync in the setup list. The
 		' Focus call sets this order, not the tab order.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			'UPGRADE_WARNING: Form event chkStartSync.KeyPress has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="85498926-AFC1-45B4-BC33-0A0060135EC6"'
 			chkRevision.Focus()
 		End If
@@ -227,7 +227,7 @@ Partial Friend Class frmPostConfig
 		txtOptionalCode.Text = txtOptionalCode.Text & ":OPERID=Tailstock" & vbCrLf
 		' Only item 1 of chkTail is read, so the tailstock block has at most one OPERLIST line
 		' whichever item raised the event.
-		If Not chkTail.Item(1).CheckState = 0 Then
+		If Not chkTail.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=tail stock" & vbCrLf
 		End If
 		' OPEREND is always written. With item 1 unticked, the block is the separator, the OPERID
@@ -239,7 +239,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkTail.GetIndex(eventSender)
 		txtOptionalCode.Text = "*-----------------------------------" & vbCrLf
 		txtOptionalCode.Text = txtOptionalCode.Text & ":OPERID=Tailstock" & vbCrLf
-		If Not chkTail.Item(1).CheckState = 0 Then
+		If Not chkTail.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtOptionalCode.Text = txtOptionalCode.Text & ":OPERLIST=tail stock" & vbCrLf
 		End If
 		txtOptionalCode.Text = txtOptionalCode.Text & ":OPEREND" & vbCrLf
@@ -257,49 +257,49 @@ Partial Friend Class frmPostConfig
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_THREADING" & vbCrLf
-		If Not chkThread.Item(1).CheckState = 0 Then
+		If Not chkThread.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If Not chkThread.Item(2).CheckState = 0 Then
+		If Not chkThread.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If Not chkThread.Item(3).CheckState = 0 Then
+		If Not chkThread.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If Not chkThread.Item(4).CheckState = 0 Then
+		If Not chkThread.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If Not chkThread.Item(5).CheckState = 0 Then
+		If Not chkThread.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If Not chkThread.Item(6).CheckState = 0 Then
+		If Not chkThread.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If Not chkThread.Item(7).CheckState = 0 Then
+		If Not chkThread.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If Not chkThread.Item(8).CheckState = 0 Then
+		If Not chkThread.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If Not chkThread.Item(9).CheckState = 0 Then
+		If Not chkThread.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If Not chkThread.Item(10).CheckState = 0 Then
+		If Not chkThread.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If Not chkThread.Item(11).CheckState = 0 Then
+		If Not chkThread.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If Not chkThread.Item(12).CheckState = 0 Then
+		If Not chkThread.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If Not chkThread.Item(13).CheckState = 0 Then
+		If Not chkThread.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If Not chkThread.Item(14).CheckState = 0 Then
+		If Not chkThread.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If Not chkThread.Item(15).CheckState = 0 Then
+		If Not chkThread.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
@@ -314,49 +314,49 @@ Partial Friend Class frmPostConfig
 		txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
 
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_THREADING" & vbCrLf
-		If Not chkThread.Item(1).CheckState = 0 Then
+		If Not chkThread.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
 		End If
-		If Not chkThread.Item(2).CheckState = 0 Then
+		If Not chkThread.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If
-		If Not chkThread.Item(3).CheckState = 0 Then
+		If Not chkThread.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If
-		If Not chkThread.Item(4).CheckState = 0 Then
+		If Not chkThread.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
 		End If
-		If Not chkThread.Item(5).CheckState = 0 Then
+		If Not chkThread.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
 		End If
-		If Not chkThread.Item(6).CheckState = 0 Then
+		If Not chkThread.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
 		End If
-		If Not chkThread.Item(7).CheckState = 0 Then
+		If Not chkThread.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
 		End If
-		If Not chkThread.Item(8).CheckState = 0 Then
+		If Not chkThread.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
 		End If
-		If Not chkThread.Item(9).CheckState = 0 Then
+		If Not chkThread.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
 		End If
-		If Not chkThread.Item(10).CheckState = 0 Then
+		If Not chkThread.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
 		End If
-		If Not chkThread.Item(11).CheckState = 0 Then
+		If Not chkThread.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
 		End If
-		If Not chkThread.Item(12).CheckState = 0 Then
+		If Not chkThread.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
 		End If
-		If Not chkThread.Item(13).CheckState = 0 Then
+		If Not chkThread.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If
-		If Not chkThread.Item(14).CheckState = 0 Then
+		If Not chkThread.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
 		End If
-		If Not chkThread.Item(15).CheckState = 0 Then
+		If Not chkThread.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
 		End If
 		txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
@@ -366,7 +366,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Index tells which array item got the key and picks the next item to focus.
 		Dim Index As Short = chkThread.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				'UPGRADE_WARNING: Form event chkThread.KeyPress has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="85498926-AFC1-45B4-BC33-0A0060135EC6"'
 				chkThread.Item(2).Focus()
@@ -437,7 +437,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	Private Sub chkUPreset_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkUPreset.CheckStateChanged
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			' The "-10" default is set before the rebuild so the u preset entry picks it up.
 			' Ticking overwrites a typed value, and unticking clears it.
 			txtUPreset.Text = "-10"
@@ -452,71 +452,71 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If Not chkSetupProNum.CheckState = 0 Then
+		If Not chkSetupProNum.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If Not chkProName.CheckState = 0 Then
+		If Not chkProName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If Not chkSetupMat.CheckState = 0 Then
+		If Not chkSetupMat.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If Not chkCoord.CheckState = 0 Then
+		If Not chkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If Not chkZPreset.CheckState = 0 Then
+		If Not chkZPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If Not chkXPreset.CheckState = 0 Then
+		If Not chkXPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If Not chkWPreset.CheckState = 0 Then
+		If Not chkWPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If Not chkMaxrpm.CheckState = 0 Then
+		If Not chkMaxrpm.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If Not chkPartNumber.CheckState = 0 Then
+		If Not chkPartNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If Not chkPartName.CheckState = 0 Then
+		If Not chkPartName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If Not chkCustomerName.CheckState = 0 Then
+		If Not chkCustomerName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If Not chkProgrammer.CheckState = 0 Then
+		If Not chkProgrammer.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If Not chkOperationNumber.CheckState = 0 Then
+		If Not chkOperationNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If Not chkDate.CheckState = 0 Then
+		If Not chkDate.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If Not chkRevision.CheckState = 0 Then
+		If Not chkRevision.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -531,7 +531,7 @@ Partial Friend Class frmPostConfig
 	''' when it is empty, and rebuilds the setup block.
 	''' </summary>
 	Private Sub chkUPreset_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkUPreset.Enter
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			If txtUPreset.Text = "" Then txtUPreset.Text = "-10"
 		Else
 			txtUPreset.Text = ""
@@ -544,71 +544,71 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
-		If Not chkSetupProNum.CheckState = 0 Then
+		If Not chkSetupProNum.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
-		If Not chkProName.CheckState = 0 Then
+		If Not chkProName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
-		If Not chkSetupMat.CheckState = 0 Then
+		If Not chkSetupMat.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
-		If Not chkCoord.CheckState = 0 Then
+		If Not chkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
-		If Not chkZPreset.CheckState = 0 Then
+		If Not chkZPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=z preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtZPreset.Text & vbCrLf
 		End If
-		If Not chkXPreset.CheckState = 0 Then
+		If Not chkXPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=x preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtXPreset.Text & vbCrLf
 		End If
-		If Not chkWPreset.CheckState = 0 Then
+		If Not chkWPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=w preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtWPreset.Text & vbCrLf
 		End If
-		If Not chkUPreset.CheckState = 0 Then
+		If Not chkUPreset.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=u preset" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtUPreset.Text & vbCrLf
 		End If
-		If Not chkMaxrpm.CheckState = 0 Then
+		If Not chkMaxrpm.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=maximum rpm" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxrpm.Text & vbCrLf
 		End If
-		If Not chkPartNumber.CheckState = 0 Then
+		If Not chkPartNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
-		If Not chkPartName.CheckState = 0 Then
+		If Not chkPartName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
-		If Not chkCustomerName.CheckState = 0 Then
+		If Not chkCustomerName.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
-		If Not chkProgrammer.CheckState = 0 Then
+		If Not chkProgrammer.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
-		If Not chkOperationNumber.CheckState = 0 Then
+		If Not chkOperationNumber.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
-		If Not chkDate.CheckState = 0 Then
+		If Not chkDate.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
-		If Not chkStartSync.CheckState = 0 Then
+		If Not chkStartSync.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=starting sync number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtStartSync.Text & vbCrLf
 		End If
-		If Not chkRevision.CheckState = 0 Then
+		If Not chkRevision.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
@@ -622,7 +622,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter jumps from u preset to chkOperationNumber, passing over the entries that come
 		' between them in the setup list.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkOperationNumber.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)

@@ -145,24 +145,24 @@ Partial Friend Class frmPostConfig
         ' CheckState not 0 counts both checked and indeterminate boxes as on. Lines are written in
         ' check box index order, and each index is tied to a fixed option text. Renumbering the
         ' boxes changes which option a tick produces. Index 0 is never read.
-        If Not chkProfile.Item(1).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkProfile.Item(2).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine compensation" & vbCrLf
-        If Not chkProfile.Item(3).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkProfile.Item(4).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkProfile.Item(5).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkProfile.Item(6).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkProfile.Item(7).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkProfile.Item(8).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkProfile.Item(9).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkProfile.Item(10).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkProfile.Item(11).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkProfile.Item(12).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkProfile.Item(13).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkProfile.Item(14).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkProfile.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkProfile.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine compensation" & vbCrLf
+        If Not chkProfile.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkProfile.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkProfile.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkProfile.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkProfile.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkProfile.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkProfile.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkProfile.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkProfile.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkProfile.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkProfile.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkProfile.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
         ' Option texts are written exactly as they appear, so changing their spelling changes the
         ' generated lines.
-        If Not chkProfile.Item(15).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkProfile.Item(16).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkProfile.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkProfile.Item(16).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
         ' Every block ends with :OPEREND, even when nothing is ticked. In that case the block is
         ' just the separator, the :OPERID line and :OPEREND, each ending in CRLF.
         txtTurningCode.Text = txtTurningCode.Text & ":OPEREND" & vbCrLf
@@ -175,23 +175,23 @@ Partial Friend Class frmPostConfig
     Private Sub fraRough_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraRough.MouseClick
         txtTurningCode.Text = "*-----------------------------------" & vbCrLf
         txtTurningCode.Text = txtTurningCode.Text & ":OPERID=LATHE_ROUGHING" & vbCrLf
-        If Not chkRough.Item(1).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkRough.Item(2).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine compensation" & vbCrLf
-        If Not chkRough.Item(3).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine path type" & vbCrLf
-        If Not chkRough.Item(4).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkRough.Item(5).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkRough.Item(6).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkRough.Item(7).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkRough.Item(8).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkRough.Item(9).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkRough.Item(10).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkRough.Item(11).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkRough.Item(12).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkRough.Item(13).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkRough.Item(14).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkRough.Item(15).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkRough.Item(16).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkRough.Item(17).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkRough.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkRough.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine compensation" & vbCrLf
+        If Not chkRough.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=machine path type" & vbCrLf
+        If Not chkRough.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkRough.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkRough.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkRough.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkRough.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkRough.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkRough.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkRough.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkRough.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkRough.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkRough.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkRough.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkRough.Item(16).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkRough.Item(17).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtTurningCode.Text = txtTurningCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
@@ -201,21 +201,21 @@ Partial Friend Class frmPostConfig
     Private Sub fraTurnMisc_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraTurnMisc.MouseClick
         txtTurningCode.Text = "*-----------------------------------" & vbCrLf
         txtTurningCode.Text = txtTurningCode.Text & ":OPERID=LATHE_MISC" & vbCrLf
-        If Not chkMisc.Item(1).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkMisc.Item(2).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkMisc.Item(3).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkMisc.Item(4).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkMisc.Item(5).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkMisc.Item(6).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkMisc.Item(7).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkMisc.Item(8).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkMisc.Item(9).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkMisc.Item(10).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkMisc.Item(11).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkMisc.Item(12).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkMisc.Item(13).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkMisc.Item(14).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkMisc.Item(15).CheckState = 0 Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkMisc.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkMisc.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkMisc.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkMisc.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkMisc.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkMisc.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkMisc.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkMisc.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkMisc.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkMisc.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkMisc.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkMisc.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkMisc.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkMisc.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkMisc.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtTurningCode.Text = txtTurningCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtTurningCode.Text = txtTurningCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
@@ -226,24 +226,24 @@ Partial Friend Class frmPostConfig
     Private Sub fraDrill_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraDrill.MouseClick
         txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_DRILLING" & vbCrLf
-        If Not chkDrill.Item(1).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkDrill.Item(2).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkDrill.Item(3).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkDrill.Item(4).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkDrill.Item(5).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkDrill.Item(6).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkDrill.Item(7).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkDrill.Item(8).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkDrill.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkDrill.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkDrill.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkDrill.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkDrill.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkDrill.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkDrill.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkDrill.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
         ' "tapping cycle" exists only in the drilling list. It pushes parts catcher and the later
         ' options one index higher than in threading, grooving and cutoff.
-        If Not chkDrill.Item(9).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tapping cycle" & vbCrLf
-        If Not chkDrill.Item(10).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkDrill.Item(11).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkDrill.Item(12).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkDrill.Item(13).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkDrill.Item(14).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkDrill.Item(15).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkDrill.Item(16).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkDrill.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tapping cycle" & vbCrLf
+        If Not chkDrill.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkDrill.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkDrill.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkDrill.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkDrill.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkDrill.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkDrill.Item(16).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
@@ -254,63 +254,63 @@ Partial Friend Class frmPostConfig
     Private Sub fraThread_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraThread.MouseClick
         txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_THREADING" & vbCrLf
-        If Not chkThread.Item(1).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkThread.Item(2).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkThread.Item(3).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkThread.Item(4).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkThread.Item(5).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkThread.Item(6).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkThread.Item(7).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkThread.Item(8).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkThread.Item(9).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkThread.Item(10).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkThread.Item(11).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkThread.Item(12).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkThread.Item(13).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkThread.Item(14).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkThread.Item(15).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkThread.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkThread.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkThread.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkThread.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkThread.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkThread.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkThread.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkThread.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkThread.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkThread.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkThread.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkThread.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkThread.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkThread.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkThread.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     Private Sub fraGroove_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraGroove.MouseClick
         txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_GROOVING" & vbCrLf
-        If Not chkGroove.Item(1).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkGroove.Item(2).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkGroove.Item(3).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkGroove.Item(4).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkGroove.Item(5).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkGroove.Item(6).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkGroove.Item(7).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkGroove.Item(8).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkGroove.Item(9).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkGroove.Item(10).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkGroove.Item(11).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkGroove.Item(12).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkGroove.Item(13).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkGroove.Item(14).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkGroove.Item(15).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkGroove.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkGroove.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkGroove.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkGroove.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkGroove.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkGroove.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkGroove.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkGroove.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkGroove.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkGroove.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkGroove.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkGroove.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkGroove.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkGroove.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkGroove.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     Private Sub fraCutoff_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraCutoff.MouseClick
         txtSpecialCode.Text = "*-----------------------------------" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPERID=LATHE_CUTOFF" & vbCrLf
-        If Not chkCutoff.Item(1).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
-        If Not chkCutoff.Item(2).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
-        If Not chkCutoff.Item(3).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
-        If Not chkCutoff.Item(4).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
-        If Not chkCutoff.Item(5).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
-        If Not chkCutoff.Item(6).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
-        If Not chkCutoff.Item(7).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
-        If Not chkCutoff.Item(8).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
-        If Not chkCutoff.Item(9).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
-        If Not chkCutoff.Item(10).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
-        If Not chkCutoff.Item(11).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
-        If Not chkCutoff.Item(12).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
-        If Not chkCutoff.Item(13).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
-        If Not chkCutoff.Item(14).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
-        If Not chkCutoff.Item(15).CheckState = 0 Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
+        If Not chkCutoff.Item(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool tip center" & vbCrLf
+        If Not chkCutoff.Item(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=abs inc" & vbCrLf
+        If Not chkCutoff.Item(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=coolant" & vbCrLf
+        If Not chkCutoff.Item(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=spindle range" & vbCrLf
+        If Not chkCutoff.Item(5).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=direct rpm" & vbCrLf
+        If Not chkCutoff.Item(6).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool offset" & vbCrLf
+        If Not chkCutoff.Item(7).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=turret rotation" & vbCrLf
+        If Not chkCutoff.Item(8).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=chuck pressure" & vbCrLf
+        If Not chkCutoff.Item(9).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=parts catcher" & vbCrLf
+        If Not chkCutoff.Item(10).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=tool sync number" & vbCrLf
+        If Not chkCutoff.Item(11).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=end sync number" & vbCrLf
+        If Not chkCutoff.Item(12).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z tool change" & vbCrLf
+        If Not chkCutoff.Item(13).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x tool change" & vbCrLf
+        If Not chkCutoff.Item(14).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=z guage length" & vbCrLf
+        If Not chkCutoff.Item(15).CheckState = System.Windows.Forms.CheckState.Unchecked Then txtSpecialCode.Text = txtSpecialCode.Text & ":OPERLIST=x guage length" & vbCrLf
         txtSpecialCode.Text = txtSpecialCode.Text & ":OPEREND" & vbCrLf
     End Sub
 End Class

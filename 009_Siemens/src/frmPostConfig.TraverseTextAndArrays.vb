@@ -219,7 +219,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus to txtMachineName, but the key is not cancelled: KeyAscii stays 13, so
 		' Handled stays False.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtMachineName.Focus()
 		End If
 		' Writes the character back unchanged, because nothing between reading and writing alters
