@@ -7,7 +7,7 @@ Partial Friend Class frmPostConfig
     ''' the next one opens it.
     ''' </summary>
     Sub CalcInitCodes()
-        chkWorkCoordinate.CheckState = 0
+        chkWorkCoordinate.CheckState = System.Windows.Forms.CheckState.Unchecked
         FileOpen(1, PostName, OpenMode.Input)
         Do Until EOF(1)
             Section = LineInput(1)
@@ -15,23 +15,23 @@ Partial Friend Class frmPostConfig
             ' The key search ignores case, but the "YES" suffix must be the last three characters
             ' of the line.
             If (Inst > 0) And (Microsoft.VisualBasic.Right(Section, 3) = "YES") Then
-                chkWorkCoordinate.CheckState = 1
+                chkWorkCoordinate.CheckState = System.Windows.Forms.CheckState.Checked
                 Exit Do
             End If
         Loop
         FileClose(1)
-        chkRapidMovesDuring.CheckState = 0
+        chkRapidMovesDuring.CheckState = System.Windows.Forms.CheckState.Unchecked
         FileOpen(1, PostName, OpenMode.Input)
         Do Until EOF(1)
             Section = LineInput(1)
             Dim Inst As Integer = InStr(1, Section, "RAPID_DURING", CompareMethod.Text)
             If (Inst > 0) And (Microsoft.VisualBasic.Right(Section, 1) = "1") Then
-                chkRapidMovesDuring.CheckState = 1
+                chkRapidMovesDuring.CheckState = System.Windows.Forms.CheckState.Checked
                 Exit Do
             End If
         Loop
         FileClose(1)
-        chkCoolantGunDrilling.CheckState = 0
+        chkCoolantGunDrilling.CheckState = System.Windows.Forms.CheckState.Unchecked
         chkGunCoolant.Enabled = False
         ' The default is 1; it becomes 0 only when a SUPPORTING_CL_COOLANT line ends in "0".
         GunDrillingCoolant = 1
@@ -40,13 +40,13 @@ Partial Friend Class frmPostConfig
             Section = LineInput(1)
             Dim Inst As Integer = InStr(1, Section, "SUPPORTING_CL_COOLANT", CompareMethod.Text)
             If (Inst > 0) And (Microsoft.VisualBasic.Right(Section, 1) = "0") Then
-                chkCoolantGunDrilling.CheckState = 1
+                chkCoolantGunDrilling.CheckState = System.Windows.Forms.CheckState.Checked
                 GunDrillingCoolant = 0
                 Exit Do
             End If
         Loop
         FileClose(1)
-        chkMaxArcRadius.CheckState = 0
+        chkMaxArcRadius.CheckState = System.Windows.Forms.CheckState.Unchecked
         lblMaxArcRadius.Enabled = False
         txtMaxArcRadius.Enabled = False
         FileOpen(1, PostName, OpenMode.Input)
@@ -56,7 +56,7 @@ Partial Friend Class frmPostConfig
             ' Any ending other than "9999" enables the radius field. A line ending in "9999"
             ' leaves it disabled and the search continues.
             If (Inst > 0) And (Microsoft.VisualBasic.Right(Section, 4) <> "9999") Then
-                chkMaxArcRadius.CheckState = 1
+                chkMaxArcRadius.CheckState = System.Windows.Forms.CheckState.Checked
                 lblMaxArcRadius.Enabled = True
                 txtMaxArcRadius.Enabled = True
                 Dim le As Integer = Len(Section)

@@ -432,7 +432,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtController_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtController.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtMillHome.Focus()
 		End If
 		' The character is written back from the value read above, so every key except NUL passes

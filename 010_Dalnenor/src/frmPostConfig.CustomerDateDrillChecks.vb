@@ -204,7 +204,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkCustomerName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkCustomerName.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkProgrammer.Focus()
 		End If
 		' The character is written back unchanged. A handler that sets KeyAscii to 0 before this
@@ -402,7 +402,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkRevision.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -479,7 +479,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkDrill_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkDrill.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkDrill.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkDrill(2).Focus()
 			End If
@@ -580,7 +580,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkFineBore_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkFineBore.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkFineBore.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkFineBore(2).Focus()
 			End If
@@ -709,13 +709,13 @@ Partial Friend Class frmPostConfig
 		
 		' Only 0 (Unchecked) gives FALSE. An Indeterminate box writes TRUE, the same as a checked
 		' one.
-		If chkIntFormat(1).CheckState <> 0 Then
+		If chkIntFormat(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If
 		
-		If chkIntFormat(2).CheckState <> 0 Then
+		If chkIntFormat(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf

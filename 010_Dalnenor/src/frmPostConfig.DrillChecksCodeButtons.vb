@@ -18,12 +18,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=SPOT_DRILLING" & vbCrLf
 		' Any state other than Unchecked counts as ticked, so an Indeterminate box still adds its
 		' line. Lines appear in item order 1 to 6, whatever order they were ticked in.
-		If chkSpotDrill.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkSpotDrill.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkSpotDrill.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkSpotDrill.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=dwell" & vbCrLf
-		If chkSpotDrill.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkSpotDrill.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkSpotDrill.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkSpotDrill.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkSpotDrill.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkSpotDrill.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=dwell" & vbCrLf
+		If chkSpotDrill.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkSpotDrill.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -38,12 +38,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = "*-----------------------------------" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=SPOT_DRILLING" & vbCrLf
-		If chkSpotDrill.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkSpotDrill.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkSpotDrill.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkSpotDrill.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=dwell" & vbCrLf
-		If chkSpotDrill.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkSpotDrill.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkSpotDrill.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkSpotDrill.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkSpotDrill.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkSpotDrill.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=dwell" & vbCrLf
+		If chkSpotDrill.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkSpotDrill.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -55,7 +55,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim index As Short = chkSpotDrill.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If index = 1 Then chkSpotDrill.Item(2).Focus()
 			If index = 2 Then chkSpotDrill.Item(3).Focus()
 			If index = 3 Then chkSpotDrill.Item(4).Focus()
@@ -82,12 +82,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = "*-----------------------------------" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=TAPPING" & vbCrLf
-		If chkTap.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkTap.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkTap.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkTap.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkTap.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
-		If chkTap.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=rigid tap" & vbCrLf
+		If chkTap.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkTap.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkTap.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkTap.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkTap.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkTap.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=rigid tap" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -100,12 +100,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = "*-----------------------------------" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=TAPPING" & vbCrLf
-		If chkTap.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkTap.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkTap.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkTap.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkTap.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
-		If chkTap.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=rigid tap" & vbCrLf
+		If chkTap.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkTap.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkTap.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkTap.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkTap.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkTap.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=rigid tap" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -117,7 +117,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim index As Short = chkTap.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If index = 1 Then chkTap.Item(2).Focus()
 			If index = 2 Then chkTap.Item(3).Focus()
 			If index = 3 Then chkTap.Item(4).Focus()
@@ -140,11 +140,11 @@ Partial Friend Class frmPostConfig
 		
 		txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_TOPO_CUT" & vbCrLf
-		If chkTopo.Item(1).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkTopo.Item(2).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkTopo.Item(3).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkTopo.Item(4).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkTopo.Item(5).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkTopo.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkTopo.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkTopo.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkTopo.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkTopo.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -156,11 +156,11 @@ Partial Friend Class frmPostConfig
 		
 		txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_TOPO_CUT" & vbCrLf
-		If chkTopo.Item(1).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkTopo.Item(2).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkTopo.Item(3).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkTopo.Item(4).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkTopo.Item(5).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkTopo.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkTopo.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkTopo.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkTopo.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkTopo.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -177,7 +177,7 @@ Partial Friend Class frmPostConfig
 		Dim index As Short = chkTopo.GetIndex(eventSender)
 		
 		' 13 is the Enter key code.
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			If index = 1 Then chkTopo.Item(2).Focus()
 			If index = 2 Then chkTopo.Item(3).Focus()
 			If index = 3 Then chkTopo.Item(4).Focus()
@@ -194,11 +194,11 @@ Partial Friend Class frmPostConfig
 		
 		txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_UV_CUT" & vbCrLf
-		If chkUV.Item(1).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkUV.Item(2).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkUV.Item(3).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkUV.Item(4).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkUV.Item(5).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkUV.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkUV.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkUV.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkUV.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkUV.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -210,11 +210,11 @@ Partial Friend Class frmPostConfig
 		
 		txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_UV_CUT" & vbCrLf
-		If chkUV.Item(1).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkUV.Item(2).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkUV.Item(3).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkUV.Item(4).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkUV.Item(5).CheckState <> 0 Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkUV.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkUV.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkUV.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkUV.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkUV.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -227,7 +227,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim index As Short = chkUV.GetIndex(eventSender)
 		
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			If index = 1 Then chkUV.Item(2).Focus()
 			If index = 2 Then chkUV.Item(3).Focus()
 			If index = 3 Then chkUV.Item(4).Focus()
@@ -246,12 +246,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = "*-----------------------------------" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=VARIABLE_PECKING" & vbCrLf
-		If chkVarPeck.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkVarPeck.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkVarPeck.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkVarPeck.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkVarPeck.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
-		If chkVarPeck.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=minimum increment" & vbCrLf
+		If chkVarPeck.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkVarPeck.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkVarPeck.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkVarPeck.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkVarPeck.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkVarPeck.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=minimum increment" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -264,12 +264,12 @@ Partial Friend Class frmPostConfig
 		txtDrillCode.Text = "*-----------------------------------" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=VARIABLE_PECKING" & vbCrLf
-		If chkVarPeck.Item(1).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
-		If chkVarPeck.Item(2).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
-		If chkVarPeck.Item(3).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
-		If chkVarPeck.Item(4).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
-		If chkVarPeck.Item(5).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
-		If chkVarPeck.Item(6).CheckState <> 0 Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=minimum increment" & vbCrLf
+		If chkVarPeck.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
+		If chkVarPeck.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=work coord" & vbCrLf
+		If chkVarPeck.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
+		If chkVarPeck.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
+		If chkVarPeck.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
+		If chkVarPeck.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=minimum increment" & vbCrLf
 		txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 	End Sub
 	
@@ -281,7 +281,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim index As Short = chkVarPeck.GetIndex(eventSender)
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If index = 1 Then chkVarPeck.Item(2).Focus()
 			If index = 2 Then chkVarPeck.Item(3).Focus()
 			If index = 3 Then chkVarPeck.Item(4).Focus()

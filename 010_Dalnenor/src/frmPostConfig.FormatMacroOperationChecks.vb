@@ -15,13 +15,13 @@ Partial Friend Class frmPostConfig
 		
 		' Any state other than unchecked counts as TRUE, so an indeterminate box (value 2) writes
 		' TRUE as well.
-		If chkIntFormat.Item(1).CheckState <> 0 Then
+		If chkIntFormat.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
 		End If 
 		
-		If chkIntFormat.Item(2).CheckState <> 0 Then
+		If chkIntFormat.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
@@ -33,7 +33,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = chkIntFormat.GetIndex(eventSender)
 		' In Help cursor mode Enter does not move focus.
 		If Me.Cursor IsNot System.Windows.Forms.Cursors.Help Then
-			If KeyAscii = 13 Then
+			If KeyAscii = System.Windows.Forms.Keys.Return Then
 				' Enter swaps focus between the two boxes of this group.
 				If Index = 1 Then
 					chkIntFormat.Item(2).Focus()
@@ -60,19 +60,19 @@ Partial Friend Class frmPostConfig
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & vbCrLf
 		' OPERLIST lines follow item order 1 to 5, not the order in which the boxes were ticked.
-		If chkLace.Item(1).CheckState <> 0 Then
+		If chkLace.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If 
-		If chkLace.Item(2).CheckState <> 0 Then
+		If chkLace.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If 
-		If chkLace.Item(3).CheckState <> 0 Then
+		If chkLace.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If 
-		If chkLace.Item(4).CheckState <> 0 Then
+		If chkLace.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If 
-		If chkLace.Item(5).CheckState <> 0 Then
+		If chkLace.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		End If 
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -86,19 +86,19 @@ Partial Friend Class frmPostConfig
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & vbCrLf
 		
-		If chkLace.Item(1).CheckState <> 0 Then
+		If chkLace.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If 
-		If chkLace.Item(2).CheckState <> 0 Then
+		If chkLace.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If 
-		If chkLace.Item(3).CheckState <> 0 Then
+		If chkLace.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If 
-		If chkLace.Item(4).CheckState <> 0 Then
+		If chkLace.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If 
-		If chkLace.Item(5).CheckState <> 0 Then
+		If chkLace.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		End If 
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -112,7 +112,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = chkLace.GetIndex(eventSender)
 		' 13 is the Enter key code.
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkLace.Item(2).Focus()
 			End If
@@ -136,7 +136,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = chkMacro.GetIndex(eventSender)
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkMacro.Item(2).Focus()
 			End If
@@ -154,17 +154,17 @@ Partial Friend Class frmPostConfig
 		
 		' Each axis writes one line whether it is set or not, giving three lines in the order X,
 		' Y, Z.
-		If chkMacroRotate.Item(1).CheckState <> 0 Then
+		If chkMacroRotate.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_X=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_X=FALSE" & vbCrLf
 		End If 
-		If chkMacroRotate.Item(2).CheckState <> 0 Then
+		If chkMacroRotate.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Y=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Y=FALSE" & vbCrLf
 		End If 
-		If chkMacroRotate.Item(3).CheckState <> 0 Then
+		If chkMacroRotate.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Z=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Z=FALSE" & vbCrLf
@@ -176,17 +176,17 @@ Partial Friend Class frmPostConfig
 		
 		txtHeaderCode.Text = ""
 		
-		If chkMacroRotate.Item(1).CheckState <> 0 Then
+		If chkMacroRotate.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_X=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_X=FALSE" & vbCrLf
 		End If 
-		If chkMacroRotate.Item(2).CheckState <> 0 Then
+		If chkMacroRotate.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Y=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Y=FALSE" & vbCrLf
 		End If 
-		If chkMacroRotate.Item(3).CheckState <> 0 Then
+		If chkMacroRotate.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Z=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":MACRO_ROTATE_Z=FALSE" & vbCrLf
@@ -196,7 +196,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkMacroRotate_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMacroRotate.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkMacroRotate.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkMacroRotate.Item(2).Focus()
 			End If
@@ -222,19 +222,19 @@ Partial Friend Class frmPostConfig
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MISC" & vbCrLf
 		
-		If chkMisc.Item(1).CheckState <> 0 Then
+		If chkMisc.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If 
-		If chkMisc.Item(2).CheckState <> 0 Then
+		If chkMisc.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If 
-		If chkMisc.Item(3).CheckState <> 0 Then
+		If chkMisc.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If 
-		If chkMisc.Item(4).CheckState <> 0 Then
+		If chkMisc.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If 
-		If chkMisc.Item(5).CheckState <> 0 Then
+		If chkMisc.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		End If 
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -248,19 +248,19 @@ Partial Friend Class frmPostConfig
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MISC" & vbCrLf
 		
-		If chkMisc.Item(1).CheckState <> 0 Then
+		If chkMisc.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
 		End If 
-		If chkMisc.Item(2).CheckState <> 0 Then
+		If chkMisc.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If 
-		If chkMisc.Item(3).CheckState <> 0 Then
+		If chkMisc.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
 		End If 
-		If chkMisc.Item(4).CheckState <> 0 Then
+		If chkMisc.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
 		End If 
-		If chkMisc.Item(5).CheckState <> 0 Then
+		If chkMisc.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
 		End If 
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -270,7 +270,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = chkMisc.GetIndex(eventSender)
-		If KeyCode = 13 Then
+		If KeyCode = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkMisc.Item(2).Focus()
 			End If
@@ -294,7 +294,7 @@ Partial Friend Class frmPostConfig
 		
 		'-Work_Coord_Config
 		If Index = 1 Then
-			If chkMMisc.Item(1).CheckState <> 0 Then
+			If chkMMisc.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: WORK_COORD_CONFIG=YES" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: WORK_COORD_CONFIG=NO" & vbCrLf
@@ -304,7 +304,7 @@ Partial Friend Class frmPostConfig
 		'-Hold_Z_Down_Flag
 		If Index = 2 Then
 			' This flag is written as 1 or 0, unlike the YES/NO of the other two settings.
-			If chkMMisc.Item(2).CheckState <> 0 Then
+			If chkMMisc.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: HOLD_Z_DOWN_FLAG=1" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: HOLD_Z_DOWN_FLAG=0" & vbCrLf
@@ -313,7 +313,7 @@ Partial Friend Class frmPostConfig
 		
 		'-End_of_Tape_Preload
 		If Index = 3 Then
-			If chkMMisc.Item(3).CheckState <> 0 Then
+			If chkMMisc.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: END_OF_TAPE_PRELOAD=YES" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: END_OF_TAPE_PRELOAD=NO" & vbCrLf
@@ -326,7 +326,7 @@ Partial Friend Class frmPostConfig
 		
 		'-Work_Coord_Config
 		If Index = 1 Then
-			If chkMMisc.Item(1).CheckState <> 0 Then
+			If chkMMisc.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: WORK_COORD_CONFIG=YES" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: WORK_COORD_CONFIG=NO" & vbCrLf
@@ -335,7 +335,7 @@ Partial Friend Class frmPostConfig
 		
 		'-Hold_Z_Down_Flag
 		If Index = 2 Then
-			If chkMMisc.Item(2).CheckState <> 0 Then
+			If chkMMisc.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: HOLD_Z_DOWN_FLAG=1" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: HOLD_Z_DOWN_FLAG=0" & vbCrLf
@@ -344,7 +344,7 @@ Partial Friend Class frmPostConfig
 		
 		'-End_of_Tape_Preload
 		If Index = 3 Then
-			If chkMMisc.Item(3).CheckState <> 0 Then
+			If chkMMisc.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				txtMiscCode.Text = ":C: END_OF_TAPE_PRELOAD=YES" & vbCrLf
 			Else 
 				txtMiscCode.Text = ":C: END_OF_TAPE_PRELOAD=NO" & vbCrLf
@@ -355,7 +355,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkMMisc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkMMisc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkMMisc.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkMMisc.Item(2).Focus()
 			End If
@@ -380,19 +380,19 @@ Partial Friend Class frmPostConfig
 		
 		' All three flags are always written, TRUE or FALSE, so the header preview holds exactly
 		' three lines after this.
-		If chkNumFormat.Item(1).CheckState <> 0 Then
+		If chkNumFormat.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":LEADING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":LEADING=FALSE" & vbCrLf
 		End If 
 		
-		If chkNumFormat.Item(2).CheckState <> 0 Then
+		If chkNumFormat.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":TRAILING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":TRAILING=FALSE" & vbCrLf
 		End If 
 		
-		If chkNumFormat.Item(3).CheckState <> 0 Then
+		If chkNumFormat.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":DECIMAL=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":DECIMAL=FALSE" & vbCrLf
@@ -404,19 +404,19 @@ Partial Friend Class frmPostConfig
 		
 		txtHeaderCode.Text = ""
 		
-		If chkNumFormat.Item(1).CheckState <> 0 Then
+		If chkNumFormat.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":LEADING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":LEADING=FALSE" & vbCrLf
 		End If 
 		
-		If chkNumFormat.Item(2).CheckState <> 0 Then
+		If chkNumFormat.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":TRAILING=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":TRAILING=FALSE" & vbCrLf
 		End If 
 		
-		If chkNumFormat.Item(3).CheckState <> 0 Then
+		If chkNumFormat.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtHeaderCode.Text = txtHeaderCode.Text & ":DECIMAL=TRUE" & vbCrLf
 		Else 
 			txtHeaderCode.Text = txtHeaderCode.Text & ":DECIMAL=FALSE" & vbCrLf
@@ -426,7 +426,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkNumFormat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkNumFormat.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkNumFormat.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkNumFormat.Item(2).Focus()
 			End If
@@ -448,7 +448,7 @@ Partial Friend Class frmPostConfig
 		' Checking resets the operation number to 1 and unchecking clears it, replacing anything
 		' typed in txtOperationNumber. This must run before the list is built so that the
 		' operation description default below sees the new value.
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(120).Enabled = True
 			txtOperationNumber.Text = "1"
 		Else
@@ -465,61 +465,61 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If 
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If 
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If 
-		If chkSetupThick.CheckState <> 0 Then
+		If chkSetupThick.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If 
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If 
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If 
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If 
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If 
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If 
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			' The default here is the value just set above, so when this box is checked it is
 			' always 1.
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If 
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If 
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If 
-		If chkHeadLength.CheckState <> 0 Then
+		If chkHeadLength.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If 
-		If chkMaxArcDeviation.CheckState <> 0 Then
+		If chkMaxArcDeviation.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If 
@@ -533,7 +533,7 @@ Partial Friend Class frmPostConfig
 	
     Private Sub chkOperationNumber_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkOperationNumber.Enter
 		' Entering the box keeps an operation number already typed while it is checked.
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			cmdCode(120).Enabled = True
 		Else
 			cmdCode(120).Enabled = False
@@ -546,59 +546,59 @@ Partial Friend Class frmPostConfig
 		Setup = Setup & ":ATTRSEL=N" & vbCrLf
 		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		
-		If chkSetupProNum.CheckState <> 0 Then
+		If chkSetupProNum.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If 
-		If chkProName.CheckState <> 0 Then
+		If chkProName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If 
-		If chkSetupMat.CheckState <> 0 Then
+		If chkSetupMat.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=material" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If 
-		If chkSetupThick.CheckState <> 0 Then
+		If chkSetupThick.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If 
-		If chkCoord.CheckState <> 0 Then
+		If chkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If 
-		If chkPartNumber.CheckState <> 0 Then
+		If chkPartNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If 
-		If chkPartName.CheckState <> 0 Then
+		If chkPartName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If 
-		If chkCustomerName.CheckState <> 0 Then
+		If chkCustomerName.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If 
-		If chkProgrammer.CheckState <> 0 Then
+		If chkProgrammer.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If 
-		If chkOperationNumber.CheckState <> 0 Then
+		If chkOperationNumber.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If 
-		If chkDate.CheckState <> 0 Then
+		If chkDate.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=date" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If 
-		If chkRevision.CheckState <> 0 Then
+		If chkRevision.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If 
-		If chkHeadLength.CheckState <> 0 Then
+		If chkHeadLength.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If 
-		If chkMaxArcDeviation.CheckState <> 0 Then
+		If chkMaxArcDeviation.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
 			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If 
@@ -618,7 +618,7 @@ Partial Friend Class frmPostConfig
 	
     Private Sub chkOperationNumber_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkOperationNumber.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter moves on to chkDate, which is also the next attribute after the operation
 			' description in the setup list.
 			chkDate.Focus()
@@ -634,14 +634,14 @@ Partial Friend Class frmPostConfig
 		' Item 1 drives the M00 program stop label and item 2 the M01 optional stop label. Only
 		' the label of the box that raised the event is updated.
 		If Index = 1 Then
-			If chkOperCW.Item(1).CheckState <> 0 Then
+			If chkOperCW.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				lblProStop.Text = "M00"
 			Else 
 				lblProStop.Text = ""
 			End If 
 		End If 
 		If Index = 2 Then
-			If chkOperCW.Item(2).CheckState <> 0 Then
+			If chkOperCW.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 				lblOptStop.Text = "M01"
 			Else 
 				lblOptStop.Text = ""
@@ -672,7 +672,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	
 	Private Sub chkOptStop_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		If chkOperCW.Item(2).CheckState <> 0 Then
+		If chkOperCW.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			lblOptStop.Text = "M01"
 		Else 
 			lblOptStop.Text = ""
@@ -698,7 +698,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
 		' Enter moves focus to the optional stop box, item 2 of chkOperCW.
-		If KeyAscii = 13 Then chkOperCW.Item(2).Focus()
+		If KeyAscii = System.Windows.Forms.Keys.Return Then chkOperCW.Item(2).Focus()
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True

@@ -144,7 +144,7 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = cboGlobal.GetIndex(eventSender)
 		' KeyAscii 13 is Enter. It moves focus 1 to 2 to 3 and then back to 1, so Enter cycles
 		' through the three boxes.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then cboGlobal.Item(2).Focus()
 			If Index = 2 Then cboGlobal.Item(3).Focus()
 			If Index = 3 Then cboGlobal.Item(1).Focus()
@@ -222,7 +222,7 @@ Partial Friend Class frmPostConfig
 	Private Sub cboMillTools_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
 
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Enter leaves the tool list for the first slice checkbox.
 			chkSlice(1).Focus()
 		End If
@@ -355,7 +355,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkBore.GetIndex(eventSender)
 		' Enter cycles the five bore options and wraps from 5 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkBore.Item(2).Focus()
 			End If
@@ -440,7 +440,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkBoreDwell.GetIndex(eventSender)
 		' Enter cycles the six bore dwell options and wraps from 6 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkBoreDwell.Item(2).Focus()
 			End If
@@ -694,7 +694,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkCurve.GetIndex(eventSender)
 		' Enter cycles the five curve options and wraps from 5 back to 1.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkCurve.Item(2).Focus()
 			End If

@@ -259,7 +259,7 @@ Partial Friend Class frmPostConfig
 		MillOper(207) = ":OPEREND" & vbCrLf
 		
 		'Program Stop AFTER CW
-		If chkOperCW(1).CheckState = 1 Or chkOperCW(2).CheckState = 1 Then 'If CW selected
+		If chkOperCW(1).CheckState = System.Windows.Forms.CheckState.Checked Or chkOperCW(2).CheckState = System.Windows.Forms.CheckState.Checked Then 'If CW selected
 			' Comparing with 1 means only a fully checked CW box writes the stop block. Unlike the
 			' other boxes, an Indeterminate state does not count here.
 			MillOper(225) = "*-----------------------------------" & vbCrLf

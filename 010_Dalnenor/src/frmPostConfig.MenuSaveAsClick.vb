@@ -542,7 +542,7 @@ UserBreak2:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = optArc.GetIndex(eventSender)
 		' Enter moves focus between the two arc options.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				optArc(2).Focus()
 			End If

@@ -19,7 +19,7 @@ Partial Friend Class frmPostConfig
         ' number. Only 13, the Enter key, changes focus.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = optArcCenter.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter steps focus through the four options in order and wraps from 4 back to 1.
             If Index = 1 Then optArcCenter(2).Focus()
             If Index = 2 Then optArcCenter(3).Focus()
@@ -51,7 +51,7 @@ Partial Friend Class frmPostConfig
     Private Sub optIpm_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optIpm.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus to the other feed option, so the two alternate.
-        If KeyAscii = 13 Then optIpr.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Return Then optIpr.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -68,7 +68,7 @@ Partial Friend Class frmPostConfig
 
     Private Sub optIpr_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optIpr.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then optIpm.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Return Then optIpm.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -110,7 +110,7 @@ Partial Friend Class frmPostConfig
     Private Sub optMacroCall_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optMacroCall.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = optMacroCall.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter toggles focus between the two macro call options.
             If Index = 1 Then optMacroCall(2).Focus()
             If Index = 2 Then optMacroCall(1).Focus()
@@ -161,7 +161,7 @@ Partial Friend Class frmPostConfig
     Private Sub optQuad_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles optQuad.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = optQuad.GetIndex(eventSender)
-        If KeyAscii = 13 Then
+        If KeyAscii = System.Windows.Forms.Keys.Return Then
             ' Enter moves focus into the arc options, not to the next quadrant option. Quadrant n
             ' goes to arc n plus 1, and quadrant 5 wraps to arc 1.
             If Index = 1 Then optArc(2).Focus()

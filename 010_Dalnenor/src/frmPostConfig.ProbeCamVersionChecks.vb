@@ -120,7 +120,7 @@ Partial Friend Class frmPostConfig
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_PROBING" & vbCrLf
 		' The test is against 0 (Unchecked), so Indeterminate also adds the work coord line.
-		If chkProbeWorkCoord.CheckState <> 0 Then
+		If chkProbeWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -132,7 +132,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkProbeWorkCoord_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkProbeWorkCoord.CheckedChanged
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_PROBING" & vbCrLf
-		If chkProbeWorkCoord.CheckState <> 0 Then
+		If chkProbeWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
@@ -140,7 +140,7 @@ Partial Friend Class frmPostConfig
 	Private Sub fraProbe_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles fraProbe.MouseClick
 		txtMillCode.Text = "*-----------------------------------" & vbCrLf
 		txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_PROBING" & vbCrLf
-		If chkProbeWorkCoord.CheckState <> 0 Then
+		If chkProbeWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
 			txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
 		End If
 		txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf

@@ -269,7 +269,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupProNum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupProNum.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' Enter moves focus to the next check box instead of toggling this one.
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkProName.Focus()
 		End If
 		' The key is written back from KeyAscii, and a value of 0 marks it handled, so setting
@@ -491,7 +491,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	Private Sub chkSetupThick_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupThick.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			chkCoord.Focus()
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -554,7 +554,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSlice_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSlice.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkSlice.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkSlice(2).Focus()
 			End If
@@ -602,7 +602,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	Private Sub chkSmallArc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSmallArc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			' Focus is moved only to a visible txtArcRound, because a hidden control cannot take
 			' focus.
 			If txtArcRound.Visible Then
@@ -649,7 +649,7 @@ Partial Friend Class frmPostConfig
 	End Sub
 	Private Sub chkSpaces_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSpaces.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 		End If
 		eventArgs.KeyChar = Chr(KeyAscii)
 		If KeyAscii = 0 Then
@@ -726,7 +726,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSpeedPeck_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSpeedPeck.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkSpeedPeck.GetIndex(eventSender)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			If Index = 1 Then
 				chkSpeedPeck(2).Focus()
 			End If

@@ -232,7 +232,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtTraverse_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtTraverse.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = 13 Then
+		If KeyAscii = System.Windows.Forms.Keys.Return Then
 			txtMachineName.Focus()
 		End If
 		' The code is written back unchanged. Setting KeyAscii to 0 earlier in this handler would
