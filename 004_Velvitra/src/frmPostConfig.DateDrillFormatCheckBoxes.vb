@@ -23,95 +23,95 @@ Partial Friend Class frmPostConfig
         End If
 
         ' Setup is a form-level field and is reset here, so lines from an earlier call never carry
-        ' over. Every line ends in CR LF (Chr(13) & Chr(10)).
-        Setup = "*-----------------------------------" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRNAME=setup" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRTYPE=LIST" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRSEL=N" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRTITLE=Setup" & Chr(13) & Chr(10)
+        ' over. Every line ends in CR LF (vbCrLf).
+        Setup = "*-----------------------------------" & vbCrLf
+        Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+        Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+        Setup = Setup & ":ATTRSEL=N" & vbCrLf
+        Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
         ' Each ticked box adds an ATTRLIST name line followed by its ATTRLISTDEF default line, and
         ' the pair must stay together in that order. The list follows the order of these blocks,
         ' not the order the boxes were ticked. An empty text box gives a bare ":ATTRLISTDEF="
         ' line.
         If chkSetupProNum.CheckState Then
-            Setup = Setup & ":ATTRLIST=program number" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
         End If
         If chkProName.CheckState Then
-            Setup = Setup & ":ATTRLIST=program id" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
         End If
         If chkSetupMat.CheckState Then
-            Setup = Setup & ":ATTRLIST=material" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=material" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
         End If
         If chkSetupThick.CheckState Then
-            Setup = Setup & ":ATTRLIST=thickness" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
         End If
         If chkCoord.CheckState Then
-            Setup = Setup & ":ATTRLIST=chord length" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
         End If
         If chkPartNumber.CheckState Then
-            Setup = Setup & ":ATTRLIST=part number" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
         End If
         If chkPartName.CheckState Then
-            Setup = Setup & ":ATTRLIST=job name" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
         End If
         If chkCustomerName.CheckState Then
-            Setup = Setup & ":ATTRLIST=company name" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
         End If
         If chkProgrammer.CheckState Then
-            Setup = Setup & ":ATTRLIST=programmer" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
         End If
         If chkOperationNumber.CheckState Then
-            Setup = Setup & ":ATTRLIST=operation description" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
         End If
         If chkDate.CheckState Then
-            Setup = Setup & ":ATTRLIST=date" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=date" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
         End If
         ' chkMinMax indices 1 to 6 map in turn to x min, x max, y min, y max, z min and z max.
         If chkMinMax(1).CheckState Then
-            Setup = Setup & ":ATTRLIST=x min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtXMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=x min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtXMin.Text & vbCrLf
         End If
         If chkMinMax(2).CheckState Then
-            Setup = Setup & ":ATTRLIST=x max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtXMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=x max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtXMax.Text & vbCrLf
         End If
         If chkMinMax(3).CheckState Then
-            Setup = Setup & ":ATTRLIST=y min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtYMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=y min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtYMin.Text & vbCrLf
         End If
         If chkMinMax(4).CheckState Then
-            Setup = Setup & ":ATTRLIST=y max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtYMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=y max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtYMax.Text & vbCrLf
         End If
         If chkMinMax(5).CheckState Then
-            Setup = Setup & ":ATTRLIST=z min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtZMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=z min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtZMin.Text & vbCrLf
         End If
         If chkMinMax(6).CheckState Then
-            Setup = Setup & ":ATTRLIST=z max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtZMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=z max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtZMax.Text & vbCrLf
         End If
         If chkRevision.CheckState Then
-            Setup = Setup & ":ATTRLIST=revision" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
         End If
         ' The closing three lines are written even when no box is ticked. For example, ticking
         ' only program number with 1000 in txtSetupProDefault gives ten lines: the five opening
         ' lines, ":ATTRLIST=program number", ":ATTRLISTDEF=1000" and these three.
-        Setup = Setup & ":ATTRUSED=1" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRDEFAULT=1" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTREND" & Chr(13) & Chr(10)
+        Setup = Setup & ":ATTRUSED=1" & vbCrLf
+        Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+        Setup = Setup & ":ATTREND" & vbCrLf
         txtSetupCode.Text = Setup
     End Sub
 
@@ -128,86 +128,86 @@ Partial Friend Class frmPostConfig
             txtDate.Text = ""
         End If
 
-        Setup = "*-----------------------------------" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRNAME=setup" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRTYPE=LIST" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRSEL=N" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRTITLE=Setup" & Chr(13) & Chr(10)
+        Setup = "*-----------------------------------" & vbCrLf
+        Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+        Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+        Setup = Setup & ":ATTRSEL=N" & vbCrLf
+        Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
         If chkSetupProNum.CheckState Then
-            Setup = Setup & ":ATTRLIST=program number" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
         End If
         If chkProName.CheckState Then
-            Setup = Setup & ":ATTRLIST=program id" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
         End If
         If chkSetupMat.CheckState Then
-            Setup = Setup & ":ATTRLIST=material" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=material" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
         End If
         If chkSetupThick.CheckState Then
-            Setup = Setup & ":ATTRLIST=thickness" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
         End If
         If chkCoord.CheckState Then
-            Setup = Setup & ":ATTRLIST=chord length" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
         End If
         If chkPartNumber.CheckState Then
-            Setup = Setup & ":ATTRLIST=part number" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
         End If
         If chkPartName.CheckState Then
-            Setup = Setup & ":ATTRLIST=job name" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
         End If
         If chkCustomerName.CheckState Then
-            Setup = Setup & ":ATTRLIST=company name" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
         End If
         If chkProgrammer.CheckState Then
-            Setup = Setup & ":ATTRLIST=programmer" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
         End If
         If chkOperationNumber.CheckState Then
-            Setup = Setup & ":ATTRLIST=operation description" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
         End If
         If chkDate.CheckState Then
-            Setup = Setup & ":ATTRLIST=date" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=date" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
         End If
         If chkMinMax(1).CheckState Then
-            Setup = Setup & ":ATTRLIST=x min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtXMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=x min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtXMin.Text & vbCrLf
         End If
         If chkMinMax(2).CheckState Then
-            Setup = Setup & ":ATTRLIST=x max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtXMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=x max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtXMax.Text & vbCrLf
         End If
         If chkMinMax(3).CheckState Then
-            Setup = Setup & ":ATTRLIST=y min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtYMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=y min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtYMin.Text & vbCrLf
         End If
         If chkMinMax(4).CheckState Then
-            Setup = Setup & ":ATTRLIST=y max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtYMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=y max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtYMax.Text & vbCrLf
         End If
         If chkMinMax(5).CheckState Then
-            Setup = Setup & ":ATTRLIST=z min" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtZMin.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=z min" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtZMin.Text & vbCrLf
         End If
         If chkMinMax(6).CheckState Then
-            Setup = Setup & ":ATTRLIST=z max" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtZMax.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=z max" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtZMax.Text & vbCrLf
         End If
         If chkRevision.CheckState Then
-            Setup = Setup & ":ATTRLIST=revision" & Chr(13) & Chr(10)
-            Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & Chr(13) & Chr(10)
+            Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+            Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
         End If
-        Setup = Setup & ":ATTRUSED=1" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTRDEFAULT=1" & Chr(13) & Chr(10)
-        Setup = Setup & ":ATTREND" & Chr(13) & Chr(10)
+        Setup = Setup & ":ATTRUSED=1" & vbCrLf
+        Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+        Setup = Setup & ":ATTREND" & vbCrLf
         txtSetupCode.Text = Setup
     End Sub
 
@@ -239,29 +239,29 @@ Partial Friend Class frmPostConfig
     Private Sub chkDrill_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDrill.CheckStateChanged
         Dim Index As Short = chkDrill.GetIndex(eventSender)
         ' Assigning the separator line first discards the previous block.
-        txtDrillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=DRILLING" & Chr(13) & Chr(10)
+        txtDrillCode.Text = "*-----------------------------------" & vbCrLf
+        txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=DRILLING" & vbCrLf
         ' Each ticked box adds one OPERLIST line, in this fixed order. OPEREND closes the block
         ' even when nothing is ticked, which gives four lines: separator, OPERID, OPERSUB and
         ' OPEREND.
         If chkDrill(1).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkDrill(2).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkDrill(3).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkDrill(4).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkDrill(5).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
 
@@ -272,26 +272,26 @@ Partial Friend Class frmPostConfig
     Private Sub chkDrill_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkDrill.Enter
         Dim Index As Short = chkDrill.GetIndex(eventSender)
 
-        txtDrillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=DRILLING" & Chr(13) & Chr(10)
+        txtDrillCode.Text = "*-----------------------------------" & vbCrLf
+        txtDrillCode.Text = txtDrillCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtDrillCode.Text = txtDrillCode.Text & ":OPERSUB=DRILLING" & vbCrLf
         If chkDrill(1).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkDrill(2).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkDrill(3).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkDrill(4).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkDrill(5).CheckState Then
-            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtDrillCode.Text = txtDrillCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtDrillCode.Text = txtDrillCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
 
@@ -319,28 +319,28 @@ Partial Friend Class frmPostConfig
     Private Sub chkFineBore_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFineBore.CheckStateChanged
         Dim Index As Short = chkFineBore.GetIndex(eventSender)
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=FINE_BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=FINE_BORING" & vbCrLf
         If chkFineBore(1).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkFineBore(2).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkFineBore(3).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         ' Only fine-bore indices 1, 2, 3, 5 and 6 produce lines, with 5 and 6 carrying the tool
         ' change entries.
         If chkFineBore(5).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkFineBore(6).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     ''' <summary>
@@ -349,26 +349,26 @@ Partial Friend Class frmPostConfig
     Private Sub chkFineBore_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFineBore.Enter
         Dim Index As Short = chkFineBore.GetIndex(eventSender)
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=FINE_BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=FINE_BORING" & vbCrLf
         If chkFineBore(1).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkFineBore(2).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkFineBore(3).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkFineBore(5).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkFineBore(6).CheckState Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     Private Sub chkFineBore_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkFineBore.KeyPress
@@ -396,25 +396,25 @@ Partial Friend Class frmPostConfig
     Private Sub chkFree_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFree.CheckStateChanged
         Dim Index As Short = chkFree.GetIndex(eventSender)
 
-        txtMill3DCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_FREEFORM_CUT" & Chr(13) & Chr(10)
+        txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
+        txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_FREEFORM_CUT" & vbCrLf
         If chkFree(1).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkFree(2).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkFree(3).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkFree(4).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkFree(5).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
         'End of chkFree_CheckStateChanged
     End Sub
 
@@ -424,25 +424,25 @@ Partial Friend Class frmPostConfig
     Private Sub chkFree_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFree.Enter
         Dim Index As Short = chkFree.GetIndex(eventSender)
 
-        txtMill3DCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_FREEFORM_CUT" & Chr(13) & Chr(10)
+        txtMill3DCode.Text = "*-----------------------------------" & vbCrLf
+        txtMill3DCode.Text = txtMill3DCode.Text & ":OPERID=MILL_FREEFORM_CUT" & vbCrLf
         If chkFree(1).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkFree(2).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkFree(3).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkFree(4).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkFree(5).CheckState Then
-            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtMill3DCode.Text = txtMill3DCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMill3DCode.Text = txtMill3DCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     ''' <summary>
@@ -472,9 +472,9 @@ Partial Friend Class frmPostConfig
         txtHeaderCode.Text = ""
         ' Unlike the operation lists, this flag is written in both states, as TRUE or FALSE.
         If chkHelical.CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=FALSE" & vbCrLf
         End If
 
     End Sub
@@ -485,9 +485,9 @@ Partial Friend Class frmPostConfig
     Private Sub chkHelical_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkHelical.Enter
         txtHeaderCode.Text = ""
         If chkHelical.CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":HELICAL=FALSE" & vbCrLf
         End If
     End Sub
 
@@ -515,14 +515,14 @@ Partial Friend Class frmPostConfig
         ' ":INT_TRAILING=TRUE".
         txtHeaderCode.Text = ""
         If chkIntFormat(1).CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
         End If
         If chkIntFormat(2).CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
         End If
     End Sub
 
@@ -538,14 +538,14 @@ Partial Friend Class frmPostConfig
 
         txtHeaderCode.Text = ""
         If chkIntFormat(1).CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_LEADING=FALSE" & vbCrLf
         End If
         If chkIntFormat(2).CheckState Then
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=TRUE" & vbCrLf
         Else
-            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & Chr(13) & Chr(10)
+            txtHeaderCode.Text = txtHeaderCode.Text & ":INT_TRAILING=FALSE" & vbCrLf
         End If
     End Sub
 
@@ -576,25 +576,25 @@ Partial Friend Class frmPostConfig
     Private Sub chkLace_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkLace.CheckStateChanged
         Dim Index As Short = chkLace.GetIndex(eventSender)
 
-        txtMillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & Chr(13) & Chr(10)
+        txtMillCode.Text = "*-----------------------------------" & vbCrLf
+        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & vbCrLf
         If chkLace(1).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkLace(2).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkLace(3).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkLace(4).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkLace(5).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     ''' <summary>
@@ -603,25 +603,25 @@ Partial Friend Class frmPostConfig
     Private Sub chkLace_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkLace.Enter
         Dim Index As Short = chkLace.GetIndex(eventSender)
 
-        txtMillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & Chr(13) & Chr(10)
+        txtMillCode.Text = "*-----------------------------------" & vbCrLf
+        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_LACE" & vbCrLf
         If chkLace(1).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkLace(2).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
 
         If chkLace(3).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkLace(4).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkLace(5).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
         'End of chkLace_Enter
     End Sub
 
@@ -647,16 +647,16 @@ Partial Friend Class frmPostConfig
     Private Sub chkMacro_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMacro.CheckStateChanged
         Dim Index As Short = chkMacro.GetIndex(eventSender)
 
-        txtMillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MACRO" & Chr(13) & Chr(10)
+        txtMillCode.Text = "*-----------------------------------" & vbCrLf
+        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MACRO" & vbCrLf
         If chkMacro(1).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=using work coord" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=using work coord" & vbCrLf
         End If
         If chkMacro(2).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     ''' <summary>
@@ -665,16 +665,16 @@ Partial Friend Class frmPostConfig
     Private Sub chkMacro_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkMacro.Enter
         Dim Index As Short = chkMacro.GetIndex(eventSender)
 
-        txtMillCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MACRO" & Chr(13) & Chr(10)
+        txtMillCode.Text = "*-----------------------------------" & vbCrLf
+        txtMillCode.Text = txtMillCode.Text & ":OPERID=MILL_MACRO" & vbCrLf
         If chkMacro(1).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=using work coord" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=using work coord" & vbCrLf
         End If
         If chkMacro(2).CheckState Then
-            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & Chr(13) & Chr(10)
+            txtMillCode.Text = txtMillCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
 
-        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtMillCode.Text = txtMillCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     Private Sub chkMacro_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles chkMacro.KeyDown

@@ -155,8 +155,8 @@ Partial Friend Class frmPostConfig
         If DefaultDriveString <> NewSaveDriveString Then
             'NOTE TOOLBAR SAVE IS CONDITIONED TO HAVE PATH SAVED AS SUCH
 
-            ToolFile = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-            ToolFile = ToolFile & ":INCLUDE=" & My.Application.Info.DirectoryPath & "\" & "MasterLibraryFiles\" & ToolString & VB.Chr(13) & VB.Chr(10)
+            ToolFile = "*-----------------------------------" & vbCrLf
+            ToolFile = ToolFile & ":INCLUDE=" & My.Application.Info.DirectoryPath & "\" & "MasterLibraryFiles\" & ToolString & vbCrLf
         Else
             DirLength = Len((NewSavePostPath))
             'MAKE INITIAL TEST TO DETERMINE IF IT IS A DIRECTORY CHARACTER "\"
@@ -180,15 +180,15 @@ Partial Friend Class frmPostConfig
 
             Next LoopCounter
 
-            ToolFile = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
+            ToolFile = "*-----------------------------------" & vbCrLf
             ToolFile = ToolFile & ":INCLUDE="
 
             If ChrString = "" Then
                 ' A post saved in the drive root needs no climb, so the path is made relative to
                 ' the current folder.
-                ToolFile = ToolFile & ".\" & TempNewGeneralLibPath & VB.Chr(13) & VB.Chr(10)
+                ToolFile = ToolFile & ".\" & TempNewGeneralLibPath & vbCrLf
             Else
-                ChrString = ToolFile & ChrString & TempNewGeneralLibPath & VB.Chr(13) & VB.Chr(10)
+                ChrString = ToolFile & ChrString & TempNewGeneralLibPath & vbCrLf
                 ToolFile = ChrString
             End If
 
@@ -249,9 +249,9 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = cboGlobal.GetIndex(eventSender)
         txtHeaderCode.Text = ""
 
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboGlobal.Item(1).Text & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboGlobal.Item(2).Text & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboGlobal.Item(3).Text & Chr(13) & Chr(10)
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboGlobal.Item(1).Text & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboGlobal.Item(2).Text & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboGlobal.Item(3).Text & vbCrLf
 
     End Sub
 
@@ -259,9 +259,9 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = cboGlobal.GetIndex(eventSender)
 
         txtHeaderCode.Text = ""
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboGlobal.Item(1).Text & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboGlobal.Item(2).Text & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboGlobal.Item(3).Text & Chr(13) & Chr(10)
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboGlobal.Item(1).Text & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboGlobal.Item(2).Text & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboGlobal.Item(3).Text & vbCrLf
 
     End Sub
 
@@ -286,7 +286,7 @@ Partial Friend Class frmPostConfig
         txtHeaderCode.Text = ""
         ' This replaces the whole header text, so the global lines written by cboGlobal are no
         ' longer shown until one of those boxes fires again.
-        txtHeaderCode.Text = ":METRIC_SHIFT=" & cboMetric.Item(1).Text & Chr(13) & Chr(10)
+        txtHeaderCode.Text = ":METRIC_SHIFT=" & cboMetric.Item(1).Text & vbCrLf
 
     End Sub
 
@@ -303,7 +303,7 @@ Partial Friend Class frmPostConfig
         End If
 
         txtHeaderCode.Text = ""
-        txtHeaderCode.Text = txtHeaderCode.Text & ":METRIC_SHIFT=" & cboMetric.Item(1).Text & Chr(13) & Chr(10)
+        txtHeaderCode.Text = txtHeaderCode.Text & ":METRIC_SHIFT=" & cboMetric.Item(1).Text & vbCrLf
         LoadHeader()
 
     End Sub
@@ -318,8 +318,8 @@ Partial Friend Class frmPostConfig
 
         Dim ToolPath As String = My.Application.Info.DirectoryPath & "\" & "MasterLibraryFiles\"
 
-        txtMiscCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
+        txtMiscCode.Text = "*-----------------------------------" & vbCrLf
+        ToolFile = "*-----------------------------------" & vbCrLf
 
         ' The "MILL.T" stem is written before the check. For text other than "32" or "99" the line
         ' ends in "MILL.T" with no line break, ToolNumber keeps its old value and ToolFile holds
@@ -327,14 +327,14 @@ Partial Friend Class frmPostConfig
         txtMiscCode.Text = txtMiscCode.Text & ":INCLUDE=" & ToolPath & "MILL.T"
 
         If cboMillTools.Text = "32" Then
-            txtMiscCode.Text = txtMiscCode.Text & "32" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "32" & vbCrLf
             ToolNumber = "T32"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & vbCrLf
         End If
         If cboMillTools.Text = "99" Then
-            txtMiscCode.Text = txtMiscCode.Text & "99" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "99" & vbCrLf
             ToolNumber = "T99"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & vbCrLf
         End If
     End Sub
 
@@ -342,20 +342,20 @@ Partial Friend Class frmPostConfig
 
         Dim ToolPath As String = My.Application.Info.DirectoryPath & "\" & "MasterLibraryFiles\"
 
-        txtMiscCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
+        txtMiscCode.Text = "*-----------------------------------" & vbCrLf
+        ToolFile = "*-----------------------------------" & vbCrLf
 
         txtMiscCode.Text = txtMiscCode.Text & ":INCLUDE=" & ToolPath & "MILL.T"
 
         If cboMillTools.Text = "32" Then
-            txtMiscCode.Text = txtMiscCode.Text & "32" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "32" & vbCrLf
             ToolNumber = "T32"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & vbCrLf
         End If
         If cboMillTools.Text = "99" Then
-            txtMiscCode.Text = txtMiscCode.Text & "99" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "99" & vbCrLf
             ToolNumber = "T99"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & vbCrLf
         End If
     End Sub
 
@@ -363,20 +363,20 @@ Partial Friend Class frmPostConfig
 
         Dim ToolPath As String = My.Application.Info.DirectoryPath & "\" & "MasterLibraryFiles\"
 
-        txtMiscCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
+        txtMiscCode.Text = "*-----------------------------------" & vbCrLf
+        ToolFile = "*-----------------------------------" & vbCrLf
 
         txtMiscCode.Text = txtMiscCode.Text & ":INCLUDE=" & ToolPath & "MILL.T"
 
         If cboMillTools.Text = "32" Then
-            txtMiscCode.Text = txtMiscCode.Text & "32" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "32" & vbCrLf
             ToolNumber = "T32"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T32" & vbCrLf
         End If
         If cboMillTools.Text = "99" Then
-            txtMiscCode.Text = txtMiscCode.Text & "99" & Chr(13) & Chr(10)
+            txtMiscCode.Text = txtMiscCode.Text & "99" & vbCrLf
             ToolNumber = "T99"
-            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & Chr(13) & Chr(10)
+            ToolFile = ToolFile & ":INCLUDE=" & ToolPath & "MILL.T99" & vbCrLf
         End If
 
     End Sub
@@ -413,109 +413,109 @@ Partial Friend Class frmPostConfig
 
         ' BackBore, Bore and BoreDwell all write to txtBoreCode, so it shows only the block of the
         ' group last changed or entered.
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BACK_BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BACK_BORING" & vbCrLf
 
         ' CheckState is compared with Unchecked, so an indeterminate box counts as on. The order
         ' of these checks is the order the list lines are written.
         If chkBackBore.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkBackBore.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
         If chkBackBore.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         ' Here the tool-change options sit at items 5 and 6, as in chkBoreDwell, while chkBore
         ' uses 4 and 5. Item 4 is not read for back boring.
         If chkBackBore.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkBackBore.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
 
         ' The block is always closed, even when no option is checked.
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
     Private Sub chkBackBore_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBackBore.Enter
         Dim Index As Short = chkBackBore.GetIndex(eventSender)
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BACK_BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BACK_BORING" & vbCrLf
 
         If chkBackBore.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkBackBore.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
         If chkBackBore.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkBackBore.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkBackBore.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
 
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
     End Sub
 
     Private Sub chkBore_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBore.CheckStateChanged
         Dim Index As Short = chkBore.GetIndex(eventSender)
 
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORING" & vbCrLf
 
         If chkBore.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkBore.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
         If chkBore.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkBore.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkBore.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
     Private Sub chkBore_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBore.Enter
         Dim Index As Short = chkBore.GetIndex(eventSender)
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORING" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORING" & vbCrLf
 
         If chkBore.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkBore.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
         If chkBore.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkBore.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkBore.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
 
@@ -539,31 +539,31 @@ Partial Friend Class frmPostConfig
     Private Sub chkBoreDwell_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBoreDwell.CheckStateChanged
         Dim Index As Short = chkBoreDwell.GetIndex(eventSender)
 
-        txtBoreCode.Text = "*-----------------------------------" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & Chr(13) & Chr(10)
-        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORE_DWELL" & Chr(13) & Chr(10)
+        txtBoreCode.Text = "*-----------------------------------" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERID=MILL_DRILLING" & vbCrLf
+        txtBoreCode.Text = txtBoreCode.Text & ":OPERSUB=BORE_DWELL" & vbCrLf
 
         If chkBoreDwell.Item(1).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=abs inc" & vbCrLf
         End If
         If chkBoreDwell.Item(2).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=plane selection" & vbCrLf
         End If
         If chkBoreDwell.Item(3).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         ' Dwell takes item 4 in this group, which moves the tool-change options to 5 and 6.
         If chkBoreDwell.Item(4).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=dwell" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=dwell" & vbCrLf
         End If
         If chkBoreDwell.Item(5).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=x tool change" & vbCrLf
         End If
         If chkBoreDwell.Item(6).CheckState <> System.Windows.Forms.CheckState.Unchecked Then
-            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & Chr(13) & Chr(10)
+            txtBoreCode.Text = txtBoreCode.Text & ":OPERLIST=y tool change" & vbCrLf
         End If
 
-        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtBoreCode.Text = txtBoreCode.Text & ":OPEREND" & vbCrLf
 
     End Sub
 

@@ -641,7 +641,7 @@ FileError:
         If eventSender.Checked Then
 
             ' The CR/LF pair ends the system line so that further text can follow it.
-            System_Renamed = ":SYSTEM=EDM" & Chr(13) & Chr(10)
+            System_Renamed = ":SYSTEM=EDM" & vbCrLf
             txtMachType.Text = System_Renamed
 
         End If

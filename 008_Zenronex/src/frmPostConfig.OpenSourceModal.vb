@@ -124,7 +124,7 @@ Exception4:
         CModal(1) = ":T:"
         CModal(2) = "<N>"
         ' The EOL slot carries a CR LF pair after its tag.
-        CModal(3) = "<EOL>" & Chr(13) & Chr(10)
+        CModal(3) = "<EOL>" & vbCrLf
         CModal(4) = "O<""%4LT"":program_number>"
         CModal(5) = ":<""%4LT"":program_number>"
         CModal(6) = "<P_SEQ>"
@@ -270,7 +270,7 @@ Exception4:
     Sub LoadNonModal()
         NonModal(1) = ":T:"
         NonModal(2) = "<N>"
-        NonModal(3) = "<EOL>" & Chr(13) & Chr(10)
+        NonModal(3) = "<EOL>" & vbCrLf
         NonModal(4) = "O<""%4LT"":program_number>"
         NonModal(5) = ":<""%4LT"":program_number>"
         NonModal(6) = "<P_SEQ>"

@@ -774,25 +774,25 @@ Partial Friend Class frmPostConfig
     ''' </summary>
     Private Sub chkSpindleOpWorkCoord_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSpindleOpWorkCoord.CheckedChanged
         txtAttachCode.Text = ""
-        txtAttachCode.Text = txtAttachCode.Text & "*----------------------------------------------------------" & Chr(13) & Chr(10)
-        txtAttachCode.Text = txtAttachCode.Text & ":OPERID=LATHE_SPINDLE_OP" & Chr(13) & Chr(10)
+        txtAttachCode.Text = txtAttachCode.Text & "*----------------------------------------------------------" & vbCrLf
+        txtAttachCode.Text = txtAttachCode.Text & ":OPERID=LATHE_SPINDLE_OP" & vbCrLf
         If chkSpindleOpWorkCoord.Checked = True Then
-            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & Chr(13) & Chr(10)
+            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=work coord" & vbCrLf
         End If
         ' This line depends on chkSpindleOpSubWorkCoord, which can only be checked while the
         ' form-wide chkWorkSubCoordinates option is on.
         If chkSpindleOpSubWorkCoord.Checked = True Then
-            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & Chr(13) & Chr(10)
+            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=sub work coord" & vbCrLf
         End If
         ' Coolant and spindle code are read as they stand when this handler runs. This handler
         ' only runs when chkSpindleOpWorkCoord changes, so changes to those two boxes alone do not
         ' rebuild the text here.
         If chkSpindleOpCoolant.Checked = True Then
-            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=coolant" & Chr(13) & Chr(10)
+            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=coolant" & vbCrLf
         End If
         If chkSpindleOpSpindleCode.Checked = True Then
-            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=spindle code" & Chr(13) & Chr(10)
+            txtAttachCode.Text = txtAttachCode.Text & ":OPERLIST=spindle code" & vbCrLf
         End If
-        txtAttachCode.Text = txtAttachCode.Text & ":OPEREND" & Chr(13) & Chr(10)
+        txtAttachCode.Text = txtAttachCode.Text & ":OPEREND" & vbCrLf
     End Sub
 End Class

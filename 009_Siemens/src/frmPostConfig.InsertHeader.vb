@@ -417,8 +417,8 @@ Partial Friend Class frmPostConfig
 					Right2 = Mid(Section, Math.Max(InStrRev(Section, "\"), InStrRev(Section, "=")) + 1)
 					' The text written back begins with a separator comment line, and each line
 					' ends in CR LF.
-					Library = "*-----------------------------------" & Chr(13) & Chr(10)
-					Library = Library & ":LIBRARY=" & PostNameCopy & Right2 & Chr(13) & Chr(10)
+					Library = "*-----------------------------------" & vbCrLf
+					Library = Library & ":LIBRARY=" & PostNameCopy & Right2 & vbCrLf
 					txtLibrary.Text = Right2
 					Right3 = PostNameCopy & Right2
 					Exit Do
@@ -426,8 +426,8 @@ Partial Friend Class frmPostConfig
 			End If
 		Loop 
 		If Library = "" Then
-			Library = "*-----------------------------------" & Chr(13) & Chr(10)
-			Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & Chr(13) & Chr(10)
+			Library = "*-----------------------------------" & vbCrLf
+			Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & vbCrLf
 			txtLibrary.Text = "ZENRONEX6T.LIB"
 		End If
 		Call FileClose(1)
@@ -487,14 +487,14 @@ Partial Friend Class frmPostConfig
 						Next 
 						If z1 = 1 Then
 							'THIS IS A QUESTION NOT ON "IgnoredAttach"  Matrix so write it to the list
-							AttachQuestion = AttachQuestion & Section & Chr(13) & Chr(10)
+							AttachQuestion = AttachQuestion & Section & vbCrLf
 							'TO SEE THE PROMPT UNDERNEATH
 							If EOF(1) Then Exit Do
 							Section = LineInput(1)
 							' The line after a kept prompt is added if it is the default line.
 							' Any other line is handled on the next pass of the loop.
 							If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
-								AttachQuestion = AttachQuestion & Section & Chr(13) & Chr(10)
+								AttachQuestion = AttachQuestion & Section & vbCrLf
 							Else
 								AttrPending = True
 							End If
@@ -780,12 +780,12 @@ Partial Friend Class frmPostConfig
 						Next 
 						If z1 = 1 Then
 							'THIS IS A QUESTION NOT ON "IgnoredSetup"  Matrix so write it to the list
-							SetupQuestion = SetupQuestion & Section & Chr(13) & Chr(10)
+							SetupQuestion = SetupQuestion & Section & vbCrLf
 							'TO SEE THE PROMPT UNDERNEATH
 							If EOF(1) Then Exit Do
 							Section = LineInput(1)
 							If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
-								SetupQuestion = SetupQuestion & Section & Chr(13) & Chr(10)
+								SetupQuestion = SetupQuestion & Section & vbCrLf
 							Else
 								AttrPending = True
 							End If
@@ -813,43 +813,43 @@ Partial Friend Class frmPostConfig
 					' both map to LATHE.T32 and tool list index 0. The T99 files map to index 1.
 					If InStr(Dummy, "GENERAL.T32") Then
 						'Write the :Include General tool path
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T32" & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T32" & vbCrLf
 						cboLatheTools.SelectedIndex = 0
 						Exit Do
 					ElseIf InStr(Dummy, "LATHE.T32") Then 
 						'Write the :Include General tool path
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T32" & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T32" & vbCrLf
 						cboLatheTools.SelectedIndex = 0
 						Exit Do
 						
 					ElseIf InStr(Dummy, "LATHE.T99") Then 
 						'Write the :Include General tool path
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T99" & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE.T99" & vbCrLf
 						cboLatheTools.SelectedIndex = 1
 						gg = 1
 						
 						Exit Do
 					ElseIf InStr(Dummy, "LATH4AX.T32") Then 
 						'Write the :Include General  4 axis tool path
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATH4AX.T32" & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATH4AX.T32" & vbCrLf
 						cboLatheTools.SelectedIndex = 0
 						Exit Do
 					ElseIf InStr(Dummy, "LATH4AX.T99") Then 
 						'Write the :Include General tool path
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATH4AX.T99" & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATH4AX.T99" & vbCrLf
 						cboLatheTools.SelectedIndex = 1
 						Exit Do
 					Else
 						' This branch does not leave the loop, so a later include line replaces
 						' this result. The extension is the last three characters of the line, so
 						' "...\ABC.T50" gives LATHE.T50. The tool list selection is not changed.
-						ToolFile = "*-----------------------------------" & Chr(13) & Chr(10)
-						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE." & Microsoft.VisualBasic.Right(Section, 3) & Chr(13) & Chr(10)
+						ToolFile = "*-----------------------------------" & vbCrLf
+						ToolFile = ToolFile & ":INCLUDE=" & InfoPath & "LATHE." & Microsoft.VisualBasic.Right(Section, 3) & vbCrLf
 					End If
 				End If
 			End If

@@ -134,7 +134,7 @@ Reopen: MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		Module1.CModal(1) = ":T:"
 		Module1.CModal(2) = "<N>"
 		' The tag is followed by a CR LF pair, so this entry also ends the output line.
-		Module1.CModal(3) = "<EOL>" & Chr(13) & Chr(10)
+		Module1.CModal(3) = "<EOL>" & vbCrLf
 		Module1.CModal(4) = "O<""%4LT"":program_number>"
 		Module1.CModal(5) = ":<""%4LT"":program_number>"
 		Module1.CModal(6) = "<P_SEQ>"
@@ -268,7 +268,7 @@ Reopen: MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
 		
 		Module1.NonModal(1) = ":T:"
 		Module1.NonModal(2) = "<N>"
-		Module1.NonModal(3) = "<EOL>" & Chr(13) & Chr(10)
+		Module1.NonModal(3) = "<EOL>" & vbCrLf
 		Module1.NonModal(4) = "O<""%4LT"":program_number>"
 		Module1.NonModal(5) = ":<""%4LT"":program_number>"
 		Module1.NonModal(6) = "<P_SEQ>"

@@ -17,82 +17,82 @@ Partial Friend Class frmPostConfig
 		' and its default set to 1000, the block is ten lines: the dash line, the four header
 		' lines, ":ATTRLIST=program number", ":ATTRLISTDEF=1000", then ATTRUSED, ATTRDEFAULT and
 		' ATTREND.
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		' With Option Strict Off, CheckState converts to Boolean. Unchecked (0) skips the entry,
 		' while Checked and Indeterminate both add it.
 		If chkSetupProNum.CheckState Then
 			' Each ATTRLIST label is followed at once by its ATTRLISTDEF line. Keep the pair
 			' adjacent so each default stays under its own label.
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
 			' The text goes in as typed, with no trimming or escaping. An empty box yields
 			' ":ATTRLISTDEF=" with nothing after it, and a line break inside the text would split
 			' the entry across lines.
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		' The written label is fixed text and does not follow the control names. txtProName goes
 		' out as program id, txtCoord as chord length, txtPartName as job name, txtCustomerName as
 		' company name and txtOperationNumber as operation description.
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
 		' These three closing lines are written whatever is checked. With nothing checked, the
 		' block holds only the header and footer, eight lines in all.
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		' Replaces the shown text rather than appending to it, so repeated edits never stack
 		' copies of the block.
 		txtSetupCode.Text = Setup
@@ -118,70 +118,70 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtProName_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtProName.TextChanged
 
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		If chkSetupProNum.CheckState Then
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		txtSetupCode.Text = Setup
 		
 	End Sub
@@ -204,70 +204,70 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtRevision_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtRevision.TextChanged
 
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		If chkSetupProNum.CheckState Then
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		txtSetupCode.Text = Setup
 		
 	End Sub
@@ -312,13 +312,13 @@ Partial Friend Class frmPostConfig
 			' Each change replaces txtMiscCode with a single line for the field that changed, so
 			' it never shows all three settings at once. Typing 10 in txtSeq(1) shows ":C: SEQ=10"
 			' followed by CR LF.
-			txtMiscCode.Text = ":C: SEQ=" & txtSeq(1).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: SEQ=" & txtSeq(1).Text & vbCrLf
 		End If
 		If Index = 2 Then
-			txtMiscCode.Text = ":C: SEQ_INCREMENT=" & txtSeq(2).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: SEQ_INCREMENT=" & txtSeq(2).Text & vbCrLf
 		End If
 		If Index = 3 Then
-			txtMiscCode.Text = ":C: MAX_SEQUENCE=" & txtSeq(3).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: MAX_SEQUENCE=" & txtSeq(3).Text & vbCrLf
 		End If
 	End Sub
 	
@@ -330,13 +330,13 @@ Partial Friend Class frmPostConfig
 		Dim Index As Short = txtSeq.GetIndex(eventSender)
 
 		If Index = 1 Then
-			txtMiscCode.Text = ":C: SEQ=" & txtSeq(1).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: SEQ=" & txtSeq(1).Text & vbCrLf
 		End If
 		If Index = 2 Then
-			txtMiscCode.Text = ":C: SEQ_INCREMENT=" & txtSeq(2).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: SEQ_INCREMENT=" & txtSeq(2).Text & vbCrLf
 		End If
 		If Index = 3 Then
-			txtMiscCode.Text = ":C: MAX_SEQUENCE=" & txtSeq(3).Text & VB.Chr(13) & VB.Chr(10)
+			txtMiscCode.Text = ":C: MAX_SEQUENCE=" & txtSeq(3).Text & vbCrLf
 		End If
 	End Sub
 	
@@ -382,70 +382,70 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtSetupMatDefault_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSetupMatDefault.TextChanged
 
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		If chkSetupProNum.CheckState Then
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		txtSetupCode.Text = Setup
 		
 	End Sub
@@ -467,70 +467,70 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtSetupProDefault_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSetupProDefault.TextChanged
 
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		If chkSetupProNum.CheckState Then
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		txtSetupCode.Text = Setup
 		
 	End Sub
@@ -553,70 +553,70 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtSetupThickDefault_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSetupThickDefault.TextChanged
 
-		Setup = "*-----------------------------------" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRNAME=setup" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTYPE=LIST" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRSEL=N" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRTITLE=Setup" & VB.Chr(13) & VB.Chr(10)
+		Setup = "*-----------------------------------" & vbCrLf
+		Setup = Setup & ":ATTRNAME=setup" & vbCrLf
+		Setup = Setup & ":ATTRTYPE=LIST" & vbCrLf
+		Setup = Setup & ":ATTRSEL=N" & vbCrLf
+		Setup = Setup & ":ATTRTITLE=Setup" & vbCrLf
 		If chkSetupProNum.CheckState Then
-			Setup = Setup & ":ATTRLIST=program number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupProDefault.Text & vbCrLf
 		End If
 		If chkProName.CheckState Then
-			Setup = Setup & ":ATTRLIST=program id" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=program id" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProName.Text & vbCrLf
 		End If
 		If chkSetupMat.CheckState Then
-			Setup = Setup & ":ATTRLIST=material" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=material" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupMatDefault.Text & vbCrLf
 		End If
 		If chkSetupThick.CheckState Then
-			Setup = Setup & ":ATTRLIST=thickness" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=thickness" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtSetupThickDefault.Text & vbCrLf
 		End If
 		If chkCoord.CheckState Then
-			Setup = Setup & ":ATTRLIST=chord length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=chord length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCoord.Text & vbCrLf
 		End If
 		If chkPartNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=part number" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=part number" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartNumber.Text & vbCrLf
 		End If
 		If chkPartName.CheckState Then
-			Setup = Setup & ":ATTRLIST=job name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=job name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtPartName.Text & vbCrLf
 		End If
 		If chkCustomerName.CheckState Then
-			Setup = Setup & ":ATTRLIST=company name" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=company name" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtCustomerName.Text & vbCrLf
 		End If
 		If chkProgrammer.CheckState Then
-			Setup = Setup & ":ATTRLIST=programmer" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=programmer" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtProgrammer.Text & vbCrLf
 		End If
 		If chkOperationNumber.CheckState Then
-			Setup = Setup & ":ATTRLIST=operation description" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=operation description" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtOperationNumber.Text & vbCrLf
 		End If
 		If chkDate.CheckState Then
-			Setup = Setup & ":ATTRLIST=date" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=date" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtDate.Text & vbCrLf
 		End If
 		If chkRevision.CheckState Then
-			Setup = Setup & ":ATTRLIST=revision" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=revision" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtRevision.Text & vbCrLf
 		End If
 		If chkHeadLength.CheckState Then
-			Setup = Setup & ":ATTRLIST=head length" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=head length" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtHeadLength.Text & vbCrLf
 		End If
 		If chkMaxArcDeviation.CheckState Then
-			Setup = Setup & ":ATTRLIST=max arc dev" & VB.Chr(13) & VB.Chr(10)
-			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & VB.Chr(13) & VB.Chr(10)
+			Setup = Setup & ":ATTRLIST=max arc dev" & vbCrLf
+			Setup = Setup & ":ATTRLISTDEF=" & txtMaxArcDeviation.Text & vbCrLf
 		End If
-		Setup = Setup & ":ATTRUSED=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTRDEFAULT=1" & VB.Chr(13) & VB.Chr(10)
-		Setup = Setup & ":ATTREND" & VB.Chr(13) & VB.Chr(10)
+		Setup = Setup & ":ATTRUSED=1" & vbCrLf
+		Setup = Setup & ":ATTRDEFAULT=1" & vbCrLf
+		Setup = Setup & ":ATTREND" & vbCrLf
 		txtSetupCode.Text = Setup
 		
 	End Sub

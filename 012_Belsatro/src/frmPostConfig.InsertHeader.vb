@@ -904,8 +904,8 @@ Partial Public Class frmPostConfig
                         FS2 = Mid(Section, CharCount + 1)
                         ' Library becomes a two-line block ending in CR LF: a separator line, then
                         ' ":LIBRARY=" with the folder and name.
-                        Library = "*-----------------------------------" & Chr(13) + Chr(10)
-                        Library = Library & ":LIBRARY=" & FS & FS2 & Chr(13) + Chr(10)
+                        Library = "*-----------------------------------" & vbCrLf
+                        Library = Library & ":LIBRARY=" & FS & FS2 & vbCrLf
                         txtLibrary.Text = FS2
                         NP = FS & FS2
                         Exit Do
@@ -916,8 +916,8 @@ Partial Public Class frmPostConfig
         ' If no usable library line was found, fall back to ZENRONEX6T.LIB. As for a found library,
         ' txtLibrary gets only the file name.
         If Library = "" Then
-            Library = "*-----------------------------------" & Chr(13) + Chr(10)
-            Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & Chr(13) + Chr(10)
+            Library = "*-----------------------------------" & vbCrLf
+            Library = Library & ":LIBRARY=ZENRONEX6T.LIB" & vbCrLf
             txtLibrary.Text = "ZENRONEX6T.LIB"
         End If
         FileClose(1)
@@ -1441,13 +1441,13 @@ Partial Public Class frmPostConfig
                         If isNewQuestion = 1 Then
                             ' SetupQuestion is emptied at the top of this method, so it holds only
                             ' the questions from this file, each followed by CR LF.
-                            SetupQuestion = SetupQuestion & Section & Chr(13) + Chr(10)
+                            SetupQuestion = SetupQuestion & Section & vbCrLf
                             ' The line after a kept question is always consumed. It is appended
                             ' only when it is an ATTRLISTDEF line, and either way it is never
                             ' itself tested as a question.
                             Section = LineInput(1)
                             If Mid(Section, 2, 12) = "ATTRLISTDEF=" Then
-                                SetupQuestion = SetupQuestion & Section & Chr(13) + Chr(10)
+                                SetupQuestion = SetupQuestion & Section & vbCrLf
                             End If
                         End If
 

@@ -457,11 +457,10 @@ Partial Public Class frmPostConfig
         ' Emptying the box first means the three lines replace whatever was shown, including a
         ' single line left by a checkbox handler.
         txtHeaderCode.Text = ""
-        ' Chr(13) & Chr(10) is the same CR LF pair as vbCrLf in the machine code, so the last line
-        ' also ends with a line break.
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboLeftPlaces.SelectedItem & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboRightPlaces.SelectedItem & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboIntLeftPlaces.SelectedItem & Chr(13) & Chr(10)
+        ' Each line ends with vbCrLf, so the last line also ends with a line break.
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboLeftPlaces.SelectedItem & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboRightPlaces.SelectedItem & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboIntLeftPlaces.SelectedItem & vbCrLf
     End Sub
 
     ''' <summary>
@@ -470,9 +469,9 @@ Partial Public Class frmPostConfig
     ''' </summary>
     Private Sub cboRightPlaces_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRightPlaces.SelectedIndexChanged
         txtHeaderCode.Text = ""
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboLeftPlaces.SelectedItem & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboRightPlaces.SelectedItem & Chr(13) & Chr(10)
-        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboIntLeftPlaces.SelectedItem & Chr(13) & Chr(10)
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_LEFT_PLACES=" & cboLeftPlaces.SelectedItem & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_RIGHT_PLACES=" & cboRightPlaces.SelectedItem & vbCrLf
+        txtHeaderCode.Text = txtHeaderCode.Text & ":G_INT_LEFT_PLACES=" & cboIntLeftPlaces.SelectedItem & vbCrLf
     End Sub
 #End Region
 End Class
