@@ -223,7 +223,7 @@ Partial Friend Class frmPostConfig
         ' Enter arrives here as character 13 (carriage return).
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves from the date box to the first min/max box, continuing the setup chain.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then chkMinMax(1).Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then chkMinMax(1).Focus()
         ' Writes the character back unchanged. Only a zero character is marked handled.
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then
@@ -299,7 +299,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkDrill.GetIndex(eventSender)
         ' Enter cycles 1 → 2 → 3 → 4 → 5 → 1, so focus wraps around within the drilling group.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkDrill(2).Focus()
             If Index = 2 Then chkDrill(3).Focus()
             If Index = 3 Then chkDrill(4).Focus()
@@ -376,7 +376,7 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = chkFineBore.GetIndex(eventSender)
         ' Enter steps 1 → 2 → 3 and 4 → 5 → 6 → 1. An index with no line here keeps focus where it
         ' is.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkFineBore(2).Focus()
             If Index = 2 Then chkFineBore(3).Focus()
             If Index = 4 Then chkFineBore(5).Focus()
@@ -454,7 +454,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Index As Short = chkFree.GetIndex(eventSender)
         ' Enter cycles 1 → 2 → 3 → 4 → 5 → 1 within the freeform group.
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If KeyCode = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkFree(2).Focus()
             If Index = 2 Then chkFree(3).Focus()
             If Index = 3 Then chkFree(4).Focus()
@@ -494,7 +494,7 @@ Partial Friend Class frmPostConfig
     Private Sub chkHelical_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkHelical.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves on to chkSpaces.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             chkSpaces.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -557,7 +557,7 @@ Partial Friend Class frmPostConfig
         If Cursor Is Cursors.Help Then
         Else
             ' Enter moves focus back and forth between the two integer format boxes.
-            If KeyAscii = System.Windows.Forms.Keys.Return Then
+            If KeyAscii = System.Windows.Forms.Keys.Enter Then
                 If Index = 1 Then chkIntFormat(2).Focus()
                 If Index = 2 Then chkIntFormat(1).Focus()
             End If
@@ -631,7 +631,7 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = chkLace.GetIndex(eventSender)
 
         ' Enter cycles 1 → 2 → 3 → 4 → 5 → 1 within the lace group.
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If KeyCode = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkLace(2).Focus()
             If Index = 2 Then chkLace(3).Focus()
             If Index = 3 Then chkLace(4).Focus()
@@ -683,7 +683,7 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = chkMacro.GetIndex(eventSender)
 
         ' Enter on the first macro box moves to the second.
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If KeyCode = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkMacro(2).Focus()
             If Index = 2 Then chkMacro(3).Focus()
         End If

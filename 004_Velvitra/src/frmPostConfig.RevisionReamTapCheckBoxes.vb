@@ -38,7 +38,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkReamDwell.GetIndex(eventSender)
 
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkReamDwell(2).Focus()
             If Index = 2 Then chkReamDwell(3).Focus()
             If Index = 3 Then chkReamDwell(4).Focus()
@@ -279,7 +279,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves from revision, which is the last setup entry, to program number, which is
         ' the first entry the setup block can emit.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then chkSetupProNum.Focus()
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then chkSetupProNum.Focus()
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub
@@ -330,7 +330,7 @@ Partial Friend Class frmPostConfig
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Dim Index As Short = chkRevTap.GetIndex(eventSender)
 
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then chkRevTap(2).Focus()
             If Index = 2 Then chkRevTap(3).Focus()
             If Index = 3 Then chkRevTap(4).Focus()

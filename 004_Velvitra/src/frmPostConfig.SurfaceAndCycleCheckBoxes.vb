@@ -49,7 +49,7 @@ Partial Friend Class frmPostConfig
 
 		' Enter (13) cycles focus 1, 2, 3, 4, 5, then back to 1 within this group. An Index
 		' outside 1 to 5 moves nothing.
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			If Index = 1 Then chkSlice(2).Focus()
 			If Index = 2 Then chkSlice(3).Focus()
 			If Index = 3 Then chkSlice(4).Focus()
@@ -98,7 +98,7 @@ Partial Friend Class frmPostConfig
    Private Sub chkSmallArc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSmallArc.KeyPress
       Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-      If KeyAscii = System.Windows.Forms.Keys.Return Then
+      If KeyAscii = System.Windows.Forms.Keys.Enter Then
          ' Focus is tried only while txtArcRound is visible. If the box is unchecked, txtArcRound
          ' is disabled and Focus does not move there.
          If txtArcRound.Visible Then txtArcRound.Focus()
@@ -148,7 +148,7 @@ Partial Friend Class frmPostConfig
    Private Sub chkSpaces_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSpaces.KeyPress
       Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-      If KeyAscii = System.Windows.Forms.Keys.Return Then
+      If KeyAscii = System.Windows.Forms.Keys.Enter Then
          ' Enter leaves this checkbox for chkHelical instead of toggling through a group.
          chkHelical.Focus()
       End If
@@ -213,7 +213,7 @@ Partial Friend Class frmPostConfig
       Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
       Dim Index As Short = chkSpeedPeck.GetIndex(eventSender)
 
-      If KeyAscii = System.Windows.Forms.Keys.Return Then
+      If KeyAscii = System.Windows.Forms.Keys.Enter Then
          If Index = 1 Then chkSpeedPeck(2).Focus()
          If Index = 2 Then chkSpeedPeck(3).Focus()
          If Index = 3 Then chkSpeedPeck(4).Focus()
@@ -263,7 +263,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkSpotDrill.GetIndex(eventSender)
 
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			If Index = 1 Then chkSpotDrill(2).Focus()
 			If Index = 2 Then chkSpotDrill(3).Focus()
 			If Index = 3 Then chkSpotDrill(4).Focus()
@@ -315,7 +315,7 @@ Partial Friend Class frmPostConfig
       Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
       Dim Index As Short = chkTap.GetIndex(eventSender)
 
-      If KeyAscii = System.Windows.Forms.Keys.Return Then
+      If KeyAscii = System.Windows.Forms.Keys.Enter Then
          If Index = 1 Then chkTap(2).Focus()
          If Index = 2 Then chkTap(3).Focus()
          If Index = 3 Then chkTap(4).Focus()
@@ -365,7 +365,7 @@ Partial Friend Class frmPostConfig
 
       ' This group reacts on KeyDown and compares KeyCode with 13, the value of Keys.Enter,
       ' instead of reading KeyAscii in KeyPress.
-      If KeyCode = System.Windows.Forms.Keys.Return Then
+      If KeyCode = System.Windows.Forms.Keys.Enter Then
          If Index = 1 Then chkTopo(2).Focus()
          If Index = 2 Then chkTopo(3).Focus()
          If Index = 3 Then chkTopo(4).Focus()
@@ -405,7 +405,7 @@ Partial Friend Class frmPostConfig
       Dim Shift As Short = eventArgs.KeyData \ &H10000
       Dim Index As Short = chkUV.GetIndex(eventSender)
 
-      If KeyCode = System.Windows.Forms.Keys.Return Then '----- Enter
+      If KeyCode = System.Windows.Forms.Keys.Enter Then '----- Enter
          If Index = 1 Then chkUV(2).Focus()
          If Index = 2 Then chkUV(3).Focus()
          If Index = 3 Then chkUV(4).Focus()
@@ -446,7 +446,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = chkVarPeck.GetIndex(eventSender)
 
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			If Index = 1 Then chkVarPeck(2).Focus()
 			If Index = 2 Then chkVarPeck(3).Focus()
 			If Index = 3 Then chkVarPeck(4).Focus()

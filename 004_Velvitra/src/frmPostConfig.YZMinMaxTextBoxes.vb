@@ -150,7 +150,7 @@ Partial Friend Class frmPostConfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' 13 is the value of Keys.Enter. Other keys do nothing here and reach the text box as
         ' usual.
-        If KeyCode = Keys.Return Then
+        If KeyCode = Keys.Enter Then
             chkMinMax(4).Focus()
         End If
     End Sub
@@ -277,7 +277,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtYMin_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtYMin.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = Keys.Return Then
+        If KeyCode = Keys.Enter Then
             ' Index 3 is y min in chkMinMax. It must match the index used for y min when the
             ' block is built.
             chkMinMax(3).Focus()
@@ -402,7 +402,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtZMax_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtZMax.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = Keys.Return Then
+        If KeyCode = Keys.Enter Then
             ' Index 6 is z max in chkMinMax.
             chkMinMax(6).Focus()
         End If
@@ -526,7 +526,7 @@ Partial Friend Class frmPostConfig
     Private Sub txtZMin_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtZMin.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = Keys.Return Then
+        If KeyCode = Keys.Enter Then
             ' Index 5 is z min in chkMinMax.
             chkMinMax(5).Focus()
         End If

@@ -343,7 +343,7 @@ Partial Friend Class frmPostConfig
         ' Asc and Chr convert the character to a code and back. KeyAscii is never changed in this
         ' handler, so the written-back KeyChar is the same character.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             chkPartNumber.Focus()
         End If
         eventArgs.KeyChar = Chr(KeyAscii)
@@ -370,7 +370,7 @@ Partial Friend Class frmPostConfig
     End Sub
     Private Sub txtLibrary_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtLibrary.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             ' Enter (13) moves focus to optSeq(1), the same target the Leave handler uses.
             optSeq(1).Focus()
         End If
@@ -550,7 +550,7 @@ Partial Friend Class frmPostConfig
     End Sub
     Private Sub txtMachineName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMachineName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             ' Enter (13) moves focus on to the controller box.
             txtController.Focus()
         End If

@@ -481,7 +481,7 @@ Partial Friend Class frmPostConfig
 
         ' Enter cycles focus through the three sequence boxes in the order 1, 2, 3, then back to
         ' 1.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then
                 txtSeq(2).Focus()
             End If

@@ -499,7 +499,7 @@ Partial Friend Class frmPostConfig
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		' 13 is the carriage return the Enter key produces, so Enter jumps to the machine name
 		' field.
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			txtMachineName.Focus()
 		End If
 		' The character is written back unchanged, so every key except code 0 reaches the box as

@@ -225,7 +225,7 @@ Partial Friend Class frmPostConfig
 	''' </summary>
 	Private Sub txtMillHome_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMillHome.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			txtTraverse.Focus()
 		End If
 		' The character is written back unchanged. Handled is set only for code 0, so every other
@@ -280,7 +280,7 @@ Partial Friend Class frmPostConfig
 	Private Sub txtMMisc_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMMisc.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim Index As Short = txtMMisc.GetIndex(eventSender)
-		If KeyAscii = System.Windows.Forms.Keys.Return Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			' Enter swaps focus between the two boxes: 1 goes to 2 and 2 goes back to 1.
 			If Index = 1 Then txtMMisc(2).Focus()
 			If Index = 2 Then txtMMisc(1).Focus()

@@ -281,7 +281,7 @@ Partial Friend Class frmPostConfig
         ' Asc gives the character code, and 13 is the carriage return that the Enter key produces
         ' in KeyPress.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             ' Enter moves on to chkOperationNumber, which is the next entry in the Setup block
             ' order.
             chkOperationNumber.Focus()
@@ -508,7 +508,7 @@ Partial Friend Class frmPostConfig
 
     Private Sub chkProName_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkProName.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             ' Enter moves on to chkSetupMat, which comes next in the Setup block order.
             chkSetupMat.Focus()
         End If
@@ -547,7 +547,7 @@ Partial Friend Class frmPostConfig
 
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
 
             chkOperCW.Item(1).Focus()
 
@@ -606,7 +606,7 @@ Partial Friend Class frmPostConfig
 
         ' Enter steps through boxes 1 to 5 and then wraps back to 1; other indices leave focus
         ' unchanged.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then
                 chkReam.Item(2).Focus()
             End If
@@ -680,7 +680,7 @@ Partial Friend Class frmPostConfig
         Dim Index As Short = chkReamDwell.GetIndex(eventSender)
 
         ' Enter steps through boxes 1 to 6 and then wraps back to 1.
-        If KeyAscii = System.Windows.Forms.Keys.Return Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Index = 1 Then
                 chkReamDwell.Item(2).Focus()
             End If

@@ -194,7 +194,7 @@ Partial Friend Class frmPostConfig
 		' further down, so KeyChar is unchanged unless KeyAscii is altered in between.
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = System.Windows.Forms.Keys.Return Then ' value "13" is the enter key
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then ' value "13" is the enter key
 			' Enter moves focus to the program number box, the first entry in the built setup
 			' order.
 			chkSetupProNum.Focus()
@@ -279,7 +279,7 @@ Partial Friend Class frmPostConfig
 		
 		' Enter moves focus to the next item, and from item 6 back to item 1, so the key cycles
 		' within the array.
-		If KeyAscii = System.Windows.Forms.Keys.Return Then ' value "13" is the enter key
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then ' value "13" is the enter key
 			If Index = 1 Then
 				chkRevTap.Item(2).Focus()
 			End If
@@ -367,7 +367,7 @@ Partial Friend Class frmPostConfig
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = chkRough.GetIndex(eventSender)
 		
-		If KeyCode = System.Windows.Forms.Keys.Return Then ' value "13" is the enter key
+		If KeyCode = System.Windows.Forms.Keys.Enter Then ' value "13" is the enter key
 			If Index = 1 Then
 				chkRough.Item(2).Focus()
 			End If
@@ -554,7 +554,7 @@ Partial Friend Class frmPostConfig
 	Private Sub chkSetupMat_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles chkSetupMat.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
-		If KeyAscii = System.Windows.Forms.Keys.Return Then ' value "13" is the enter key
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then ' value "13" is the enter key
 			' Enter moves focus on to the thickness box, which follows material in the built
 			' order.
 			chkSetupThick.Focus()
