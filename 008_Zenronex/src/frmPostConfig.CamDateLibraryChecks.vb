@@ -59,24 +59,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":ATTRUSED=1" & vbCrLf
             Machine = Machine & ":ATTREND" & vbCrLf
 
-
-            Machine = Machine & "*-----------------------------------" & vbCrLf
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
-
             ' The traverse rate block has only type, length, label and default lines before
             ' ATTREND. Its text is not checked as a number here, even though the type says
             ' DECIMAL.
@@ -249,26 +231,6 @@ Partial Friend Class frmPostConfig
 			Machine = Machine & ":ATTRUSED=1" & vbCrLf
 			Machine = Machine & ":ATTREND" & vbCrLf
 
-			Machine = Machine & "*-----------------------------------" & vbCrLf
-			Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-			Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-			Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-			Machine = Machine & ":ATTRSEL=N" & vbCrLf
-			Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-			Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-			Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & vbCrLf
-			Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-			Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-			Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-			Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-			Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-			Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-			Machine = Machine & ":ATTRUSED=1" & vbCrLf
-			Machine = Machine & ":ATTREND" & vbCrLf
-
-
-			' The fixed blocks come first in the same order as in the version date handler:
-			' machine name, controller, traverse rate.
 			Machine = Machine & "*-----------------------------------" & vbCrLf
 			Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
 			Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf

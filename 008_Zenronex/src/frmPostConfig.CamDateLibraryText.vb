@@ -57,29 +57,11 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRUSED=1" & vbCrLf
         Machine = Machine & ":ATTREND" & vbCrLf
 
-        'CONTROLLER#
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
         'TRAVERSE RATE#
         Machine = Machine & "*-----------------------------------" & vbCrLf
         ' The traverse entry is shorter than the others: it is DECIMAL, and it has no CODETYPE,
         ' word address, places, UNITFLAG or ATTRUSED lines. With every box unchecked, Machine
-        ' holds 16 + 16 + 16 + 9 = 57 lines.
+        ' holds 16 + 16 + 9 = 41 lines.
         Machine = Machine & ":ATTRNAME=TRAVERSE RATE" & vbCrLf
         Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
         Machine = Machine & ":ATTRVTYPE=DECIMAL" & vbCrLf
@@ -286,24 +268,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
         Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
-        'CONTROLLER#
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
         Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
         Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf

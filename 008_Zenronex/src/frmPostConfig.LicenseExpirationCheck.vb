@@ -54,24 +54,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
             Machine = Machine & ":ATTRUSED=1" & vbCrLf
             Machine = Machine & ":ATTREND" & vbCrLf
-            ' A second CONTROLLER_TYPE block with the same content as the one above. Both are
-            ' written on every rebuild.
-            Machine = Machine & "*-----------------------------------" & vbCrLf
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
             ' Unlike the other blocks, the traverse block has no CODETYPE, word address or place
             ' lines. It only declares a DECIMAL value with a default.
             Machine = Machine & "*-----------------------------------" & vbCrLf
@@ -252,24 +234,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
             Machine = Machine & ":ATTRUSED=1" & vbCrLf
             Machine = Machine & ":ATTREND" & vbCrLf
-            Machine = Machine & "*-----------------------------------" & vbCrLf
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
-            ' This repeats the CONTROLLER_TYPE block exactly as the checked branch does, so both
-            ' states produce identical text apart from the expiration block.
             Machine = Machine & "*-----------------------------------" & vbCrLf
             Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
             Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf

@@ -62,23 +62,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":UNITFLAG=NON_CONVERT" + vbNewLine
             Machine = Machine & ":ATTRUSED=1" + vbNewLine
             Machine = Machine & ":ATTREND" + vbNewLine
-
-            Machine = Machine & "*-----------------------------------" + vbNewLine
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" + vbNewLine
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" + vbNewLine
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" + vbNewLine
-            Machine = Machine & ":ATTRSEL=N" + vbNewLine
-            Machine = Machine & ":ATTRINLEN=60" + vbNewLine
-            Machine = Machine & ":ATTRSHORT=Controller Type" + vbNewLine
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbNewLine
-            Machine = Machine & ":CODETYPE=FORMAT" + vbNewLine
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" + vbNewLine
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" + vbNewLine
-            Machine = Machine & ":LEFT_PLACES=0" + vbNewLine
-            Machine = Machine & ":RIGHT_PLACES=0" + vbNewLine
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" + vbNewLine
-            Machine = Machine & ":ATTRUSED=1" + vbNewLine
-            Machine = Machine & ":ATTREND" + vbNewLine
             Machine = Machine & "*-----------------------------------" + vbNewLine
             ' Z home and traverse rate are DECIMAL sections. Unlike the CHARACTER sections around
             ' them, they carry no CODETYPE, word address, place or ATTRUSED lines.
@@ -252,23 +235,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":ATTRUSED=1" + vbNewLine
             Machine = Machine & ":ATTREND" + vbNewLine
 
-
-            Machine = Machine & "*-----------------------------------" + vbNewLine
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" + vbNewLine
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" + vbNewLine
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" + vbNewLine
-            Machine = Machine & ":ATTRSEL=N" + vbNewLine
-            Machine = Machine & ":ATTRINLEN=60" + vbNewLine
-            Machine = Machine & ":ATTRSHORT=Controller Type" + vbNewLine
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbNewLine
-            Machine = Machine & ":CODETYPE=FORMAT" + vbNewLine
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" + vbNewLine
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" + vbNewLine
-            Machine = Machine & ":LEFT_PLACES=0" + vbNewLine
-            Machine = Machine & ":RIGHT_PLACES=0" + vbNewLine
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" + vbNewLine
-            Machine = Machine & ":ATTRUSED=1" + vbNewLine
-            Machine = Machine & ":ATTREND" + vbNewLine
 
             Machine = Machine & "*-----------------------------------" + vbNewLine
             Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" + vbNewLine

@@ -33,24 +33,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbNewLine
         Machine = Machine & ":ATTRUSED=1" & vbNewLine
         Machine = Machine & ":ATTREND" & vbNewLine
-        ' The controller entry below is written twice in the same form, so Machine holds two
-        ' CONTROLLER_TYPE entries with the same default.
-        Machine = Machine & "*-----------------------------------" & vbNewLine
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbNewLine
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbNewLine
-        Machine = Machine & ":ATTRSEL=N" & vbNewLine
-        Machine = Machine & ":ATTRINLEN=60" & vbNewLine
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbNewLine
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbNewLine
-        Machine = Machine & ":CODETYPE=FORMAT" & vbNewLine
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbNewLine
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbNewLine
-        Machine = Machine & ":LEFT_PLACES=0" & vbNewLine
-        Machine = Machine & ":RIGHT_PLACES=0" & vbNewLine
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbNewLine
-        Machine = Machine & ":ATTRUSED=1" & vbNewLine
-        Machine = Machine & ":ATTREND" & vbNewLine
         Machine = Machine & "*-----------------------------------" & vbNewLine
         Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbNewLine
         Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
@@ -87,8 +69,8 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRINLEN=10" & vbNewLine
         Machine = Machine & ":ATTRSHORT=Traverse Rate" & vbNewLine
         Machine = Machine & ":ATTRDEFAULT=" & txtTraverse.Text & vbNewLine
-        ' At this point the five fixed entries are in place: 16 lines each for the name and two
-        ' controller entries and 9 each for Z home and traverse, 66 lines in all. This is the
+        ' At this point the four fixed entries are in place: 16 lines each for the name and the
+        ' controller entry and 9 each for Z home and traverse, 50 lines in all. This is the
         ' whole of Machine when no box is checked.
         Machine = Machine & ":ATTREND" & vbNewLine
 
@@ -215,7 +197,7 @@ Partial Friend Class frmPostConfig
         ' depends only on whether the box is checked.
         If chkSysLicense.CheckState = CheckState.Checked Then
             ' The licence entries have no VAR or ATTRSPACES lines, so each is 16 lines. With every
-            ' option checked, Machine totals 66 + 4 × 18 + 2 × 16 = 170 lines.
+            ' option checked, Machine totals 50 + 4 × 18 + 2 × 16 = 154 lines.
             Machine = Machine & "*-----------------------------------" & vbNewLine
             Machine = Machine & ":ATTRNAME=SYS LICENSE" & vbNewLine
             Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
@@ -301,24 +283,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRUSED=1" & vbNewLine
         Machine = Machine & ":ATTREND" & vbNewLine
         Machine = Machine & "*-----------------------------------" & vbNewLine
-        ' As in the version handler, the controller entry appears twice here. Keep both copies the
-        ' same as those in txtCAMWorksVersion_TextChanged.
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbNewLine
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbNewLine
-        Machine = Machine & ":ATTRSEL=N" & vbNewLine
-        Machine = Machine & ":ATTRINLEN=60" & vbNewLine
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbNewLine
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbNewLine
-        Machine = Machine & ":CODETYPE=FORMAT" & vbNewLine
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbNewLine
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbNewLine
-        Machine = Machine & ":LEFT_PLACES=0" & vbNewLine
-        Machine = Machine & ":RIGHT_PLACES=0" & vbNewLine
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbNewLine
-        Machine = Machine & ":ATTRUSED=1" & vbNewLine
-        Machine = Machine & ":ATTREND" & vbNewLine
-        Machine = Machine & "*-----------------------------------" & vbNewLine
         Machine = Machine & ":ATTRNAME=MILL Z HOME" & vbNewLine
         Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbNewLine
         Machine = Machine & ":ATTRVTYPE=DECIMAL" & vbNewLine
@@ -336,7 +300,7 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRINLEN=10" & vbNewLine
         Machine = Machine & ":ATTRSHORT=Traverse Rate" & vbNewLine
         Machine = Machine & ":ATTRDEFAULT=" & txtTraverse.Text & vbNewLine
-        ' The five fixed entries end here, 66 lines, matching the version handler exactly.
+        ' The four fixed entries end here, 50 lines, matching the version handler exactly.
         Machine = Machine & ":ATTREND" & vbNewLine
 
 
@@ -474,7 +438,7 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":ATTREND" & vbNewLine
 
         End If
-        ' This is the last optional entry. With every box checked, Machine reaches the same 170
+        ' This is the last optional entry. With every box checked, Machine reaches the same 154
         ' lines as in the version handler.
         If chkLicenseExperationDate.CheckState = CheckState.Checked Then
             Machine = Machine & "*-----------------------------------" & vbNewLine

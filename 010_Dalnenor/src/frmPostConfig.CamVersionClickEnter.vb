@@ -8,7 +8,7 @@ Partial Friend Class frmPostConfig
 
     ''' <summary>
     ''' Rebuilds the whole machine-definition text into Machine every time the version box is
-    ''' clicked. The five fixed blocks always come first. The optional blocks follow in a fixed
+    ''' clicked. The four fixed blocks always come first. The optional blocks follow in a fixed
     ''' order: version, version date, library version, library subversion, licence number, then
     ''' licence expiry.
     ''' </summary>
@@ -34,23 +34,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
         Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
         Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
         Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
@@ -305,23 +288,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
         Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
         Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
         Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
         Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf

@@ -53,27 +53,9 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRUSED=1" & vbCrLf
 		Machine = Machine & ":ATTREND" & vbCrLf
 		
-		
-		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		
 		' The two DECIMAL blocks have no CODETYPE, word-address, places or UNITFLAG lines, so each
 		' is 9 lines against 16 for the character blocks above. With every box unchecked, Machine
-		' holds 16 + 16 + 16 + 9 + 9 = 66 CRLF-terminated lines.
+		' holds 16 + 16 + 9 + 9 = 50 CRLF-terminated lines.
 		Machine = Machine & "*-----------------------------------" & vbCrLf
 		Machine = Machine & ":ATTRNAME=MILL Z HOME" & vbCrLf
 		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
@@ -122,8 +104,8 @@ Partial Friend Class frmPostConfig
 			Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
 			Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
 			' Only the four version blocks carry ATTRSPACES=YES and a VAR line, which makes them
-			' 18 lines each. With all six optional boxes checked, Machine grows from 66 to 66 + 4
-			' × 18 + 2 × 16 = 170 lines.
+			' 18 lines each. With all six optional boxes checked, Machine grows from 50 to 50 + 4
+			' × 18 + 2 × 16 = 154 lines.
 			Machine = Machine & ":ATTRSPACES=YES" & vbCrLf
 			Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
 			Machine = Machine & ":ATTRUSED=1" & vbCrLf
@@ -285,24 +267,6 @@ Partial Friend Class frmPostConfig
 		
 		' Controller text is read on every rebuild. Editing txtController alone changes nothing
 		' until this handler or the focus handler runs.
-		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		
-		
 		Machine = Machine & "*-----------------------------------" & vbCrLf
 		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
 		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf

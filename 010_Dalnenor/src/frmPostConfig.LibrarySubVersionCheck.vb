@@ -56,22 +56,6 @@ Partial Friend Class frmPostConfig
             Machine += ":ATTRUSED=1" & vbNewLine
             Machine += ":ATTREND" & vbNewLine
             Machine += "*-----------------------------------" & vbNewLine
-            Machine += ":ATTRNAME=CONTROLLER_TYPE" & vbNewLine
-            Machine += ":ATTRTYPE=DESCRIPTOR" & vbNewLine
-            Machine += ":ATTRVTYPE=CHARACTER" & vbNewLine
-            Machine += ":ATTRSEL=N" & vbNewLine
-            Machine += ":ATTRINLEN=60" & vbNewLine
-            Machine += ":ATTRSHORT=Controller Type" & vbNewLine
-            Machine += ":ATTRDEFAULT=" & Me.txtController.Text & vbNewLine
-            Machine += ":CODETYPE=FORMAT" & vbNewLine
-            Machine += ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbNewLine
-            Machine += ":WORD_ADDRESS_AFT=|)" & vbNewLine
-            Machine += ":LEFT_PLACES=0" & vbNewLine
-            Machine += ":RIGHT_PLACES=0" & vbNewLine
-            Machine += ":UNITFLAG=NON_CONVERT" & vbNewLine
-            Machine += ":ATTRUSED=1" & vbNewLine
-            Machine += ":ATTREND" & vbNewLine
-            Machine += "*-----------------------------------" & vbNewLine
             ' The Z home and traverse blocks are DECIMAL and end straight after ATTRDEFAULT,
             ' without the format and word address lines the character blocks carry. Their input
             ' lengths differ: 3 for Z home and 10 for traverse rate. The text is not checked as a

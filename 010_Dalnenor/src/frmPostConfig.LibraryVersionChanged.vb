@@ -55,24 +55,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":ATTRUSED=1" & vbCrLf
         Machine = Machine & ":ATTREND" & vbCrLf
 
-
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
         Machine = Machine & "*-----------------------------------" & vbCrLf
         ' This block and the traverse block carry no CODETYPE, WORD_ADDRESS or UNITFLAG lines,
         ' unlike the character blocks around them.
@@ -295,24 +277,6 @@ Partial Friend Class frmPostConfig
         Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
         Machine = Machine & ":ATTRUSED=1" & vbCrLf
         Machine = Machine & ":ATTREND" & vbCrLf
-
-        Machine = Machine & "*-----------------------------------" & vbCrLf
-        Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-        Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-        Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-        Machine = Machine & ":ATTRSEL=N" & vbCrLf
-        Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-        Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-        Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-        Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-        Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-        Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-        Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-        Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-        Machine = Machine & ":ATTRUSED=1" & vbCrLf
-        Machine = Machine & ":ATTREND" & vbCrLf
-
 
         Machine = Machine & "*-----------------------------------" & vbCrLf
         Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf

@@ -52,22 +52,6 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRUSED=1" & vbCrLf
 		Machine = Machine & ":ATTREND" & vbCrLf
 		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		Machine = Machine & "*-----------------------------------" & vbCrLf
 		' The Z home and traverse blocks carry only descriptor lines, with no CODETYPE or
 		' word-address lines. They are typed DECIMAL, but the box text is copied as typed, so
 		' non-numeric text passes straight into the block.
@@ -264,22 +248,6 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
 		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
 		Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
 		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
 		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
 		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf

@@ -51,22 +51,6 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRUSED=1" & ControlChars.CrLf
 		Machine = Machine & ":ATTREND" & ControlChars.CrLf
 		Machine = Machine & "*-----------------------------------" & ControlChars.CrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & ControlChars.CrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & ControlChars.CrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & ControlChars.CrLf
-		Machine = Machine & ":ATTRSEL=N" & ControlChars.CrLf
-		Machine = Machine & ":ATTRINLEN=60" & ControlChars.CrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & ControlChars.CrLf
-		Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & ControlChars.CrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & ControlChars.CrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & ControlChars.CrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & ControlChars.CrLf
-		Machine = Machine & ":LEFT_PLACES=0" & ControlChars.CrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & ControlChars.CrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & ControlChars.CrLf
-		Machine = Machine & ":ATTRUSED=1" & ControlChars.CrLf
-		Machine = Machine & ":ATTREND" & ControlChars.CrLf
-		Machine = Machine & "*-----------------------------------" & ControlChars.CrLf
 		' Z home and traverse are DECIMAL, and their blocks stop right after ATTRDEFAULT, with no
 		' CODETYPE, word address, place or unit lines. The text box value is not parsed as a
 		' number here, so any text typed is written as it stands.
@@ -260,22 +244,6 @@ Partial Friend Class frmPostConfig
 		Machine = Machine & ":ATTRDEFAULT=" & Me.txtMachineName.Text & ControlChars.CrLf
 		Machine = Machine & ":CODETYPE=FORMAT" & ControlChars.CrLf
 		Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & ControlChars.CrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & ControlChars.CrLf
-		Machine = Machine & ":LEFT_PLACES=0" & ControlChars.CrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & ControlChars.CrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & ControlChars.CrLf
-		Machine = Machine & ":ATTRUSED=1" & ControlChars.CrLf
-		Machine = Machine & ":ATTREND" & ControlChars.CrLf
-		Machine = Machine & "*-----------------------------------" & ControlChars.CrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & ControlChars.CrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & ControlChars.CrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & ControlChars.CrLf
-		Machine = Machine & ":ATTRSEL=N" & ControlChars.CrLf
-		Machine = Machine & ":ATTRINLEN=60" & ControlChars.CrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & ControlChars.CrLf
-		Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & ControlChars.CrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & ControlChars.CrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & ControlChars.CrLf
 		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & ControlChars.CrLf
 		Machine = Machine & ":LEFT_PLACES=0" & ControlChars.CrLf
 		Machine = Machine & ":RIGHT_PLACES=0" & ControlChars.CrLf

@@ -59,23 +59,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":ATTREND" & vbCrLf
 
             Machine = Machine & "*-----------------------------------" & vbCrLf
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
-
-            Machine = Machine & "*-----------------------------------" & vbCrLf
             ' The two DECIMAL blocks, Z Home and Traverse Rate, have no CODETYPE, WORD_ADDRESS or
             ' UNITFLAG lines, so each is only 9 lines from separator to ATTREND.
             Machine = Machine & ":ATTRNAME=MILL Z HOME" & vbCrLf
@@ -283,23 +266,6 @@ Partial Friend Class frmPostConfig
             Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
             Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
             Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-            Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-            Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-            Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-            Machine = Machine & ":ATTRUSED=1" & vbCrLf
-            Machine = Machine & ":ATTREND" & vbCrLf
-
-            Machine = Machine & "*-----------------------------------" & vbCrLf
-            Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-            Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-            Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-            Machine = Machine & ":ATTRSEL=N" & vbCrLf
-            Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-            Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-            Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-            Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-            Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
             Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
             Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
             Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf

@@ -48,22 +48,6 @@ Partial Class frmPostConfig
 		Machine = Machine & ":ATTRUSED=1" & vbCrLf
 		Machine = Machine & ":ATTREND" & vbCrLf
 		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		Machine = Machine & "*-----------------------------------" & vbCrLf
 		' The Z home and traverse blocks are shorter than the others. They are DECIMAL rather than
 		' CHARACTER and carry no CODETYPE, WORD_ADDRESS, UNITFLAG or ATTRUSED lines.
 		Machine = Machine & ":ATTRNAME=MILL Z HOME" & vbCrLf
@@ -254,22 +238,6 @@ Partial Class frmPostConfig
 		Machine = Machine & ":ATTRDEFAULT=" & txtMachineName.Text & vbCrLf
 		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
 		Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-		Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-		Machine = Machine & ":ATTRUSED=1" & vbCrLf
-		Machine = Machine & ":ATTREND" & vbCrLf
-		Machine = Machine & "*-----------------------------------" & vbCrLf
-		Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-		Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-		Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-		Machine = Machine & ":ATTRSEL=N" & vbCrLf
-		Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-		Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-		Machine = Machine & ":ATTRDEFAULT=" & txtController.Text & vbCrLf
-		Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-		Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
 		Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
 		Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
 		Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf

@@ -48,22 +48,6 @@ Partial Public Class frmPostConfig
       Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
       Machine = Machine & ":ATTRUSED=1" & vbCrLf
       Machine = Machine & ":ATTREND" & vbCrLf
-      Machine = Machine & "*-----------------------------------" & vbCrLf
-      Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-      Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-      Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-      Machine = Machine & ":ATTRSEL=N" & vbCrLf
-      Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-      Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-      Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & vbCrLf
-      Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-      Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
-      Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-      Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-      Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-      Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-      Machine = Machine & ":ATTRUSED=1" & vbCrLf
-      Machine = Machine & ":ATTREND" & vbCrLf
       ' Unlike the blocks before it, the traverse rate block carries only the descriptor lines and
       ' ":ATTREND", with no CODETYPE, WORD_ADDRESS or UNITFLAG entries.
       Machine = Machine & "*-----------------------------------" & vbCrLf
@@ -242,22 +226,6 @@ Partial Public Class frmPostConfig
       Machine = Machine & ":ATTRDEFAULT=" & Me.txtMachineName.Text & vbCrLf
       Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
       Machine = Machine & ":WORD_ADDRESS_BEF=|(|MACHINE=" & vbCrLf
-      Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
-      Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
-      Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
-      Machine = Machine & ":UNITFLAG=NON_CONVERT" & vbCrLf
-      Machine = Machine & ":ATTRUSED=1" & vbCrLf
-      Machine = Machine & ":ATTREND" & vbCrLf
-      Machine = Machine & "*-----------------------------------" & vbCrLf
-      Machine = Machine & ":ATTRNAME=CONTROLLER_TYPE" & vbCrLf
-      Machine = Machine & ":ATTRTYPE=DESCRIPTOR" & vbCrLf
-      Machine = Machine & ":ATTRVTYPE=CHARACTER" & vbCrLf
-      Machine = Machine & ":ATTRSEL=N" & vbCrLf
-      Machine = Machine & ":ATTRINLEN=60" & vbCrLf
-      Machine = Machine & ":ATTRSHORT=Controller Type" & vbCrLf
-      Machine = Machine & ":ATTRDEFAULT=" & Me.txtController.Text & vbCrLf
-      Machine = Machine & ":CODETYPE=FORMAT" & vbCrLf
-      Machine = Machine & ":WORD_ADDRESS_BEF=|(|CONTROLLER=" & vbCrLf
       Machine = Machine & ":WORD_ADDRESS_AFT=|)" & vbCrLf
       Machine = Machine & ":LEFT_PLACES=0" & vbCrLf
       Machine = Machine & ":RIGHT_PLACES=0" & vbCrLf
