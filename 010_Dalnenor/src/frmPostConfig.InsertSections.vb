@@ -145,7 +145,7 @@ NextSection8:
             Check = 1
             Section = LineInput(1)
             ' A ":SECTION" header is kept as a miscellaneous section when it is not in the known
-            ' ranges 0-99, 122-146, 147-175 or 176-192, and not in IgnoredSections(0) to (21). A
+            ' ranges 0-99, 122-146, 147-175 or 176-192, and not in IgnoredSections(0) to (23). A
             ' new known range read as a block must be added here too, or it is also saved here.
             If Strings.Left(Section, 8) = ":SECTION" Then
                 For j = 0 To 99
@@ -179,7 +179,7 @@ NextSection8:
                     Next j
                 End If
                 If Check = 1 Then
-                    For x = 0 To 21
+                    For x = 0 To 23
                         If Section = IgnoredSections(x) Then
                             IgnoreStuff = 1
                             Exit For

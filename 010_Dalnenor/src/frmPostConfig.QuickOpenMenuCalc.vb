@@ -471,7 +471,7 @@ OuchFile:
 	End Sub
 	
 	Sub Ignored_Sections()
-		' IgnoredSections is declared without bounds, so it must be sized to hold index 21 before
+		' IgnoredSections is declared without bounds, so it must be sized to hold index 23 before
 		' this runs.
 		IgnoredSections(0) = ":SECTION=OUTPUT_OPER_COMMENT"
 		IgnoredSections(1) = ":SECTION=SETUP_SHEET_MILL"
@@ -489,8 +489,8 @@ OuchFile:
 		IgnoredSections(13) = ":SECTION=CALC_INIT_MCODES"
 		IgnoredSections(14) = ":SECTION=END_SUB"
 		IgnoredSections(15) = ":SECTION=BOLT_HOLE_PATTERN"
-		IgnoredSections(16) = ":SECTION=FASTLINE"
-		IgnoredSections(17) = ":SECTION=DEBUG"
+		IgnoredSections(22) = ":SECTION=FASTLINE"
+		IgnoredSections(23) = ":SECTION=DEBUG"
 		IgnoredSections(16) = ":SECTION=OUTPUT_COOLANT"
 		IgnoredSections(17) = ":SECTION=CHANGE_MILL_SPEED"
 		IgnoredSections(18) = ":SECTION=OUTPUT_DWELL"

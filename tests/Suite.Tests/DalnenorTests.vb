@@ -258,21 +258,23 @@ Public Class DalnenorTests
         Shut(f)
     End Sub
 
-    ''' <summary>A post whose last section, the high speed pecking cycle, runs to the end of the file:
-    ''' it is read into its own slot with its code, and a save writes it once, not also as a commented header.</summary>
-    <Fact>
-    Public Sub HighSpeedPeckingSectionEndingTheFileIsReadAndSavedOnce()
+    ''' <summary>A post whose last section runs to the end of the file: it is read into its own slot
+    ''' with its code, and a save writes it once, not also as a commented header or an extra section.</summary>
+    <Theory>
+    <InlineData("HIGH_SPEED_PECKING_CYCLE", "G83 Q1")>
+    <InlineData("FASTLINE", "G01 X1")>
+    Public Sub SectionEndingTheFileIsReadAndSavedOnce(name As String, code As String)
         File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=HIGH_SPEED_PECKING_CYCLE" & vbCrLf & "G83 Q1" & vbCrLf)
+            "*" & vbCrLf & ":SECTION=" & name & vbCrLf & code & vbCrLf)
         File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
         Dim f = Start("post.src")
         Using w As New DialogWatcher("OK")
             f.SaveFile()
         End Using
         Dim lines = File.ReadAllText(Path.Combine(dir, "post.src")).Split({vbCrLf}, StringSplitOptions.None)
-        Assert.Equal(1, lines.Count(Function(l) l = ":SECTION=HIGH_SPEED_PECKING_CYCLE"))
-        Assert.Equal("G83 Q1", lines(Array.IndexOf(lines, ":SECTION=HIGH_SPEED_PECKING_CYCLE") + 1))
-        Assert.DoesNotContain("*:SECTION=HIGH_SPEED_PECKING_CYCLE", lines)
+        Assert.Equal(1, lines.Count(Function(l) l = ":SECTION=" & name))
+        Assert.Equal(code, lines(Array.IndexOf(lines, ":SECTION=" & name) + 1))
+        Assert.DoesNotContain("*:SECTION=" & name, lines)
         Shut(f)
     End Sub
 
