@@ -486,10 +486,9 @@ MPSError:
 		Dim Success As Integer
 
 		On Error GoTo MPSError
-        ' The command line is the reader path, a space, then the document path. Note that the
-        ' shared MPSHelpPath itself is reassigned here.
-        MPSHelpPath = AdobePath & " " & MPSHelpPath
-		Success = Shell(MPSHelpPath, "1", False)
+        ' The command line is the reader path, a space, then the document path.
+        Dim HelpCommand As String = AdobePath & " " & MPSHelpPath
+		Success = Shell(HelpCommand, "1", False)
 
 		Exit Sub
 MPSError: 

@@ -99,10 +99,9 @@ ErrSub:
             X = Shell(MPSEditorPath, AppWinStyle.NormalFocus)
         End If
         If Index = 2 Then 'Help
-            ' Builds a command line of the reader path followed by the help file, and stores it
-            ' back into MPSHelpPath.
-            MPSHelpPath = AdobePath & " " & MPSHelpPath
-            X = Shell(MPSHelpPath, AppWinStyle.NormalFocus)
+            ' Builds a command line of the reader path followed by the help file.
+            Dim HelpCommand As String = AdobePath & " " & MPSHelpPath
+            X = Shell(HelpCommand, AppWinStyle.NormalFocus)
         End If
         Exit Sub
 
