@@ -22,7 +22,7 @@ Public Class frmCompiler
     ''' Compile_Post takes no arguments. CompileSource writes loadfile.spc and sets the working
     ''' directory before calling it.
     ''' </summary>
-    Public Declare Function Compile_Post Lib "loadfdll.dll" () As Boolean
+    Public Declare Function Compile_Post Lib "loadfdll.dll" () As Integer
     Public Declare Function GetWindowsDirectory Lib "kernel32" Alias _
         "GetWindowsDirectoryA" (ByVal lpBuffer As String, _
         ByVal nSize As Integer) As Integer

@@ -5,7 +5,8 @@
  * This reads the source named on the first line, checks that it exists and holds a ":SYSTEM=" line,
  * checks that the master.atr named on the second line exists, and writes loadfile.err: one line
  * when all is well, one more line for each problem. The other lines, the licence among them, are
- * left as they are and not checked. Returns TRUE. */
+ * left as they are and not checked. Returns 0 once loadfile.err is written, 1 when it cannot run:
+ * loadfile.err cannot be written or loadfile.spc cannot be read. */
 #include <ctype.h>
 #include <dirent.h>
 #include <stdio.h>
@@ -69,5 +70,5 @@ int Compile_Post(void)
     if (src == NULL) fprintf(err, "Master.atr not found - %s\n", atr);
     else fclose(src);
     fclose(err);
-    return 1;
+    return 0;
 }

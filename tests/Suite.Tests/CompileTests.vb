@@ -79,6 +79,14 @@ Public Class CompileTests
         Assert.Equal({"Post compile of ../SRC/MILL.SRC", "Master.atr not found - ../MASTER.ATR"}, File.ReadAllLines(Path.Combine(app, "loadfile.err")))
     End Sub
 
+    ''' <summary>A compiler that cannot write loadfile.err reports failure: the code's own Compile Error.</summary>
+    <Fact>
+    Public Sub ReportsACompilerThatCouldNotRun()
+        Directory.CreateDirectory(Path.Combine(app, "loadfile.err"))
+
+        Assert.Equal("Error: Compile Error", Run("OK", Args("MILL.SRC")))
+    End Sub
+
     <Theory>
     <InlineData("", "Error: No Source path entered - Program will now exit!")>
     <InlineData("MILL.TXT", "compile: No SRC file was entered in your batch file")>
