@@ -360,20 +360,12 @@ Public Class DalnenorTests
     <Fact>
     Public Sub HelpOpensTheReaderWithTheHelpFileEachTime()
         Dim f = Open("*FADALM")
-        Dim reader = Path.Combine(dir, "reader.sh")
-        File.WriteAllText(reader, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & Path.Combine(dir, "calls.txt") & vbLf)
-        Process.Start("chmod", "+x " & reader).WaitForExit()
-        Dalnenor.Module1.AdobePath = reader
+        Dalnenor.Module1.AdobePath = RecordingReader(dir)
         Dalnenor.Module1.MPSHelpPath = "help.pdf"
         f.mnuMPSEditor(2).Enabled = True
         f.mnuMPSEditor(2).PerformClick()
         f.mnuMPSEditor(2).PerformClick()
-        Dim calls = Path.Combine(dir, "calls.txt")
-        Dim waited = Stopwatch.StartNew()
-        Do Until (File.Exists(calls) AndAlso File.ReadAllLines(calls).Length = 2) OrElse waited.ElapsedMilliseconds > 10000
-            Threading.Thread.Sleep(100)
-        Loop
-        Assert.Equal({"help.pdf", "help.pdf"}, File.ReadAllLines(calls))
+        Assert.Equal({"help.pdf", "help.pdf"}, RecordedCalls(dir, 2))
         Shut(f)
     End Sub
 End Class

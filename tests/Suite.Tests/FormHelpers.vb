@@ -44,6 +44,25 @@ Module FormHelpers
         End Using
     End Function
 
+    ''' <summary>Writes folder\reader.sh, a script that appends its arguments as a line to
+    ''' folder\calls.txt, and returns its path.</summary>
+    Function RecordingReader(folder As String) As String
+        Dim reader = IO.Path.Combine(folder, "reader.sh")
+        IO.File.WriteAllText(reader, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & IO.Path.Combine(folder, "calls.txt") & vbLf)
+        Process.Start("chmod", "+x " & reader).WaitForExit()
+        Return reader
+    End Function
+
+    ''' <summary>Waits up to 10 s for folder\calls.txt to hold count lines and returns its lines.</summary>
+    Function RecordedCalls(folder As String, count As Integer) As String()
+        Dim calls = IO.Path.Combine(folder, "calls.txt")
+        Dim waited = Stopwatch.StartNew()
+        Do Until (IO.File.Exists(calls) AndAlso IO.File.ReadAllLines(calls).Length = count) OrElse waited.ElapsedMilliseconds > 10000
+            Threading.Thread.Sleep(100)
+        Loop
+        Return IO.File.ReadAllLines(calls)
+    End Function
+
     Function Descendants(c As Control) As List(Of Control)
         Dim l As New List(Of Control)
         For Each k As Control In c.Controls

@@ -246,21 +246,14 @@ Public Class LauncherTests
     ''' <summary>Multaxis Simulator Help opens the reader with the help file each time it is clicked.</summary>
     <Fact>
     Public Sub HelpOpensTheReaderWithTheHelpFileEachTime()
-        Dim reader = Path.Combine(Temp, "reader.sh")
-        File.WriteAllText(reader, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & Path.Combine(Temp, "calls.txt") & vbLf)
-        Process.Start("chmod", "+x " & reader).WaitForExit()
-        Module1.AdobePath = reader
+        Module1.AdobePath = RecordingReader(Temp)
         Module1.MPSHelpPath = "help.pdf"
         Machine.mnuMPSHelp.Enabled = True
         Machine.mnuMPSHelp.PerformClick()
         Machine.mnuMPSHelp.PerformClick()
-        Dim calls = Path.Combine(Temp, "calls.txt")
-        Dim waited = Stopwatch.StartNew()
-        Do Until (File.Exists(calls) AndAlso File.ReadAllLines(calls).Length = 2) OrElse waited.ElapsedMilliseconds > 10000
-            Threading.Thread.Sleep(100)
-        Loop
+        Dim calls = RecordedCalls(Temp, 2)
         Module1.AdobePath = ""
         Module1.MPSHelpPath = ""
-        Assert.Equal({"help.pdf", "help.pdf"}, File.ReadAllLines(calls))
+        Assert.Equal({"help.pdf", "help.pdf"}, calls)
     End Sub
 End Class
