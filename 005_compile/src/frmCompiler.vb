@@ -487,7 +487,7 @@ BadCompile:
                 PathLib = RightHold & RightString
             Else
                 CommandPath = BadBegin & DirPath & RightString
-                PathLib = RightString
+                PathLib = DirPath & RightString
                 If Mid$(PathLib, 2, 1) <> ":" Then
                     PathLib = "?"
                 End If

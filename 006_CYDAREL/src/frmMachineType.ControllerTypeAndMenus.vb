@@ -373,8 +373,10 @@ MPSError:
         Dim SuccessInt As Integer
 
 
-        ' On entry control jumps straight to MenuEntry, so the menu caption is taken as the path;
-        ' the dialog block above runs only through the GoTo after the "Universal" header check.
+        ' On entry the menu caption is taken as the path and control jumps straight to MenuEntry;
+        ' the dialog block below runs only through the GoTo after the "Universal" header check,
+        ' and the file chosen there is checked in its place.
+        Dialogpath = mnuFileArray(Index).Text
         GoTo MenuEntry
 
 GetFile:
@@ -386,7 +388,7 @@ GetFile:
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Dialogpath = dlgOpenOpen.FileName
 
-MenuEntry: Dialogpath = mnuFileArray(Index).Text
+MenuEntry:
 
         If Dir(Dialogpath) = "" Then
             ' Dir returns an empty string when the file does not exist, which covers recent-file

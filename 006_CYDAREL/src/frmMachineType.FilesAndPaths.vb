@@ -377,7 +377,9 @@ HandlerError:
         End If
         GenCount = i
         Counter2 = Len(Path)
-        NewLeftPath = Strings.Left(Path, Counter2 - GenCount)
+        ' The loop stops one pass after TempVar has reached the backslash, so the folder with its
+        ' backslash is one character longer than Counter2 - GenCount.
+        NewLeftPath = Strings.Left(Path, Counter2 - GenCount + 1)
         SourcePath = NewLeftPath
         GenName = UCase(TempVar)
         Counter2 = Len(CommandPath)
@@ -402,7 +404,7 @@ HandlerError:
             TempPath = FinalPath & RestOfPath
         Else
             CommandPath = DriveLetter & NewLeftPath & RestOfPath
-            TempPath = RestOfPath
+            TempPath = NewLeftPath & RestOfPath
             If Mid(TempPath, 2, 1) <> ":" Then
                 TempPath = "?"
             End If

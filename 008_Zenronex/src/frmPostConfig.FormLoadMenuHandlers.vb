@@ -143,7 +143,7 @@ L0:
 
     End Sub
 
-    Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPostConfig_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Answer As Short
         Dim Shell As Integer
         ' The style adds up to 2 + 1 + 48 = 51, which is Yes/No/Cancel (3) with an exclamation
@@ -151,8 +151,9 @@ L0:
         Answer = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "")
         If Answer = MsgBoxResult.Yes Then SaveFile()
         If Answer = MsgBoxResult.No Then GoTo L0
-        ' Only Cancel skips the relaunch. Yes saves first, and No goes straight to L0.
-        If Answer = MsgBoxResult.Cancel Then Exit Sub
+        ' Cancel keeps the form open and skips the relaunch. Yes saves first, and No goes straight
+        ' to L0.
+        If Answer = MsgBoxResult.Cancel Then eventArgs.Cancel = True : Exit Sub
 L0:
         Direct = My.Application.Info.DirectoryPath
         ' Keeps only the drive part of the application folder, for example "C:".

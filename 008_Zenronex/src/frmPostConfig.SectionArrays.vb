@@ -378,11 +378,11 @@ Partial Friend Class frmPostConfig
         NoCodeSectionName(107) = "*" & vbCrLf & "*:SECTION=CHANGE_SPEED" & vbCrLf
         NoCodeSectionName(108) = "*" & vbCrLf & "*:SECTION=SHIFT_OFFSET_PRIMARY" & vbCrLf
         NoCodeSectionName(109) = "*" & vbCrLf & "*:SECTION=SHIFT_OFFSET_SECONDARY" & vbCrLf
-        NoCodeSectionName(110) = "*" & vbCrLf & ":SECTION=LINE_MOVE_LATHE_BAXIS" & vbCrLf
-        NoCodeSectionName(111) = "*" & vbCrLf & ":SECTION=LINE_LEADIN_MOVE_LATHE_BAXIS" & vbCrLf
-        NoCodeSectionName(112) = "*" & vbCrLf & ":SECTION=LINE_LEADOUT_MOVE_LATHE_BAXIS" & vbCrLf
-        NoCodeSectionName(113) = "*" & vbCrLf & ":SECTION=ARC_MOVE_LATHE_BAXIS" & vbCrLf
-        NoCodeSectionName(114) = "*" & vbCrLf & ":SECTION=RADIUS_MOVE_LATHE_BAXIS" & vbCrLf
+        NoCodeSectionName(110) = "*" & vbCrLf & "*:SECTION=LINE_MOVE_LATHE_BAXIS" & vbCrLf
+        NoCodeSectionName(111) = "*" & vbCrLf & "*:SECTION=LINE_LEADIN_MOVE_LATHE_BAXIS" & vbCrLf
+        NoCodeSectionName(112) = "*" & vbCrLf & "*:SECTION=LINE_LEADOUT_MOVE_LATHE_BAXIS" & vbCrLf
+        NoCodeSectionName(113) = "*" & vbCrLf & "*:SECTION=ARC_MOVE_LATHE_BAXIS" & vbCrLf
+        NoCodeSectionName(114) = "*" & vbCrLf & "*:SECTION=RADIUS_MOVE_LATHE_BAXIS" & vbCrLf
     End Sub
 
 #End Region

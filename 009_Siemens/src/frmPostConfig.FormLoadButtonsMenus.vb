@@ -342,12 +342,12 @@ UnivINI:
     ''' Yes saves first; Yes and No both start post.exe and end the process. End stops the program
     ''' immediately without raising any further form events.
     ''' </summary>
-    Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPostConfig_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Save As Short
         Save = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, "SAVE")
         If Save = vbYes Then SaveFile() : GoTo skipper
         If Save = vbNo Then GoTo skipper
-        If Save = vbCancel Then Exit Sub
+        If Save = vbCancel Then eventArgs.Cancel = True : Exit Sub
 skipper:
         Direct = My.Application.Info.DirectoryPath
         ' Keeps only the first two characters of the program folder, for example "C:".

@@ -55,12 +55,13 @@ Partial Friend Class frmCAMWorksMultiAxis
         Call Me.Hide()
     End Sub
     
-	Private Sub frmCAMWorksMultiAxis_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+	Private Sub frmCAMWorksMultiAxis_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.VisibleChanged
 		Dim i As Integer
         Dim Item_VB As String
 		Dim n, j As Short
-		' This runs on every activation, so the controls are refilled from the stored values or
-		' the defaults each time the form regains focus.
+		' This runs each time the form is shown, so the controls are refilled from the stored values
+		' or the defaults then, and not when the form only regains focus.
+		If Not Me.Visible Then Exit Sub
 		Call Load_Language()
         'Tools, Options, Post Parameters had been used to modify the .  Get CAMWorks defaults from TEMPLATE.TBL
         If Template = "TEMPLATE" Then
@@ -95,7 +96,7 @@ Partial Friend Class frmCAMWorksMultiAxis
             txtSecondMin.Text = "-10000.000000"
             txtSecondMax.Text = "10000.000000"
 
-            ' The list is cleared before reloading so repeated activations do not duplicate
+            ' The list is cleared before reloading so repeated showings do not duplicate
             ' entries.
             cboMachSim.Items.Clear()
             MachineSimulator = "TableTable"
@@ -168,7 +169,7 @@ Partial Friend Class frmCAMWorksMultiAxis
                 End If
             Next i
 		ElseIf KinFile = 1 Then
-            ' All buttons are cleared first so a choice left from an earlier activation cannot
+            ' All buttons are cleared first so a choice left from an earlier showing cannot
             ' survive when the stored type matches none of them.
             optFiveAxisType(1).Checked = False
             optFiveAxisType(2).Checked = False

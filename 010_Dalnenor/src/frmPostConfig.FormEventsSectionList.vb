@@ -184,18 +184,18 @@ Defaults:
         SSTab1.Refresh()
     End Sub
 
-    Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPostConfig_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim YesOrNo As Short
 
-        ' FormClosed fires after the form has already closed, so Cancel cannot keep it open. It
-        ' only skips relaunching post.exe and ending the process below. Yes saves before the
-        ' relaunch, and No relaunches without saving.
+        ' Cancel keeps the form open and skips relaunching post.exe and ending the process below.
+        ' Yes saves before the relaunch, and No relaunches without saving.
         YesOrNo = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "")
         Select Case YesOrNo
             Case MsgBoxResult.Yes
                 SaveFile()
             Case MsgBoxResult.No
             Case MsgBoxResult.Cancel
+                eventArgs.Cancel = True
                 Exit Sub
         End Select
         Direct = My.Application.Info.DirectoryPath

@@ -188,7 +188,7 @@ Partial Class frmPostConfig
             If chkCoolantGunDrilling.CheckState Then If chkGunCoolant.CheckState Then DrillOper(265) = ":OPERLIST=coolant" & vbCrLf
             If chkGunXToolChangePos.CheckState Then DrillOper(266) = ":OPERLIST=x tool change" & vbCrLf
             If chkGunYToolChangePos.CheckState Then DrillOper(267) = ":OPERLIST=y tool change" & vbCrLf
-            If FineBore <> "" Then DrillOper(267) = DrillOper(267) & FineBore
+            If GunDrill <> "" Then DrillOper(267) = DrillOper(267) & GunDrill
             DrillOper(268) = ":OPEREND" & vbCrLf
         End If
         ' This block has no OPERSUB line and takes its abs inc, work coord and coolant choices

@@ -194,10 +194,9 @@ Partial Public Class frmPostConfig
 
     End Sub
 
-    Private Sub frmPostConfig_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmPostConfig_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' This runs after the form has already closed. Exit Sub on Cancel only returns from the
-        ' handler; the form does not reappear.
+        ' This runs before the form closes, so Cancel keeps it open.
         Dim r As Short = MsgBox(Msg34 & " ( " & Me.Text & " )", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "")
         If r = MsgBoxResult.Yes Then
             Module1.Control = Me.Text
@@ -229,7 +228,7 @@ Partial Public Class frmPostConfig
             End If
             End
         End If
-        If r = MsgBoxResult.Cancel Then Exit Sub
+        If r = MsgBoxResult.Cancel Then eventArgs.Cancel = True : Exit Sub
 
     End Sub
 
