@@ -384,6 +384,7 @@ GetFile:
         dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath & "\LatheSourceTemplates\"
         dlgOpenOpen.FilterIndex = 1
+        dlgOpenOpen.FileName = ""
         dlgOpenOpen.ShowDialog()
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Dialogpath = dlgOpenOpen.FileName
