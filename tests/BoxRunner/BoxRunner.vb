@@ -2,6 +2,9 @@
 ''' BOXRUNNER_PROGRAM=X.exe BOXRUNNER_ANSWERS=Yes,OK mono BoxRunner.exe ARGS: starts X.exe's own
 ''' entry point here with ARGS as the command line (element 0 is this runner, beside X.exe), answers
 ''' each message box with the next answer and prints it as one line "title: text".
+''' BOXRUNNER_CLICK=text clicks the menu item of that text once a form shows it. BOXRUNNER_FILE=path
+''' is typed into the first file dialog and accepted; a file dialog shown after that is printed as
+''' "title: shown again" and ends the run.
 ''' </summary>
 Module BoxRunner
     <STAThread>
@@ -13,7 +16,44 @@ Module BoxRunner
                                 Console.WriteLine(m.Replace(vbCrLf, " ").Replace(vbLf, " "))
                                 Console.Out.Flush()
                             End Sub
+        Dim file = Environment.GetEnvironmentVariable("BOXRUNNER_FILE")
+        Dim answered = False
+        Dim again = Sub(f As Form)
+                        Console.WriteLine(f.Text & ": shown again")
+                        Console.Out.Flush()
+                        Environment.Exit(1)
+                    End Sub
+        If file IsNot Nothing Then
+            ' Mono shows the same dialog form again, which the watcher has then seen.
+            watcher.OnForm = Sub(f)
+                                 If answered Then again(f)
+                                 answered = True
+                                 AddHandler f.VisibleChanged, Sub() If f.Visible Then again(f)
+                                 Dim all = Descendants(f)
+                                 all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                 all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                             End Sub
+        End If
+        Dim click = Environment.GetEnvironmentVariable("BOXRUNNER_CLICK")
+        If click IsNot Nothing Then
+            Dim clicker As New Timer With {.Interval = 50}
+            AddHandler clicker.Tick, Sub()
+                                         Dim item = Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) f.Controls.OfType(Of MenuStrip)()).SelectMany(Function(m) MenuItems(m.Items)).FirstOrDefault(Function(i) i.Text = click)
+                                         If item Is Nothing Then Return
+                                         clicker.Stop()
+                                         item.PerformClick()
+                                     End Sub
+            clicker.Start()
+        End If
         Dim entry = program.EntryPoint
         entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {Environment.GetCommandLineArgs().Skip(1).ToArray()}))
     End Sub
+
+    Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
+    End Function
+
+    Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Descendants(k)))
+    End Function
 End Module

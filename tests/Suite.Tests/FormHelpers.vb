@@ -17,9 +17,10 @@ Module FormHelpers
     ''' <summary>
     ''' Starts program out of process through BoxRunner in the fresh folder app, with postinfo naming
     ''' source, and returns the message boxes it answered. The folder's target exe is a script that
-    ''' records it was started (app\started).
+    ''' records it was started (app\started). click and file, if given, are BoxRunner's menu item to
+    ''' click and file to give the file dialog.
     ''' </summary>
-    Function HandOff(app As String, program As String, target As String, source As String) As String
+    Function HandOff(app As String, program As String, target As String, source As String, Optional click As String = Nothing, Optional file As String = Nothing) As String
         IO.Directory.CreateDirectory(app)
         For Each f In {program, "Microsoft.VisualBasic.Compatibility.dll", "BoxRunner.exe"}
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, f), IO.Path.Combine(app, f))
@@ -32,6 +33,8 @@ Module FormHelpers
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = app}
         psi.EnvironmentVariables("BOXRUNNER_PROGRAM") = program
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        If click IsNot Nothing Then psi.EnvironmentVariables("BOXRUNNER_CLICK") = click
+        If file IsNot Nothing Then psi.EnvironmentVariables("BOXRUNNER_FILE") = file
         Using p = Process.Start(psi)
             Dim ended = p.WaitForExit(60000)
             If Not ended Then p.Kill()

@@ -5,7 +5,7 @@ Imports CYDAREL
 ''' The launcher's (post.exe) jobs through frmPostGenerater and frmMachineType as post.exe joins
 ''' them. The launcher reads and writes univ.ini beside its assembly (My.Application.Info), so each
 ''' test writes a fresh one there and removes it again; the test's own files go in a temp folder.
-''' The paths that start a configurator end the program (End), so they are run under Xvfb, not here.
+''' The paths that start a configurator end the program (End), so they are run out of process (HandOff).
 ''' </summary>
 Public Class LauncherTests
     Implements IDisposable
@@ -122,6 +122,23 @@ Public Class LauncherTests
             Machine.mnuFileArray(0).PerformClick()
             Assert.Equal("Editor: File Error", w.Last)
         End Using
+    End Sub
+
+    ''' <summary>A recent-file entry naming a Universal source shows the message once and then the
+    ''' dialog; the source picked there is handed to its controller's exe through postinfo (run out of
+    ''' process, as the hand-off ends the program).</summary>
+    <Fact>
+    Public Sub RecentFile_AUniversalSource_HandsOnTheSourcePickedInTheDialog()
+        Dim universal = Src("universal.src", "*     Universal Post")
+        Dim siemens = Src("siemens.src", "*SIEMENST")
+        Dim entry = Replace(universal, "/", "\") ' as Open lists it in univ.ini
+        Dim app = Path.Combine(Temp, "app")
+        Directory.CreateDirectory(app)
+        File.WriteAllLines(Path.Combine(app, "univ.ini"), Univ.Take(14).Concat({entry, "File", "File", "File"}))
+
+        Assert.Equal("Error: " & Machine.Msg2, HandOff(app, "post.exe", "SIEMENST.exe", universal, entry, siemens))
+        Assert.Equal({"NO_TEMPLATE", Replace(siemens, "/", "\"), "\t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
+        Assert.True(File.Exists(Path.Combine(app, "started")))
     End Sub
 
     <Fact>
