@@ -49,6 +49,20 @@ Public Class ZenronexTests
         Shut(f)
     End Sub
 
+    ''' <summary>Closing the form (as the title-bar X does) asks to save; Cancel keeps it open.</summary>
+    <Fact>
+    Public Sub CloseAnsweredCancelKeepsTheFormOpen()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        Using w As New DialogWatcher("Cancel")
+            f.Close()
+            Application.DoEvents()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.True(f.Visible AndAlso Not f.IsDisposed)
+        Shut(f)
+    End Sub
+
     ''' <summary>Save on a template asks for a name (SaveFileAs): the copy and its .LIB are written,
     ''' the copy names its own library, and it reopens with that library.</summary>
     <Fact>
@@ -165,8 +179,11 @@ Public Class ZenronexTests
         Shut(f)
     End Sub
 
+    ''' <summary>The template's five B-axis sections have no code: each Save writes them starred,
+    ''' like every no-code section, with no active empty header and no None line, and three saves
+    ''' keep the length.</summary>
     <Fact>
-    Public Sub ThreeSavesKeepTheLengthAndWriteNoNone()
+    Public Sub ThreeSavesKeepTheLengthAndStarTheNoCodeSections()
         CopyTemplate("post")
         Dim lengths As New List(Of Long)
         For i = 1 To 3
@@ -176,7 +193,12 @@ Public Class ZenronexTests
             lengths.Add(New FileInfo(Path.Combine(dir, "post.src")).Length)
         Next
         Assert.Equal({lengths(0), lengths(0), lengths(0)}, lengths)
-        Assert.DoesNotContain(Lines("post.src"), Function(l) l.StartsWith("None"))
+        Dim l = Lines("post.src")
+        Assert.DoesNotContain(l, Function(x) x.StartsWith("None"))
+        For Each s In {"LINE_MOVE", "LINE_LEADIN_MOVE", "LINE_LEADOUT_MOVE", "ARC_MOVE", "RADIUS_MOVE"}
+            Assert.Contains("*:SECTION=" & s & "_LATHE_BAXIS", l)
+            Assert.DoesNotContain(":SECTION=" & s & "_LATHE_BAXIS", l)
+        Next
     End Sub
 
     ''' <summary>Each lathe operation keeps its own extra lines: Save writes the cutoff section's
