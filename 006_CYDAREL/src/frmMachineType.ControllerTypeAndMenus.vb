@@ -384,8 +384,8 @@ GetFile:
         dlgOpenOpen.Filter = "Source Files (*.SRC)|*.SRC"
         dlgOpenOpen.InitialDirectory = My.Application.Info.DirectoryPath & "\LatheSourceTemplates\"
         dlgOpenOpen.FilterIndex = 1
-        dlgOpenOpen.FileName = ""
-        dlgOpenOpen.ShowDialog()
+        ' Cancel ends the open; otherwise the file chosen replaces the refused one.
+        If dlgOpenOpen.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then GoTo NoFile
         dlgOpenOpen.FileName = Replace(dlgOpenOpen.FileName, "/", "\")
         Dialogpath = dlgOpenOpen.FileName
 

@@ -2,8 +2,9 @@
 ''' BOXRUNNER_PROGRAM=X.exe BOXRUNNER_ANSWERS=Yes,OK mono BoxRunner.exe ARGS: starts X.exe's own
 ''' entry point here with ARGS as the command line (element 0 is this runner, beside X.exe), answers
 ''' each message box with the next answer and prints it as one line "title: text".
-''' BOXRUNNER_CLICK=text clicks the menu item of that text once a form shows it. BOXRUNNER_FILE=path
-''' is typed into the first file dialog and accepted; a file dialog shown after that is printed as
+''' BOXRUNNER_CLICK=text clicks the menu item of that text once a form shows it, and ends the run
+''' when its handler returns. BOXRUNNER_FILE=path is typed into the first file dialog and accepted
+''' (BOXRUNNER_FILE=Cancel cancels it); a file dialog shown after that is printed as
 ''' "title: shown again" and ends the run.
 ''' </summary>
 Module BoxRunner
@@ -30,8 +31,8 @@ Module BoxRunner
                                  answered = True
                                  AddHandler f.VisibleChanged, Sub() If f.Visible Then again(f)
                                  Dim all = Descendants(f)
-                                 all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                 all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                 If file <> "Cancel" Then all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                 all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = If(file = "Cancel", "Cancel", "Open")).PerformClick()
                              End Sub
         End If
         Dim click = Environment.GetEnvironmentVariable("BOXRUNNER_CLICK")
@@ -42,6 +43,7 @@ Module BoxRunner
                                          If item Is Nothing Then Return
                                          clicker.Stop()
                                          item.PerformClick()
+                                         Environment.Exit(0)
                                      End Sub
             clicker.Start()
         End If

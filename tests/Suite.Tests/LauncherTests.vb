@@ -125,10 +125,12 @@ Public Class LauncherTests
     End Sub
 
     ''' <summary>A recent-file entry naming a Universal source shows the message once and then the
-    ''' dialog; the source picked there is handed to its controller's exe through postinfo (run out of
-    ''' process, as the hand-off ends the program).</summary>
-    <Fact>
-    Public Sub RecentFile_AUniversalSource_HandsOnTheSourcePickedInTheDialog()
+    ''' dialog; the source picked there is handed to its controller's exe through postinfo, and Cancel
+    ''' there ends the open (run out of process, as the hand-off ends the program).</summary>
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub RecentFile_AUniversalSource_HandsOnTheSourcePickedInTheDialog(pick As Boolean)
         Dim universal = Src("universal.src", "*     Universal Post")
         Dim siemens = Src("siemens.src", "*SIEMENST")
         Dim entry = Replace(universal, "/", "\") ' as Open lists it in univ.ini
@@ -136,9 +138,9 @@ Public Class LauncherTests
         Directory.CreateDirectory(app)
         File.WriteAllLines(Path.Combine(app, "univ.ini"), Univ.Take(14).Concat({entry, "File", "File", "File"}))
 
-        Assert.Equal("Error: " & Machine.Msg2, HandOff(app, "post.exe", "SIEMENST.exe", universal, entry, siemens))
-        Assert.Equal({"NO_TEMPLATE", Replace(siemens, "/", "\"), "\t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
-        Assert.True(File.Exists(Path.Combine(app, "started")))
+        Assert.Equal("Error: " & Machine.Msg2, HandOff(app, "post.exe", "SIEMENST.exe", universal, entry, If(pick, siemens, "Cancel")))
+        Assert.Equal(pick, File.Exists(Path.Combine(app, "started")))
+        If pick Then Assert.Equal({"NO_TEMPLATE", Replace(siemens, "/", "\"), "\t"}, File.ReadAllLines(Path.Combine(app, "postinfo")))
     End Sub
 
     <Fact>
