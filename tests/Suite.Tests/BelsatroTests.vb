@@ -27,10 +27,11 @@ Public Class BelsatroTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Closing asks to save; Cancel keeps the program (here the test host) from ending.
+        ' Closing asks to save and Cancel keeps the form open, so the forms are disposed; any
+        ' question still shown is answered Cancel, which keeps the test host from ending.
         Using w As New DialogWatcher("Cancel")
             For Each f In forms
-                f.Close()
+                f.Dispose()
             Next
         End Using
         File.Delete(Path.Combine(appDir, "postinfo"))
@@ -379,5 +380,17 @@ Public Class BelsatroTests
         Pick(f, 15)
         Assert.True(f.cmdG92Mill.Visible)
         Assert.False(f.cmdG50Mill.Visible)
+    End Sub
+
+    ''' <summary>Closing the window (the title-bar X) asks to save; Cancel keeps it open.</summary>
+    <Fact>
+    Public Sub CancelOnTheCloseQuestionKeepsTheFormOpen()
+        Dim f = Open(source)
+        Using w As New DialogWatcher("Cancel")
+            f.Close()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.True(f.Visible)
+        Assert.False(f.IsDisposed)
     End Sub
 End Class

@@ -23,12 +23,13 @@ Public Class SiemensTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Closing asks to save; Cancel keeps the program (here the test host) from ending.
+        ' Closing asks to save and Cancel keeps the form open, so the forms are disposed; any
+        ' question still shown is answered Cancel, which keeps the test host from ending.
         Using w As New DialogWatcher("Cancel")
             For Each f In forms
-                f.Close()
+                f.Dispose()
             Next
-            Global.Siemens.My.MyProject.Forms.MDISiemens.Close()
+            Global.Siemens.My.MyProject.Forms.MDISiemens.Dispose()
         End Using
         File.Delete(Path.Combine(appDir, "postinfo"))
         Directory.Delete(work, True)
@@ -268,5 +269,20 @@ Public Class SiemensTests
         f.optSection(1).Checked = True
         f.lstSectionList.SelectedIndex = 0
         Assert.Equal(":T:<N><M:06><EOL>" & vbCrLf, f.txtWindow.Text)
+    End Sub
+
+    ''' <summary>Closing the window (the title-bar X of MDISiemens, the editor's frame) asks to save;
+    ''' Cancel keeps the editor open.</summary>
+    <Fact>
+    Public Sub CancelOnTheCloseQuestionKeepsTheEditorOpen()
+        Dim f = Open(source)
+        Dim frame = f.MdiParent
+        Using w As New DialogWatcher("Cancel")
+            frame.Close()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.True(frame.Visible)
+        Assert.True(f.Visible)
+        Assert.False(f.IsDisposed)
     End Sub
 End Class
