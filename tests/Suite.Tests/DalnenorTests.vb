@@ -73,6 +73,7 @@ Public Class DalnenorTests
 
     <Fact>
     Public Sub MultiAxisDialogEditsGoIntoTheKinOnSave()
+        Dim machsim = BesideProgram("machsim.ini")
         Dim f = Open("*FADALM", Kin)
         f.chk5AxisMultiaxis.Checked = True
         Dim d As New Dalnenor.frmCAMWorksMultiAxis()
@@ -90,6 +91,7 @@ Public Class DalnenorTests
         Assert.Contains("12.500000 * Rotation Axis Base Point X", File.ReadAllText(Path.Combine(dir, "post.kin")))
         Shut(d)
         Shut(f)
+        File.Delete(machsim)
     End Sub
 
     <Fact>
@@ -218,6 +220,22 @@ Public Class DalnenorTests
         Shut(f)
     End Sub
 
+    ''' <summary>With long code gun drilling ticked, the gun drilling block is saved with its own extra lines, not fine boring's.</summary>
+    <Fact>
+    Public Sub GunDrillingBlockIsSavedWithItsOwnExtraLines()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf & ":ALLOW_GUN_DRILLING=TRUE" & vbCrLf &
+            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=FINE_BORING" & vbCrLf & ":OPERLIST=orient angle" & vbCrLf & ":OPEREND" & vbCrLf &
+            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=GUN_DRILLING" & vbCrLf & ":OPERLIST=abs inc" & vbCrLf & ":OPERLIST=peck depth" & vbCrLf & ":OPEREND" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        f.chkGunLongCode.Checked = True
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains(":OPERSUB=GUN_DRILLING" & vbCrLf & ":OPERLIST=abs inc" & vbCrLf & ":OPERLIST=peck depth" & vbCrLf & ":OPEREND" & vbCrLf, File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
     ''' <summary>A source handed on without a .kin gets the defaults and the machsim.ini simulators, which OK keeps.</summary>
     <Fact>
     Public Sub MultiAxisDialogWithoutKinShowsTheDefaults()
@@ -290,6 +308,7 @@ Public Class DalnenorTests
     ''' <summary>A lone minus sign left in a direction or base point box becomes the box's default when focus leaves.</summary>
     <Fact>
     Public Sub MultiAxisBoxLeftWithALoneMinusGetsItsDefault()
+        Dim machsim = BesideProgram("machsim.ini")
         Dim f = Open("*FADALM", Kin)
         Dim d As New Dalnenor.frmCAMWorksMultiAxis()
         d.Show()
@@ -303,6 +322,35 @@ Public Class DalnenorTests
         Assert.Equal("0.000000", d.txtBasePointY.Text)
         Shut(d)
         Shut(f)
+        File.Delete(machsim)
+    End Sub
+
+    ''' <summary>An edit in the multi-axis dialog stays when another window and then the dialog are activated;
+    ''' cancelling and showing it again refills it from the stored values.</summary>
+    <Fact>
+    Public Sub MultiAxisEditStaysWhenTheDialogIsActivatedAgain()
+        Dim machsim = BesideProgram("machsim.ini")
+        Dim f = Open("*FADALM", Kin)
+        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
+        d.Show()
+        Application.DoEvents()
+        d.txtFirstMin.Text = "-30.000000"
+        ' No window manager runs under Xvfb, so the activation messages it would bring are sent
+        ' here: the dialog hands the activation to the main window and gets it back.
+        Dim wndProc = GetType(Form).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim activate = Sub(w As Form, state As Integer) wndProc.Invoke(w, {Message.Create(w.Handle, &H6, New IntPtr(state), IntPtr.Zero)})
+        activate(d, 0)
+        activate(f, 1)
+        activate(f, 0)
+        activate(d, 1)
+        Assert.Equal("-30.000000", d.txtFirstMin.Text)
+        d.cmdCancel.PerformClick()
+        d.Show()
+        Application.DoEvents()
+        Assert.Equal("-90.000000", d.txtFirstMin.Text)
+        Shut(d)
+        Shut(f)
+        File.Delete(machsim)
     End Sub
 
     ''' <summary>A univ.ini of only its first lines is reported once on opening, and a File > Open leaves it as it was.</summary>
@@ -366,6 +414,20 @@ Public Class DalnenorTests
         f.mnuMPSEditor(2).PerformClick()
         f.mnuMPSEditor(2).PerformClick()
         Assert.Equal({"help.pdf", "help.pdf"}, RecordedCalls(dir, 2))
+        Shut(f)
+    End Sub
+
+    ''' <summary>Closing the window and answering Cancel to the save question keeps it open.</summary>
+    <Fact>
+    Public Sub CancelToTheSaveQuestionOnClosingKeepsTheWindowOpen()
+        Dim f = Open("*FADALM")
+        Using w As New DialogWatcher("Cancel")
+            f.Close()
+            Application.DoEvents()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.False(f.IsDisposed)
+        Assert.True(f.Visible)
         Shut(f)
     End Sub
 End Class
