@@ -386,11 +386,6 @@ Public Class BelsatroTests
     <Fact>
     Public Sub CancelOnTheCloseQuestionKeepsTheFormOpen()
         Dim f = Open(source)
-        Using w As New DialogWatcher("Cancel")
-            f.Close()
-            Assert.Single(w.Messages)
-        End Using
-        Assert.True(f.Visible)
-        Assert.False(f.IsDisposed)
+        CloseAnsweringCancel(f, f)
     End Sub
 End Class

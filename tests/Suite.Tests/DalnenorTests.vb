@@ -51,6 +51,20 @@ Public Class DalnenorTests
         Return target
     End Function
 
+    ''' <summary>Opens a *FADALM source with its .kin and the multi-axis dialog (machsim.ini beside the
+    ''' program), hands both to act and closes them.</summary>
+    Private Sub WithMultiAxisDialog(act As Action(Of Dalnenor.frmPostConfig, Dalnenor.frmCAMWorksMultiAxis))
+        Dim machsim = BesideProgram("machsim.ini")
+        Dim f = Open("*FADALM", Kin)
+        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
+        d.Show()
+        Application.DoEvents()
+        act(f, d)
+        Shut(d)
+        Shut(f)
+        File.Delete(machsim)
+    End Sub
+
     <Fact>
     Public Sub StartOpensTheHandedSourceAndItsKin()
         Dim f = Open("*FADALM", Kin)
@@ -73,25 +87,19 @@ Public Class DalnenorTests
 
     <Fact>
     Public Sub MultiAxisDialogEditsGoIntoTheKinOnSave()
-        Dim machsim = BesideProgram("machsim.ini")
-        Dim f = Open("*FADALM", Kin)
-        f.chk5AxisMultiaxis.Checked = True
-        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
-        d.Show()
-        Application.DoEvents()
-        Assert.Equal("-90.000000", d.txtFirstMin.Text)
-        d.txtBasePointX.Text = "12.500000"
-        d.txtSecondMax.Text = "30.000000"
-        d.cmdOK.PerformClick()
-        Assert.Equal("12.500000", Dalnenor.Module1.BasePointX)
-        Assert.Equal("30.000000", Dalnenor.Module1.SecondRotaryMax)
-        Using w As New DialogWatcher("OK")
-            f.SaveFile()
-        End Using
-        Assert.Contains("12.500000 * Rotation Axis Base Point X", File.ReadAllText(Path.Combine(dir, "post.kin")))
-        Shut(d)
-        Shut(f)
-        File.Delete(machsim)
+        WithMultiAxisDialog(Sub(f, d)
+                                f.chk5AxisMultiaxis.Checked = True
+                                Assert.Equal("-90.000000", d.txtFirstMin.Text)
+                                d.txtBasePointX.Text = "12.500000"
+                                d.txtSecondMax.Text = "30.000000"
+                                d.cmdOK.PerformClick()
+                                Assert.Equal("12.500000", Dalnenor.Module1.BasePointX)
+                                Assert.Equal("30.000000", Dalnenor.Module1.SecondRotaryMax)
+                                Using w As New DialogWatcher("OK")
+                                    f.SaveFile()
+                                End Using
+                                Assert.Contains("12.500000 * Rotation Axis Base Point X", File.ReadAllText(Path.Combine(dir, "post.kin")))
+                            End Sub)
     End Sub
 
     <Fact>
@@ -308,49 +316,37 @@ Public Class DalnenorTests
     ''' <summary>A lone minus sign left in a direction or base point box becomes the box's default when focus leaves.</summary>
     <Fact>
     Public Sub MultiAxisBoxLeftWithALoneMinusGetsItsDefault()
-        Dim machsim = BesideProgram("machsim.ini")
-        Dim f = Open("*FADALM", Kin)
-        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
-        d.Show()
-        Application.DoEvents()
-        Dim onLeave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        d.txtZSpindleDirection.Text = "-"
-        onLeave.Invoke(d.txtZSpindleDirection, {EventArgs.Empty})
-        Assert.Equal("1.000000", d.txtZSpindleDirection.Text)
-        d.txtBasePointY.Text = "-"
-        onLeave.Invoke(d.txtBasePointY, {EventArgs.Empty})
-        Assert.Equal("0.000000", d.txtBasePointY.Text)
-        Shut(d)
-        Shut(f)
-        File.Delete(machsim)
+        WithMultiAxisDialog(Sub(f, d)
+                                Dim onLeave = GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                d.txtZSpindleDirection.Text = "-"
+                                onLeave.Invoke(d.txtZSpindleDirection, {EventArgs.Empty})
+                                Assert.Equal("1.000000", d.txtZSpindleDirection.Text)
+                                d.txtBasePointY.Text = "-"
+                                onLeave.Invoke(d.txtBasePointY, {EventArgs.Empty})
+                                Assert.Equal("0.000000", d.txtBasePointY.Text)
+                            End Sub)
     End Sub
 
     ''' <summary>An edit in the multi-axis dialog stays when another window and then the dialog are activated;
     ''' cancelling and showing it again refills it from the stored values.</summary>
     <Fact>
     Public Sub MultiAxisEditStaysWhenTheDialogIsActivatedAgain()
-        Dim machsim = BesideProgram("machsim.ini")
-        Dim f = Open("*FADALM", Kin)
-        Dim d As New Dalnenor.frmCAMWorksMultiAxis()
-        d.Show()
-        Application.DoEvents()
-        d.txtFirstMin.Text = "-30.000000"
-        ' No window manager runs under Xvfb, so the activation messages it would bring are sent
-        ' here: the dialog hands the activation to the main window and gets it back.
-        Dim wndProc = GetType(Form).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim activate = Sub(w As Form, state As Integer) wndProc.Invoke(w, {Message.Create(w.Handle, &H6, New IntPtr(state), IntPtr.Zero)})
-        activate(d, 0)
-        activate(f, 1)
-        activate(f, 0)
-        activate(d, 1)
-        Assert.Equal("-30.000000", d.txtFirstMin.Text)
-        d.cmdCancel.PerformClick()
-        d.Show()
-        Application.DoEvents()
-        Assert.Equal("-90.000000", d.txtFirstMin.Text)
-        Shut(d)
-        Shut(f)
-        File.Delete(machsim)
+        WithMultiAxisDialog(Sub(f, d)
+                                d.txtFirstMin.Text = "-30.000000"
+                                ' No window manager runs under Xvfb, so the activation messages it would bring are sent
+                                ' here: the dialog hands the activation to the main window and gets it back.
+                                Dim wndProc = GetType(Form).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                Dim activate = Sub(w As Form, state As Integer) wndProc.Invoke(w, {Message.Create(w.Handle, &H6, New IntPtr(state), IntPtr.Zero)})
+                                activate(d, 0)
+                                activate(f, 1)
+                                activate(f, 0)
+                                activate(d, 1)
+                                Assert.Equal("-30.000000", d.txtFirstMin.Text)
+                                d.cmdCancel.PerformClick()
+                                d.Show()
+                                Application.DoEvents()
+                                Assert.Equal("-90.000000", d.txtFirstMin.Text)
+                            End Sub)
     End Sub
 
     ''' <summary>A univ.ini of only its first lines is reported once on opening, and a File > Open leaves it as it was.</summary>
@@ -421,13 +417,7 @@ Public Class DalnenorTests
     <Fact>
     Public Sub CancelToTheSaveQuestionOnClosingKeepsTheWindowOpen()
         Dim f = Open("*FADALM")
-        Using w As New DialogWatcher("Cancel")
-            f.Close()
-            Application.DoEvents()
-            Assert.Single(w.Messages)
-        End Using
-        Assert.False(f.IsDisposed)
-        Assert.True(f.Visible)
+        CloseAnsweringCancel(f, f)
         Shut(f)
     End Sub
 End Class

@@ -7,6 +7,17 @@ Module FormHelpers
         End Using
     End Sub
 
+    ''' <summary>Closes closing as its title-bar X does and answers the save question Cancel: the
+    ''' question comes once and editor stays open.</summary>
+    Sub CloseAnsweringCancel(closing As Form, editor As Form)
+        Using w As New DialogWatcher("Cancel")
+            closing.Close()
+            Application.DoEvents()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.True(closing.Visible AndAlso editor.Visible AndAlso Not editor.IsDisposed)
+    End Sub
+
     ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
     Sub Accept(form As Form, file As String)
         Dim all = Descendants(form)

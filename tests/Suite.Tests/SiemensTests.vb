@@ -276,13 +276,6 @@ Public Class SiemensTests
     <Fact>
     Public Sub CancelOnTheCloseQuestionKeepsTheEditorOpen()
         Dim f = Open(source)
-        Dim frame = f.MdiParent
-        Using w As New DialogWatcher("Cancel")
-            frame.Close()
-            Assert.Single(w.Messages)
-        End Using
-        Assert.True(frame.Visible)
-        Assert.True(f.Visible)
-        Assert.False(f.IsDisposed)
+        CloseAnsweringCancel(f.MdiParent, f)
     End Sub
 End Class

@@ -54,12 +54,7 @@ Public Class ZenronexTests
     Public Sub CloseAnsweredCancelKeepsTheFormOpen()
         CopyTemplate("post")
         Dim f = Open("post")
-        Using w As New DialogWatcher("Cancel")
-            f.Close()
-            Application.DoEvents()
-            Assert.Single(w.Messages)
-        End Using
-        Assert.True(f.Visible AndAlso Not f.IsDisposed)
+        CloseAnsweringCancel(f, f)
         Shut(f)
     End Sub
 
