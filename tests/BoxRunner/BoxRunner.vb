@@ -30,9 +30,11 @@ Module BoxRunner
                                  If answered Then again(f)
                                  answered = True
                                  AddHandler f.VisibleChanged, Sub() If f.Visible Then again(f)
-                                 Dim all = Descendants(f)
-                                 If file <> "Cancel" Then all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                 all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = If(file = "Cancel", "Cancel", "Open")).PerformClick()
+                                 If file = "Cancel" Then
+                                     Descendants(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick()
+                                 Else
+                                     Accept(f, file)
+                                 End If
                              End Sub
         End If
         Dim click = Environment.GetEnvironmentVariable("BOXRUNNER_CLICK")
@@ -53,9 +55,5 @@ Module BoxRunner
 
     Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
         Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
-    Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Descendants(k)))
     End Function
 End Module

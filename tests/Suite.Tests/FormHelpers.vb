@@ -18,13 +18,6 @@ Module FormHelpers
         Assert.True(closing.Visible AndAlso editor.Visible AndAlso Not editor.IsDisposed)
     End Sub
 
-    ''' <summary>Fills a file dialog's name box with the given path and accepts it.</summary>
-    Sub Accept(form As Form, file As String)
-        Dim all = Descendants(form)
-        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Starts program out of process through BoxRunner in the fresh folder app, with postinfo naming
     ''' source, and returns the message boxes it answered. The folder's target exe is a script that
@@ -75,14 +68,5 @@ Module FormHelpers
             Threading.Thread.Sleep(100)
         Loop
         Return IO.File.ReadAllLines(calls)
-    End Function
-
-    Function Descendants(c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each k As Control In c.Controls
-            l.Add(k)
-            l.AddRange(Descendants(k))
-        Next
-        Return l
     End Function
 End Module
