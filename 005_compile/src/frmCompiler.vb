@@ -476,12 +476,12 @@ BadCompile:
         RightHold = RightString
         BldSPath = ""
         FoundPosition = InStr(1, RightHold, "\", CompareMethod.Text)
-        ' A path that already has a drive is used as it is. A path containing a backslash gets the
-        ' drive of PostPath in front, so "\LIB\A.INC" becomes "C:\LIB\A.INC".
+        ' A path that already has a drive is used as it is. A path starting with a backslash gets
+        ' the drive of PostPath in front, so "\LIB\A.INC" becomes "C:\LIB\A.INC".
         If Mid$(RightString, 2, 1) = ":" Then
             PathLib = RightString
         Else
-            If FoundPosition > 0 Then
+            If FoundPosition = 1 Then
                 RightHold = Strings.Left(PostPath, 2)
                 CommandPath = BadBegin & RightHold & RightString
                 PathLib = RightHold & RightString

@@ -396,7 +396,7 @@ HandlerError:
             TempPath = RestOfPath
             GoTo LeaveFalseLoop
         End If
-        If BackSlash > 0 Then
+        If BackSlash = 1 Then
             ' A rooted path without a drive takes the source file's drive. Example: Path
             ' "D:\POSTS\X.SRC" with "\LIBS\MILL.LIB" gives "D:\LIBS\MILL.LIB".
             FinalPath = Strings.Left(Path, 2)

@@ -198,21 +198,21 @@ Partial Friend Class frmPostConfig
             LatheOper(231) = ":OPERID=LATHE_SPINDLE_OP" & vbNewLine
             OperType = "LatheSpindleOp"
             Call InsertOper()
-            ' The same four setup checkboxes gate this section, mapped in order onto InsOper(1) to
-            ' InsOper(4) of the LatheSpindleOp list.
-            If chkSetupQuestionsAbsInc.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
+            ' The four spindle operation checkboxes gate this section, mapped in order onto
+            ' InsOper(1) to InsOper(4) of the LatheSpindleOp list.
+            If chkSpindleOpWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
                 LatheOper(232) = InsOper(1) & vbNewLine
             End If
 
-            If chkSetupQuestionsWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
+            If chkSpindleOpSubWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
                 LatheOper(233) = InsOper(2) & vbNewLine
             End If
 
-            If chkSetupQuestionsSubWorkCoord.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
+            If chkSpindleOpCoolant.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
                 LatheOper(234) = InsOper(3) & vbNewLine
             End If
 
-            If chkSetupQuestionsCoolant.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
+            If chkSpindleOpSpindleCode.CheckState <> System.Windows.Forms.CheckState.Unchecked Then
                 LatheOper(235) = InsOper(4) & vbNewLine
             End If
 

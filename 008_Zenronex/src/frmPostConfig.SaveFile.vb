@@ -865,8 +865,10 @@ ErrHandler:
 		Exit Sub
 FileErr: 
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		' Shows the file error and resumes at the statement after the one that failed, so the save
-		' carries on.
-		Resume Next
+		' Shows the file error, closes the open file and ends the save, so no file is rewritten
+		' with empty or partial content.
+		FileClose(1)
+		Me.Cursor = Cursors.Default
+		Exit Sub
 	End Sub
 End Class

@@ -511,7 +511,6 @@ NextSection8:
         IgnoreStuff = 0
         Dummy = ""
         FileOpen(1, PostName, OpenMode.Input)
-        chkDebug.CheckState = System.Windows.Forms.CheckState.Unchecked
         Do While Not EOF(1)
             Section = LineInput(1)
             ' Here IgnoreStuff becomes 1 whenever the header is found and its block is read, so it

@@ -700,8 +700,10 @@ SaveKin:
 CancelHandler: Exit Sub
 MErrHandler:
 		MsgBox(Msg1, MsgBoxStyle.Exclamation, Msg11)
-		' After a file error the message is shown and the next statement runs, so later steps
-		' still execute.
-		Resume Next
+		' After a file error the message is shown, the open file is closed and the save ends, so
+		' no file is rewritten with empty or partial content.
+		FileClose(1)
+		Me.Cursor = Cursors.Default
+		Exit Sub
 	End Sub
 End Class

@@ -954,11 +954,11 @@ Partial Public Class frmPostConfig
 		StoreMillText()
 	End Sub
 	Private Sub cmdRotaryBMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotaryBMill.Click
-		Insertedtxt = " B<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_X>"
+		Insertedtxt = " B<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_Y>"
 		StoreMillText()
 	End Sub
 	Private Sub cmdRotaryCMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotaryCMill.Click
-		Insertedtxt = " C<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_X>"
+		Insertedtxt = " C<" & Chr(34) & "#3.3N" & Chr(34) & ":ROTATE_ANGLE_Z>"
 		StoreMillText()
 	End Sub
 	Private Sub cmdOperationNameMill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOperationNameMill.Click
