@@ -155,15 +155,16 @@ Public Class BelsatroTests
         f.MillSectionList.SelectedIndex = 0
         Assert.Contains("<M:06>", f.txtMillSections.Text)
         f.cmdClearMillText.PerformClick()
-        For Each b In {f.cmdTemplateCommandMill, f.cmdSeqNumberMill, f.cmdG00Mill, f.cmdM06Mill, f.cmdEOLMill}
+        For Each b In {f.cmdTemplateCommandMill, f.cmdSeqNumberMill, f.cmdG00Mill, f.cmdM06Mill, f.cmdRotaryBMill, f.cmdRotaryCMill, f.cmdEOLMill}
             b.PerformClick()
         Next
-        Assert.Equal(":T:<N><G:00><M:06><EOL>" & vbCrLf, f.txtMillSections.Text)
+        Const code = ":T:<N><G:00><M:06> B<""#3.3N"":ROTATE_ANGLE_Y> C<""#3.3N"":ROTATE_ANGLE_Z><EOL>"
+        Assert.Equal(code & vbCrLf, f.txtMillSections.Text)
         f.cmdSaveMillSections.PerformClick()
         Using New DialogWatcher("Yes")
             f.mnuSave.PerformClick()
         End Using
-        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & ":T:<N><G:00><M:06><EOL>" & vbCrLf & "*", File.ReadAllText(source))
+        Assert.Contains(":SECTION=INIT_TOOL_CHANGE_MILL" & vbCrLf & code & vbCrLf & "*", File.ReadAllText(source))
     End Sub
 
     ''' <summary>Select ticks a tab's operation boxes and Unselect clears them; Save writes the

@@ -125,10 +125,13 @@ Public Class VelvitraTests
         ToolSection(f)
         f.cmdCode(1).PerformClick()
         f.cmdCode(9).PerformClick()
+        f.cmdCode(111).PerformClick()
+        f.cmdCode(112).PerformClick()
         f.cmdCode(3).PerformClick()
-        Assert.StartsWith(":T:<G:00><EOL>", f.txtWindow.Text)
+        Const code = ":T:<G:00> B<""#3.3N"":ROTATE_ANGLE_Y> C<""#3.3N"":ROTATE_ANGLE_Z><EOL>"
+        Assert.StartsWith(code, f.txtWindow.Text)
         f.mnuSave_Click(Nothing, EventArgs.Empty)
-        Assert.Contains(":T:<G:00><EOL>", Lines("post.src"))
+        Assert.Contains(code, Lines("post.src"))
         Shut(f)
     End Sub
 
