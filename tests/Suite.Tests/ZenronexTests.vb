@@ -125,6 +125,25 @@ Public Class ZenronexTests
         Shut(g)
     End Sub
 
+    ''' <summary>Dual spindle: the sub-spindle operation section written on Save holds the lines of
+    ''' its own ticked boxes, not those of the setup questions.</summary>
+    <Fact>
+    Public Sub SpindleOperationSectionFollowsItsOwnBoxes()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        f.chkTurnOperSetup.Checked = True
+        f.chkDualSpindle.Checked = True
+        f.SSTab1.SelectedIndex = 8
+        f.chkSetupQuestionsAbsInc.Checked = True
+        f.chkSpindleOpSpindleCode.Checked = True
+        f.mnuSave_Click(Nothing, EventArgs.Empty)
+        Dim text = File.ReadAllText(Path.Combine(dir, "post.src"))
+        Dim start = text.IndexOf(":OPERID=LATHE_SPINDLE_OP")
+        Dim op = text.Substring(start, text.IndexOf(":OPEREND", start) - start)
+        Assert.Equal(":OPERID=LATHE_SPINDLE_OP" & vbCrLf & ":OPERLIST=spindle code" & vbCrLf, op)
+        Shut(f)
+    End Sub
+
     ''' <summary>Two turrets: Save writes LATHE4AX with the multi-turret library first, the file per
     ''' turret switch, and reopening reads the post library from the line after it.</summary>
     <Fact>
@@ -308,6 +327,23 @@ Public Class ZenronexTests
             f.mnuSaveAs_Click(Nothing, EventArgs.Empty)
             Assert.Single(w.Messages)
         End Using
+        Shut(f)
+    End Sub
+
+    ''' <summary>Save in place after the source's library was deleted writes the source, then shows
+    ''' its one error message and ends the save without making a new library.</summary>
+    <Fact>
+    Public Sub SaveWithoutTheLibraryShowsOneMessage()
+        CopyTemplate("post")
+        Dim f = Open("post")
+        File.Delete(Path.Combine(dir, "post.LIB"))
+        f.chkProfile(4).Checked = True
+        Using w As New DialogWatcher("OK")
+            f.mnuSave_Click(Nothing, EventArgs.Empty)
+            Assert.Single(w.Messages)
+        End Using
+        Assert.Contains(":OPERID=LATHE_PROFILING" & vbCrLf & ":OPERLIST=coolant" & vbCrLf, File.ReadAllText(Path.Combine(dir, "post.src")))
+        Assert.False(File.Exists(Path.Combine(dir, "post.LIB")))
         Shut(f)
     End Sub
 
