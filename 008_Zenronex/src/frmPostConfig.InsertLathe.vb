@@ -394,8 +394,8 @@ Partial Friend Class frmPostConfig
             Section = LineInput(1)
             ' The spindle and setup passes match fixed ":OPERLIST=" lines. The work coord, sub
             ' work coord and coolant lines appear in both, but each pass reads only its own
-            ' ":OPERSUB=" section, so one line ticks only that section's box.
-            If Section = ":OPERSUB=LATHE_SPINDLE_OP" Then
+            ' ":OPERID=" section, so one line ticks only that section's box.
+            If Section = ":OPERID=LATHE_SPINDLE_OP" Then
                 chkSpindleOpWorkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSpindleOpSubWorkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSpindleOpCoolant.CheckState = System.Windows.Forms.CheckState.Unchecked
@@ -431,7 +431,7 @@ Partial Friend Class frmPostConfig
         chkSetupQuestionsCoolant.CheckState = System.Windows.Forms.CheckState.Unchecked
         Do Until EOF(1)
             Section = LineInput(1)
-            If Section = ":OPERSUB=LATHE_OPER_SETUP" Then
+            If Section = ":OPERID=LATHE_OPER_SETUP" Then
                 chkSetupQuestionsAbsInc.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSetupQuestionsWorkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked
                 chkSetupQuestionsSubWorkCoord.CheckState = System.Windows.Forms.CheckState.Unchecked

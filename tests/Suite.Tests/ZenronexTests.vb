@@ -126,7 +126,7 @@ Public Class ZenronexTests
     End Sub
 
     ''' <summary>Dual spindle: the sub-spindle operation section written on Save holds the lines of
-    ''' its own ticked boxes, not those of the setup questions.</summary>
+    ''' its own ticked boxes, not those of the setup questions, and reopening ticks them again.</summary>
     <Fact>
     Public Sub SpindleOperationSectionFollowsItsOwnBoxes()
         CopyTemplate("post")
@@ -142,6 +142,11 @@ Public Class ZenronexTests
         Dim op = text.Substring(start, text.IndexOf(":OPEREND", start) - start)
         Assert.Equal(":OPERID=LATHE_SPINDLE_OP" & vbCrLf & ":OPERLIST=spindle code" & vbCrLf, op)
         Shut(f)
+        Dim g = Open("post")
+        Assert.True(g.chkSpindleOpSpindleCode.Checked)
+        Assert.False(g.chkSpindleOpWorkCoord.Checked)
+        Assert.True(g.chkSetupQuestionsAbsInc.Checked)
+        Shut(g)
     End Sub
 
     ''' <summary>Two turrets: Save writes LATHE4AX with the multi-turret library first, the file per
