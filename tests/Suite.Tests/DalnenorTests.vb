@@ -110,11 +110,43 @@ Public Class DalnenorTests
         f.lstSectionList.SelectedIndex = 0
         f.cmdCodeClear.PerformClick()
         f.cmdCode(9).PerformClick()
-        Assert.Equal("<G:00>", f.txtWindow.Text)
+        f.cmdCode(111).PerformClick()
+        f.cmdCode(112).PerformClick()
+        Const code = "<G:00> B<""#3.3N"":ROTATE_ANGLE_Y> C<""#3.3N"":ROTATE_ANGLE_Z>"
+        Assert.Equal(code, f.txtWindow.Text)
         Using w As New DialogWatcher("OK")
             f.SaveFile()
         End Using
-        Assert.Contains("<G:00>", File.ReadAllText(Path.Combine(dir, "post.src")))
+        Assert.Contains(code, File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
+    ''' <summary>A source holding the DEBUG section opens with Output Debug ticked and keeps the section on save.</summary>
+    <Fact>
+    Public Sub DebugSectionTicksOutputDebugAndIsSavedAgain()
+        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
+            "*" & vbCrLf & ":SECTION=DEBUG" & vbCrLf & ":T:<DEBUG><EOL>" & vbCrLf)
+        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
+        Dim f = Start("post.src")
+        Assert.True(f.chkDebug.Checked)
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+        End Using
+        Assert.Contains(":SECTION=DEBUG" & vbCrLf & ":T:<DEBUG><EOL>" & vbCrLf, File.ReadAllText(Path.Combine(dir, "post.src")))
+        Shut(f)
+    End Sub
+
+    ''' <summary>Saving in place when the library beside the source is gone gives one message and makes no new library.</summary>
+    <Fact>
+    Public Sub SaveWithTheLibraryGoneStopsAtOneMessage()
+        Dim f = Open("*FADALM")
+        File.Delete(Path.Combine(dir, "post.LIB"))
+        Using w As New DialogWatcher("OK")
+            f.SaveFile()
+            Assert.Single(w.Messages)
+        End Using
+        Assert.False(File.Exists(Path.Combine(dir, "post.LIB")))
+        Assert.StartsWith("*FADALM", File.ReadAllText(Path.Combine(dir, "post.src")))
         Shut(f)
     End Sub
 
