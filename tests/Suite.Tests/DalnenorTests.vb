@@ -16,9 +16,10 @@ Public Class DalnenorTests
         "-90.000000 * 1" & vbCrLf & "90.000000 * 1" & vbCrLf & "-45.000000 * 2" & vbCrLf & "45.000000 * 2" & vbCrLf &
         "HeadHead * Default Machine Simulation" & vbCrLf
 
-    ''' <summary>Writes post.src (and a .kin when given) and opens it as the launcher does.</summary>
-    Private Function Open(first As String, Optional kinText As String = Nothing) As Dalnenor.frmPostConfig
-        File.WriteAllText(Path.Combine(dir, "post.src"), first & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf)
+    ''' <summary>Writes post.src (with extra lines after its library line, and a .kin when given) and
+    ''' opens it as the launcher does.</summary>
+    Private Function Open(first As String, Optional kinText As String = Nothing, Optional extra As String = "") As Dalnenor.frmPostConfig
+        File.WriteAllText(Path.Combine(dir, "post.src"), first & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf & extra)
         File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
         If kinText IsNot Nothing Then File.WriteAllText(Path.Combine(dir, "post.kin"), kinText)
         Return Start("post.src")
@@ -124,10 +125,7 @@ Public Class DalnenorTests
     ''' <summary>A source holding the DEBUG section opens with Output Debug ticked and keeps the section on save.</summary>
     <Fact>
     Public Sub DebugSectionTicksOutputDebugAndIsSavedAgain()
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=DEBUG" & vbCrLf & ":T:<DEBUG><EOL>" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
+        Dim f = Open("*FADALM", extra:="*" & vbCrLf & ":SECTION=DEBUG" & vbCrLf & ":T:<DEBUG><EOL>" & vbCrLf)
         Assert.True(f.chkDebug.Checked)
         Using w As New DialogWatcher("OK")
             f.SaveFile()
@@ -263,11 +261,9 @@ Public Class DalnenorTests
     ''' <summary>With long code gun drilling ticked, the gun drilling block is saved with its own extra lines, not fine boring's.</summary>
     <Fact>
     Public Sub GunDrillingBlockIsSavedWithItsOwnExtraLines()
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf & ":ALLOW_GUN_DRILLING=TRUE" & vbCrLf &
-            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=FINE_BORING" & vbCrLf & ":OPERLIST=orient angle" & vbCrLf & ":OPEREND" & vbCrLf &
-            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=GUN_DRILLING" & vbCrLf & ":OPERLIST=abs inc" & vbCrLf & ":OPERLIST=peck depth" & vbCrLf & ":OPEREND" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
+        Dim f = Open("*FADALM", extra:=":ALLOW_GUN_DRILLING=TRUE" & vbCrLf &
+                     "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=FINE_BORING" & vbCrLf & ":OPERLIST=orient angle" & vbCrLf & ":OPEREND" & vbCrLf &
+                     "*-----------------------------------" & vbCrLf & ":OPERID=MILL_DRILLING" & vbCrLf & ":OPERSUB=GUN_DRILLING" & vbCrLf & ":OPERLIST=abs inc" & vbCrLf & ":OPERLIST=peck depth" & vbCrLf & ":OPEREND" & vbCrLf)
         f.chkGunLongCode.Checked = True
         Using w As New DialogWatcher("OK")
             f.SaveFile()
@@ -298,10 +294,7 @@ Public Class DalnenorTests
     ''' <summary>The rows after the six fixed ones of the second section group are the post's own extra sections.</summary>
     <Fact>
     Public Sub ExtraSectionRowShowsItsTextAndKeepsACodeButton()
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=MY_EXTRA" & vbCrLf & "G04 P1" & vbCrLf & "*" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
+        Dim f = Open("*FADALM", extra:="*" & vbCrLf & ":SECTION=MY_EXTRA" & vbCrLf & "G04 P1" & vbCrLf & "*" & vbCrLf)
         f.SSTab1.SelectedIndex = f.SSTab1.TabCount - 1
         f.optSection(2).Checked = True
         Assert.Equal("MY_EXTRA", f.lstSectionList.Items(6))
@@ -322,10 +315,7 @@ Public Class DalnenorTests
     <InlineData("HIGH_SPEED_PECKING_CYCLE", "G83 Q1")>
     <InlineData("FASTLINE", "G01 X1")>
     Public Sub SectionEndingTheFileIsReadAndSavedOnce(name As String, code As String)
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*" & vbCrLf & ":SECTION=" & name & vbCrLf & code & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
+        Dim f = Open("*FADALM", extra:="*" & vbCrLf & ":SECTION=" & name & vbCrLf & code & vbCrLf)
         Using w As New DialogWatcher("OK")
             f.SaveFile()
         End Using
@@ -417,10 +407,7 @@ Public Class DalnenorTests
     <Fact>
     Public Sub ProbingPostOpenedAgainSavesItsQuestionsOnce()
         Dim univ = BesideProgram("univ.ini")
-        File.WriteAllText(Path.Combine(dir, "post.src"), "*FADALM" & vbCrLf & ":SYSTEM=MILL" & vbCrLf & ":LIBRARY=.\post.LIB" & vbCrLf &
-            "*-----------------------------------" & vbCrLf & ":OPERID=MILL_PROBING" & vbCrLf & ":OPERLIST=probe feed" & vbCrLf & ":OPEREND" & vbCrLf)
-        File.WriteAllText(Path.Combine(dir, "post.LIB"), "* post.LIB" & vbCrLf)
-        Dim f = Start("post.src")
+        Dim f = Open("*FADALM", extra:="*-----------------------------------" & vbCrLf & ":OPERID=MILL_PROBING" & vbCrLf & ":OPERLIST=probe feed" & vbCrLf & ":OPEREND" & vbCrLf)
         Using w As New DialogWatcher("OK")
             w.OnForm = Sub(d) Accept(d, Path.Combine(dir, "post.src"))
             f.OpenFile()
