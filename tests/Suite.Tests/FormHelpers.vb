@@ -37,6 +37,8 @@ Module FormHelpers
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = app}
         psi.EnvironmentVariables("BOXRUNNER_PROGRAM") = program
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        ' A home of its own: Mono's file dialog opens in the last folder that home's mwf_config names, which an earlier run may have removed.
+        psi.EnvironmentVariables("HOME") = app
         If click IsNot Nothing Then psi.EnvironmentVariables("BOXRUNNER_CLICK") = click
         If file IsNot Nothing Then psi.EnvironmentVariables("BOXRUNNER_FILE") = file
         Using p = Process.Start(psi)
